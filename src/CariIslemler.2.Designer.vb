@@ -1,0 +1,54 @@
+Partial Class CariIslemler
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btngeri As System.Windows.Forms.PictureBox
+    Friend WithEvents btniptal As System.Windows.Forms.PictureBox
+    Friend WithEvents btnkaydet As System.Windows.Forms.PictureBox
+    Friend WithEvents btnyeni As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents btnduzelt As System.Windows.Forms.PictureBox
+    Friend WithEvents btnsil As System.Windows.Forms.PictureBox
+    Friend WithEvents tabcariislemler As System.Windows.Forms.TabControl
+    Friend WithEvents tabliste As System.Windows.Forms.TabPage
+    Friend WithEvents tabdetay As System.Windows.Forms.TabPage
+    Friend WithEvents PocketDataSet As DalviNia.PocketDataSet
+    Friend WithEvents TBLCARIISLEMLERBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TBLCARIISLEMLERTableAdapter As DalviNia.PocketDataSetTableAdapters.TBLCARIISLEMLERTableAdapter
+    Friend WithEvents TBLCARIISLEMLERDataGrid As System.Windows.Forms.DataGrid
+    Friend WithEvents TBLCARIISLEMLERTableStyleDataGridTableStyle As System.Windows.Forms.DataGridTableStyle
+    Friend WithEvents pnltop As System.Windows.Forms.Panel
+    Friend WithEvents cmbtipibul As System.Windows.Forms.ComboBox
+    Friend WithEvents txtadibul As System.Windows.Forms.TextBox
+    Friend WithEvents txtkodbul As System.Windows.Forms.TextBox
+    Friend WithEvents AciklamaTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CariAdiTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CariKoduTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TutarTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents KasaAdiComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents KasaKoduComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents IslemTuruComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents TarihDateTimePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents BelgeNoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TBLKASABindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TBLKASATableAdapter As DalviNia.PocketDataSetTableAdapters.TBLKASATableAdapter
+    Friend WithEvents pnlkasa As System.Windows.Forms.Panel
+    Friend WithEvents KasaTipiCombobox As System.Windows.Forms.ComboBox
+    Friend WithEvents pnlbilgi As System.Windows.Forms.Panel
+    Friend WithEvents LinkHareketler As System.Windows.Forms.LinkLabel
+    Friend WithEvents txtbakiye As System.Windows.Forms.Label
+    Friend WithEvents txtalacak As System.Windows.Forms.Label
+    Friend WithEvents txtborc As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents btncogalt As System.Windows.Forms.PictureBox
+    Friend WithEvents btnara As System.Windows.Forms.PictureBox
+    Friend WithEvents klavye As Microsoft.WindowsCE.Forms.InputPanel
+    Friend WithEvents txtrisklimiti As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents btnyazdir As System.Windows.Forms.PictureBox
+    Friend WithEvents btnsonbakiye As System.Windows.Forms.Button
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents pnlyaz As System.Windows.Forms.Panel
+    Friend WithEvents btnyaziptal As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,54 @@
+Partial Class CariKartlar
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents tabcarikartlar As System.Windows.Forms.TabControl
+    Friend WithEvents tabliste As System.Windows.Forms.TabPage
+    Friend WithEvents tabdetay As System.Windows.Forms.TabPage
+    Friend WithEvents PocketDataSet As DalviNia.PocketDataSet
+    Friend WithEvents TBLCARIKARTLARBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TBLCARIKARTLARTableAdapter As DalviNia.PocketDataSetTableAdapters.TBLCARIKARTLARTableAdapter
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents pnltop As System.Windows.Forms.Panel
+    Friend WithEvents btngeri As System.Windows.Forms.PictureBox
+    Friend WithEvents btniptal As System.Windows.Forms.PictureBox
+    Friend WithEvents btnkaydet As System.Windows.Forms.PictureBox
+    Friend WithEvents btnyeni As System.Windows.Forms.PictureBox
+    Friend WithEvents TBLCARIKARTLARDataGrid As System.Windows.Forms.DataGrid
+    Friend WithEvents DataGridTableStyle1 As System.Windows.Forms.DataGridTableStyle
+    Friend WithEvents DataGridTextBoxColumn1 As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents DataGridTextBoxColumn2 As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents DataGridTextBoxColumn3 As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents txtadibul As System.Windows.Forms.TextBox
+    Friend WithEvents txtkodbul As System.Windows.Forms.TextBox
+    Friend WithEvents tabbilgiler As System.Windows.Forms.TabControl
+    Friend WithEvents tabbilgi1 As System.Windows.Forms.TabPage
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents BakiyeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents AlacakTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents BorcTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CepTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Tel2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Tel1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents YetkiliTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CariAdiTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CariKoduTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents tabbilgi2 As System.Windows.Forms.TabPage
+    Friend WithEvents tabbilgi3 As System.Windows.Forms.TabPage
+    Friend WithEvents VergiDairesiTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents VergiNoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents VadeGunTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents RiskLimitiTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents IlceTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents IlTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Adres2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Adres1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Iskonto3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Iskonto2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Iskonto1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Aciklama3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Aciklama2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Aciklama1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CariTipiComboBox As System.Windows.Forms.ComboBox
+End Class

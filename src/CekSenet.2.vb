@@ -1,0 +1,32 @@
+Imports System.Data.SqlClient
+Partial Public Class CekSenet
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Hiding instead of closing keeps this form, its loaded tables and its bindings alive, so the
+    ''' menu can show it again in the same state.
+    ''' </summary>
+    Private Sub btngeri_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btngeri.Click
+        AnaMenu.Show()
+        Me.Hide()
+    End Sub
+
+    ''' <summary>
+    ''' Load fires only the first time this instance is shown. Because the back button only hides
+    ''' the form, reshowing it does not refill the tables, and database changes made elsewhere in
+    ''' the meantime stay out of view.
+    ''' </summary>
+    Private Sub CekSenet_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        ' Each fill runs only when IsRunTime is true, so no database access happens otherwise. The
+        ' slip table is filled before the cheque and note table.
+        If PocketDataSetUtil.DesignerUtil.IsRunTime Then
+            Me.TBLBORDROTableAdapter.Fill(Me.PocketDataSet.TBLBORDRO)
+        End If
+        If PocketDataSetUtil.DesignerUtil.IsRunTime Then
+            Me.TBLCEKSENETTableAdapter.Fill(Me.PocketDataSet.TBLCEKSENET)
+        End If
+
+    End Sub
+
+End Class

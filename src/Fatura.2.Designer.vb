@@ -1,0 +1,57 @@
+Partial Class Fatura
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btnsil As System.Windows.Forms.PictureBox
+    Friend WithEvents btnduzelt As System.Windows.Forms.PictureBox
+    Friend WithEvents btngeri As System.Windows.Forms.PictureBox
+    Friend WithEvents btniptal As System.Windows.Forms.PictureBox
+    Friend WithEvents btnkaydet As System.Windows.Forms.PictureBox
+    Friend WithEvents btnyeni As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents tabfaturalar As System.Windows.Forms.TabControl
+    Friend WithEvents tabliste As System.Windows.Forms.TabPage
+    Friend WithEvents tabdetay As System.Windows.Forms.TabPage
+    Friend WithEvents tabtoplamlar As System.Windows.Forms.TabPage
+    Friend WithEvents PocketDataSet As DalviNia.PocketDataSet
+    Friend WithEvents TBLSTOKHARDETBAGBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TBLSTOKHARDETBAGTableAdapter As DalviNia.PocketDataSetTableAdapters.TBLSTOKHARDETBAGTableAdapter
+    Friend WithEvents TBLSTOKHARDETBAGDataGrid As System.Windows.Forms.DataGrid
+    Friend WithEvents TBLSTOKHARDETBAGTableStyleDataGridTableStyle As System.Windows.Forms.DataGridTableStyle
+    Friend WithEvents pnlustbilgi As System.Windows.Forms.Panel
+    Friend WithEvents TBLSTOKHARBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TBLSTOKHARTableAdapter As DalviNia.PocketDataSetTableAdapters.TBLSTOKHARTableAdapter
+    Friend WithEvents TBLSTOKHARDataGrid As System.Windows.Forms.DataGrid
+    Friend WithEvents TBLSTOKHARTableStyleDataGridTableStyle As System.Windows.Forms.DataGridTableStyle
+    Friend WithEvents btnasagi As System.Windows.Forms.PictureBox
+    Friend WithEvents btnyukari As System.Windows.Forms.PictureBox
+    Friend WithEvents cmbak As System.Windows.Forms.ComboBox
+    Friend WithEvents txtfisno As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents cmbturu As System.Windows.Forms.ComboBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents cmbkdv As System.Windows.Forms.ComboBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents TarihDateTime As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents txtcariadi As System.Windows.Forms.TextBox
+    Friend WithEvents txtcarikodu As System.Windows.Forms.TextBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents usttuspanel As System.Windows.Forms.Panel
+    Friend WithEvents btnsatirsil As System.Windows.Forms.PictureBox
+    Friend WithEvents btnsatirekle As System.Windows.Forms.PictureBox
+    Friend WithEvents usttusresim As System.Windows.Forms.PictureBox
+    Friend WithEvents pnltop As System.Windows.Forms.Panel
+    Friend WithEvents cmbtipibul As System.Windows.Forms.ComboBox
+    Friend WithEvents txtadibul As System.Windows.Forms.TextBox
+    Friend WithEvents txtkodbul As System.Windows.Forms.TextBox
+    Friend WithEvents pnlbilgi As System.Windows.Forms.Panel
+    Friend WithEvents txtrisklimiti As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents LinkHareketler As System.Windows.Forms.LinkLabel
+    Friend WithEvents txtbakiye As System.Windows.Forms.Label
+    Friend WithEvents txtalacak As System.Windows.Forms.Label
+    Friend WithEvents txtborc As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,67 @@
+Public Class KasaIslemleri
+
+    Private Sub KasaIslemleri_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If PocketDataSetUtil.DesignerUtil.IsRunTime Then
+            Me.TBLKASATableAdapter.Fill(Me.PocketDataSet.TBLKASA)
+            Dim r As DataRowView = Sabitler.TBLSABITLERBindingSource.Current
+            ' Lists only the cash and card box codes from the current settings row.
+            TBLKASABindingSource.Filter = "KasaKodu in ('" & r("VKasaKodu") & "','" & r("VVisaKodu") & "')"
+        End If
+        If PocketDataSetUtil.DesignerUtil.IsRunTime Then Me.TBLKASAHAREKETLERITableAdapter.Fill(Me.PocketDataSet.TBLKASAHAREKETLERI)
+        If TBLKASABindingSource.Count > 0 Then
+            Dim r As DataRowView = TBLKASABindingSource.Current
+            TBLKASAHAREKETLERIBindingSource.Filter = "KasaKodu='" & r("KasaKodu") & "'"
+        End If
+    End Sub
+
+    Private Sub TBLKASABindingSource_PositionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBLKASABindingSource.PositionChanged
+        ' Current is Nothing when the filtered list is empty.
+        If TBLKASABindingSource.Count > 0 Then
+            Dim r As DataRowView = TBLKASABindingSource.Current
+            TBLKASAHAREKETLERIBindingSource.Filter = String.Format("KasaKodu='{0}'", r("KasaKodu"))
+        End If
+    End Sub
+    Private Sub btngeri_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btngeri.Click
+        AnaMenu.Show()
+        Me.Hide()
+    End Sub
+
+    Private Sub btnsil_Click(sender As Object, e As EventArgs) Handles btnsil.Click
+        'yetki kontrol
+        Dim rw As DataRowView = Sabitler.TBLYETKILERBindingSource.Current
+        ' Only "H" denies. Any other value allows the delete.
+        If rw("TahsilatSil") = "H" Then
+            MsgBox("Cari İşlem Silme Yetkiniz Bulunmamaktadır!")
+        Else
+            ' Show then Hide makes CekSenet run its Load without staying on screen.
+            CekSenet.Show()
+            CekSenet.Hide()
+
+
+            Dim r As DataRowView = TBLKASAHAREKETLERIBindingSource.Current
+            If r("IslemTipi") = "Senet Tahsil" Then
+                Dim result As MsgBoxResult = MsgBox("Senet Tahsilatı Silinecek Emin Misiniz?", MsgBoxStyle.YesNo)
+                If result = MsgBoxResult.Yes Then
+                    Cursor.Current = Cursors.WaitCursor
+                    CekSenet.Show()
+                    CekSenet.Hide()
+                    Dim zno As Integer = r("PocketIslemNo")
+                    ' Reverses the collection on the note by this entry's Borc amount and
+                    ' PortfoyNo, before the cash row itself is removed.
+                    CekSenet.TBLCEKSENETTableAdapter.SenetTahsilatiSil(r("Borc"), r("PortfoyNo"))
+                    CekSenet.TBLCEKSENETTableAdapter.Fill(CekSenet.PocketDataSet.TBLCEKSENET)
+                    TBLKASAHAREKETLERIBindingSource.RemoveCurrent()
+                    ' Update must run before AcceptChanges, because AcceptChanges discards the
+                    ' pending delete so it would never reach the database.
+                    TBLKASAHAREKETLERITableAdapter.Update(PocketDataSet.TBLKASAHAREKETLERI)
+                    PocketDataSet.AcceptChanges()
+                    TBLKASAHAREKETLERITableAdapter.Fill(PocketDataSet.TBLKASAHAREKETLERI)
+                    Cursor.Current = Cursors.Default
+                End If
+            Else
+                MsgBox("Seçili İşlem Buradan Silinemez!")
+            End If
+        End If
+
+    End Sub
+End Class
