@@ -4,7 +4,6 @@ Option Explicit On
 Partial Public Class PocketDataSet
     Inherits Global.System.Data.DataSet
     
-    <Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class TBLSTOKHARDataTable
         Inherits Global.System.Data.TypedTableBase(Of TBLSTOKHARRow)
         

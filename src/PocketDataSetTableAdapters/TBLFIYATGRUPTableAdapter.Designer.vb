@@ -1,0 +1,15 @@
+Namespace PocketDataSetTableAdapters
+    Partial Public Class TBLFIYATGRUPTableAdapter
+        Inherits System.ComponentModel.Component
+        Public Property ClearBeforeFill As Boolean = True
+        Public Function Fill(ParamArray ByVal a() As Object) As Integer
+            Return 0
+        End Function
+        Public Function TabloBosalt(ParamArray ByVal a() As Object) As Integer
+            Return 0
+        End Function
+        Public Function YeniFiyatGrup(ParamArray ByVal a() As Object) As Integer
+            Return 0
+        End Function
+    End Class
+End Namespace

@@ -1,0 +1,9 @@
+Namespace PocketDataSetTableAdapters
+    Partial Public Class TBLYAZICIUSTTASARIMTableAdapter
+        Inherits System.ComponentModel.Component
+        Public Property ClearBeforeFill As Boolean = True
+        Public Function Fill(ParamArray ByVal a() As Object) As Integer
+            Return 0
+        End Function
+    End Class
+End Namespace
