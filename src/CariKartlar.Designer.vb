@@ -315,7 +315,6 @@ Partial Class CariKartlar
         '
         Me.TBLCARIKARTLARBindingSource.DataMember = "TBLCARIKARTLAR"
         Me.TBLCARIKARTLARBindingSource.DataSource = Me.PocketDataSet
-        Me.TBLCARIKARTLARBindingSource.Sort = "RutSira ASC, CariAdi ASC"
         '
         'TBLCARIKARTLARDataGrid
         '
@@ -906,6 +905,7 @@ Partial Class CariKartlar
         Me.tabliste.ResumeLayout(False)
         CType(Me.TBLCARIKARTLARBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PocketDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TBLCARIKARTLARBindingSource.Sort = "RutSira ASC, CariAdi ASC"
         Me.pnltop.ResumeLayout(False)
         Me.tabdetay.ResumeLayout(False)
         Me.tabbilgiler.ResumeLayout(False)

@@ -166,7 +166,6 @@ Partial Class ListeSatis
         '
         Me.TBLSTOKKARTLARIBindingSource.DataMember = "TBLSTOKKARTLARI"
         Me.TBLSTOKKARTLARIBindingSource.DataSource = Me.PocketDataSet
-        Me.TBLSTOKKARTLARIBindingSource.Sort = "StokAdi"
         '
         'PocketDataSet
         '
@@ -514,6 +513,7 @@ Partial Class ListeSatis
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.TBLSTOKKARTLARIBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PocketDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TBLSTOKKARTLARIBindingSource.Sort = "StokAdi"
         CType(Me.TBLGRUPBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Panel1.ResumeLayout(False)
         Me.Panel2.ResumeLayout(False)

@@ -811,7 +811,6 @@ Partial Class StokKartlari
         '
         Me.TBLSTOKKARTLARIBindingSource.DataMember = "TBLSTOKKARTLARI"
         Me.TBLSTOKKARTLARIBindingSource.DataSource = Me.PocketDataSet
-        Me.TBLSTOKKARTLARIBindingSource.Sort = "StokAdi ASC"
         '
         'TBLSTOKKARTLARIDataGrid
         '
@@ -1743,7 +1742,6 @@ Partial Class StokKartlari
         '
         Me.TBLGRUPBindingSource.DataMember = "TBLGRUP"
         Me.TBLGRUPBindingSource.DataSource = Me.PocketDataSet
-        Me.TBLGRUPBindingSource.Sort = "GrupAdi ASC"
         '
         'cmbstokdurum
         '
@@ -1789,7 +1787,6 @@ Partial Class StokKartlari
         '
         Me.TBLGRUPBindingSource1.DataMember = "TBLGRUP"
         Me.TBLGRUPBindingSource1.DataSource = Me.PocketDataSet
-        Me.TBLGRUPBindingSource1.Sort = "GrupAdi ASC"
         '
         'cmburetici
         '
@@ -1846,6 +1843,7 @@ Partial Class StokKartlari
         Me.tabliste.ResumeLayout(False)
         CType(Me.TBLSTOKKARTLARIBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PocketDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TBLSTOKKARTLARIBindingSource.Sort = "StokAdi ASC"
         Me.Panel1.ResumeLayout(False)
         Me.tabdetay.ResumeLayout(False)
         Me.tabdetaylibilgi.ResumeLayout(False)
@@ -1858,6 +1856,8 @@ Partial Class StokKartlari
         CType(Me.TBLSTOKHARBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TBLGRUPBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TBLGRUPBindingSource1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TBLGRUPBindingSource.Sort = "GrupAdi ASC"
+        Me.TBLGRUPBindingSource1.Sort = "GrupAdi ASC"
         CType(Me.TBLKAMPANYABindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Panel2.ResumeLayout(False)
         Me.ResumeLayout(False)
