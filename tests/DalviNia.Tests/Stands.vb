@@ -2,8 +2,9 @@ Imports System.IO
 Imports System.Net
 Imports System.Net.Sockets
 
-' The serial printer stand-in (stubs/Serial/serial-printer PORT FILE) for a test class (IClassFixture):
-' a pseudo-terminal at Port, the value for TBLSABITLER.YaziciPortu; Text is what the program printed.
+' The serial printer stand-in (stubs/Serial/serial-printer LINK FILE) for a test class (IClassFixture): a
+' pseudo-terminal at /COMnn, a free name; the program runs from /, so Port ("COMnn", as short as
+' TBLSABITLER.YaziciPortu must be) names it. Text is what the program printed.
 Public Class SerialPrinter
     Implements IDisposable
     Public ReadOnly Port As String
@@ -11,11 +12,14 @@ Public Class SerialPrinter
     Private ReadOnly Stand As Process
 
     Public Sub New()
-        Dim dir As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "dalvinia-printer-" & Guid.NewGuid().ToString("N"))).FullName
-        Port = Path.Combine(dir, "tty")
-        Output = Path.Combine(dir, "printed.txt")
-        Stand = Db.Launch(Path.Combine(Db.Repo, "stubs", "Serial", "serial-printer"), """" & Port & """ """ & Output & """")
-        Db.WaitFor(Function() File.Exists(Port), "The serial printer stand-in's port " & Port)
+        Dim n As Integer = New Random().Next(10, 100)
+        Do While File.Exists("/COM" & n)
+            n = If(n = 99, 10, n + 1)
+        Loop
+        Port = "COM" & n
+        Output = Path.Combine(Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "dalvinia-printer-" & Guid.NewGuid().ToString("N"))).FullName, "printed.txt")
+        Stand = Db.Launch(Path.Combine(Db.Repo, "stubs", "Serial", "serial-printer"), "/" & Port & " """ & Output & """")
+        Db.WaitFor(Function() File.Exists("/" & Port), "The serial printer stand-in's port /" & Port)
     End Sub
 
     Public ReadOnly Property Text() As String
@@ -26,6 +30,7 @@ Public Class SerialPrinter
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Db.Halt(Stand)
+        Directory.Delete(Path.GetDirectoryName(Output), True)
     End Sub
 End Class
 
@@ -75,5 +80,6 @@ Public Class CentralServer
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Db.Halt(Stand)
+        Directory.Delete(Data, True)
     End Sub
 End Class

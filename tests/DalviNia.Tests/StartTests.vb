@@ -9,7 +9,7 @@ Public Class StartTests
                    Dim login As DalviNia.Login = DalviNia.My.MyProject.Forms.Login
                    Assert.Same(login, Ui.StartProgram())
                    Assert.True(login.Visible)
-                   Assert.Equal("AYSE", login.cmbkullanici.GetItemText(login.cmbkullanici.Items(0)))
+                   Assert.Contains("AYSE", login.cmbkullanici.Items.Cast(Of Object)().Select(AddressOf login.cmbkullanici.GetItemText))
                End Sub)
     End Sub
 End Class

@@ -110,9 +110,11 @@ Public NotInheritable Class Ui
 End Class
 
 ' Base of every test class: before each test the default instances are reset, the local database is made
-' afresh from src/PocketData.sql and Ayar.txt is in /FlashDisk/Entegre.
+' afresh from src/PocketData.sql, Ayar.txt is in /FlashDisk/Entegre and the current folder is / (as for
+' the program; xunit sets it to the test assembly's).
 Public MustInherit Class ProgramTest
     Protected Sub New()
+        Environment.CurrentDirectory = "/"
         Ui.Run(AddressOf Ui.Reset)
         Db.Fresh()
     End Sub
