@@ -79,7 +79,7 @@ Public Class Login
             CariKartlar.TBLCARIKARTLARTableAdapter.Fill(CariKartlar.PocketDataSet.TBLCARIKARTLAR)
         Else
             CariKartlar.btnKayitGetir.Visible = False
-            CariKartlar.TBLCARIKARTLARTableAdapter.TumunuGetir(Me.PocketDataSet.TBLCARIKARTLAR, "%")
+            CariKartlar.TBLCARIKARTLARTableAdapter.TumunuGetir(CariKartlar.PocketDataSet.TBLCARIKARTLAR, "%")
             CariKartlar.TBLCARIKARTLARBindingSource.Filter = "RutIci='E'"
         End If
         CariKartlar.TBLCARICLUBKARTTableAdapter.Fill(CariKartlar.PocketDataSet.TBLCARICLUBKART)
@@ -133,7 +133,7 @@ Public Class Login
         Else
             SatirAktar.txtsatirkdvorani.ReadOnly = True
         End If
-        If YetkiAyarlari("Iskontolar") = "E" Then
+        If YetkiAyarlari("Iskontolar") = "A" Then
             SatirAktar.txtsatirisk1.ReadOnly = False
             SatirAktar.txtsatirisk2.ReadOnly = False
             SatirAktar.txtsatirisk3.ReadOnly = False

@@ -1976,7 +1976,7 @@ Public Class Sabitler
             Else
                 A24BAslik = A24BAslik + Space(BosUzunluk)
             End If
-            A24Veri = AltBaslikSablon.Item("A23Veri")
+            A24Veri = AltBaslikSablon.Item("A24Veri")
             TextUzunlugu = Len(A24Veri)
             Uzunluk = AltBaslikSablon.Item("A24VeriUzunluk")
             BosUzunluk = Uzunluk - TextUzunlugu
