@@ -81,6 +81,14 @@ Partial Public Class CariIslemler
     End Sub
     Private Sub txtkodbul_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtkodbul.GotFocus
         klavye.Enabled = True
+        If KlavyeAcilacakMi = "Evet" Then
+            HarfKlavye.lblyazi.Text = txtkodbul.Text
+            HarfKlavye.GelenForm = "CariIslemler"
+            HarfKlavye.GelenTextBox = "txtkodbul"
+            HarfKlavye.Show()
+        Else
+            KlavyeAcilacakMi = "Evet"
+        End If
     End Sub
     Private Sub txtkodbul_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtkodbul.LostFocus
         klavye.Enabled = False
@@ -98,6 +106,14 @@ Partial Public Class CariIslemler
     End Sub
     Private Sub txtadibul_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtadibul.GotFocus
         klavye.Enabled = True
+        If KlavyeAcilacakMi = "Evet" Then
+            HarfKlavye.lblyazi.Text = txtadibul.Text
+            HarfKlavye.GelenForm = "CariIslemler"
+            HarfKlavye.GelenTextBox = "txtadibul"
+            HarfKlavye.Show()
+        Else
+            KlavyeAcilacakMi = "Evet"
+        End If
     End Sub
     Private Sub txtadibul_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtadibul.LostFocus
         klavye.Enabled = False

@@ -418,6 +418,14 @@ Partial Public Class CariIslemler
     Private Sub AciklamaTextBox_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AciklamaTextBox.GotFocus
         ' The input panel is shown only while the description box has focus.
         klavye.Enabled = True
+        If KlavyeAcilacakMi = "Evet" And islem <> "incele" Then
+            HarfKlavye.lblyazi.Text = AciklamaTextBox.Text
+            HarfKlavye.GelenForm = "CariIslemler"
+            HarfKlavye.GelenTextBox = "AciklamaTextBox"
+            HarfKlavye.Show()
+        Else
+            KlavyeAcilacakMi = "Evet"
+        End If
     End Sub
 
     Private Sub AciklamaTextBox_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AciklamaTextBox.LostFocus

@@ -125,11 +125,27 @@ Partial Public Class CariKartlar
     ''' </summary>
     Private Sub txtkodbul_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtkodbul.GotFocus
         klavye.Enabled = True
+        If KlavyeAcilacakMi = "Evet" Then
+            HarfKlavye.lblyazi.Text = txtkodbul.Text
+            HarfKlavye.GelenForm = "CariKartlar"
+            HarfKlavye.GelenTextBox = "txtkodbul"
+            HarfKlavye.Show()
+        Else
+            KlavyeAcilacakMi = "Evet"
+        End If
 
     End Sub
 
     Private Sub txtadibul_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtadibul.GotFocus
         klavye.Enabled = True
+        If KlavyeAcilacakMi = "Evet" Then
+            HarfKlavye.lblyazi.Text = txtadibul.Text
+            HarfKlavye.GelenForm = "CariKartlar"
+            HarfKlavye.GelenTextBox = "txtadibul"
+            HarfKlavye.Show()
+        Else
+            KlavyeAcilacakMi = "Evet"
+        End If
     End Sub
 
     Private Sub txtkodbul_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtkodbul.LostFocus

@@ -296,6 +296,14 @@ Partial Public Class Fatura
 
     Private Sub txtadibul_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtadibul.GotFocus
         klavye.Enabled = True
+        If KlavyeAcilacakMi = "Evet" Then
+            HarfKlavye.lblyazi.Text = txtadibul.Text
+            HarfKlavye.GelenForm = "Fatura"
+            HarfKlavye.GelenTextBox = "txtadibul"
+            HarfKlavye.Show()
+        Else
+            KlavyeAcilacakMi = "Evet"
+        End If
     End Sub
 
     Private Sub txtadibul_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtadibul.LostFocus

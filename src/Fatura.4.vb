@@ -458,6 +458,14 @@ Partial Public Class Fatura
 
     Private Sub txtkodbul_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtkodbul.GotFocus
         klavye.Enabled = True
+        If KlavyeAcilacakMi = "Evet" Then
+            HarfKlavye.lblyazi.Text = txtkodbul.Text
+            HarfKlavye.GelenForm = "Fatura"
+            HarfKlavye.GelenTextBox = "txtkodbul"
+            HarfKlavye.Show()
+        Else
+            KlavyeAcilacakMi = "Evet"
+        End If
     End Sub
 
 

@@ -252,10 +252,26 @@ Partial Public Class StokKartlari
     'FİLTRELEME BÖLMESİ
     Private Sub txtkodbul_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtkodbul.GotFocus
         klavye.Enabled = True
+        If KlavyeAcilacakMi = "Evet" Then
+            HarfKlavye.lblyazi.Text = txtkodbul.Text
+            HarfKlavye.GelenForm = "StokKartlari"
+            HarfKlavye.GelenTextBox = "txtkodbul"
+            HarfKlavye.Show()
+        Else
+            KlavyeAcilacakMi = "Evet"
+        End If
     End Sub
 
     Private Sub txtadibul_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtadibul.GotFocus
         klavye.Enabled = True
+        If KlavyeAcilacakMi = "Evet" Then
+            HarfKlavye.lblyazi.Text = txtadibul.Text
+            HarfKlavye.GelenForm = "StokKartlari"
+            HarfKlavye.GelenTextBox = "txtadibul"
+            HarfKlavye.Show()
+        Else
+            KlavyeAcilacakMi = "Evet"
+        End If
     End Sub
 
     Private Sub tabdetaylibilgi_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tabdetaylibilgi.SelectedIndexChanged
