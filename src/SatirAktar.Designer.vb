@@ -226,7 +226,7 @@ Partial Class SatirAktar
         Me.Label8.Location = New System.Drawing.Point(0, 176)
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(118, 20)
-        Me.Label8.Text = "Fatura Alt İskontosu :"
+        Me.Label8.Text = "Alt İskonto :"
         Me.Label8.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
         'lblfaltisktutari
