@@ -475,9 +475,10 @@ Namespace System.Data.SqlServerCe
         End Property
     End Class
 
-    ' SQL CE compares text without regard to case; SQLite's own NOCASE folds ASCII only. This one,
-    ' under the same name, folds Turkish letters too, so the schema's NOCASE columns compare as on
-    ' the handheld.
+    ' SQL CE compares text without regard to case or trailing spaces; SQLite's own NOCASE folds ASCII
+    ' only. This one, under the same name, folds Turkish letters too (i with İ, ı with I), so the
+    ' schema's NOCASE columns compare as on the handheld. Mono's culture compare with IgnoreCase
+    ' does not fold them, so both sides are upper-cased the Turkish way first.
     <SqliteFunction(Name:="NOCASE", FuncType:=FunctionType.Collation)>
     Public Class TurkishNoCase
         Inherits SqliteFunction
@@ -485,7 +486,12 @@ Namespace System.Data.SqlServerCe
         Friend Shared ReadOnly Turkish As CultureInfo = New CultureInfo("tr-TR")
 
         Public Overrides Function Compare(ByVal param1 As String, ByVal param2 As String) As Integer
-            Return String.Compare(param1, param2, Turkish, CompareOptions.IgnoreCase)
+            Dim a As String = param1.TrimEnd(" "c).ToUpper(Turkish)
+            Dim b As String = param2.TrimEnd(" "c).ToUpper(Turkish)
+            If String.Equals(a, b, StringComparison.Ordinal) Then Return 0
+            Dim order As Integer = String.Compare(a, b, Turkish, CompareOptions.None)
+            If order = 0 Then order = String.CompareOrdinal(a, b)
+            Return order
         End Function
     End Class
 
