@@ -337,10 +337,11 @@ Namespace PocketDataSetUtil
             Return false
         End Function
         
+        ' The handheld's mscorlib (969DB8053D3322AC) or the desktop one this program runs on here.
         Public Shared Function IsRunTime() As Boolean
             Dim currentAssembly As Global.System.Reflection.Assembly = GetType(Integer).Assembly
             If ((Not (currentAssembly) Is Nothing)  _
-                        AndAlso currentAssembly.FullName.ToUpper.EndsWith("969DB8053D3322AC")) Then
+                        AndAlso (currentAssembly.FullName.ToUpper.EndsWith("969DB8053D3322AC") OrElse currentAssembly.FullName.ToUpper.EndsWith("B77A5C561934E089"))) Then
                 Return true
             End If
             Return false
