@@ -84,7 +84,7 @@ Partial Class Login
         '
         'chkonlineaktif
         '
-        Me.chkonlineaktif.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TBLSABITLERBindingSource, "Online", True))
+        Me.chkonlineaktif.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TBLSABITLERBindingSource, "Online", True))
         Me.chkonlineaktif.ForeColor = System.Drawing.Color.White
         Me.chkonlineaktif.Location = New System.Drawing.Point(76, 60)
         Me.chkonlineaktif.Name = "chkonlineaktif"
