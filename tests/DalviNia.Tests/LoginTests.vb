@@ -126,4 +126,116 @@ Public Class LoginTests
         Assert.Equal({"Çıkmak İstediğinize Emin Misiniz?", "Bitiş Km'si Başlangıç Km'sinden Küçük Olamaz!"}, Ui.Boxes)
         Assert.Equal(1L, Db.Sql(Db.Local, "SELECT RutBaslangicKm = 12500 AND RutBitisKm = 12620 FROM TBLSABITLER"))
     End Sub
+
+    <Fact>
+    Public Sub L6_quit_saves_the_local_tables_first()
+        Db.Sql(Db.Local, "INSERT INTO TBLCARIKARTLAR (CariKodu, CariAdi, RutIci) VALUES ('C1', 'BAKKAL', 'E')")
+        Ui.Run(Sub()
+                   Giris("1")
+                   Dim menu As DalviNia.AnaMenu = DalviNia.My.MyProject.Forms.AnaMenu
+                   ' A customer card changed on the device and not yet written.
+                   Dim kart As BindingSource = DalviNia.My.MyProject.Forms.CariKartlar.TBLCARIKARTLARBindingSource
+                   kart(0)("CariAdi") = "MARKET"
+                   kart.EndEdit()
+                   LoginTests.Menu("Çıkış")
+                   Assert.True(menu.IsDisposed)
+               End Sub)
+        Assert.Equal({"Çıkmak İstediğinize Emin Misiniz?"}, Ui.Boxes)
+        Assert.Equal("MARKET", Db.Sql(Db.Local, "SELECT CariAdi FROM TBLCARIKARTLAR"))
+    End Sub
+
+    <Fact>
+    Public Sub L6_the_logo_double_click_asks_and_No_stays()
+        Ui.Answers.Enqueue(DialogResult.No)
+        Ui.Run(Sub()
+                   Giris("1")
+                   Ui.Raise(DalviNia.My.MyProject.Forms.AnaMenu.PictureBox1, "DoubleClick")
+                   Assert.True(DalviNia.My.MyProject.Forms.AnaMenu.Visible)
+               End Sub)
+        Assert.Equal({"Çıkmak İstediğinize Emin Misiniz?"}, Ui.Boxes)
+    End Sub
+
+    <Fact>
+    Public Sub L7_each_menu_item_opens_its_screen()
+        ' Kasa İşlemleri opens on the first register (the online login brings them).
+        Db.Sql(Db.Local, "INSERT INTO TBLKASA (KasaKodu, KasaAdi, KasaTuru) VALUES ('01', 'MERKEZ', 'K')")
+        Ui.Run(Sub()
+                   Giris("1")
+                   Dim m As DalviNia.AnaMenu = DalviNia.My.MyProject.Forms.AnaMenu
+                   For Each madde In {("Cari", m.lstCari, "Cari Kartlar", "CariKartlar"), ("Cari", m.lstCari, "Cari İşlemler", "CariIslemler"),
+                                      ("Cari", m.lstCari, "Ziyaret İşlemleri", "Ziyaret"), ("Stok", m.lstStok, "Stok Kartları", "StokKartlari"),
+                                      ("Stok", m.lstStok, "Depo Virman", "DepoVirman"), ("Sipariş", m.lstSiparis, "Sipariş İşlemleri", "Fatura"),
+                                      ("Fatura", m.lstFatura, "Fatura İşlemleri", "Fatura"), ("Kasa", m.lstKasa, "Kasa İşlemleri", "KasaIslemleri"),
+                                      ("Çek-Senet", m.lstBordrolar, "Bordrolar", "CekSenet"), ("Çek-Senet", m.lstBordrolar, "Çekler-Senetler", "CekSenet"),
+                                      ("Gelir-Gider", m.lstGelirGider, "Gelir-Gider İşlemleri", "GelirGider"),
+                                      ("Raporlar", m.lstRapor, "Genel Alış-Satış", "AlisSatisRaporu"), ("Raporlar", m.lstRapor, "Detaylı Alış-Satış", "AlisSatisDetayRaporu")}
+                       LoginTests.Menu(madde.Item1, madde.Item2, madde.Item3)
+                       Dim ekran As Form = Application.OpenForms(madde.Item4)
+                       Assert.True(ekran IsNot Nothing AndAlso ekran.Visible, madde.Item3 & " opens " & madde.Item4)
+                       ekran.Hide()
+                       m.Show()
+                   Next
+               End Sub)
+        Assert.Empty(Ui.Boxes)
+    End Sub
+
+    <Fact>
+    Public Sub L7_Depo_Virman_needs_the_right()
+        Db.Sql(Db.Local, "UPDATE TBLYETKILER SET VirmanYapabilir = 'H'")
+        Ui.Run(Sub()
+                   Giris("1")
+                   LoginTests.Menu("Stok", DalviNia.My.MyProject.Forms.AnaMenu.lstStok, "Depo Virman")
+                   Assert.True(DalviNia.My.MyProject.Forms.AnaMenu.Visible)
+               End Sub)
+        Assert.Equal({"Bu kısmı kullanmaya yetkiniz yok !"}, Ui.Boxes)
+    End Sub
+
+    <Fact>
+    Public Sub L8_backup_copies_the_database_to_the_storage_card()
+        File.Copy(Db.Local, "/FlashDisk/Entegre/PocketData.sdf", True)
+        ' Ent_<day><month>_<hour><minute>.sdf, for the minute the backup is taken in.
+        Dim ad As Func(Of Date, String) = Function(t) "/Storage Card/Entegre/Ent_" & t.Day & t.Month & "_" & t.Hour & t.Minute & ".sdf"
+        Dim once As Date = Now
+        File.Delete(ad(once))
+        Try
+            Ui.Run(Sub()
+                       Giris("1")
+                       LoginTests.Menu("Genel", DalviNia.My.MyProject.Forms.AnaMenu.lstSistem, "Yedek Al")
+                   End Sub)
+            Assert.Equal({"Yedek Oluşturuldu"}, Ui.Boxes)
+            Dim yedek As String = If(File.Exists(ad(once)), ad(once), ad(Now))
+            Assert.Equal(File.ReadAllBytes("/FlashDisk/Entegre/PocketData.sdf"), File.ReadAllBytes(yedek))
+        Finally
+            File.Delete(ad(once))
+            File.Delete(ad(Now))
+            File.Delete("/FlashDisk/Entegre/PocketData.sdf")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub L9_the_load_list_prints_the_stock_with_quantity()
+        Db.Sql(Db.Local, "UPDATE TBLSABITLER SET YaziciPortu = @p0", Printer.Port)
+        Db.Sql(Db.Local, "INSERT INTO TBLSTOKKARTLARI (StokKodu, StokAdi, StokAdedi, AnaBirim) VALUES ('S1', 'ÇAY', 12, 'KG'), ('S2', 'ŞEKER', 0, 'KG')")
+        Ui.Run(Sub()
+                   Giris("1")
+                   LoginTests.Menu("Genel", DalviNia.My.MyProject.Forms.AnaMenu.lstSistem, "İrsaliye Yazdır")
+               End Sub)
+        Db.WaitFor(Function() Printer.Text.Contains("TESLIM ALAN"), "The load list's footer")
+        Assert.Contains("YUKLEME LISTESI", Printer.Text)
+        Assert.Matches("S1 +CAY +12 KG", Printer.Text)
+        Assert.DoesNotContain("SEKER", Printer.Text)
+        Assert.Empty(Ui.Boxes)
+    End Sub
+
+    <Fact>
+    Public Sub L9_footer_block_24_prints_its_own_text()
+        Db.Sql(Db.Local, "UPDATE TBLSABITLER SET YaziciPortu = @p0", Printer.Port)
+        Db.Sql(Db.Local, "UPDATE TBLYAZICIALTTASARIM SET AltBlokSayisi = 6, A23Veri = 'BLOK23', A23VeriUzunluk = 6, A24Veri = 'BLOK24', A24VeriUzunluk = 6 WHERE TasarimNo = 3")
+        Ui.Run(Sub()
+                   Giris("1")
+                   LoginTests.Menu("Genel", DalviNia.My.MyProject.Forms.AnaMenu.lstSistem, "İrsaliye Yazdır")
+               End Sub)
+        Db.WaitFor(Function() Printer.Text.Contains("BLOK23"), "The footer's second group")
+        Assert.Contains("BLOK23BLOK24", Printer.Text)
+    End Sub
 End Class
