@@ -86,12 +86,11 @@ Partial Public Class CariIslemler
             HarfKlavye.GelenForm = "CariIslemler"
             HarfKlavye.GelenTextBox = "txtkodbul"
             HarfKlavye.Show()
-        Else
-            KlavyeAcilacakMi = "Evet"
         End If
     End Sub
     Private Sub txtkodbul_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtkodbul.LostFocus
         klavye.Enabled = False
+        KlavyeAcilacakMi = "Evet"
     End Sub
     Private Sub txtkodbul_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtkodbul.TextChanged
         txtadibul.Text = ""
@@ -111,12 +110,11 @@ Partial Public Class CariIslemler
             HarfKlavye.GelenForm = "CariIslemler"
             HarfKlavye.GelenTextBox = "txtadibul"
             HarfKlavye.Show()
-        Else
-            KlavyeAcilacakMi = "Evet"
         End If
     End Sub
     Private Sub txtadibul_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtadibul.LostFocus
         klavye.Enabled = False
+        KlavyeAcilacakMi = "Evet"
     End Sub
 
     Private Sub txtadibul_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtadibul.TextChanged

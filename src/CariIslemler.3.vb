@@ -423,13 +423,12 @@ Partial Public Class CariIslemler
             HarfKlavye.GelenForm = "CariIslemler"
             HarfKlavye.GelenTextBox = "AciklamaTextBox"
             HarfKlavye.Show()
-        Else
-            KlavyeAcilacakMi = "Evet"
         End If
     End Sub
 
     Private Sub AciklamaTextBox_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AciklamaTextBox.LostFocus
         klavye.Enabled = False
+        KlavyeAcilacakMi = "Evet"
     End Sub
 
     Private Sub TutarTextBox_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TutarTextBox.LostFocus

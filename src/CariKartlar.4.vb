@@ -130,8 +130,6 @@ Partial Public Class CariKartlar
             HarfKlavye.GelenForm = "CariKartlar"
             HarfKlavye.GelenTextBox = "txtkodbul"
             HarfKlavye.Show()
-        Else
-            KlavyeAcilacakMi = "Evet"
         End If
 
     End Sub
@@ -143,17 +141,17 @@ Partial Public Class CariKartlar
             HarfKlavye.GelenForm = "CariKartlar"
             HarfKlavye.GelenTextBox = "txtadibul"
             HarfKlavye.Show()
-        Else
-            KlavyeAcilacakMi = "Evet"
         End If
     End Sub
 
     Private Sub txtkodbul_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtkodbul.LostFocus
         klavye.Enabled = False
+        KlavyeAcilacakMi = "Evet"
     End Sub
 
     Private Sub txtadibul_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtadibul.LostFocus
         klavye.Enabled = False
+        KlavyeAcilacakMi = "Evet"
     End Sub
 
     Private Sub CariKoduTextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles CariKoduTextBox.LostFocus

@@ -265,6 +265,7 @@ Partial Public Class Fatura
 
     Private Sub txtkodbul_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtkodbul.LostFocus
         klavye.Enabled = False
+        KlavyeAcilacakMi = "Evet"
     End Sub
     ''' <summary>
     ''' Only one search control filters at a time: changing it resets the name and type controls.
@@ -301,13 +302,12 @@ Partial Public Class Fatura
             HarfKlavye.GelenForm = "Fatura"
             HarfKlavye.GelenTextBox = "txtadibul"
             HarfKlavye.Show()
-        Else
-            KlavyeAcilacakMi = "Evet"
         End If
     End Sub
 
     Private Sub txtadibul_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtadibul.LostFocus
         klavye.Enabled = False
+        KlavyeAcilacakMi = "Evet"
     End Sub
 
 

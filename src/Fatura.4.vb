@@ -463,8 +463,6 @@ Partial Public Class Fatura
             HarfKlavye.GelenForm = "Fatura"
             HarfKlavye.GelenTextBox = "txtkodbul"
             HarfKlavye.Show()
-        Else
-            KlavyeAcilacakMi = "Evet"
         End If
     End Sub
 

@@ -67,10 +67,12 @@ Partial Public Class StokKartlari
 
     Private Sub txtkodbul_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtkodbul.LostFocus
         klavye.Enabled = False
+        KlavyeAcilacakMi = "Evet"
     End Sub
 
     Private Sub txtadibul_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtadibul.LostFocus
         klavye.Enabled = False
+        KlavyeAcilacakMi = "Evet"
     End Sub
 
 

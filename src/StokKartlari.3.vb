@@ -257,8 +257,6 @@ Partial Public Class StokKartlari
             HarfKlavye.GelenForm = "StokKartlari"
             HarfKlavye.GelenTextBox = "txtkodbul"
             HarfKlavye.Show()
-        Else
-            KlavyeAcilacakMi = "Evet"
         End If
     End Sub
 
@@ -269,8 +267,6 @@ Partial Public Class StokKartlari
             HarfKlavye.GelenForm = "StokKartlari"
             HarfKlavye.GelenTextBox = "txtadibul"
             HarfKlavye.Show()
-        Else
-            KlavyeAcilacakMi = "Evet"
         End If
     End Sub
 

@@ -238,4 +238,40 @@ Public Class LoginTests
         Db.WaitFor(Function() Printer.Text.Contains("BLOK23"), "The footer's second group")
         Assert.Contains("BLOK23BLOK24", Printer.Text)
     End Sub
+
+    <Fact>
+    Public Sub L11_the_letter_keyboard_types_into_the_box_it_was_opened_for()
+        Db.Sql(Db.Local, "INSERT INTO TBLCARIKARTLAR (CariKodu, CariAdi, RutIci) VALUES ('C1', 'BAKKAL', 'E'), ('D2', 'MARKET', 'E')")
+        Ui.Run(Sub()
+                   Giris("1")
+                   Dim f = DalviNia.My.MyProject.Forms
+                   Dim m As DalviNia.AnaMenu = f.AnaMenu
+                   Dim harf As DalviNia.HarfKlavye = f.HarfKlavye
+                   For Each kutu In {("Cari", m.lstCari, "Cari Kartlar", f.CariKartlar.txtkodbul), ("Cari", m.lstCari, "Cari Kartlar", f.CariKartlar.txtadibul),
+                                     ("Stok", m.lstStok, "Stok Kartları", f.StokKartlari.txtkodbul), ("Stok", m.lstStok, "Stok Kartları", f.StokKartlari.txtadibul),
+                                     ("Cari", m.lstCari, "Cari İşlemler", f.CariIslemler.txtkodbul), ("Cari", m.lstCari, "Cari İşlemler", f.CariIslemler.txtadibul),
+                                     ("Cari", m.lstCari, "Cari İşlemler", f.CariIslemler.AciklamaTextBox),
+                                     ("Fatura", m.lstFatura, "Fatura İşlemleri", f.Fatura.txtkodbul), ("Fatura", m.lstFatura, "Fatura İşlemleri", f.Fatura.txtadibul)}
+                       m.Show()
+                       LoginTests.Menu(kutu.Item1, kutu.Item2, kutu.Item3)
+                       If kutu.Item4 Is f.CariIslemler.AciklamaTextBox Then f.CariIslemler.islem = "yeni"
+                       Ui.Raise(kutu.Item4, "GotFocus")
+                       Assert.True(harf.Visible, kutu.Item4.Name & " opens the keyboard")
+                       For Each tus As PictureBox In {harf.PictureBox41, harf.PictureBox35, harf.PictureBox2}
+                           Ui.Raise(tus, "Click")
+                       Next
+                       Ui.Raise(harf.PictureBox39, "Click")
+                       Assert.False(harf.Visible)
+                       Assert.Equal("C1", kutu.Item4.Text)
+                       ' The box taking the focus back does not open the keyboard again; leaving it lets the
+                       ' next box open it.
+                       Ui.Raise(kutu.Item4, "GotFocus")
+                       Assert.False(harf.Visible)
+                       Ui.Raise(kutu.Item4, "LostFocus")
+                       If kutu.Item4 Is f.CariKartlar.txtkodbul Then Assert.Equal(1, f.CariKartlar.TBLCARIKARTLARBindingSource.Count)
+                       kutu.Item4.FindForm().Hide()
+                   Next
+               End Sub)
+        Assert.Empty(Ui.Boxes)
+    End Sub
 End Class
