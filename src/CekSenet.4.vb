@@ -270,7 +270,7 @@ Partial Public Class CekSenet
         Try
             Cursor.Current = Cursors.WaitCursor
             BordroAktar()
-            CariHareketler.TBLCARIISLEMLERBindingSource.RemoveFilter()
+            CariIslemler.TBLCARIISLEMLERBindingSource.RemoveFilter()
             Cursor.Current = Cursors.Default
         Catch ex As Exception
             Cursor.Current = Cursors.Default
@@ -281,27 +281,21 @@ Partial Public Class CekSenet
     Private Sub BordroAktar()
         Dim BordroSayisi As Integer = TBLBORDROBindingSource.Count
         If BordroSayisi > 0 Then
-            TBLBORDROBindingSource.MoveFirst()
-            Dim i As Integer
-            ' The row count is taken once, and the loop walks from the first row with MoveNext.
-            ' CekSenetBordroYaz catches its own errors, so a failing row shows a message and the
-            ' loop continues with the next row.
-            For i = 1 To BordroSayisi
-                Dim drv As DataRowView
-                drv = TBLBORDROBindingSource.Current
-                MUSKOD = drv("CariKodu")
-                IslemNoAl()
-                SabitlerAl()
-                BordroNoAl()
-                ' A slip without a customer code is sent with MUSNO 0.
-                If MUSKOD <> "" Then
-                    CariBilgiAl()
-                Else
-                    MUSNO = 0
-                End If
-                CekSenetBordroYaz()
-                TBLBORDROBindingSource.MoveNext()
-            Next
+            ' Only the selected slip (the current row of the slip list) is sent. CekSenetBordroYaz
+            ' catches its own errors and shows a message.
+            Dim drv As DataRowView
+            drv = TBLBORDROBindingSource.Current
+            MUSKOD = drv("CariKodu")
+            IslemNoAl()
+            SabitlerAl()
+            BordroNoAl()
+            ' A slip without a customer code is sent with MUSNO 0.
+            If MUSKOD <> "" Then
+                CariBilgiAl()
+            Else
+                MUSNO = 0
+            End If
+            CekSenetBordroYaz()
         End If
     End Sub
     Private Sub CekSenetBordroYaz()

@@ -108,26 +108,26 @@ Partial Public Class CekSenet
     ''' </summary>
     Private Sub BordroBagliCariHareketlerAktar()
         Dim drv As DataRowView = TBLBORDROBindingSource.Current
-        CariHareketler.TBLCARIISLEMLERBindingSource.Filter = "PocketIslemNo=" & drv.Item("PocketIslemNo")
-        Dim iSAT As Integer = CariHareketler.TBLCARIISLEMLERBindingSource.Count
+        CariIslemler.TBLCARIISLEMLERBindingSource.Filter = "PocketIslemNo=" & drv.Item("PocketIslemNo")
+        Dim iSAT As Integer = CariIslemler.TBLCARIISLEMLERBindingSource.Count
         ' With no matching entries nothing is written.
         If iSAT > 0 Then
             Dim drCari As DataRowView
-            CariHareketler.TBLCARIISLEMLERBindingSource.MoveFirst()
+            CariIslemler.TBLCARIISLEMLERBindingSource.MoveFirst()
             For i As Integer = 1 To iSAT
-                drCari = CariHareketler.TBLCARIISLEMLERBindingSource.Current
+                drCari = CariIslemler.TBLCARIISLEMLERBindingSource.Current
                 MUSKOD = drCari.Item("CariKodu")
                 ' Runs after MUSKOD is set and before the insert, so anything it derives from
                 ' MUSKOD is current for this entry.
                 CariBilgiAl()
                 BordroBagliCariHareketYaz()
-                CariHareketler.TBLCARIISLEMLERBindingSource.MoveNext()
+                CariIslemler.TBLCARIISLEMLERBindingSource.MoveNext()
             Next
         End If
     End Sub
 
     ''' <summary>
-    ''' Inserts one ACARI row for the entry under the CariHareketler cursor. It then writes cash
+    ''' Inserts one ACARI row for the entry under the CariIslemler cursor. It then writes cash
     ''' movements for collections and payments, and a payment plan for the four listed entry types.
     ''' </summary>
     Private Sub BordroBagliCariHareketYaz()
@@ -141,7 +141,7 @@ Partial Public Class CekSenet
             Dim commandARI As New SqlCommand("insert into ACARI (TESSIRNO,MUSNO,MUSADI,TARIH,ACIKLAMA,BORC,ALACAK,BA,BAACIKLA,BAKIYE,BORDRONO,ISLEMNO,TDATE,DOVIZTUT,DOVIZCINSI,MUSKOD,DOVIZKODU,BELGENO,KULNO,KULADI,SaticiKodu,SaticiAdi,CariOPlanGunu,GunAy,OpsiyonGunu,AcikKapali,DovizBorc,DovizAlacak,VardiyaKodu,VardiyaDurumu,Departman,IslemNo2,KayitDuzeyi,KayitDuzeyiNo,IslemNo3,OnOdeme,VadeTarihi,IsIstasyonKodu,IsIstasyonAdi,SiraNo,VardiyaNo)" & _
             "values(@TESSIRNO,@MUSNO,@MUSADI,@TARIH,@ACIKLAMA,@BORC,@ALACAK,@BA,@BAACIKLA,0,@BORDRONO,@ISLEMNO,@TDATE,@DOVIZTUT,@DOVIZCINSI,@MUSKOD,@DOVIZKODU,@BELGENO,@KULNO,@KULADI,@SaticiKodu,@SaticiAdi,@CariOPlanGunu,@GunAy,@OpsiyonGunu,'A',@DovizBorc,@DovizAlacak,'99','Bekliyor',@Departman,0,0,0,0,'H',@VadeTarihi,'01','Merkez',1,@VardiyaNo)", objConnection)
 
-            Dim drvCari As DataRowView = CariHareketler.TBLCARIISLEMLERBindingSource.Current
+            Dim drvCari As DataRowView = CariIslemler.TBLCARIISLEMLERBindingSource.Current
             Dim drSab As DataRowView = Sabitler.TBLSABITLERBindingSource.Current
             commandARI.Parameters.Add("@TESSIRNO", SqlDbType.Int).Value = drvCari.Item("FaturaNo")
             commandARI.Parameters.Add("@MUSNO", SqlDbType.Int).Value = MUSNO
