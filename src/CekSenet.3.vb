@@ -45,7 +45,8 @@ Partial Public Class CekSenet
         ' instead of loading the current batch.
         islem = "yeni"
         DataGirisModuAc()
-        TarihDateTime.Text = Date.Now
+        ' A DateTimePicker (Mono's) takes Text only in its own date format, so the date without a time.
+        TarihDateTime.Text = Date.Today
         TarihDateTime.Value = Date.Now
         cmbturu.SelectedIndex = 1
         ' AktifIslemNo becomes the PocketIslemNo of every row this batch writes, and later
@@ -277,7 +278,7 @@ Partial Public Class CekSenet
         Dim Drv As DataRowView = Sabitler.TBLSABITLERBindingSource.Current
         EvrakAktar.txtportfoyno.Text = Drv.Item("PortfoyNo").ToString
         EvrakAktar.txtevrakno.Text = ""
-        EvrakAktar.dtvadetarih.Text = Date.Now
+        EvrakAktar.dtvadetarih.Text = Date.Today
         EvrakAktar.dtvadetarih.Value = Date.Now
         EvrakAktar.txttutar.Text = "0"
         EvrakAktar.cmbciro.SelectedIndex = 0

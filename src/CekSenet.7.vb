@@ -86,7 +86,7 @@ Partial Public Class CekSenet
             MsgBox("Eski tarihli giriş yapamazsınız !")
             ' The picker is forced back to ServerTarih, and focus is not held, so the user can
             ' move on with the corrected date.
-            TarihDateTime.Text = Convert.ToDateTime(yetkirow.Item("ServerTarih"))
+            TarihDateTime.Text = Convert.ToDateTime(yetkirow.Item("ServerTarih")).Date
             TarihDateTime.Value = Convert.ToDateTime(yetkirow.Item("ServerTarih"))
         End If
     End Sub
@@ -97,7 +97,7 @@ Partial Public Class CekSenet
         ' Same rule as TarihDateTime, applied to the collection date.
         If yetkirow.Item("GecmisTarih").ToString = "H" And dttahsilattarihi.Value < Convert.ToDateTime(yetkirow.Item("ServerTarih")) Then
             MsgBox("Eski tarihli giriş yapamazsınız !")
-            dttahsilattarihi.Text = Convert.ToDateTime(yetkirow.Item("ServerTarih"))
+            dttahsilattarihi.Text = Convert.ToDateTime(yetkirow.Item("ServerTarih")).Date
             dttahsilattarihi.Value = Convert.ToDateTime(yetkirow.Item("ServerTarih"))
         End If
     End Sub

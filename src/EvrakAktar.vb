@@ -270,7 +270,7 @@ Public Class EvrakAktar
         ' date.
         If gecmistarih_durum = "H" And dtvadetarih.Value < sunucutarihi Then
             MsgBox("Eski tarihli giriş yapamazsınız !")
-            dtvadetarih.Text = Convert.ToDateTime(drv1("ServerTarih"))
+            dtvadetarih.Text = Convert.ToDateTime(drv1("ServerTarih")).Date
             dtvadetarih.Value = Convert.ToDateTime(drv1("ServerTarih"))
         End If
 
