@@ -339,8 +339,9 @@ Namespace PocketDataSetUtil
         
         Public Shared Function IsRunTime() As Boolean
             Dim currentAssembly As Global.System.Reflection.Assembly = GetType(Integer).Assembly
+            ' The running program: the Compact Framework's mscorlib on the handheld, Mono's here.
             If ((Not (currentAssembly) Is Nothing)  _
-                        AndAlso currentAssembly.FullName.ToUpper.EndsWith("969DB8053D3322AC")) Then
+                        AndAlso currentAssembly.FullName.ToUpper.EndsWith("969DB8053D3322AC")) OrElse Type.GetType("Mono.Runtime") IsNot Nothing Then
                 Return true
             End If
             Return false
