@@ -17,6 +17,10 @@ Partial Public Class CekSenet
     ''' the meantime stay out of view.
     ''' </summary>
     Private Sub CekSenet_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono's DataGrid refuses a change of position until its window is made, and the cheque
+        ' grids of the tabs not yet shown have none; they are made here, before the fills.
+        Dim pencere As IntPtr = TBLCEKSENETDataGrid.Handle
+        pencere = TBLCEKSENETDataGrid1.Handle
 
         ' Each fill runs only when IsRunTime is true, so no database access happens otherwise. The
         ' slip table is filled before the cheque and note table.

@@ -79,7 +79,6 @@ Partial Public Class CekSenet
         TBLCEKSENETBindingSource.EndEdit()
         TBLCEKSENETTableAdapter.Update(Me.PocketDataSet.TBLCEKSENET)
         Me.PocketDataSet.AcceptChanges()
-        TBLCEKSENETTableAdapter.Fill(Me.PocketDataSet.TBLCEKSENET)
 
         Dim cevap As MsgBoxResult = MsgBox("Makbuz Yazdırılsın Mı?", MsgBoxStyle.YesNo)
         If cevap = MsgBoxResult.Yes Then
@@ -158,7 +157,9 @@ Partial Public Class CekSenet
 
         End If
 
-        ' The panel closes whether or not the receipt was printed.
+        ' The notes are read again only now: the receipt above reads the note row, which a refill
+        ' takes out of the table. The panel closes whether or not the receipt was printed.
+        TBLCEKSENETTableAdapter.Fill(Me.PocketDataSet.TBLCEKSENET)
         pnltahsilat.Visible = False
     End Sub
     Private Sub AltBilgiAl(ByVal CariKodu As String, ByVal CariAdi As String, ByVal TahsilatTutari As Double)
