@@ -4,9 +4,10 @@ Imports DalviNia
 ' slip to the server.
 Public Class ChequeTests
     Inherits ProgramTest
-    Implements IClassFixture(Of SerialPrinter)
+    Implements IClassFixture(Of SerialPrinter), IClassFixture(Of CentralServer)
 
     Private ReadOnly Printer As SerialPrinter
+    Private ReadOnly Server As CentralServer
 
     ' The UI thread's default instances (My.Forms is one per thread).
     Private Shared ReadOnly Property Forms() As Object
@@ -16,16 +17,23 @@ Public Class ChequeTests
     End Property
 
     ' A user AHMET (password 1) and the customer C001 on the route.
-    Public Sub New(ByVal printer As SerialPrinter)
+    Public Sub New(ByVal printer As SerialPrinter, ByVal server As CentralServer)
         Me.Printer = printer
+        Me.Server = server
         Db.Sql(Db.Local, "INSERT INTO TBLKULLANICILAR (KullaniciNo, KullaniciAdi, Sifre) VALUES (1, 'AHMET', '1')")
         Db.Sql(Db.Local, "INSERT INTO TBLCARIKARTLAR (CariNo, CariKodu, CariAdi, RutIci, Kilitli) VALUES (5, 'C001', 'ALİ VELİ', 'E', 'Açık')")
     End Sub
 
-    ' Logs in as AHMET and opens "Çek-Senet" > item of AnaMenu.
-    Private Shared Function Open(ByVal item As String) As CekSenet
+    ' Logs in as AHMET (online to the server's catalog Ent_<firma> when firma is given) and opens
+    ' "Çek-Senet" > item of AnaMenu.
+    Private Function Open(ByVal item As String, Optional ByVal firma As String = Nothing) As CekSenet
         Dim login As Login = Forms.Login
         Ui.StartProgram()
+        If firma IsNot Nothing Then
+            login.txtsunucu.Text = Server.Server
+            login.txtfirma.Text = firma
+            login.chkonlineaktif.Checked = True
+        End If
         Ui.Raise(login.cmbkullanici, "GotFocus")
         login.txtsifre.Text = "1"
         Ui.Raise(login.btngiris, "Click")
@@ -40,19 +48,40 @@ Public Class ChequeTests
         Ui.Raise(list, "ItemActivate")
     End Sub
 
-    ' K1: a new note slip for C001 with one 150.00 note, saved.
-    Private Shared Sub EnterSlip(ByVal cek As CekSenet)
+    ' "Yeni", the customer C001 picked from the customer list, and the line form opened.
+    Private Function NewSlip(ByVal cek As CekSenet) As EvrakAktar
         Ui.Raise(cek.btnyeni, "Click")
         Ui.Raise(cek.btnara, "Click")
         Dim kartlar As CariKartlar = Forms.CariKartlar
         Ui.Raise(kartlar.TBLCARIKARTLARDataGrid, "DoubleClick")
         Ui.Raise(cek.btnsatirekle, "Click")
-        Dim evrak As EvrakAktar = Forms.EvrakAktar
+        Return Forms.EvrakAktar
+    End Function
+
+    ' K1: a new note slip for C001 with one 150.00 note, saved.
+    Private Sub EnterSlip(ByVal cek As CekSenet)
+        Dim evrak As EvrakAktar = NewSlip(cek)
         evrak.txtevrakno.Text = "77"
         evrak.txttutar.Text = "150"
         Ui.Raise(evrak.btnaktar, "Click")
         Ui.Raise(cek.btnkaydet, "Click")
     End Sub
+
+    ' A note of C001 from the main system in the portfolio: portfolio no 40, 500 of which 500 is open.
+    Private Shared Sub PortfolioNote()
+        Db.Sql(Db.Local, "INSERT INTO TBLCEKSENET (BordroNo, EvrakNo, PortfoyNo, EvrakTuru, EvrakDurum, Tarih, CariKodu, CariAdi, VadeTarihi, Tutar, Durum, Parcali, ParcaliBakiye, IslemNo, PocketIslemNo) " &
+               "VALUES (3, 12, 40, 'Senet Girişi', 'Portföyde', '2024-01-10', 'C001', 'ALİ VELİ', '2024-06-10', 500, 'SG', 'Hayır', 500, 900, 0)")
+    End Sub
+
+    ' K3: "Tahsilat" on the portfolio's note with the amount given, in cash, "Kaydet".
+    Private Function Collect(ByVal tutar As String) As CekSenet
+        Dim cek As CekSenet = Open("Çekler-Senetler")
+        Ui.Raise(cek.btntahsilat, "Click")
+        cek.txttahsilattutar.Text = tutar
+        cek.rdnakit.Checked = True
+        Ui.Raise(cek.Button1, "Click")
+        Return cek
+    End Function
 
     <Fact>
     Public Sub K1_a_note_slip_is_saved_with_its_note_credit_row_balance_and_visit()
@@ -83,20 +112,91 @@ Public Class ChequeTests
     <Fact>
     Public Sub K3_a_part_collection_of_a_portfolio_note_books_the_cash_and_prints_its_receipt()
         Db.Sql(Db.Local, "UPDATE TBLSABITLER SET YaziciPortu = @p0", Printer.Port)
-        Db.Sql(Db.Local, "INSERT INTO TBLCEKSENET (BordroNo, EvrakNo, PortfoyNo, EvrakTuru, EvrakDurum, Tarih, CariKodu, CariAdi, VadeTarihi, Tutar, Durum, Parcali, ParcaliBakiye, IslemNo, PocketIslemNo) " &
-               "VALUES (3, 12, 40, 'Senet Girişi', 'Portföyde', '2024-01-10', 'C001', 'ALİ VELİ', '2024-06-10', 500, 'SG', 'Hayır', 500, 900, 0)")
-        Ui.Run(Sub()
-                   Dim cek As CekSenet = Open("Çekler-Senetler")
-                   Ui.Raise(cek.btntahsilat, "Click")
-                   cek.txttahsilattutar.Text = "200"
-                   cek.rdnakit.Checked = True
-                   Ui.Raise(cek.Button1, "Click")
-               End Sub)
+        PortfolioNote()
+        Ui.Run(Sub() Collect("200"))
         Assert.Equal({"Makbuz Yazdırılsın Mı?"}, Ui.Boxes)
         Assert.Equal(1L, Db.Sql(Db.Local, "SELECT COUNT(*) FROM TBLKASAHAREKETLERI WHERE IslemTipi = 'Senet Tahsil' AND BA = 'B' AND Borc = 200 AND TahsilatTipi = 'N' AND PortfoyNo = 40 AND CariKodu = 'C001'"))
         Assert.Equal(300.0, Db.Sql(Db.Local, "SELECT ParcaliBakiye FROM TBLCEKSENET WHERE PortfoyNo = 40 AND Durum = 'ST'"))
         Assert.Contains("Cari Kodu  : C001", Printer.Text)
         Assert.Contains("Cari Adi   : ALI VELI", Printer.Text)
         Assert.Contains("Tahsilat T.: 200", Printer.Text)
+    End Sub
+
+    <Fact>
+    Public Sub K4_the_selected_slip_goes_to_the_server_with_its_notes_customer_row_and_payment_plan()
+        Dim ent As String = Server.Catalog("K4")
+        Db.Sql(ent, "INSERT INTO Kullanicilar (No, GirisAdi, AdsSifre) VALUES (1, 'AHMET', '1')")
+        ' The settings an online login reads for its user: defaults '01', switches '0', and a few values.
+        For Each ayar As String In {"Varsayılan Depo", "Varsayılan Satıcı Kodu", "Varsayilan Satıcı Adı", "Varsayılan Kasa Kodu", "Varsayılan Kasa Adi", "Varsayılan Visa Kasa Kodu", "Varsayılan Visa Kasa Adi",
+                                    "Alış Fiyatı Görsün", "Araç Km Takibi", "CariKart Seçebilirmi", "ET Peşin İskonto", "Fiyat Değişikliği", "Günü Geçen Tutar Risk Limitinden Düşsün", "Iskonto Otomatik Uygulansın",
+                                    "KDV Oran Değişikliği", "Müşteri Kartı Aktif", "Petrol Satışı Uygulansın", "Risk Limiti Uygulansın", "Risk Limiti Uygulansın Gecebilir", "Rut Dışına Çıkabilir", "Satır İskontosu Aktif",
+                                    "Stok Kontrolü Yap", "Stok Seçimi Yapabilir", "Stok Uyarısı geçebilsin", "Tahsilat Silebilir", "Yeni Cari Kart Açma",
+                                    "Araç Adı", "Araç Plaka", "Fatura Varsayılan Kdv", "Sipariş Varsayılan Kdv", "Min/Maks", "Petrol Yazar Kasa No", "Varsayılan Cari Fiyat Grubu", "Yazıcı Portu", "Yazıcı Portu2"}
+            Db.Sql(ent, "INSERT INTO KullaniciAyarlari (KullaniciNo, Ayar, Deger) VALUES (1, @p0, @p1)", ayar, If(ayar.StartsWith("Var"), "01", "0"))
+        Next
+        Db.Sql(ent, "INSERT INTO KASAT (KASAKODU, KASAADI, KasaPos) VALUES ('01', 'MERKEZ', 'N')")
+        Db.Sql(ent, "INSERT INTO AMUSTERI (MUSNO, MUSKOD, MUSADI) VALUES (55, 'C002', 'AYŞE KAYA')")
+        Db.Sql(ent, "INSERT INTO Parametre (Param, Deger) VALUES ('Vardiya No', '3')")
+        Db.Sql(ent, "INSERT INTO DOVIZT (DovizKodu, DovizAdi, GunFiyati, Tarih) VALUES ('USD', 'DOLAR', 30, '2024-01-01')")
+        Db.Sql(ent, "UPDATE ADIGSABITLER SET BORDRONO = 41, PORTFOYNO = 300, ISLEMNO = 900")
+        ' Two slips entered on the handheld; the second (C002, PocketIslemNo 102) is the one selected.
+        For Each slip As Object() In {New Object() {101, "C001", "ALİ VELİ", 80.0}, New Object() {102, "C002", "AYŞE KAYA", 150.0}}
+            Db.Sql(Db.Local, "INSERT INTO TBLBORDRO (BordroNo, Tarih, CariKodu, CariAdi, EvrakTuru, Tutar, IslemNo, PocketIslemNo) VALUES (@p0, '2024-05-02', @p1, @p2, 'Senet Girişi', @p3, 0, @p0)", slip)
+            Db.Sql(Db.Local, "INSERT INTO TBLCEKSENET (BordroNo, EvrakNo, PortfoyNo, EvrakTuru, EvrakDurum, Tarih, CariKodu, CariAdi, VadeTarihi, Tutar, Durum, Parcali, ParcaliBakiye, IslemNo, PocketIslemNo) " &
+                   "VALUES (@p0, 77, 5, 'Senet Girişi', 'Portföyde', '2024-05-02', @p1, @p2, '2024-08-02', @p3, 'SG', 'Hayır', @p3, 0, @p0)", slip)
+            Db.Sql(Db.Local, "INSERT INTO TBLCARIISLEMLER (CariNo, CariKodu, CariAdi, Tarih, IslemTipi, Aciklama, BA, Borc, Alacak, IslemNo, PocketIslemNo) " &
+                   "VALUES (0, @p1, @p2, '2024-05-02', 'Senet Girişi', 'No''lu Bordro', 'A', 0, @p3, 0, @p0)", slip)
+        Next
+        Ui.Run(Sub()
+                   Dim cek As CekSenet = Open("Bordrolar", "K4")
+                   cek.TBLBORDROBindingSource.Position = 1
+                   cek.tabceksenet.SelectedIndex = 2
+                   cek.btnsunucuyaz.PerformClick()
+               End Sub)
+        Assert.Empty(Ui.Boxes)
+        Assert.Equal(1L, Db.Sql(ent, "SELECT COUNT(*) FROM BORDRO"))
+        Assert.Equal(1L, Db.Sql(ent, "SELECT COUNT(*) FROM BORDRO WHERE BORDRONO = 41 AND MUSKODU = 'C002' AND MUSNO = 55 AND TUTAR = 150 AND DURUM = 'SG' AND ISLEMNO = 900"))
+        Assert.Equal(1L, Db.Sql(ent, "SELECT COUNT(*) FROM CEK WHERE BORDRONO = 41 AND PORTFOYNO = 300 AND CEKNO = 77 AND MUSKODU = 'C002' AND TUTAR = 150 AND ISLEMNO = 900"))
+        Assert.Equal(1L, Db.Sql(ent, "SELECT COUNT(*) FROM ACARI WHERE MUSKOD = 'C002' AND MUSNO = 55 AND ALACAK = 150 AND BA = 'A' AND ISLEMNO = 900"))
+        Assert.Equal(1L, Db.Sql(ent, "SELECT COUNT(*) FROM Odeme WHERE CariKodu = 'C002' AND CariNo = 55 AND Alacak = 150 AND IslemNo = 900"))
+    End Sub
+
+    <Fact>
+    Public Sub A_cheque_line_without_its_bank_details_is_refused()
+        Ui.Run(Sub()
+                   Dim cek As CekSenet = Open("Bordrolar")
+                   Dim evrak As EvrakAktar = NewSlip(cek)
+                   cek.cmbturu.SelectedIndex = 0
+                   evrak.txttutar.Text = "100"
+                   Ui.Raise(evrak.btnaktar, "Click")
+                   Assert.Equal(0, cek.TBLCEKSENETBindingSource.Count)
+                   evrak.txtbanka.Text = "ZİRAAT"
+                   evrak.txtodemeyeri.Text = "ANKARA"
+                   evrak.txtsube.Text = "ULUS"
+                   evrak.txthesapno.Text = "12345"
+                   Ui.Raise(evrak.btnaktar, "Click")
+                   Assert.Equal(1, cek.TBLCEKSENETBindingSource.Count)
+                   Assert.Equal("100.00", cek.lbltoplam.Text)
+               End Sub)
+        Assert.Equal({"Banka Bilgisini Girmeliniz", "Ödeme Yeri Bilgisini Girmeliniz", "Şube Bilgisini Girmeliniz", "Hesap No Bilgisini Girmeliniz"}, Ui.Boxes)
+    End Sub
+
+    <Fact>
+    Public Sub A_collection_above_the_notes_open_balance_is_refused()
+        PortfolioNote()
+        Ui.Run(Sub() Collect("600"))
+        Assert.Equal({"Tahsilat Tutarı Kalan Bakiyeden Büyük Olamaz"}, Ui.Boxes)
+        Assert.Equal(0L, Db.Sql(Db.Local, "SELECT COUNT(*) FROM TBLKASAHAREKETLERI"))
+        Assert.Equal(500.0, Db.Sql(Db.Local, "SELECT ParcaliBakiye FROM TBLCEKSENET WHERE PortfoyNo = 40"))
+    End Sub
+
+    <Fact>
+    Public Sub A_receipt_with_no_printer_on_the_port_says_so_and_the_collection_stands()
+        Db.Sql(Db.Local, "UPDATE TBLSABITLER SET YaziciPortu = 'COM0'")
+        PortfolioNote()
+        Ui.Run(Sub() Collect("500"))
+        Assert.Equal({"Makbuz Yazdırılsın Mı?", "Yazıcı Bağlantısı Yok"}, Ui.Boxes)
+        Assert.Equal(1L, Db.Sql(Db.Local, "SELECT COUNT(*) FROM TBLKASAHAREKETLERI WHERE Borc = 500"))
+        Assert.Equal(0.0, Db.Sql(Db.Local, "SELECT ParcaliBakiye FROM TBLCEKSENET WHERE PortfoyNo = 40"))
     End Sub
 End Class
