@@ -199,4 +199,16 @@ Public Class ChequeTests
         Assert.Equal(1L, Db.Sql(Db.Local, "SELECT COUNT(*) FROM TBLKASAHAREKETLERI WHERE Borc = 500"))
         Assert.Equal(0.0, Db.Sql(Db.Local, "SELECT ParcaliBakiye FROM TBLCEKSENET WHERE PortfoyNo = 40"))
     End Sub
+
+    <Fact>
+    Public Sub A_due_date_before_the_server_date_goes_back_to_it_when_past_dates_are_barred()
+        Db.Sql(Db.Local, "UPDATE TBLYETKILER SET GecmisTarih = 'H', ServerTarih = @p0", Date.Today.AddHours(9))
+        Ui.Run(Sub()
+                   Dim evrak As EvrakAktar = NewSlip(Open("Bordrolar"))
+                   evrak.dtvadetarih.Value = Date.Today.AddDays(-3)
+                   Ui.Raise(evrak.dtvadetarih, "LostFocus")
+                   Assert.Equal(Date.Today.AddHours(9), evrak.dtvadetarih.Value)
+               End Sub)
+        Assert.Equal({"Eski tarihli giriş yapamazsınız !"}, Ui.Boxes)
+    End Sub
 End Class
