@@ -100,7 +100,6 @@ Friend Class Catalog
 
     Private Shared ReadOnly Making As New Object()
     Friend Shared ReadOnly Turkish As CultureInfo = New CultureInfo("tr-TR")
-    Public ReadOnly Name As String
     Private ReadOnly Db As SqliteConnection
     Public NoCount As Boolean
 
@@ -109,8 +108,7 @@ Friend Class Catalog
         SqliteFunction.RegisterFunction(GetType(TurkishLike))
     End Sub
 
-    Private Sub New(ByVal name As String, ByVal file As String)
-        Me.Name = name
+    Private Sub New(ByVal file As String)
         Db = New SqliteConnection("Data Source=" & file & ";Version=3;Default Timeout=30")
         Db.Open()
         Using cmd As SqliteCommand = Db.CreateCommand()
@@ -139,7 +137,7 @@ Friend Class Catalog
                 IO.File.Move(made, file)
             End If
         End SyncLock
-        Return New Catalog(name, file)
+        Return New Catalog(file)
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
