@@ -48,11 +48,12 @@ Public Class Login
             Dim baglantistr As String = "Data Source=" + txtsunucu.Text + ";persist security info=True;uid=ENTEGRE;password=<password>;initial catalog=Ent_" + txtfirma.Text + ";"
             sunucubaglantisi = New SqlConnection(baglantistr)
             sunucubaglantisi.Open()
-            KullaniciVarsayilanAl()
             'FiyatGrupları Getir
             OnlineFiyatGrupOku()
             'Gruplar Getişr
             OnlineGrupOku()
+            ' After the groups: saving their last number refills TBLSABITLER, which drops unsaved defaults.
+            KullaniciVarsayilanAl()
             'Sabitden Olması Gerekenler
             OnlineSabitlerOku()
             'Tevkifat Oranını Okuyor
@@ -253,7 +254,7 @@ Public Class Login
                     aktarkullanici("KullaniciNo") = kullanicioku("No")
                     aktarkullanici("KullaniciAdi") = kullanicioku("GirisAdi")
                     aktarkullanici("Sifre") = kullanicioku("AdsSifre")
-                    Me.TBLKULLANICILARBindingSource.EndEdit()
+                    aktarkullanici.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
                 End While
                 kullanicioku.Close()
                 sunucubaglantisi.Close()
@@ -640,7 +641,7 @@ Public Class Login
             EklemeYeri("Cikan") = 0
             EklemeYeri("Bakiye") = 0
 
-            KasaIslemleri.TBLKASABindingSource.EndEdit()
+            EklemeYeri.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
         End While
         okuyucu.Close()
         KasaIslemleri.TBLKASATableAdapter.Update(KasaIslemleri.PocketDataSet.TBLKASA)

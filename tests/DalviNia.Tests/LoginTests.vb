@@ -275,3 +275,74 @@ Public Class LoginTests
         Assert.Empty(Ui.Boxes)
     End Sub
 End Class
+
+' L4 online: the login against the central-server stand-in.
+Public Class OnlineLoginTests
+    Inherits ProgramTest
+    Implements IClassFixture(Of CentralServer)
+    Private ReadOnly Server As CentralServer
+
+    Public Sub New(ByVal server As CentralServer)
+        Me.Server = server
+    End Sub
+
+    ' The settings Login's "<>" panel saved: this server, the firma, Online ticked.
+    Private Sub OnlineAyarla(ByVal sunucu As String, ByVal firma As String)
+        Db.Sql(Db.Local, "UPDATE TBLSABITLER SET Sunucu = @p0, Firma = @p1, Online = 1", sunucu, firma)
+    End Sub
+
+    <Fact>
+    Public Sub L4_online_login_brings_the_users_settings_groups_and_registers_from_the_server()
+        Dim ent As String = Server.Catalog("L4")
+        Db.Sql(ent, "INSERT INTO Kullanicilar (No, GirisAdi, AdsSifre) VALUES (2, 'ALI', '5'), (3, 'MEHMET', '9')")
+        ' The user's settings: defaults, switches and values as the server holds them.
+        For Each ayar As String() In {({"Varsayılan Depo", "D2"}), ({"Varsayılan Satıcı Kodu", "S7"}), ({"Varsayilan Satıcı Adı", "SATICI 7"}), ({"Varsayılan Kasa Kodu", "K1"}),
+                                      ({"Varsayılan Kasa Adi", "KASA 1"}), ({"Varsayılan Visa Kasa Kodu", "V1"}), ({"Varsayılan Visa Kasa Adi", "POS 1"}),
+                                      ({"Alış Fiyatı Görsün", "1"}), ({"Araç Km Takibi", "0"}), ({"CariKart Seçebilirmi", "1"}), ({"ET Peşin İskonto", "2"}), ({"Fiyat Değişikliği", "1"}),
+                                      ({"Günü Geçen Tutar Risk Limitinden Düşsün", "0"}), ({"Iskonto Otomatik Uygulansın", "0"}), ({"KDV Oran Değişikliği", "0"}), ({"Müşteri Kartı Aktif", "0"}),
+                                      ({"Petrol Satışı Uygulansın", "0"}), ({"Risk Limiti Uygulansın", "0"}), ({"Risk Limiti Uygulansın Gecebilir", "0"}), ({"Rut Dışına Çıkabilir", "1"}),
+                                      ({"Satır İskontosu Aktif", "0"}), ({"Stok Kontrolü Yap", "0"}), ({"Stok Seçimi Yapabilir", "1"}), ({"Stok Uyarısı geçebilsin", "0"}),
+                                      ({"Tahsilat Silebilir", "0"}), ({"Yeni Cari Kart Açma", "1"}), ({"Araç Adı", "KAMYONET"}), ({"Araç Plaka", "06 AB 123"}),
+                                      ({"Fatura Varsayılan Kdv", "E"}), ({"Sipariş Varsayılan Kdv", "H"}), ({"Min/Maks", "0"}), ({"Petrol Yazar Kasa No", ""}),
+                                      ({"Varsayılan Cari Fiyat Grubu", "TOPTAN"}), ({"Yazıcı Portu", "COM5:"}), ({"Yazıcı Portu2", "COM6:"}),
+                                      ({"Virman Yapabilir", "0"}), ({"Geçmiş Tarih", "0"}), ({"Fatura Zaman Aşımı", "5"}), ({"Fatura Mevcut Stok", "1"})}
+            Db.Sql(ent, "INSERT INTO KullaniciAyarlari (KullaniciNo, Ayar, Deger) VALUES (3, @p0, @p1)", ayar(0), ayar(1))
+        Next
+        Db.Sql(ent, "UPDATE ADIGSABITLER SET FatSerNo = 'F', FATURANO = 120")
+        Db.Sql(ent, "INSERT INTO Parametre (Param, Deger) VALUES ('Tevkifat Oranı', '5'), ('Fatura Satır Sayısı', '30')")
+        Db.Sql(ent, "INSERT INTO CariFiyatlari (FiyatGrupAdi, AlisFiyati, SatisFiyati) VALUES ('TOPTAN', 'F1Fiyat', 'F3Fiyat')")
+        Db.Sql(ent, "INSERT INTO GRUP (NoId, GrupAdi, Turu) VALUES (4, 'İÇECEK', 'G')")
+        Db.Sql(ent, "INSERT INTO KASAT (KASAKODU, KASAADI, KasaPos) VALUES ('K1', 'KASA 1', 'N'), ('V1', 'POS 1', 'V')")
+        OnlineAyarla(Server.Server, "L4")
+        Ui.Run(Sub()
+                   Dim login As DalviNia.Login = Ui.StartProgram()
+                   Ui.Raise(login.cmbkullanici, "GotFocus")
+                   Assert.Equal({"ALI", "MEHMET"}, login.cmbkullanici.Items.Cast(Of Object)().Select(AddressOf login.cmbkullanici.GetItemText))
+                   login.cmbkullanici.SelectedIndex = 1
+                   login.txtsifre.Text = "9"
+                   Ui.Raise(login.btngiris, "Click")
+                   Assert.True(DalviNia.My.MyProject.Forms.AnaMenu.Visible)
+                   Assert.Equal(5, login.FaturaTimeOut)
+                   Assert.True(login.FaturaMevcutStok)
+               End Sub)
+        Assert.Empty(Ui.Boxes)
+        Assert.Equal("D2|S7|K1|V1|F|120|5|30|COM5:|KAMYONET", Db.Sql(Db.Local, "SELECT VDepoKodu || '|' || VSaticiKodu || '|' || VKasaKodu || '|' || VVisaKodu || '|' || FSeri || '|' || FNo || '|' || CAST(TevkifatOrani AS INT) || '|' || FaturaKalemSayisi || '|' || YaziciPortu || '|' || AracAdi FROM TBLSABITLER"))
+        Assert.Equal("E|P|E|H|H|5|E", Db.Sql(Db.Local, "SELECT FiyatDegistir || '|' || Iskontolar || '|' || RutDisi || '|' || VirmanYapabilir || '|' || GecmisTarih || '|' || FaturaTimeOut || '|' || FaturaMevcutStok FROM TBLYETKILER"))
+        Assert.Equal(Today, CDate(Db.Sql(Db.Local, "SELECT ServerTarih FROM TBLYETKILER")).Date)
+        Assert.Equal("TOPTAN F1Fiyat F3Fiyat", Db.Sql(Db.Local, "SELECT FiyatGrupAdi || ' ' || AlisFiyat || ' ' || SatisFiyat FROM TBLFIYATGRUP"))
+        Assert.Equal(1L, Db.Sql(Db.Local, "SELECT COUNT(*) FROM TBLGRUP WHERE GrupAdi = 'İÇECEK' AND Turu = 'G'"))
+        Assert.Equal("K1 KASA 1 N, V1 POS 1 V", Db.Sql(Db.Local, "SELECT group_concat(KasaKodu || ' ' || KasaAdi || ' ' || KasaTuru, ', ') FROM (SELECT * FROM TBLKASA ORDER BY KasaKodu)"))
+    End Sub
+
+    <Fact>
+    Public Sub L4_no_server_is_told_when_the_user_list_is_opened()
+        OnlineAyarla("127.0.0.1,1", "L4")
+        Ui.Run(Sub()
+                   Dim login As DalviNia.Login = Ui.StartProgram()
+                   Ui.Raise(login.cmbkullanici, "GotFocus")
+                   Assert.Equal(0, login.cmbkullanici.Items.Count)
+               End Sub)
+        Assert.NotEmpty(Ui.Boxes)
+        Assert.All(Ui.Boxes, Sub(b) Assert.StartsWith("Server Yok veya Erişim Engellendi!", b))
+    End Sub
+End Class
