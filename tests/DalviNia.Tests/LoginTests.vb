@@ -192,7 +192,10 @@ Public Class LoginTests
 
     <Fact>
     Public Sub L8_backup_copies_the_database_to_the_storage_card()
-        File.Copy(Db.Local, "/FlashDisk/Entegre/PocketData.sdf", True)
+        ' The program's folder on the handheld; a database deployed there by ./start is left as it is.
+        Dim veri As String = "/FlashDisk/Entegre/PocketData.sdf"
+        Dim kopya As Boolean = Not File.Exists(veri)
+        If kopya Then File.Copy(Db.Local, veri)
         ' Ent_<day><month>_<hour><minute>.sdf, for the minute the backup is taken in.
         Dim ad As Func(Of Date, String) = Function(t) "/Storage Card/Entegre/Ent_" & t.Day & t.Month & "_" & t.Hour & t.Minute & ".sdf"
         Dim once As Date = Now
@@ -204,11 +207,11 @@ Public Class LoginTests
                    End Sub)
             Assert.Equal({"Yedek Oluşturuldu"}, Ui.Boxes)
             Dim yedek As String = If(File.Exists(ad(once)), ad(once), ad(Now))
-            Assert.Equal(File.ReadAllBytes("/FlashDisk/Entegre/PocketData.sdf"), File.ReadAllBytes(yedek))
+            Assert.Equal(File.ReadAllBytes(veri), File.ReadAllBytes(yedek))
         Finally
             File.Delete(ad(once))
             File.Delete(ad(Now))
-            File.Delete("/FlashDisk/Entegre/PocketData.sdf")
+            If kopya Then File.Delete(veri)
         End Try
     End Sub
 
