@@ -243,6 +243,16 @@ Public Class LoginTests
     End Sub
 
     <Fact>
+    Public Sub L9_no_printer_on_the_port_is_told()
+        Db.Sql(Db.Local, "UPDATE TBLSABITLER SET YaziciPortu = 'COM00'")
+        Ui.Run(Sub()
+                   Giris("1")
+                   LoginTests.Menu("Genel", DalviNia.My.MyProject.Forms.AnaMenu.lstSistem, "İrsaliye Yazdır")
+               End Sub)
+        Assert.Equal({"Yazıcı Bağlantısı Yok"}, Ui.Boxes)
+    End Sub
+
+    <Fact>
     Public Sub L11_the_letter_keyboard_types_into_the_box_it_was_opened_for()
         Db.Sql(Db.Local, "INSERT INTO TBLCARIKARTLAR (CariKodu, CariAdi, RutIci) VALUES ('C1', 'BAKKAL', 'E'), ('D2', 'MARKET', 'E')")
         Ui.Run(Sub()
