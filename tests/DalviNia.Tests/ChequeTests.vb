@@ -28,12 +28,9 @@ Public Class ChequeTests
     ' "Çek-Senet" > item of AnaMenu.
     Private Function Open(ByVal item As String, Optional ByVal firma As String = Nothing) As CekSenet
         Dim login As Login = Forms.Login
+        ' The settings saved from Login's "<>" panel (its boxes are bound to TBLSABITLER).
+        If firma IsNot Nothing Then Db.Sql(Db.Local, "UPDATE TBLSABITLER SET Sunucu = @p0, Firma = @p1, Online = 1", Server.Server, firma)
         Ui.StartProgram()
-        If firma IsNot Nothing Then
-            login.txtsunucu.Text = Server.Server
-            login.txtfirma.Text = firma
-            login.chkonlineaktif.Checked = True
-        End If
         Ui.Raise(login.cmbkullanici, "GotFocus")
         login.txtsifre.Text = "1"
         Ui.Raise(login.btngiris, "Click")
