@@ -460,15 +460,15 @@ Partial Public Class Fatura
                 ' This first block assigns rather than appends, so yazi restarts from the
                 ' hundred-thousands word.
                 If str6 = "" Then yazi = ""
-                If str6 = "1" Then yazi = "YuzBin"
-                If str6 = "2" Then yazi = "IkiYuzBin"
-                If str6 = "3" Then yazi = "UcYuzBin"
-                If str6 = "4" Then yazi = "DortYuzBin"
-                If str6 = "5" Then yazi = "BesYuzBin"
-                If str6 = "6" Then yazi = "AltiYuzBin"
-                If str6 = "7" Then yazi = "YediYuzBin"
-                If str6 = "8" Then yazi = "SekizYuzBin"
-                If str6 = "9" Then yazi = "DokuzYuzBin"
+                If str6 = "1" Then yazi = "Yuz"
+                If str6 = "2" Then yazi = "IkiYuz"
+                If str6 = "3" Then yazi = "UcYuz"
+                If str6 = "4" Then yazi = "DortYuz"
+                If str6 = "5" Then yazi = "BesYuz"
+                If str6 = "6" Then yazi = "AltiYuz"
+                If str6 = "7" Then yazi = "YediYuz"
+                If str6 = "8" Then yazi = "SekizYuz"
+                If str6 = "9" Then yazi = "DokuzYuz"
 
                 If str7 = "" Then yazi += ""
                 If str7 = "1" Then yazi += "On"
@@ -483,9 +483,10 @@ Partial Public Class Fatura
 
                 If str5 = "" Then yazi += ""
                 ' A 1 in the thousands or hundreds place gives "Bin" or "Yuz" alone, without
-                ' "Bir", as Turkish numbers are spoken. A "0" in any slot matches no case and adds
-                ' nothing.
-                If str5 = "1" Then yazi += "Bin"
+                ' "Bir", as Turkish numbers are spoken, unless higher digits come before it (11,000
+                ' gives "OnBirBin"). "Bin" closes the whole thousands group, so 20,000 gives
+                ' "YirmiBin" and 120,000 "YuzYirmiBin". Any other "0" adds nothing.
+                If str5 = "1" Then yazi += If(yazi = "", "Bin", "BirBin")
                 If str5 = "2" Then yazi += "IkiBin"
                 If str5 = "3" Then yazi += "UcBin"
                 If str5 = "4" Then yazi += "DortBin"
@@ -494,6 +495,7 @@ Partial Public Class Fatura
                 If str5 = "7" Then yazi += "YediBin"
                 If str5 = "8" Then yazi += "SekizBin"
                 If str5 = "9" Then yazi += "DokuzBin"
+                If str5 = "0" And Val(str6 & str7) > 0 Then yazi += "Bin"
 
                 If str1 = "" Then yazi += ""
                 If str1 = "1" Then yazi += "Yuz"

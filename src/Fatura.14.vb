@@ -204,6 +204,8 @@ Partial Public Class Fatura
         ' This is set after the column mapping is chosen, so it names the price column actually
         ' shown.
         ListeSatis.ListeFiyatAdi = ListeSatis.TBLSTOKKARTLARIDataGrid.TableStyles(0).GridColumnStyles(2).MappingName
+        ' The FnKdv column that says whether that FnFiyat price includes VAT, as in BarkodHesapla.
+        ListeSatis.fiyatkdvgrup = Replace(ListeSatis.ListeFiyatAdi, "Fiyat", "Kdv")
 
         ListeSatis.TBLSTOKKARTLARIBindingSource.Filter = ListeSatis.MevcutOlanlar
         klavye.Enabled = False

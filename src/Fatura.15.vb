@@ -250,11 +250,12 @@ Partial Public Class Fatura
         YazilacakData("StokAdi") = StokKart.Item("StokAdi").ToString
         If UrunTipi = "24" Or UrunTipi = "27" Or UrunTipi = "28" Or UrunTipi = "29" Then
             ' Weighed items take their quantity from the barcode digits. For all other items the
-            ' quantity comes from txtcarpan.
+            ' quantity comes from txtcarpan, and Miktar is that quantity in main units (miktari
+            ' from BarkodHesapla), so a second-unit barcode moves the right stock.
             YazilacakData("Miktar") = UrunBarkodMiktariANA & "." & UrunBarkodMiktariKUSURAT
             YazilacakData("FaturaMiktari") = UrunBarkodMiktariANA & "." & UrunBarkodMiktariKUSURAT
         Else
-            YazilacakData("Miktar") = txtcarpan.Text
+            YazilacakData("Miktar") = miktari
             YazilacakData("FaturaMiktari") = txtcarpan.Text
         End If
         YazilacakData("Birim") = birimadi

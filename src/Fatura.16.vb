@@ -85,8 +85,27 @@ Partial Public Class Fatura
 
     End Sub
 
+    ''' <summary>
+    ''' Sends one document to the central server as CariIslemler does for its transactions: the
+    ''' connection to Ent_ and the firm typed at login, the lists narrowed to the document, the
+    ''' invoice or order writes, then the local copy removed.
+    ''' </summary>
     Private Sub SunucuyaYaz(ByVal PocketIslemNo As Integer)
-
+        sqlbaglanti = New SqlConnection("Data Source=" & Login.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=<password>;initial catalog=Ent_" & Login.txtfirma.Text & ";")
+        sqlbaglanti.Open()
+        TBLSTOKHARDETBAGBindingSource.Filter = "PocketIslemNo=" & PocketIslemNo
+        TBLSTOKHARBindingSource.Filter = "PocketIslemNo=" & PocketIslemNo
+        If FormTuru = "Fatura" Then
+            FaturaAktar()
+        Else
+            SiparisAktar()
+        End If
+        sqlbaglanti.Close()
+        AktarilanFaturaSil(PocketIslemNo)
+        TBLSTOKHARTableAdapter.Fill(PocketDataSet.TBLSTOKHAR)
+        TBLSTOKHARDETBAGTableAdapter.Fill(PocketDataSet.TBLSTOKHARDETBAG)
+        CariIslemler.TBLCARIISLEMLERTableAdapter.Fill(CariIslemler.PocketDataSet.TBLCARIISLEMLER)
+        KasaIslemleri.TBLKASAHAREKETLERITableAdapter.Fill(KasaIslemleri.PocketDataSet.TBLKASAHAREKETLERI)
     End Sub
 
     Private Sub AktarilanFaturaSil(ByVal PocketIslemNo As Integer)

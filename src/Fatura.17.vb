@@ -84,7 +84,7 @@ Partial Public Class Fatura
 
                 ' Only one of DovizBorc and DovizAlacak carries the amount and the other is 0. The
                 ' side depends on the header's IslemTipi.
-                If drvhrkttbagcurrent("IslemTipi") = "Satış" Or drvhrkttbagcurrent("IslemTipi") = "Alışİade" Then
+                If drvhrkttbagcurrent("IslemTipi") = "Satış" Or drvhrkttbagcurrent("IslemTipi") = "Alış İade" Then
                     sqlkmt6.Parameters.Add("@DovizBorc", SqlDbType.Float).Value = drvsthrcurrent("GenelTutar") / DovizKuru
                     sqlkmt6.Parameters.Add("@DovizAlacak", SqlDbType.Float).Value = 0
                 Else

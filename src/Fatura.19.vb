@@ -149,10 +149,39 @@ Partial Public Class Fatura
         Next
     End Sub
 
+    ''' <summary>
+    ''' The reverse of AltIskTutarYaz, for a footer discount typed as an amount: each amount box
+    ''' becomes the percentage it is of what the document's lines leave after their line discounts
+    ''' and the footer discounts before it. For example, 20 off 200 is 10%, then 9 off 180 is 5%.
+    ''' </summary>
     Public Sub AltIskYuzdeYaz()
+        Dim satirsayisi As Integer
+        Dim tutar1 As Double = 0
+        Dim tutar2 As Double = txtekisktutar1.Text
+        Dim tutar4 As Double = txtekisktutar2.Text
+        Dim tutar6 As Double = txtekisktutar3.Text
+
+        TBLSTOKHARBindingSource.Filter = "PocketIslemNo=" & FisIslemNo
+        satirsayisi = TBLSTOKHARBindingSource.Count
+        TBLSTOKHARBindingSource.MoveFirst()
+        For i As Integer = 1 To satirsayisi
+            Dim TBLSTOKHARRow As DataRowView = TBLSTOKHARBindingSource.Current
+            tutar1 = tutar1 + TBLSTOKHARRow("IsksizTutar") - TBLSTOKHARRow("SatirIskTutar")
+            TBLSTOKHARBindingSource.MoveNext()
+        Next
+
+        If tutar1 > 0 Then
+            txtekisk1.Text = tutar2 / tutar1 * 100
+            Dim tutar3 As Double = tutar1 - tutar2
+            If tutar3 > 0 Then txtekisk2.Text = tutar4 / tutar3 * 100
+            Dim tutar5 As Double = tutar3 - tutar4
+            If tutar5 > 0 Then txtekisk3.Text = tutar6 / tutar5 * 100
+        End If
     End Sub
 
-    Private Sub MenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem4.Click
+    Private Sub MenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem4.Click, MenuItem8.Click
+        Dim row As DataRowView = TBLSTOKHARDETBAGBindingSource.Current
+        SunucuyaYaz(row("PocketIslemNo"))
     End Sub
 
     Private Sub MusteriGetir()

@@ -195,11 +195,12 @@ Partial Public Class Fatura
                 dr("StokAdedi") = Adet
                 StokKartlari.TBLSTOKKARTLARIBindingSource.EndEdit()
             End If
+            ' Each card is saved before StokGetir refills the table for the next line.
+            StokKartlari.TBLSTOKKARTLARITableAdapter.Update(StokKartlari.PocketDataSet.TBLSTOKKARTLARI)
             TBLSTOKHARBindingSource.MoveNext()
         Next
 
 
-        StokKartlari.TBLSTOKKARTLARITableAdapter.Update(StokKartlari.PocketDataSet.TBLSTOKKARTLARI)
         StokKartlari.txtadibul.Text = ""
         StokKartlari.txtkodbul.Text = ""
         StokKartlari.PocketDataSet.AcceptChanges()

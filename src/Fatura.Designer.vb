@@ -154,6 +154,7 @@ Partial Class Fatura
         Me.MenuItem5 = New System.Windows.Forms.MenuItem()
         Me.BosMenu = New System.Windows.Forms.ContextMenu()
         Me.MenuItem6 = New System.Windows.Forms.MenuItem()
+        Me.MenuItem8 = New System.Windows.Forms.MenuItem()
         Me.btnyazdir = New System.Windows.Forms.PictureBox()
         Me.btntahsilat = New System.Windows.Forms.PictureBox()
         Me.btnbarkod = New System.Windows.Forms.Button()
@@ -1636,10 +1637,15 @@ Partial Class Fatura
         'BosMenu
         '
         Me.BosMenu.MenuItems.Add(Me.MenuItem6)
+        Me.BosMenu.MenuItems.Add(Me.MenuItem8)
         '
         'MenuItem6
         '
         Me.MenuItem6.Text = "GPS Pozisyon"
+        '
+        'MenuItem8
+        '
+        Me.MenuItem8.Text = "Server Aktarma(Online)"
         '
         'btnyazdir
         '

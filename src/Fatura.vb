@@ -52,6 +52,7 @@ Partial Public Class Fatura
     Friend WithEvents MenuItem5 As System.Windows.Forms.MenuItem
     Friend WithEvents MenuItem6 As System.Windows.Forms.MenuItem
     Friend WithEvents MenuItem7 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem8 As System.Windows.Forms.MenuItem
     Friend WithEvents txttaksittutar As System.Windows.Forms.Label
     Friend WithEvents Label26 As System.Windows.Forms.Label
     Friend WithEvents LinkZiyaret As System.Windows.Forms.LinkLabel
@@ -378,8 +379,8 @@ Partial Public Class Fatura
     Public AdresNo As Integer = 1
     Public PckCariAdresNo As Integer = 1
     ''' <summary>
-    ''' Created with no connection string, so one must be set before Open. It is a SqlClient
-    ''' connection, not a SQL Server Compact one. It is not in components, so the Dispose override
+    ''' Created with no connection string; SunucuyaYaz makes it for the central server before the
+    ''' writes use it. It is a SqlClient connection, not a SQL Server Compact one. It is not in components, so the Dispose override
     ''' does not close it.
     ''' </summary>
     Private sqlbaglanti As New SqlConnection

@@ -265,7 +265,7 @@ Public Class ListeSatis
         BirimFiyatBul(stokatt)
         ' The quantity is converted into main units with the multiplier of the selected unit.
         uisktutar = uisktutar * carpan
-        If GelenForm = "Satış" Then
+        If GelenForm = "Satis" Then
             ' The stock check runs only when the permissions row has StokKontrol "E" and the
             ' invoice type is Satış.
             If pvtt("StokKontrol") = "E" And My.Forms.Fatura.cmbturu.Text = "Satış" Then
@@ -501,22 +501,18 @@ Public Class ListeSatis
         If cmbsatirbirim.SelectedIndex = 0 Then
             carpan = 1
             birimfiyat = satir(ListeFiyatAdi)
-            birimfiyat = birimfiyat * carpan
         End If
         If cmbsatirbirim.SelectedIndex = 1 Then
             carpan = satir("IkinciBirimMiktari")
             birimfiyat = satir(ListeFiyatAdi)
-            birimfiyat = birimfiyat * carpan
         End If
         If cmbsatirbirim.SelectedIndex = 2 Then
             carpan = satir("UcuncuBirimMiktari")
             birimfiyat = satir(ListeFiyatAdi)
-            birimfiyat = birimfiyat * carpan
         End If
         If cmbsatirbirim.SelectedIndex = 3 Then
             carpan = satir("DorduncuBirimMiktari")
             birimfiyat = satir(ListeFiyatAdi)
-            birimfiyat = birimfiyat * carpan
         End If
         birim = cmbsatirbirim.Text
 
@@ -530,7 +526,7 @@ Public Class ListeSatis
             Else
                 kdvorani = satir("SatisKdv")
             End If
-            If fiyatkdvgrup = "H" Then
+            If satir(fiyatkdvgrup) = "H" Then
                 kdvsizbirimfiyat = birimfiyat
                 ' Here the list price excludes VAT. For example, 100 at 18% gives 118.
                 kdvlibirimfiyat = birimfiyat * (1 + kdvorani / 100)
@@ -571,6 +567,7 @@ Public Class ListeSatis
 
 
         End If
+        ' The unit prices are per main unit until here, and are multiplied once for the chosen unit.
         birimfiyat = birimfiyat * carpan
         kdvsizbirimfiyat = kdvsizbirimfiyat * carpan
         kdvlibirimfiyat = kdvlibirimfiyat * carpan
