@@ -69,8 +69,9 @@ Partial Public Class Fatura
 
     Private Sub txtekisktutar1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtekisktutar1.LostFocus
         If islem <> "incele" Then
-            ' Leaving the box re-arms the numeric keypad for the next focus and recalculates the
-            ' footer discounts.
+            ' Leaving the box turns the typed amounts into percentages, re-arms the numeric keypad
+            ' for the next focus and recalculates the footer discounts.
+            AltIskYuzdeYaz()
             KlavyeAcilacakMi = "Evet"
             AltIskHesap()
         End If
@@ -78,6 +79,7 @@ Partial Public Class Fatura
 
     Private Sub txtekisktutar2_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtekisktutar2.LostFocus
         If islem <> "incele" Then
+            AltIskYuzdeYaz()
             KlavyeAcilacakMi = "Evet"
             AltIskHesap()
         End If
@@ -85,6 +87,7 @@ Partial Public Class Fatura
 
     Private Sub txtekisktutar3_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtekisktutar3.LostFocus
         If islem <> "incele" Then
+            AltIskYuzdeYaz()
             KlavyeAcilacakMi = "Evet"
             AltIskHesap()
         End If

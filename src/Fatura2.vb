@@ -431,6 +431,7 @@ Partial Public Class Fatura
         Dim SatirSayisi As Integer
         Dim Tutar, IskTutar, EkIskTutar, KdvTutar, GenelTutar As Double
         Dim EkIsk1, EkIsk2, EkIsk3 As Double
+        Dim EkIskToplam1, EkIskToplam2, EkIskToplam3 As Double
         SatirSayisi = TBLSTOKHARBindingSource.Count()
         TBLSTOKHARBindingSource.MoveFirst()
         For i = 1 To SatirSayisi
@@ -450,16 +451,19 @@ Partial Public Class Fatura
             ' after line discount, 10% then 5%: 100, then 45, leaving 855.
             Dim ekisk1hes = EkIsk1 / 100 * anainsk1
             Dim anaekisk1 = anainsk1 - ekisk1hes
-            ' These boxes keep only the values of the last line processed.
-            txtekisktutar1.Text = ekisk1hes
+            ' These boxes show the document's totals, as AltIskYuzdeYaz reads them back.
+            EkIskToplam1 += ekisk1hes
+            txtekisktutar1.Text = EkIskToplam1
 
             Dim ekisk2hes = EkIsk2 / 100 * anaekisk1
             Dim anaekisk2 = anaekisk1 - ekisk2hes
-            txtekisktutar2.Text = ekisk2hes
+            EkIskToplam2 += ekisk2hes
+            txtekisktutar2.Text = EkIskToplam2
 
             Dim ekisk3hes = EkIsk3 / 100 * anaekisk2
             Dim anaekisk3 = anaekisk2 - ekisk3hes
-            txtekisktutar3.Text = ekisk3hes
+            EkIskToplam3 += ekisk3hes
+            txtekisktutar3.Text = EkIskToplam3
 
             EkIskTutar = ekisk1hes + ekisk2hes + ekisk3hes
             ' Tax is added on the discounted amount. Example: 855 at 18% gives 1008.90, so
