@@ -402,7 +402,6 @@ Partial Public Class Fatura
         ' then reset to the server date.
         If YetkilerSatir("GecmisTarih").ToString = "H" And TarihDateTime.Value < Convert.ToDateTime(YetkilerSatir("ServerTarih")) Then
             MsgBox("Eski tarihli giriş yapamazsınız !")
-            TarihDateTime.Text = Convert.ToDateTime(YetkilerSatir("ServerTarih"))
             TarihDateTime.Value = Convert.ToDateTime(YetkilerSatir("ServerTarih"))
         End If
     End Sub

@@ -237,8 +237,7 @@ Partial Public Class Fatura
         lblsonmiktar.Text = ""
         lblsonbarkod.Text = ""
         txtirsaliyeno.Text = dr("INo")
-        ' Both Text and Value are set so the picker's display and its value agree.
-        dtirsaliyetarihi.Text = DateTime.Now
+        ' Value sets the picker's display as well (a Text of date and time is no short date).
         dtirsaliyetarihi.Value = DateTime.Now
 
         btnyukari.Visible = True
@@ -251,10 +250,8 @@ Partial Public Class Fatura
         ' With GecmisTarih "H", the document date follows the server date instead of the device
         ' clock. ServerTarih must convert to a date.
         If dryetki("GecmisTarih").ToString = "H" Then
-            TarihDateTime.Text = Convert.ToDateTime(dryetki("ServerTarih"))
             TarihDateTime.Value = Convert.ToDateTime(dryetki("ServerTarih"))
         Else
-            TarihDateTime.Text = DateTime.Now
             TarihDateTime.Value = DateTime.Now
         End If
 

@@ -275,7 +275,8 @@ Partial Public Class Fatura
             drw("AcikKapali") = cmbak.Text
             drw("VadeGun") = txtvadegun.Text
             drw("IrsaliyeNo") = txtirsaliyeno.Text
-            drw("IrsaliyeTarihi") = dtirsaliyetarihi.Text
+            ' Value, as the picker sits on the Ek Bilgi tab and has no text until that tab is shown.
+            drw("IrsaliyeTarihi") = dtirsaliyetarihi.Value.Date
             drw("Aciklama1") = txtaciklama1.Text
             drw("Aciklama2") = txtaciklama2.Text
             drw("Aciklama3") = txtaciklama3.Text
@@ -327,7 +328,7 @@ Partial Public Class Fatura
             drw("AcikKapali") = cmbak.Text
             drw("VadeGun") = txtvadegun.Text
             drw("IrsaliyeNo") = txtirsaliyeno.Text
-            drw("IrsaliyeTarihi") = dtirsaliyetarihi.Text
+            drw("IrsaliyeTarihi") = dtirsaliyetarihi.Value.Date
             drw("Aciklama1") = txtaciklama1.Text
             drw("Aciklama2") = txtaciklama2.Text
             drw("Aciklama3") = txtaciklama3.Text

@@ -101,7 +101,7 @@ Partial Public Class Fatura
             If tabfaturalar.SelectedIndex > 0 And islem <> "yeni" Then
                 Dim row As DataRowView = _
                     TBLSTOKHARDETBAGBindingSource.Current()
-                TarihDateTime.Text = row("IslemTarihi")
+                TarihDateTime.Value = row("IslemTarihi")
 
                 If row("KdvHD") = "H" Then
                     cmbkdv.SelectedIndex = 0
@@ -118,7 +118,7 @@ Partial Public Class Fatura
                 FisIslemNo = row("PocketIslemNo")
                 txtvadegun.Text = row("VadeGun")
                 txtirsaliyeno.Text = row("IrsaliyeNo")
-                dtirsaliyetarihi.Text = row("IrsaliyeTarihi")
+                dtirsaliyetarihi.Value = row("IrsaliyeTarihi")
                 txtaciklama1.Text = row("Aciklama1")
                 txtaciklama2.Text = row("Aciklama2")
                 txtaciklama3.Text = row("Aciklama3")
