@@ -27,6 +27,9 @@ Public Class ListeSatis
         ' Only rows of type 'G' are offered as groups.
         TBLGRUPBindingSource.Filter = "Turu='G'"
         Me.TBLKAMPANYATableAdapter.Fill(Me.PocketDataSet.TBLKAMPANYA)
+        ' The hidden quantity box gets its window here: Mono binds a control to its row only once
+        ' the control has one, and this box is the row's GonderAdet.
+        Dim AdetPenceresi As IntPtr = txtgonderadet.Handle
         Yukleniyor = False
     End Sub
     Private Sub txtkodbul_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtkodbul.GotFocus
@@ -141,7 +144,9 @@ Public Class ListeSatis
     End Sub
     Private Sub KaydiTamamla(ByVal Kontrol As Boolean)
         ' The entered quantity is committed into the bound row and flagged for the next database
-        ' write. That write happens in KaydiTamamla() before a reload or transfer.
+        ' write. That write happens in KaydiTamamla() before a reload or transfer. The box is
+        ' written to the row here, as its binding writes by itself only when the box loses focus.
+        txtgonderadet.DataBindings("Text").WriteValue()
         TBLSTOKKARTLARIBindingSource.EndEdit()
         Kaydedildi = True
         If Kontrol = True Then
@@ -275,7 +280,7 @@ Public Class ListeSatis
                     If pvtt("StokKontrolGec") = "E" Then
                         Dim cvp As MsgBoxResult = MsgBox("Ürün Adedi 0'ın altına düşmektedir.Mevcut Stok Adedi : " & stokatt("StokAdedi") & " İstenilen Stok Adedi : " & Convert.ToString(uisktutar), MsgBoxStyle.YesNo)
                         If cvp = MsgBoxResult.Yes Then
-                            txtgonderadet.Text = CStr(uisktutar)
+                            txtgonderadet.Text = CStr(uisktutar / carpan)
                         Else
                             txtgonderadet.Text = "0"
                         End If
@@ -285,7 +290,8 @@ Public Class ListeSatis
                         txtgonderadet.Text = "0"
                     End If
                 Else
-                    txtgonderadet.Text = CStr(uisktutar)
+                    ' The box keeps the quantity in the chosen unit; uisktutar is in main units.
+                    txtgonderadet.Text = CStr(uisktutar / carpan)
                 End If
             End If
 
@@ -330,7 +336,7 @@ Public Class ListeSatis
         TutarHesapla()
         Stokhar("FisNo") = My.Forms.Fatura.txtfisno.Text
         Stokhar("HareketTuru") = sfhareketturu
-        Stokhar("CariNo") = 0
+        Stokhar("CariNo") = My.Forms.Fatura.IslemCariNo
         Stokhar("CariKodu") = My.Forms.Fatura.txtcarikodu.Text
         Stokhar("CariAdi") = My.Forms.Fatura.txtcariadi.Text
         Stokhar("IslemTipi") = My.Forms.Fatura.cmbturu.Text
@@ -351,7 +357,7 @@ Public Class ListeSatis
         Stokhar("EkIsk1") = ekisk1
         Stokhar("EkIsk2") = ekisk2
         Stokhar("EkIsk3") = ekisk3
-        Stokhar("KdvOrani") = stokatt("SatisKdv")
+        Stokhar("KdvOrani") = kdvorani
         Stokhar("IsksizTutar") = isksiztutar
         Stokhar("SatirIskTutar") = satirisktutari
         Stokhar("EkIskTutar") = ekisktutari

@@ -191,7 +191,7 @@ Public Class PetrolSatis
         dr_sbt = CType(Fatura.TBLSTOKHARBindingSource.AddNew(), DataRowView)
         dr_sbt("FisNo") = Fatura.txtfisno.Text
         dr_sbt("HareketTuru") = hreketturu
-        dr_sbt("CariNo") = 0
+        dr_sbt("CariNo") = Fatura.IslemCariNo
         dr_sbt("CariKodu") = Fatura.txtcarikodu.Text
         dr_sbt("CariAdi") = Fatura.txtcariadi.Text
         dr_sbt("IslemTipi") = Fatura.cmbturu.Text
