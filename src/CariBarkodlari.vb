@@ -39,7 +39,7 @@ Public Class CariBarkodlari
                 drv.Item("Barkodu") = txtbarkodu.Text
                 drv.Item("Aciklama") = AciklamaTextBox.Text
                 drv.Item("KontrolTarihi") = Date.Now
-                Me.TBLCARIBARKODLARIBindingSource.EndEdit()
+                drv.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
                 Me.TBLCARIBARKODLARITableAdapter.Update(Me.PocketDataSet.TBLCARIBARKODLARI)
                 ' Marks the saved row unchanged so a later Update does not send it again.
                 Me.PocketDataSet.AcceptChanges()

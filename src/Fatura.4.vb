@@ -69,7 +69,7 @@ Partial Public Class Fatura
             drw("KasaAdi") = ""
             drw("IslemNo") = 0
             drw("PocketIslemNo") = FisIslemNo
-            CariIslemler.TBLCARIISLEMLERBindingSource.EndEdit()
+            drw.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
             ' The invoice is closed against a payment only when it is first saved, never on edit.
             If FaturaKapatilacak = "E" Then
                 If rdnakit.Checked = True Then
@@ -307,6 +307,7 @@ Partial Public Class Fatura
             drw("Tevkifat") = txttevkifatorani.Text
             drw("TevkifatTutar") = txttevkifattutari.Text
             drw("AdresNo") = PckCariAdresNo
+            drw.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
         Else
             Dim ayarlar As DataRowView = Sabitler.TBLSABITLERBindingSource.Current
             Dim yetkiler As DataRowView = Sabitler.TBLYETKILERBindingSource.Current

@@ -96,8 +96,8 @@ Partial Public Class Fatura
 
                 ' EndEdit commits the rows created by AddNew. Until then they are not part of the
                 ' tables the adapters save.
-                CariIslemler.TBLCARIISLEMLERBindingSource.EndEdit()
-                KasaIslemleri.TBLKASAHAREKETLERIBindingSource.EndEdit()
+                TBLCARIISLEMLERRowView.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
+                TBLKASAHAREKETLERIRowView.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
 
                 Me.TBLSTOKHARDETBAGBindingSource.EndEdit()
 
@@ -245,8 +245,8 @@ Partial Public Class Fatura
                 TBLKASAHAREKETLERIRowView.Item("IslemNo") = 0
                 TBLKASAHAREKETLERIRowView.Item("PocketIslemNo") = TBLSTOKHARDETBAGRowView.Item("PocketIslemNo")
 
-                CariIslemler.TBLCARIISLEMLERBindingSource.EndEdit()
-                KasaIslemleri.TBLKASAHAREKETLERIBindingSource.EndEdit()
+                TBLCARIISLEMLERRowView.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
+                TBLKASAHAREKETLERIRowView.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
 
                 Me.TBLSTOKHARDETBAGBindingSource.EndEdit()
 

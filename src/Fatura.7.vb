@@ -273,8 +273,8 @@ Partial Public Class Fatura
         drv5("IslemNo") = 0
         drv5("PocketIslemNo") = FisIslemNo
 
-        CariIslemler.TBLCARIISLEMLERBindingSource.EndEdit()
-        KasaIslemleri.TBLKASAHAREKETLERIBindingSource.EndEdit()
+        drv.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
+        drv5.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
 
         KasaIslemleri.TBLKASAHAREKETLERITableAdapter.Update(KasaIslemleri.PocketDataSet.TBLKASAHAREKETLERI)
         KasaIslemleri.PocketDataSet.AcceptChanges()
@@ -341,8 +341,8 @@ Partial Public Class Fatura
         drv5("IslemNo") = 0
         drv5("PocketIslemNo") = FisIslemNo
 
-        CariIslemler.TBLCARIISLEMLERBindingSource.EndEdit()
-        KasaIslemleri.TBLKASAHAREKETLERIBindingSource.EndEdit()
+        drv.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
+        drv5.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
 
         KasaIslemleri.TBLKASAHAREKETLERITableAdapter.Update(KasaIslemleri.PocketDataSet.TBLKASAHAREKETLERI)
         KasaIslemleri.PocketDataSet.AcceptChanges()
@@ -386,7 +386,7 @@ Partial Public Class Fatura
         drv("IslemNo") = 0
         drv("PocketIslemNo") = NewIslemNo
 
-        CekSenet.TBLBORDROBindingSource.EndEdit()
+        drv.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
 
         Dim drv1 As DataRowView = CekSenet.TBLCEKSENETBindingSource.AddNew
         drv1("BordroNo") = NewNo
@@ -414,7 +414,7 @@ Partial Public Class Fatura
         drv1("ParcaliBakiye") = txtgeneltutar.Text
         drv1("IslemNo") = 0
         drv1("PocketIslemNo") = NewIslemNo
-        CekSenet.TBLCEKSENETBindingSource.EndEdit()
+        drv1.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
 
 
         ' The bordro table is written before the cheque table that refers to it by BordroNo.
@@ -442,7 +442,7 @@ Partial Public Class Fatura
         drv46("KasaAdi") = ""
         drv46("IslemNo") = 0
         drv46("PocketIslemNo") = NewIslemNo
-        CariIslemler.TBLCARIISLEMLERBindingSource.EndEdit()
+        drv46.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
 
         CariIslemler.TBLCARIISLEMLERTableAdapter.Update(CariIslemler.PocketDataSet.TBLCARIISLEMLER)
         CariIslemler.PocketDataSet.AcceptChanges()

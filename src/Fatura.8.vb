@@ -41,7 +41,7 @@ Partial Public Class Fatura
         ' The same PocketIslemNo goes on the bordro, note and account rows, which ties the three
         ' together.
         DRBordro("PocketIslemNo") = DRSabitIslemNo
-        CekSenet.TBLBORDROBindingSource.EndEdit()
+        DRBordro.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
 
 
         Dim DRCekSenet As DataRowView
@@ -71,7 +71,7 @@ Partial Public Class Fatura
         DRCekSenet("ParcaliBakiye") = txtgeneltutar.Text
         DRCekSenet("IslemNo") = 0
         DRCekSenet("PocketIslemNo") = DRSabitIslemNo
-        CekSenet.TBLCEKSENETBindingSource.EndEdit()
+        DRCekSenet.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
 
         ' Both rows are already ended, so the two tables are saved one after the other and then
         ' accepted together.
@@ -100,7 +100,7 @@ Partial Public Class Fatura
         DRCariIslem("KasaAdi") = ""
         DRCariIslem("IslemNo") = 0
         DRCariIslem("PocketIslemNo") = DRSabitIslemNo
-        CariIslemler.TBLCARIISLEMLERBindingSource.EndEdit()
+        DRCariIslem.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
 
         CariIslemler.TBLCARIISLEMLERTableAdapter.Update(CariIslemler.PocketDataSet.TBLCARIISLEMLER)
         CariIslemler.PocketDataSet.AcceptChanges()

@@ -294,7 +294,7 @@ Partial Public Class Fatura
         ' Hour and minute are not zero padded. Example: 9:05 is stored as "9:5".
         row("ZiyaretSaati") = DateTime.Now.Hour & ":" & DateTime.Now.Minute
         row("PocketIslemNo") = FisIslemNo
-        Ziyaret.TBLZIYARETBindingSource.EndEdit()
+        row.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
         Ziyaret.TBLZIYARETTableAdapter.Update(Ziyaret.PocketDataSet.TBLZIYARET)
         ' AcceptChanges applies to the whole Ziyaret dataset, not just the visit table.
         Ziyaret.PocketDataSet.AcceptChanges()
