@@ -57,6 +57,9 @@ Partial Public Class Fatura
             scarikodu = StokHareketRow("CariKodu")
             scari = StokHareketRow("CariAdi")
             IslemTipi = StokHareketRow("IslemTipi")
+            ' The document's lines are read again before they are deleted, so StokSonBakiyeYaz
+            ' below puts their quantities back even when the list holds another document's lines.
+            TBLSTOKHARTableAdapter.GetPocketIslemNo(PocketDataSet.TBLSTOKHAR, IslemNo)
             TBLSTOKHARBindingSource.Filter = "PocketIslemNo=" & IslemNo
 
             '###################################################################################
