@@ -67,8 +67,9 @@ Partial Public Class Fatura
             CariIslemler.TBLCARIISLEMLERTableAdapter.CariHareketleriniSil(IslemNo)
             KasaIslemleri.TBLKASAHAREKETLERITableAdapter.Sil(IslemNo)
             TBLSTOKHARDETBAGTableAdapter.StokHarDetBagSil(IslemNo)
-            ' GC is set before StokSonBakiyeYaz runs. Any other IslemTipi leaves GC at its
-            ' previous value.
+            ' GC is set before StokSonBakiyeYaz runs. An order's type (Alınan, Verilen) leaves it
+            ' empty, so an order moves no stock, whatever an earlier deletion left in GC.
+            GC = ""
             If IslemTipi = "Alış" Or IslemTipi = "Satış İade" Then
                 GC = "C"
             End If
