@@ -414,7 +414,7 @@ Partial Public Class CariKartlar
         End Try
 
     End Sub
-    Private Sub OnlineCariGetir()
+    Friend Sub OnlineCariGetir()
         Try
 
 

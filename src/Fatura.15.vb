@@ -148,6 +148,8 @@ Partial Public Class Fatura
         sonuc = 0
         ' The filter is cleared so that Count reflects every row each query loads.
         StokKartlari.TBLSTOKKARTLARIBindingSource.RemoveFilter()
+        ' Online the card is brought from the server into the local table first.
+        If Login.chkonlineaktif.Checked = True Then OnlineStokGetir(UrunKodu)
         StokKartlari.TBLSTOKKARTLARITableAdapter.StokGetirBarkod1(StokKartlari.PocketDataSet.TBLSTOKKARTLARI, UrunKodu)
         sonuc = StokKartlari.TBLSTOKKARTLARIBindingSource.Count
         If sonuc > 0 Then

@@ -338,13 +338,44 @@ Partial Public Class Fatura
         End If
     End Sub
 
+    ''' <summary>
+    ''' Online the local cards are emptied at login, so the card is brought from the server as
+    ''' CariKartlar's "Bul" brings it, by its code.
+    ''' </summary>
     Private Sub OnlineCariKodGetir(ByVal ArananCariKodu As String)
+        CariKartlar.txtadibul.Text = ""
+        CariKartlar.txtkodbul.Text = ArananCariKodu
+        CariKartlar.OnlineCariGetir()
     End Sub
 
+    ''' <summary>
+    ''' Online the local stock cards are emptied at login. The card one of whose barcodes this is
+    ''' comes from the server as StokKartlari's "Bul" brings it by its code, with all its prices, and
+    ''' is kept in the local table, where the barcode lookups and the later line and stock work read
+    ''' it. A card already there is not brought again.
+    ''' </summary>
     Private Sub OnlineStokGetir(ByVal Barkod As String)
+        Dim kod As New SqlClient.SqlCommand("SELECT Kodu FROM STOKKARTI WHERE Barkodu=@Barkod OR IkinciBirimBarkodu=@Barkod OR UcuncuBirimBarkodu=@Barkod OR DorduncuBirimBarkodu=@Barkod", Login.sunucubaglantisi)
+        kod.Parameters.AddWithValue("@Barkod", Barkod)
+        Login.sunucubaglantisi.Open()
+        Dim BulunanKod As String = Convert.ToString(kod.ExecuteScalar())
+        Login.sunucubaglantisi.Close()
+        If BulunanKod = "" Then Exit Sub
+        StokKartlari.TBLSTOKKARTLARITableAdapter.StokGetir(StokKartlari.PocketDataSet.TBLSTOKKARTLARI, BulunanKod)
+        If StokKartlari.TBLSTOKKARTLARIBindingSource.Count > 0 Then Exit Sub
+        StokKartlari.txtadibul.Text = ""
+        StokKartlari.txtkodbul.Text = BulunanKod
+        StokKartlari.OnlineStokGetir()
+        StokKartlari.TBLSTOKKARTLARIBindingSource.Position = StokKartlari.TBLSTOKKARTLARIBindingSource.Find("StokKodu", BulunanKod)
+        OnlineStokFiyatOku()
+        StokKartlari.TBLSTOKKARTLARITableAdapter.Update(StokKartlari.PocketDataSet.TBLSTOKKARTLARI)
     End Sub
 
+    ''' <summary>
+    ''' The current card's twenty prices from the server, as StokKartlari reads them.
+    ''' </summary>
     Private Sub OnlineStokFiyatOku()
+        StokKartlari.OnlineStokFiyatOku()
     End Sub
 
     Private Sub btnRut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRut.Click

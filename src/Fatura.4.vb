@@ -157,6 +157,9 @@ Partial Public Class Fatura
     ''' Updates the stock quantity of each invoice line's item.
     ''' </summary>
     Private Sub StokSonBakiyeYaz()
+        ' Online the local stock cards are emptied at login and the server keeps the stock, as
+        ' CariSonBakiyeYaz leaves the card's balance to it.
+        If Login.chkonlineaktif.Checked = True Then Exit Sub
         Dim Adet As Double
         Dim Giren As Double
         Dim Cikan As Double

@@ -27,6 +27,11 @@ Partial Public Class Fatura
                 txtcarikodu.Text = metin
             End If
 
+            ' Online the card comes from the server first, as CariFiyatGrupAl has it.
+            If Login.chkonlineaktif.Checked = True Then
+                OnlineCariKodGetir(txtcarikodu.Text)
+            End If
+
             ' A permission row with RutDisi = "E" drops the route condition. Any other value
             ' limits the search to cards with RutIci 'E' or 'B'.
             If drv1("RutDisi") = "E" Then

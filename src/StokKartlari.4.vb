@@ -21,7 +21,7 @@ Partial Public Class StokKartlari
     ''' code and name start with the two search boxes' text. Each search replaces the rows already
     ''' in the list.
     ''' </summary>
-    Private Sub OnlineStokGetir()
+    Friend Sub OnlineStokGetir()
         Try
             TBLSTOKKARTLARIDataGrid.DataSource = Nothing 'Kullanıcı DataGridi
             ' The filter is removed first so that Count covers every row and the loop below
@@ -141,7 +141,7 @@ Partial Public Class StokKartlari
     ''' Fills all twenty price levels and KDV flags of the selected card. There must be a current
     ''' row. SqlException is not caught here, so it reaches the caller.
     ''' </summary>
-    Private Sub OnlineStokFiyatOku()
+    Friend Sub OnlineStokFiyatOku()
         Dim kayitsatiri As System.Data.DataRowView
         kayitsatiri = Me.TBLSTOKKARTLARIBindingSource.Current
         Dim knmtbl As SqlCommand
