@@ -396,8 +396,9 @@ Partial Public Class Fatura
 
     Public Sub CariKontrolu(ByVal CariSatir As DataRowView)
         Dim OzelDurumSatir As DataRowView = TBLSABITLERBindingSource.Current
-        ' Customers flagged with fixtures open their barcode list before the campaign check.
-        If CariSatir("DemirbasVar") = "E" Then
+        ' Customers flagged with fixtures open their barcode list before the campaign check. A card
+        ' from the server carries no flag (DBNull), which counts as none.
+        If CariSatir("DemirbasVar").ToString = "E" Then
             CariBarkodlari.PckCariAdresNo = PckCariAdresNo
             CariBarkodlari.CariBarkodGetir(CariSatir("CariKodu"), CariSatir("AdresNo"))
             CariBarkodlari.btnara.Visible = False
