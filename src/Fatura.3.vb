@@ -269,8 +269,10 @@ Partial Public Class Fatura
     ''' </summary>
     Private Sub txtkodbul_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtkodbul.TextChanged
         AcikKalmaSn = 0
-        txtadibul.Text = ""
-        cmbtipibul.SelectedIndex = 0
+        ' The others are reset only by a search value, so the reset they answer with, which
+        ' empties this box or puts the type back to 0, does not wipe their own new value.
+        If txtkodbul.Text <> "" Then txtadibul.Text = ""
+        If txtkodbul.Text <> "" Then cmbtipibul.SelectedIndex = 0
         If FormTuru = "Fatura" Then
             If txtkodbul.Text = "" Then
                 TBLSTOKHARDETBAGBindingSource.Filter = "HareketTuru='F'"
@@ -302,8 +304,8 @@ Partial Public Class Fatura
 
     Private Sub txtadibul_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtadibul.TextChanged
         AcikKalmaSn = 0
-        txtkodbul.Text = ""
-        cmbtipibul.SelectedIndex = 0
+        If txtadibul.Text <> "" Then txtkodbul.Text = ""
+        If txtadibul.Text <> "" Then cmbtipibul.SelectedIndex = 0
         If FormTuru = "Fatura" Then
             If txtadibul.Text = "" Then
                 TBLSTOKHARDETBAGBindingSource.Filter = "HareketTuru='F'"
@@ -324,8 +326,8 @@ Partial Public Class Fatura
     Private Sub cmbtipibul_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbtipibul.TextChanged
         AcikKalmaSn = 0
 
-        txtkodbul.Text = ""
-        txtadibul.Text = ""
+        If cmbtipibul.SelectedIndex > 0 Then txtkodbul.Text = ""
+        If cmbtipibul.SelectedIndex > 0 Then txtadibul.Text = ""
         If FormTuru = "Fatura" Then
             ' Index 0 means no type restriction. Any other entry filters on its exact text.
             If cmbtipibul.SelectedIndex = 0 Then
