@@ -1,0 +1,312 @@
+Imports DalviNia
+
+' F1-F7 and F10: invoices and orders (Fatura and its line forms) offline, on the local database.
+Public Class InvoiceTests
+    Inherits ProgramTest
+    Implements IClassFixture(Of SerialPrinter)
+
+    Private ReadOnly Yazici As SerialPrinter
+
+    Public Sub New(ByVal yazici As SerialPrinter)
+        Me.Yazici = yazici
+        ' User AHMET (password 1); customer C1 on the route; stock S1 (barcode 111, price group F2
+        ' 18.00 with VAT at 18%, second unit KOLI of 12 with barcode 222) and the weighed S2 (code
+        ' barcode 2712345, F2 100.00 without VAT at 8%).
+        Db.Sql(Db.Local, "INSERT INTO TBLKULLANICILAR (KullaniciNo, KullaniciAdi, Sifre) VALUES (1, 'AHMET', '1')")
+        Db.Sql(Db.Local, "INSERT INTO TBLCARIKARTLAR (CariNo, CariKodu, CariAdi, RutIci, AdresNo, Kilitli, FiyatGrup, VadeGun, DemirbasVar) VALUES (7, 'C1', 'ALI VELI', 'E', 1, 'Açık', '', 30, 'H')")
+        Db.Sql(Db.Local, "INSERT INTO TBLSTOKKARTLARI (StokNo, StokKodu, StokAdi, Barkodu, AnaBirim, IkinciBirim, IkinciBirimMiktari, IkinciBirimBarkodu, F2Fiyat, F2Kdv, SatisKdv, AlisKdv, StokAdedi) VALUES (1, 'S1', 'SU', '111', 'ADET', 'KOLI', 12, '222', 18, 'D', 18, 18, 100)")
+        Db.Sql(Db.Local, "INSERT INTO TBLSTOKKARTLARI (StokNo, StokKodu, StokAdi, Barkodu, AnaBirim, F2Fiyat, F2Kdv, SatisKdv, AlisKdv, StokAdedi) VALUES (2, 'S2', 'PEYNIR', '2712345', 'KG', 100, 'H', 8, 8, 50)")
+    End Sub
+
+    Private Shared ReadOnly Property Forms() As Object
+        Get
+            Return DalviNia.My.MyProject.Forms
+        End Get
+    End Property
+
+    ' Logs in offline as AHMET and opens a main-menu module and its item (e.g. "Fatura", "Fatura İşlemleri").
+    Friend Shared Function Ac(ByVal modul As String, ByVal islem As String) As Fatura
+        Dim login As Login = Forms.Login
+        Ui.StartProgram()
+        Ui.Raise(login.cmbkullanici, "GotFocus")
+        login.txtsifre.Text = "1"
+        Ui.Raise(login.btngiris, "Click")
+        Return Menu(modul, islem)
+    End Function
+
+    Friend Shared Function Menu(ByVal modul As String, ByVal islem As String) As Fatura
+        Dim m As AnaMenu = Forms.AnaMenu
+        Sec(m.lstAna, modul)
+        Sec(If(modul = "Fatura", m.lstFatura, m.lstSiparis), islem)
+        Return Forms.Fatura
+    End Function
+
+    Private Shared Sub Sec(ByVal liste As ListView, ByVal metin As String)
+        liste.FocusedItem = liste.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = metin)
+        Ui.Raise(liste, "ItemActivate")
+    End Sub
+
+    ' Keys a number into the open numeric keypad and confirms it.
+    Friend Shared Sub Tus(ByVal sayi As String)
+        Dim k As SayisalKlavye = Forms.SayisalKlavye
+        For Each c As Char In sayi
+            Ui.Raise(If(c = "."c, k.btnnokta, k.Controls.Find("Button" & c, True)(0)), "Click")
+        Next
+        Ui.Raise(k.btntamam, "Click")
+    End Sub
+
+    ' "Yeni", the customer by its code, then the barcode panel.
+    Friend Shared Sub Yeni(ByVal f As Fatura, ByVal cari As String)
+        Ui.Raise(f.btnyeni, "Click")
+        f.txtcarikodu.Text = cari
+        Ui.Raise(f.txtcarikodu, "LostFocus")
+        Ui.Raise(f.btnbarkod, "Click")
+    End Sub
+
+    ' A barcode read with the multiplier typed before it.
+    Friend Shared Sub Okut(ByVal f As Fatura, ByVal carpan As String, ByVal barkod As String)
+        f.txtcarpan.Text = carpan
+        f.txtbarkodu.Text = barkod
+        Ui.Raise(f.txtbarkodu, "KeyDown", New KeyEventArgs(Keys.Enter))
+    End Sub
+
+    Private Shared Function Deger(ByVal sql As String) As String
+        Return Convert.ToString(Db.Sql(Db.Local, sql), Globalization.CultureInfo.InvariantCulture)
+    End Function
+
+    ' F1: the invoice list with its code and type searches and a document's view; the order list apart.
+    <Fact>
+    Public Sub F1_Invoices_and_orders_browsed_and_searched()
+        Db.Sql(Db.Local, "INSERT INTO TBLSTOKHARDETBAG (FisNo, HareketTuru, CariNo, CariKodu, CariAdi, IslemTarihi, IslemTipi, KdvHD, AcikKapali, IrsaliyeTarihi, GenelTutar, PocketIslemNo, AdresNo) VALUES " &
+               "(11, 'F', 7, 'C1', 'ALI VELI', '2026-01-05 10:00:00', 'Satış', 'H', 'A', '2026-01-05', 118, 50, 1), (12, 'F', 8, 'C2', 'AYSE', '2026-01-06 10:00:00', 'Alış', 'H', 'A', '2026-01-06', 59, 51, 1), " &
+               "(3, 'S', 7, 'C1', 'ALI VELI', '2026-01-07 10:00:00', 'Alınan', 'H', 'A', '2026-01-07', 10, 52, 1)")
+        Db.Sql(Db.Local, "INSERT INTO TBLSTOKHAR (FisNo, HareketTuru, CariKodu, IslemTipi, StokKodu, StokAdi, Miktar, FaturaMiktari, GenelTutar, PocketIslemNo) VALUES (12, 'F', 'C2', 'Alış', 'S1', 'SU', 5, 5, 59, 51)")
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   Assert.Equal(2, f.TBLSTOKHARDETBAGBindingSource.Count)
+                   f.txtkodbul.Text = "C2"
+                   Assert.Equal("12", CType(f.TBLSTOKHARDETBAGBindingSource.Cast(Of DataRowView)().Single(), DataRowView)("FisNo").ToString)
+                   f.cmbtipibul.SelectedIndex = 2
+                   Assert.Equal("11", CType(f.TBLSTOKHARDETBAGBindingSource.Cast(Of DataRowView)().Single(), DataRowView)("FisNo").ToString)
+                   f.cmbtipibul.SelectedIndex = 0
+                   f.TBLSTOKHARDETBAGBindingSource.Position = f.TBLSTOKHARDETBAGBindingSource.Find("FisNo", 12)
+                   f.tabfaturalar.SelectedIndex = 1
+                   Assert.Equal({"12", "C2", "Alış", "1"}, {f.txtfisno.Text, f.txtcarikodu.Text, f.cmbturu.Text, f.lblsatirsayisi.Text})
+                   f.tabfaturalar.SelectedIndex = 0
+                   Ui.Raise(f.btngeri, "Click")
+                   Menu("Sipariş", "Sipariş İşlemleri")
+                   Assert.Equal("3", CType(f.TBLSTOKHARDETBAGBindingSource.Cast(Of DataRowView)().Single(), DataRowView)("FisNo").ToString)
+                   Assert.Empty(Ui.Boxes)
+               End Sub)
+    End Sub
+
+    ' F2: a sale by the customer's code, a second-unit barcode with a multiplier and a weighed barcode;
+    ' the lines, header, customer movement, card and stock balances and the visit are saved.
+    <Fact>
+    Public Sub F2_Sale_by_code_and_barcodes_saved_with_its_balances()
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   Yeni(f, "C1")
+                   Assert.Equal("ALI VELI", f.txtcariadi.Text)
+                   Okut(f, "2", "222")
+                   Okut(f, "1", "2712345012503")
+                   Ui.Raise(f.btnkaydet, "Click")
+                   Assert.Empty(Ui.Boxes)
+               End Sub)
+        ' Two boxes of 12 move 24 pieces of S1 (432.00 with VAT); 1.250 kg of S2 is 135.00.
+        Assert.Equal("S1 24.0 2.0 KOLI 432.0;S2 1.25 1.25 KG 135.0", Deger("SELECT group_concat(StokKodu || ' ' || Miktar || ' ' || FaturaMiktari || ' ' || Birim || ' ' || round(GenelTutar, 2), ';') FROM TBLSTOKHAR"))
+        Assert.Equal("F Satış 567.0", Deger("SELECT HareketTuru || ' ' || IslemTipi || ' ' || round(GenelTutar, 2) FROM TBLSTOKHARDETBAG"))
+        Assert.Equal("B 567.0", Deger("SELECT BA || ' ' || round(Borc, 2) FROM TBLCARIISLEMLER"))
+        Assert.Equal("567", Deger("SELECT Bakiye FROM TBLCARIKARTLAR"))
+        Assert.Equal("S1 76.0;S2 48.75", Deger("SELECT group_concat(StokKodu || ' ' || StokAdedi, ';') FROM TBLSTOKKARTLARI"))
+        Assert.Equal("Fatura İşlemi", Deger("SELECT Aciklama FROM TBLZIYARET"))
+    End Sub
+
+    ' F2, list sale (ListeSatis): two boxes picked in the list's second unit are priced once for the
+    ' unit (216.00 a box with VAT) and move 24 pieces.
+    <Fact>
+    Public Sub F2_List_sale_in_a_second_unit()
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   Yeni(f, "C1")
+                   Ui.Raise(f.btnlistesatis, "Click")
+                   Dim l As ListeSatis = Forms.ListeSatis
+                   l.TBLSTOKKARTLARIBindingSource.Position = l.TBLSTOKKARTLARIBindingSource.Find("StokKodu", "S1")
+                   l.cmbsatirbirim.SelectedIndex = 1
+                   Ui.Raise(l.Button2, "Click")
+                   Assert.Equal("432.00", l.lbltoplam.Text)
+                   Ui.Raise(l.btnaktar, "Click")
+                   Ui.Raise(f.btnkaydet, "Click")
+               End Sub)
+        Assert.Equal("7 24.0 2.0 KOLI 216.0 432.0", Deger("SELECT CariNo || ' ' || Miktar || ' ' || FaturaMiktari || ' ' || Birim || ' ' || round(KdvliBirimFiyat, 2) || ' ' || round(GenelTutar, 2) FROM TBLSTOKHAR"))
+    End Sub
+
+    ' F2, extra discount typed as an amount: 20.00 off 2 kg at 100.00 is 10% (AltIskYuzdeYaz), taken from
+    ' the line before its 8% VAT.
+    <Fact>
+    Public Sub F2_Extra_discount_typed_as_an_amount()
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   Yeni(f, "C1")
+                   Okut(f, "1", "2712345020003")
+                   f.tabfaturalar.SelectedIndex = 2
+                   Ui.Raise(f.txtekisktutar1, "GotFocus")
+                   Tus("20")
+                   Ui.Raise(f.txtekisktutar1, "LostFocus")
+                   Assert.Equal({"10", "20"}, {f.txtekisk1.Text, f.txtekisktutar1.Text})
+                   Assert.Equal("194.40", f.txtgeneltutar.Text)
+               End Sub)
+    End Sub
+
+    ' F3: one sale saved and settled in cash, one saved with a cheque, and an open one closed by card.
+    <Fact>
+    Public Sub F3_Settled_in_cash_by_cheque_and_closed_by_card()
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   For Each odeme As RadioButton In {f.rdnakit, f.rdcek}
+                       Yeni(f, "C1")
+                       Okut(f, "5", "111")
+                       f.cmbak.SelectedIndex = 1
+                       Ui.Raise(f.btnkaydet, "Click")
+                       Assert.True(f.pnlfaturakapat.Visible)
+                       odeme.Checked = True
+                       Ui.Raise(f.btnfatkapattamam, "Click")
+                   Next
+                   Yeni(f, "C1")
+                   Okut(f, "2", "111")
+                   Ui.Raise(f.btnkaydet, "Click")
+                   f.MenuItem3.PerformClick()
+                   Assert.Equal({"Fatura Kapatılacaktır. Emin Misiniz?"}, Ui.Boxes)
+               End Sub)
+        Assert.Equal("1 K;2 K;3 K", Deger("SELECT group_concat(FisNo || ' ' || AcikKapali, ';') FROM TBLSTOKHARDETBAG"))
+        Assert.Equal("1 Tahsilat N 90.0;0 Çek Girişi  90.0;3 Tahsilat V 36.0", Deger("SELECT group_concat(FaturaNo || ' ' || IslemTipi || ' ' || KasaTipi || ' ' || Alacak, ';') FROM TBLCARIISLEMLER WHERE BA = 'A'"))
+        Assert.Equal("01 N 90.0;02 V 36.0", Deger("SELECT group_concat(KasaKodu || ' ' || TahsilatTipi || ' ' || Borc, ';') FROM TBLKASAHAREKETLERI"))
+        Assert.Equal("Çek Girişi 90.0 Portföyde", Deger("SELECT EvrakTuru || ' ' || Tutar || ' ' || EvrakDurum FROM TBLCEKSENET"))
+        Assert.Equal("0", Deger("SELECT Bakiye FROM TBLCARIKARTLAR"))
+    End Sub
+
+    ' F4: an invoice's line quantity edited through the keypad, a new one cancelled, another deleted;
+    ' the stock is what the van was loaded with less what stays sold.
+    <Fact>
+    Public Sub F4_Edited_cancelled_and_deleted()
+        Db.Sql(Db.Local, "INSERT INTO TBLSTOKHAR (HareketTuru, IslemTipi, StokKodu, StokAdi, Miktar, FaturaMiktari, GC, PocketIslemNo) VALUES ('V', 'Depo Virman', 'S1', 'SU', 100, 100, 'G', 1)")
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   For Each adet As String In {"5", "2"}
+                       Yeni(f, "C1")
+                       Okut(f, adet, "111")
+                       Ui.Raise(f.btnkaydet, "Click")
+                   Next
+                   f.TBLSTOKHARDETBAGBindingSource.Position = f.TBLSTOKHARDETBAGBindingSource.Find("FisNo", 1)
+                   Ui.Raise(f.btnduzelt, "Click")
+                   f.TBLSTOKHARDataGrid.CurrentCell = New DataGridCell(0, 2)
+                   Ui.Raise(f.TBLSTOKHARDataGrid, "DoubleClick")
+                   Tus("3")
+                   Ui.Raise(f.btnkaydet, "Click")
+                   Yeni(f, "C1")
+                   Okut(f, "7", "111")
+                   Ui.Raise(f.btniptal, "Click")
+                   f.TBLSTOKHARDETBAGBindingSource.Position = f.TBLSTOKHARDETBAGBindingSource.Find("FisNo", 2)
+                   Ui.Raise(f.btnsil, "Click")
+                   Assert.Equal({"İşlem İptal Edilecek. Emin Misiniz?", "Faturayı Silmek İstediğinize Emin Misiniz?"}, Ui.Boxes)
+               End Sub)
+        Assert.Equal("1 54.0", Deger("SELECT group_concat(FisNo || ' ' || round(GenelTutar, 2), ';') FROM TBLSTOKHARDETBAG"))
+        Assert.Equal("3.0 54.0", Deger("SELECT group_concat(Miktar || ' ' || round(GenelTutar, 2), ';') FROM TBLSTOKHAR WHERE HareketTuru = 'F'"))
+        Assert.Equal("54.0", Deger("SELECT group_concat(Borc, ';') FROM TBLCARIISLEMLER"))
+        Assert.Equal("54.0 97.0", Deger("SELECT (SELECT CAST(Bakiye AS REAL) FROM TBLCARIKARTLAR) || ' ' || StokAdedi FROM TBLSTOKKARTLARI WHERE StokKodu = 'S1'"))
+    End Sub
+
+    ' F5: an order (Alınan) takes the order number and moves neither the customer nor the stock.
+    <Fact>
+    Public Sub F5_Order_saved()
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Sipariş", "Sipariş İşlemleri")
+                   Yeni(f, "C1")
+                   Assert.Equal("Alınan", f.cmbturu.Text)
+                   Okut(f, "4", "111")
+                   Ui.Raise(f.btnkaydet, "Click")
+                   Assert.Equal(1, f.TBLSTOKHARDETBAGBindingSource.Count)
+               End Sub)
+        Assert.Equal("1 S Alınan 72.0", Deger("SELECT FisNo || ' ' || HareketTuru || ' ' || IslemTipi || ' ' || round(GenelTutar, 2) FROM TBLSTOKHARDETBAG"))
+        Assert.Equal("2 0 100.0 Sipariş İşlemi", Deger("SELECT SNo || ' ' || (SELECT count(*) FROM TBLCARIISLEMLER) || ' ' || (SELECT StokAdedi FROM TBLSTOKKARTLARI WHERE StokKodu = 'S1') || ' ' || (SELECT Aciklama FROM TBLZIYARET) FROM TBLSABITLER"))
+    End Sub
+
+    ' F6: a customer with fixtures gets their barcode check, and one in a campaign its campaign list,
+    ' from which a line is taken with its quantity before the list lets go.
+    <Fact>
+    Public Sub F6_Fixtures_check_and_campaign_items()
+        Db.Sql(Db.Local, "UPDATE TBLSABITLER SET KampanyaStkGoster = 1, KampanyaCariAlani = 'OZELKOD1'")
+        Db.Sql(Db.Local, "UPDATE TBLCARIKARTLAR SET OZELKOD1 = 'K1', DemirbasVar = 'E'")
+        Db.Sql(Db.Local, "INSERT INTO TBLKAMPANYALISTOK (KampanyaKodu, StokKodu, StokAdi, CariAlanDegeri) VALUES ('KMP', 'S1', 'SU', 'K1')")
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   Yeni(f, "C1")
+                   Dim demirbas As CariBarkodlari = Forms.CariBarkodlari
+                   Dim kampanya As KampanyaliStokListesi = Forms.KampanyaliStokListesi
+                   Assert.True(demirbas.Visible And kampanya.Visible)
+                   demirbas.txtbarkodu.Text = "DB01"
+                   demirbas.AciklamaTextBox.Text = "Dolap"
+                   Ui.Raise(demirbas.btnkaydet, "Click")
+                   Ui.Raise(kampanya.btnsatirekle, "Click")
+                   Tus("4")
+                   Ui.Raise(kampanya.btngeri, "Click")
+                   Assert.False(kampanya.Visible)
+                   Assert.Equal(4.0, CDbl(CType(f.TBLSTOKHARBindingSource.Current, DataRowView)("FaturaMiktari")))
+                   Assert.Equal({"Kayıt İşlemi Tamamlandı."}, Ui.Boxes)
+               End Sub)
+        Assert.Equal("C1 DB01 Dolap 1", Deger("SELECT CariKodu || ' ' || Barkodu || ' ' || Aciklama || ' ' || AdresNo FROM TBLCARIBARKODLARI"))
+    End Sub
+
+    ' F7: an invoice of 20,000.00 printed to the built-in printer with design 1 and to the serial printer
+    ' with design 2, the amount in words included.
+    <Fact>
+    Public Sub F7_Printed_on_both_printers()
+        Db.Sql(Db.Local, "INSERT INTO TBLSTOKKARTLARI (StokNo, StokKodu, StokAdi, Barkodu, AnaBirim, F2Fiyat, F2Kdv, SatisKdv, StokAdedi) VALUES (3, 'S3', 'TV', '333', 'ADET', 20000, 'D', 18, 5)")
+        Db.Sql(Db.Local, "UPDATE TBLSABITLER SET YaziciPortu = @p0", Yazici.Port)
+        Dim dahili As String = IO.Path.GetTempFileName()
+        Environment.SetEnvironmentVariable("DALVINIA_M3POS_FILE", dahili)
+        Try
+            Ui.Run(Sub()
+                       Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                       Yeni(f, "C1")
+                       Okut(f, "1", "333")
+                       Ui.Raise(f.btnkaydet, "Click")
+                       Ui.Raise(f.btnyazdir, "Click")
+                       f.chkdahiliyazici.Checked = True
+                       f.rdfatura.Checked = True
+                       Ui.Raise(f.btnyaz1, "Click")
+                       Ui.Raise(f.btnyazdir, "Click")
+                       f.chkdahiliyazici.Checked = False
+                       f.rdsiparis.Checked = True
+                       Ui.Raise(f.btnyaz1, "Click")
+                       Assert.Empty(Ui.Boxes)
+                   End Sub)
+            For Each metin As String In {IO.File.ReadAllText(dahili), Yazici.Text}
+                Assert.Contains("Sayin ALI VELI", metin)
+                Assert.Matches("S3 +TV +1 ADET +18 +16949\.15 +20000\.00", metin)
+                Assert.Contains("YALNIZYirmiBinTL", metin)
+            Next
+        Finally
+            Environment.SetEnvironmentVariable("DALVINIA_M3POS_FILE", Nothing)
+            IO.File.Delete(dahili)
+        End Try
+    End Sub
+
+    ' F10: the GPS position from the invoice list's menu and again from the order list's.
+    <Fact>
+    Public Sub F10_GPS_position_from_the_invoice_and_order_menus()
+        Environment.SetEnvironmentVariable("DALVINIA_GPS", "41.0082,28.9784")
+        Try
+            Ui.Run(Sub()
+                       Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                       f.MenuItem5.PerformClick()
+                       Ui.Raise(f.btngeri, "Click")
+                       Menu("Sipariş", "Sipariş İşlemleri").MenuItem6.PerformClick()
+                       Assert.Equal({"GPS Pozisyon Alındı. Enlem : 41d 0 29 / Boylam : 28d 58 42", "Bu Konum Bilgisi Daha Önce Alınmıştır",
+                                     "GPS Pozisyon Alındı. Enlem : 41d 0 29 / Boylam : 28d 58 42"}, Ui.Boxes)
+                   End Sub)
+        Finally
+            Environment.SetEnvironmentVariable("DALVINIA_GPS", Nothing)
+        End Try
+    End Sub
+End Class
