@@ -310,3 +310,124 @@ Public Class InvoiceTests
         End Try
     End Sub
 End Class
+
+' F8 and F9 online: Login's "Online Bağlantı" ticked, against the central-server stand-in's catalog Ent_TEST.
+Public Class InvoiceOnlineTests
+    Inherits ProgramTest
+    Implements IClassFixture(Of CentralServer)
+
+    Private ReadOnly Server As CentralServer
+    Private ReadOnly Catalog As String
+
+    Public Sub New(ByVal server As CentralServer)
+        Me.Server = server
+        Catalog = server.Catalog("TEST")
+        For Each table As String In {"Kullanicilar", "KullaniciAyarlari", "KASAT", "DOVIZT", "Parametre", "CariFiyatlari", "AMUSTERI", "STOKKARTI", "STOKHARDETBAG", "STOKHAR", "ACARI", "KASA", "Odeme", "SIPARISHARDETBAG", "SIPARISHAR"}
+            Db.Sql(Catalog, "DELETE FROM " & table)
+        Next
+        ' The user's settings the online login reads ("1" allows, "0" refuses).
+        For Each ayar As String() In {({"Varsayılan Depo", "01"}), ({"Varsayılan Satıcı Kodu", "01"}), ({"Varsayilan Satıcı Adı", "SATICI"}),
+                                      ({"Varsayılan Kasa Kodu", "01"}), ({"Varsayılan Kasa Adi", "MERKEZ"}), ({"Varsayılan Visa Kasa Kodu", "02"}),
+                                      ({"Varsayılan Visa Kasa Adi", "POS"}), ({"Alış Fiyatı Görsün", "1"}), ({"Araç Adı", ""}), ({"Araç Km Takibi", "0"}),
+                                      ({"Araç Plaka", ""}), ({"CariKart Seçebilirmi", "1"}), ({"ET Peşin İskonto", "0"}), ({"Fatura Varsayılan Kdv", "H"}),
+                                      ({"Fiyat Değişikliği", "1"}), ({"Günü Geçen Tutar Risk Limitinden Düşsün", "0"}), ({"Iskonto Otomatik Uygulansın", "1"}),
+                                      ({"KDV Oran Değişikliği", "1"}), ({"Min/Maks", "0"}), ({"Müşteri Kartı Aktif", "1"}), ({"Petrol Satışı Uygulansın", "0"}),
+                                      ({"Petrol Yazar Kasa No", "1"}), ({"Risk Limiti Uygulansın", "0"}), ({"Risk Limiti Uygulansın Gecebilir", "1"}),
+                                      ({"Rut Dışına Çıkabilir", "1"}), ({"Satır İskontosu Aktif", "1"}), ({"Sipariş Varsayılan Kdv", "H"}), ({"Stok Kontrolü Yap", "0"}),
+                                      ({"Stok Seçimi Yapabilir", "1"}), ({"Stok Uyarısı geçebilsin", "1"}), ({"Tahsilat Silebilir", "1"}),
+                                      ({"Varsayılan Cari Fiyat Grubu", ""}), ({"Yazıcı Portu", "COM1"}), ({"Yazıcı Portu2", "COM2"}), ({"Yeni Cari Kart Açma", "1"})}
+            Db.Sql(Catalog, "INSERT INTO KullaniciAyarlari (KullaniciNo, Ayar, Deger) VALUES (1, @p0, @p1)", ayar(0), ayar(1))
+        Next
+        Db.Sql(Catalog, "INSERT INTO Kullanicilar (No, GirisAdi, AdsSifre) VALUES (1, 'AHMET', '1')")
+        Db.Sql(Catalog, "INSERT INTO KASAT (KASAKODU, KASAADI, KasaPos) VALUES ('01', 'MERKEZ', 'N'), ('02', 'POS', 'V')")
+        Db.Sql(Catalog, "INSERT INTO DOVIZT (DovizKodu, GunFiyati) VALUES ('TL', 1)")
+        Db.Sql(Catalog, "INSERT INTO Parametre (Param, Deger) VALUES ('Vardiya No', '7')")
+        Db.Sql(Catalog, "UPDATE ADIGSABITLER SET ISLEMNO = 500")
+        ' Customer M011 in price group BAYI (sales at F5); stock K5: barcode 555, second unit KOLI of 10
+        ' with barcode 5550, F1 8.00, F2 10.00 and F5 12.00 without VAT at 8%.
+        Db.Sql(Catalog, "INSERT INTO CariFiyatlari (FiyatGrupAdi, AlisFiyati, SatisFiyati) VALUES ('BAYI', 'F1Fiyat', 'F5Fiyat')")
+        Db.Sql(Catalog, "INSERT INTO AMUSTERI (MUSNO, MUSKOD, MUSADI) VALUES (11, 'M011', 'DELTA'), (12, 'M012', 'EPSILON')")
+        Db.Sql(Catalog, "UPDATE AMUSTERI SET FiyatGrupAdi = 'BAYI' WHERE MUSKOD = 'M012'")
+        Db.Sql(Catalog, "INSERT INTO STOKKARTI (StokNo, Kodu, StokAdi, Barkodu, AnaBirim, IkinciBirim, IkinciBirimMiktari, IkinciBirimBarkodu, F1Fiyat, F2Fiyat, F5Fiyat, AlisKdv, SatisKdv, StokAdedi) VALUES (5, 'K5', 'CAY', '555', 'ADET', 'KOLI', 10, '5550', 8, 10, 12, 8, 8, 40)")
+    End Sub
+
+    ' Starts the program, logs in as AHMET with "Online Bağlantı" ticked and opens the module's item.
+    Private Function Ac(ByVal modul As String, ByVal islem As String) As Fatura
+        Dim login As Login = DalviNia.My.MyProject.Forms.Login
+        Ui.StartProgram()
+        login.chkonlineaktif.Checked = True
+        login.txtsunucu.Text = Server.Server
+        login.txtfirma.Text = "TEST"
+        Ui.Raise(login.cmbkullanici, "GotFocus")
+        login.txtsifre.Text = "1"
+        Ui.Raise(login.btngiris, "Click")
+        Return InvoiceTests.Menu(modul, islem)
+    End Function
+
+    Private Function Sunucu(ByVal sql As String) As String
+        Return Convert.ToString(Db.Sql(Catalog, sql), Globalization.CultureInfo.InvariantCulture)
+    End Function
+
+    ' F8: a sale settled in cash and an order, each sent with "Server Aktarma(Online)" from its list's
+    ' menu, land in the server's tables and leave the handheld.
+    <Fact>
+    Public Sub F8_Invoice_and_order_sent_to_the_server()
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   InvoiceTests.Yeni(f, "M011")
+                   InvoiceTests.Okut(f, "2", "555")
+                   f.cmbak.SelectedIndex = 1
+                   Ui.Raise(f.btnkaydet, "Click")
+                   Ui.Raise(f.btnfatkapattamam, "Click")
+                   f.MenuItem4.PerformClick()
+                   Assert.Equal(0, f.TBLSTOKHARDETBAGBindingSource.Count)
+                   Ui.Raise(f.btngeri, "Click")
+                   InvoiceTests.Menu("Sipariş", "Sipariş İşlemleri")
+                   InvoiceTests.Yeni(f, "M011")
+                   InvoiceTests.Okut(f, "4", "555")
+                   Ui.Raise(f.btnkaydet, "Click")
+                   Assert.Contains(f.MenuItem8, f.TBLSTOKHARDETBAGDataGrid.ContextMenu.MenuItems.Cast(Of MenuItem)())
+                   f.MenuItem8.PerformClick()
+                   Assert.Equal(0, f.TBLSTOKHARDETBAGBindingSource.Count)
+                   Assert.Empty(Ui.Boxes)
+               End Sub)
+        Assert.Equal("500 Satış M011 21.6 F C 1", Sunucu("SELECT IslemNo || ' ' || IslemTuru || ' ' || CariKodu || ' ' || Tutar || ' ' || FisTuru || ' ' || GC || ' ' || FaturaNo FROM STOKHARDETBAG"))
+        Assert.Equal("500 K5 2.0 21.6 7", Sunucu("SELECT IslemNo || ' ' || StokKodu || ' ' || Miktar || ' ' || TopTutar || ' ' || VardiyaNo FROM STOKHAR"))
+        Assert.Equal("Satış B 21.6;Tahsilat A 21.6", Sunucu("SELECT group_concat(BAACIKLA || ' ' || BA || ' ' || (BORC + ALACAK), ';') FROM ACARI WHERE ISLEMNO = 500"))
+        Assert.Equal("01 N 21.6", Sunucu("SELECT KASAKODU || ' ' || NakitVisa || ' ' || BORC FROM KASA"))
+        Assert.Equal("T 21.6;B 21.6", Sunucu("SELECT group_concat(Durum || ' ' || Tutar, ';') FROM Odeme"))
+        Assert.Equal("501 Alınan 43.2 A;K5 4", Sunucu("SELECT IslemNo || ' ' || IslemTuru || ' ' || Tutar || ' ' || FisTuru || ';' || (SELECT StokKodu || ' ' || Miktar FROM SIPARISHAR) FROM SIPARISHARDETBAG"))
+    End Sub
+
+    ' F9: the customer by its code, the stock by its second unit's barcode and the price of the
+    ' customer's group (F5) come from the server while the document is written.
+    <Fact>
+    Public Sub F9_Customer_stock_and_price_from_the_server()
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   InvoiceTests.Yeni(f, "M012")
+                   Assert.Equal("EPSILON", f.txtcariadi.Text)
+                   InvoiceTests.Okut(f, "1", "5550")
+                   Dim satir As DataRowView = f.TBLSTOKHARBindingSource.Current
+                   Assert.Equal("K5 10 1 KOLI 120 129.6", String.Format(Globalization.CultureInfo.InvariantCulture, "{0} {1} {2} {3} {4} {5:0.##}", satir("StokKodu"), satir("Miktar"), satir("FaturaMiktari"), satir("Birim"), satir("KdvsizBirimFiyat"), satir("GenelTutar")))
+                   Assert.Empty(Ui.Boxes)
+               End Sub)
+    End Sub
+
+    ' A purchase return (Alış İade) is sent with its lines on the debit side, as a sale's are.
+    <Fact>
+    Public Sub Purchase_return_lines_sent_on_the_debit_side()
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   Ui.Raise(f.btnyeni, "Click")
+                   f.cmbturu.SelectedIndex = 2
+                   f.txtcarikodu.Text = "M011"
+                   Ui.Raise(f.txtcarikodu, "LostFocus")
+                   Ui.Raise(f.btnbarkod, "Click")
+                   InvoiceTests.Okut(f, "1", "555")
+                   Ui.Raise(f.btnkaydet, "Click")
+                   f.MenuItem4.PerformClick()
+               End Sub)
+        Assert.Equal("Alış İade C 8.64 0.0", Sunucu("SELECT IslemTuru || ' ' || GC || ' ' || DovizBorc || ' ' || DovizAlacak FROM STOKHAR"))
+    End Sub
+End Class
