@@ -85,6 +85,11 @@ Partial Public Class Fatura
         CariKartlar.Show()
         CariKartlar.Hide()
 
+        ' Each grid's table style is named as the grid names its list (Mono names a binding
+        ' source's list by its row type, not its table), so the columns, their widths and the line
+        ' edits' column numbers are the designed ones.
+        TBLSTOKHARDETBAGTableStyleDataGridTableStyle.MappingName = CType(TBLSTOKHARDETBAGBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
+        TBLSTOKHARTableStyleDataGridTableStyle.MappingName = CType(TBLSTOKHARBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
         AnaKolonlariOzellestir()
         DetayKolonlariOzellestir()
 

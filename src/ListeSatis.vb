@@ -30,6 +30,9 @@ Public Class ListeSatis
         ' The hidden quantity box gets its window here: Mono binds a control to its row only once
         ' the control has one, and this box is the row's GonderAdet.
         Dim AdetPenceresi As IntPtr = txtgonderadet.Handle
+        ' The grid's table style is named as the grid names its list (Mono names a binding
+        ' source's list by its row type), so the designed columns, the price one among them, show.
+        TBLSTOKKARTLARITableStyleDataGridTableStyle.MappingName = CType(TBLSTOKKARTLARIBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
         Yukleniyor = False
     End Sub
     Private Sub txtkodbul_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtkodbul.GotFocus
