@@ -92,7 +92,13 @@ Partial Public Class Fatura
     ''' </summary>
     Private Sub SunucuyaYaz(ByVal PocketIslemNo As Integer)
         sqlbaglanti = New SqlConnection("Data Source=" & Login.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=<password>;initial catalog=Ent_" & Login.txtfirma.Text & ";")
-        sqlbaglanti.Open()
+        ' With no server the document stays on the handheld to be sent again.
+        Try
+            sqlbaglanti.Open()
+        Catch ex As SqlException
+            MsgBox("Sunucu ile bağlantı bulunamadı.Lütfen tekrar bağlantı kurarak bilgiyi sunucuya aktarınız.")
+            Exit Sub
+        End Try
         TBLSTOKHARDETBAGBindingSource.Filter = "PocketIslemNo=" & PocketIslemNo
         TBLSTOKHARBindingSource.Filter = "PocketIslemNo=" & PocketIslemNo
         If FormTuru = "Fatura" Then

@@ -292,6 +292,24 @@ Public Class InvoiceTests
         End Try
     End Sub
 
+    ' "Server Aktarma(Online)" with no server reachable keeps the invoice on the handheld.
+    <Fact>
+    Public Sub Sending_without_a_server_keeps_the_invoice()
+        Ui.Run(Sub()
+                   Dim login As Login = Forms.Login
+                   login.txtsunucu.Text = "127.0.0.1,1"
+                   login.txtfirma.Text = "TEST"
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   Yeni(f, "C1")
+                   Okut(f, "1", "111")
+                   Ui.Raise(f.btnkaydet, "Click")
+                   f.MenuItem4.PerformClick()
+                   Assert.Equal({"Sunucu ile bağlantı bulunamadı.Lütfen tekrar bağlantı kurarak bilgiyi sunucuya aktarınız."}, Ui.Boxes)
+                   Assert.Equal(1, f.TBLSTOKHARDETBAGBindingSource.Count)
+               End Sub)
+        Assert.Equal("1 1", Deger("SELECT count(*) || ' ' || (SELECT count(*) FROM TBLCARIISLEMLER) FROM TBLSTOKHAR"))
+    End Sub
+
     ' F10: the GPS position from the invoice list's menu and again from the order list's.
     <Fact>
     Public Sub F10_GPS_position_from_the_invoice_and_order_menus()
