@@ -380,8 +380,8 @@ Partial Public Class Fatura
     Public PckCariAdresNo As Integer = 1
     ''' <summary>
     ''' Created with no connection string; SunucuyaYaz makes it for the central server before the
-    ''' writes use it. It is a SqlClient connection, not a SQL Server Compact one. It is not in components, so the Dispose override
-    ''' does not close it.
+    ''' writes use it. It is a SqlClient connection, not a SQL Server Compact one. It is not in
+    ''' components, so the Dispose override does not close it.
     ''' </summary>
     Private sqlbaglanti As New SqlConnection
     ''' <summary>
