@@ -69,8 +69,9 @@ Partial Public Class Fatura
 
     Private Sub txtekisktutar1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtekisktutar1.LostFocus
         If islem <> "incele" Then
-            ' Leaving the box re-arms the numeric keypad for the next focus and recalculates the
-            ' footer discounts.
+            ' Leaving the box turns the typed amounts into percentages, re-arms the numeric keypad
+            ' for the next focus and recalculates the footer discounts.
+            AltIskYuzdeYaz()
             KlavyeAcilacakMi = "Evet"
             AltIskHesap()
         End If
@@ -78,6 +79,7 @@ Partial Public Class Fatura
 
     Private Sub txtekisktutar2_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtekisktutar2.LostFocus
         If islem <> "incele" Then
+            AltIskYuzdeYaz()
             KlavyeAcilacakMi = "Evet"
             AltIskHesap()
         End If
@@ -85,6 +87,7 @@ Partial Public Class Fatura
 
     Private Sub txtekisktutar3_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtekisktutar3.LostFocus
         If islem <> "incele" Then
+            AltIskYuzdeYaz()
             KlavyeAcilacakMi = "Evet"
             AltIskHesap()
         End If
@@ -149,10 +152,39 @@ Partial Public Class Fatura
         Next
     End Sub
 
+    ''' <summary>
+    ''' The reverse of AltIskTutarYaz, for a footer discount typed as an amount: each amount box
+    ''' becomes the percentage it is of what the document's lines leave after their line discounts
+    ''' and the footer discounts before it. For example, 20 off 200 is 10%, then 9 off 180 is 5%.
+    ''' </summary>
     Public Sub AltIskYuzdeYaz()
+        Dim satirsayisi As Integer
+        Dim tutar1 As Double = 0
+        Dim tutar2 As Double = txtekisktutar1.Text
+        Dim tutar4 As Double = txtekisktutar2.Text
+        Dim tutar6 As Double = txtekisktutar3.Text
+
+        TBLSTOKHARBindingSource.Filter = "PocketIslemNo=" & FisIslemNo
+        satirsayisi = TBLSTOKHARBindingSource.Count
+        TBLSTOKHARBindingSource.MoveFirst()
+        For i As Integer = 1 To satirsayisi
+            Dim TBLSTOKHARRow As DataRowView = TBLSTOKHARBindingSource.Current
+            tutar1 = tutar1 + TBLSTOKHARRow("IsksizTutar") - TBLSTOKHARRow("SatirIskTutar")
+            TBLSTOKHARBindingSource.MoveNext()
+        Next
+
+        If tutar1 > 0 Then
+            txtekisk1.Text = tutar2 / tutar1 * 100
+            Dim tutar3 As Double = tutar1 - tutar2
+            If tutar3 > 0 Then txtekisk2.Text = tutar4 / tutar3 * 100
+            Dim tutar5 As Double = tutar3 - tutar4
+            If tutar5 > 0 Then txtekisk3.Text = tutar6 / tutar5 * 100
+        End If
     End Sub
 
-    Private Sub MenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem4.Click
+    Private Sub MenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem4.Click, MenuItem8.Click
+        Dim row As DataRowView = TBLSTOKHARDETBAGBindingSource.Current
+        SunucuyaYaz(row("PocketIslemNo"))
     End Sub
 
     Private Sub MusteriGetir()
@@ -306,13 +338,44 @@ Partial Public Class Fatura
         End If
     End Sub
 
+    ''' <summary>
+    ''' Online the local cards are emptied at login, so the card is brought from the server as
+    ''' CariKartlar's "Bul" brings it, by its code.
+    ''' </summary>
     Private Sub OnlineCariKodGetir(ByVal ArananCariKodu As String)
+        CariKartlar.txtadibul.Text = ""
+        CariKartlar.txtkodbul.Text = ArananCariKodu
+        CariKartlar.OnlineCariGetir()
     End Sub
 
+    ''' <summary>
+    ''' Online the local stock cards are emptied at login. The card one of whose barcodes this is
+    ''' comes from the server as StokKartlari's "Bul" brings it by its code, with all its prices, and
+    ''' is kept in the local table, where the barcode lookups and the later line and stock work read
+    ''' it. A card already there is not brought again.
+    ''' </summary>
     Private Sub OnlineStokGetir(ByVal Barkod As String)
+        Dim kod As New SqlClient.SqlCommand("SELECT Kodu FROM STOKKARTI WHERE Barkodu=@Barkod OR IkinciBirimBarkodu=@Barkod OR UcuncuBirimBarkodu=@Barkod OR DorduncuBirimBarkodu=@Barkod", Login.sunucubaglantisi)
+        kod.Parameters.AddWithValue("@Barkod", Barkod)
+        Login.sunucubaglantisi.Open()
+        Dim BulunanKod As String = Convert.ToString(kod.ExecuteScalar())
+        Login.sunucubaglantisi.Close()
+        If BulunanKod = "" Then Exit Sub
+        StokKartlari.TBLSTOKKARTLARITableAdapter.StokGetir(StokKartlari.PocketDataSet.TBLSTOKKARTLARI, BulunanKod)
+        If StokKartlari.TBLSTOKKARTLARIBindingSource.Count > 0 Then Exit Sub
+        StokKartlari.txtadibul.Text = ""
+        StokKartlari.txtkodbul.Text = BulunanKod
+        StokKartlari.OnlineStokGetir()
+        StokKartlari.TBLSTOKKARTLARIBindingSource.Position = StokKartlari.TBLSTOKKARTLARIBindingSource.Find("StokKodu", BulunanKod)
+        OnlineStokFiyatOku()
+        StokKartlari.TBLSTOKKARTLARITableAdapter.Update(StokKartlari.PocketDataSet.TBLSTOKKARTLARI)
     End Sub
 
+    ''' <summary>
+    ''' The current card's twenty prices from the server, as StokKartlari reads them.
+    ''' </summary>
     Private Sub OnlineStokFiyatOku()
+        StokKartlari.OnlineStokFiyatOku()
     End Sub
 
     Private Sub btnRut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRut.Click
@@ -333,8 +396,9 @@ Partial Public Class Fatura
 
     Public Sub CariKontrolu(ByVal CariSatir As DataRowView)
         Dim OzelDurumSatir As DataRowView = TBLSABITLERBindingSource.Current
-        ' Customers flagged with fixtures open their barcode list before the campaign check.
-        If CariSatir("DemirbasVar") = "E" Then
+        ' Customers flagged with fixtures open their barcode list before the campaign check. A card
+        ' from the server carries no flag (DBNull), which counts as none.
+        If CariSatir("DemirbasVar").ToString = "E" Then
             CariBarkodlari.PckCariAdresNo = PckCariAdresNo
             CariBarkodlari.CariBarkodGetir(CariSatir("CariKodu"), CariSatir("AdresNo"))
             CariBarkodlari.btnara.Visible = False
@@ -370,7 +434,6 @@ Partial Public Class Fatura
         ' then reset to the server date.
         If YetkilerSatir("GecmisTarih").ToString = "H" And TarihDateTime.Value < Convert.ToDateTime(YetkilerSatir("ServerTarih")) Then
             MsgBox("Eski tarihli giriş yapamazsınız !")
-            TarihDateTime.Text = Convert.ToDateTime(YetkilerSatir("ServerTarih"))
             TarihDateTime.Value = Convert.ToDateTime(YetkilerSatir("ServerTarih"))
         End If
     End Sub

@@ -57,6 +57,9 @@ Partial Public Class Fatura
             scarikodu = StokHareketRow("CariKodu")
             scari = StokHareketRow("CariAdi")
             IslemTipi = StokHareketRow("IslemTipi")
+            ' The document's lines are read again before they are deleted, so StokSonBakiyeYaz
+            ' below puts their quantities back even when the list holds another document's lines.
+            TBLSTOKHARTableAdapter.GetPocketIslemNo(PocketDataSet.TBLSTOKHAR, IslemNo)
             TBLSTOKHARBindingSource.Filter = "PocketIslemNo=" & IslemNo
 
             '###################################################################################
@@ -64,8 +67,9 @@ Partial Public Class Fatura
             CariIslemler.TBLCARIISLEMLERTableAdapter.CariHareketleriniSil(IslemNo)
             KasaIslemleri.TBLKASAHAREKETLERITableAdapter.Sil(IslemNo)
             TBLSTOKHARDETBAGTableAdapter.StokHarDetBagSil(IslemNo)
-            ' GC is set before StokSonBakiyeYaz runs. Any other IslemTipi leaves GC at its
-            ' previous value.
+            ' GC is set before StokSonBakiyeYaz runs. An order's type (Alınan, Verilen) leaves it
+            ' empty, so an order moves no stock, whatever an earlier deletion left in GC.
+            GC = ""
             If IslemTipi = "Alış" Or IslemTipi = "Satış İade" Then
                 GC = "C"
             End If
