@@ -372,10 +372,9 @@ Public Class InvoiceOnlineTests
     ' Starts the program, logs in as AHMET with "Online Bağlantı" ticked and opens the module's item.
     Private Function Ac(ByVal modul As String, ByVal islem As String) As Fatura
         Dim login As Login = DalviNia.My.MyProject.Forms.Login
+        ' The settings saved from Login's "<>" panel (its boxes are bound to TBLSABITLER).
+        Db.Sql(Db.Local, "UPDATE TBLSABITLER SET Sunucu = @p0, Firma = 'TEST', Online = 1", Server.Server)
         Ui.StartProgram()
-        login.chkonlineaktif.Checked = True
-        login.txtsunucu.Text = Server.Server
-        login.txtfirma.Text = "TEST"
         Ui.Raise(login.cmbkullanici, "GotFocus")
         login.txtsifre.Text = "1"
         Ui.Raise(login.btngiris, "Click")
