@@ -447,9 +447,9 @@ Public Class DepoVirman
             Drvstokkartlari = StokKartlari.TBLSTOKKARTLARIBindingSource.Current()
             Drvstokkartlari.Item("StokAdedi") = STOKADEDI
             StokKartlari.TBLSTOKKARTLARIBindingSource.EndEdit()
+            StokKartlari.TBLSTOKKARTLARITableAdapter.Update(StokKartlari.PocketDataSet.TBLSTOKKARTLARI)
             Me.TBLSTOKHARBindingSource.MoveNext()
         Next
-        StokKartlari.TBLSTOKKARTLARITableAdapter.Update(StokKartlari.PocketDataSet.TBLSTOKKARTLARI)
         StokKartlari.PocketDataSet.AcceptChanges()
         StokKartlari.TBLSTOKKARTLARIBindingSource.RemoveFilter()
     End Sub
@@ -512,7 +512,7 @@ Public Class DepoVirman
         End If
     End Sub
 
-    Private Sub lblsatirsayisi_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lblsatirsayisi_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblsatirsayisi.TextChanged
         If islem <> "incele" Then
             If Me.lblsatirsayisi.Text <> "0" Then
                 Me.cmbcikisdepo.Enabled = False
@@ -563,7 +563,7 @@ Public Class DepoVirman
             Dim bolum As String = ""
             column = TBLSTOKHARDataGrid.CurrentCell.ColumnNumber
             bolum = ""
-            If column = 2 Then
+            If column = 3 Then
                 bolum = "FaturaMiktari"
                 Dim drskok As DataRowView
                 drskok = TBLSTOKHARBindingSource.Current
