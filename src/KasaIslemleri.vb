@@ -15,8 +15,9 @@ Public Class KasaIslemleri
     End Sub
 
     Private Sub TBLKASABindingSource_PositionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBLKASABindingSource.PositionChanged
-        ' Current is Nothing when the filtered list is empty.
-        If TBLKASABindingSource.Count > 0 Then
+        ' No row is current when the filtered list is empty, nor while a fill moves the position
+        ' from -1 (Mono raises this before it sets the new position).
+        If TBLKASABindingSource.Position > -1 Then
             Dim r As DataRowView = TBLKASABindingSource.Current
             TBLKASAHAREKETLERIBindingSource.Filter = String.Format("KasaKodu='{0}'", r("KasaKodu"))
         End If
