@@ -326,7 +326,7 @@ Public Class DepoVirman
         AktifIslemNo = Sabitler.IslemNoAl
         Me.txtfisno.Text = Sabitler.SiparisNoAl
         DataGirisModuAc()
-        Me.TarihDateTime.Text = Date.Now
+        Me.TarihDateTime.Text = Date.Today
         Me.TarihDateTime.Value = Date.Now
         Me.tabdepo.SelectedIndex = 1
         Sonsecilen = 0
@@ -354,7 +354,7 @@ Public Class DepoVirman
             ' row.
             If tabdepo.SelectedIndex > 0 And islem <> "yeni" Then
                 Dim Drv As DataRowView = Me.TBLDEPOHARDETBAGBindingSource.Current
-                Me.TarihDateTime.Text = Drv.Item("Tarih")
+                Me.TarihDateTime.Value = Drv.Item("Tarih")
                 Me.cmbcikisdepo.Text = Drv.Item("CikisDepo")
                 Me.cmbgirisdepo.Text = Drv.Item("GirisDepo")
                 Me.txtfisno.Text = Drv.Item("FisNo")
@@ -1778,7 +1778,7 @@ Public Class DepoVirman
         ' are accepted.
         If drv.Item("GecmisTarih").ToString = "H" And TarihDateTime.Value < Convert.ToDateTime(drv.Item("ServerTarih")) Then
             MsgBox("Eski tarihli giriş yapamazsınız !")
-            Me.TarihDateTime.Text = Convert.ToDateTime(drv.Item("ServerTarih"))
+            Me.TarihDateTime.Text = Convert.ToDateTime(drv.Item("ServerTarih")).Date
             Me.TarihDateTime.Value = Convert.ToDateTime(drv.Item("ServerTarih"))
             Exit Sub
         End If

@@ -82,7 +82,7 @@ Public Class GelirGider
         GGKoduTextBox.Focus()
         GGKoduTextBox.Text = ("")
         GGAdiTextBox.Text = ("")
-        TarihDateTimePicker.Text = DateTime.Now
+        TarihDateTimePicker.Text = DateTime.Today
         TarihDateTimePicker.Value = DateTime.Now
         ' Index 1 is "Gider", so new entries default to expense.
         IslemTuruComboBox.SelectedIndex = 1
@@ -390,7 +390,7 @@ Public Class GelirGider
                 drv = TBLGELIRGIDERBindingSource.Current
                 GGKoduTextBox.Text = drv("GGKodu")
                 GGAdiTextBox.Text = drv("GGAdi")
-                TarihDateTimePicker.Text = drv("Tarih")
+                TarihDateTimePicker.Value = drv("Tarih")
                 IslemTuruComboBox.Text = drv("IslemTuru")
                 If IslemTuruComboBox.Text = "Gider" Then
                     TutarTextBox.Text = drv("Borc")

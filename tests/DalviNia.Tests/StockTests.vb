@@ -1,0 +1,115 @@
+' S1-S3: stock cards, their movements and the warehouse transfer, from the Login screen through the
+' menu as the user runs them.
+Public Class StockTests
+    Inherits ProgramTest
+
+    Public Sub New()
+        Db.Sql(Db.Local, "INSERT INTO TBLKULLANICILAR (KullaniciNo, KullaniciAdi, Sifre) VALUES (@p0, @p1, @p2)", 7, "AYSE", "1")
+    End Sub
+
+    ' Offline login (the list is AYSE alone), then a main-menu item and an item of the list it shows.
+    Friend Shared Sub Ac(ByVal modul As String, ByVal liste As Func(Of DalviNia.AnaMenu, ListView), ByVal madde As String)
+        Dim login As DalviNia.Login = Ui.StartProgram()
+        Ui.Raise(login.cmbkullanici, "GotFocus")
+        login.txtsifre.Text = "1"
+        Ui.Raise(login.btngiris, "Click")
+        Dim menu As DalviNia.AnaMenu = DalviNia.My.MyProject.Forms.AnaMenu
+        Sec(menu.lstAna, modul)
+        Sec(liste(menu), madde)
+    End Sub
+
+    Private Shared Sub Sec(ByVal liste As ListView, ByVal madde As String)
+        liste.FocusedItem = liste.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = madde)
+        Ui.Raise(liste, "ItemActivate")
+    End Sub
+
+    Private Shared Sub Kart(ByVal kod As String, ByVal adi As String, ByVal grup As String, ByVal uretici As String, ByVal fiyat As Double)
+        Db.Sql(Db.Local, "INSERT INTO TBLSTOKKARTLARI (StokKodu, StokAdi, GrupAdi, UreticiFirma, Barkodu, AnaBirim, SatisKdv, F1Kdv, F2Fiyat, F4Fiyat) VALUES (@p0, @p1, @p2, @p3, @p0, 'ADET', 18, 'H', @p4, @p4)", kod, adi, grup, uretici, fiyat)
+    End Sub
+
+    <Fact>
+    Public Sub S1_stock_cards_searched_by_group_maker_and_code_with_details_prices_and_description()
+        Db.Sql(Db.Local, "INSERT INTO TBLGRUP (GrupAdi, Turu) VALUES ('GIDA', 'G'), ('MEYVE', 'G'), ('ACME', 'U'), ('ZETA', 'U')")
+        Kart("A1", "ARMUT", "MEYVE", "ZETA", 12.5)
+        Kart("B1", "BAL", "GIDA", "ACME", 40)
+        Kart("B2", "BADEM", "MEYVE", "ZETA", 90)
+        Db.Sql(Db.Local, "INSERT INTO TBLACIKLAMA (Kodu, Aciklama) VALUES ('B2', 'KABUKLU')")
+        Ui.Run(Sub()
+                   Ac("Stok", Function(m) m.lstStok, "Stok Kartları")
+                   Dim stok As DalviNia.StokKartlari = DalviNia.My.MyProject.Forms.StokKartlari
+                   Assert.True(stok.Visible)
+                   stok.cmbstokdurum.SelectedIndex = 1
+                   stok.cmburetici.SelectedIndex = 1
+                   Assert.Equal(2, stok.TBLSTOKKARTLARIBindingSource.Count)
+                   stok.txtkodbul.Text = "B"
+                   Assert.Equal(1, stok.TBLSTOKKARTLARIBindingSource.Count)
+                   stok.tabstokkartlari.SelectedIndex = 1
+                   Assert.Equal("BADEM", stok.StokAdiTextBox.Text)
+                   Assert.Equal("90", stok.F2FiyatTextBox.Text)
+                   stok.tabdetaylibilgi.SelectedIndex = 3
+                   Assert.Equal("KABUKLU", stok.txtstokaciklama.Text)
+               End Sub)
+        Assert.Empty(Ui.Boxes)
+    End Sub
+
+    <Fact>
+    Public Sub S2_the_invoice_lines_of_a_card_under_its_movements()
+        Kart("A1", "ARMUT", "", "", 12.5)
+        Kart("B1", "BAL", "", "", 40)
+        Db.Sql(Db.Local, "INSERT INTO TBLSTOKHAR (FisNo, HareketTuru, CariKodu, CariAdi, IslemTipi, StokKodu, StokAdi, Miktar, GC, PocketIslemNo) VALUES " &
+               "(5, 'F', 'C1', 'BAKKAL', 'Satış', 'B1', 'BAL', 3, 'C', 11), (6, 'F', 'C1', 'BAKKAL', 'Satış', 'A1', 'ARMUT', 2, 'C', 12), " &
+               "(7, 'V', 'MERKEZ DEPO', 'MERKEZ DEPO', 'Depo Virman', 'B1', 'BAL', 4, 'G', 13)")
+        Ui.Run(Sub()
+                   Ac("Stok", Function(m) m.lstStok, "Stok Kartları")
+                   Dim stok As DalviNia.StokKartlari = DalviNia.My.MyProject.Forms.StokKartlari
+                   stok.txtkodbul.Text = "B"
+                   stok.tabstokkartlari.SelectedIndex = 2
+                   Dim satir As DataRowView = stok.TBLSTOKHARBindingSource.Cast(Of DataRowView)().Single()
+                   Assert.Equal("5|BAKKAL|3", satir("FisNo") & "|" & satir("CariAdi") & "|" & satir("Miktar"))
+               End Sub)
+        Assert.Empty(Ui.Boxes)
+    End Sub
+
+    ' The barcode box takes a code and Enter, as the scanner types it.
+    Private Shared Sub Okut(ByVal depo As DalviNia.DepoVirman, ByVal barkod As String)
+        depo.txtbarkodu.Text = barkod
+        Ui.Raise(depo.txtbarkodu, "KeyDown", New KeyEventArgs(Keys.Enter))
+    End Sub
+
+    <Fact>
+    Public Sub S3_a_transfer_by_barcode_with_a_keyed_quantity_saves_lines_slip_and_both_balances()
+        Db.Sql(Db.Local, "INSERT INTO TBLGRUP (GrupAdi, Turu) VALUES ('MERKEZ DEPO', 'D'), ('ARAC 1', 'D')")
+        Kart("A1", "ARMUT", "", "", 10)
+        Kart("B1", "BAL", "", "", 40)
+        Db.Sql(Db.Local, "UPDATE TBLSTOKKARTLARI SET IkinciBirim = 'KOLI', IkinciBirimMiktari = 12, IkinciBirimBarkodu = 'K1' WHERE StokKodu = 'B1'")
+        ' Stock received earlier: 50 of each.
+        Db.Sql(Db.Local, "INSERT INTO TBLSTOKHAR (HareketTuru, StokKodu, Miktar, GC, PocketIslemNo) VALUES ('F', 'A1', 50, 'G', 1), ('F', 'B1', 50, 'G', 2)")
+        Ui.Run(Sub()
+                   Ac("Stok", Function(m) m.lstStok, "Depo Virman")
+                   Dim depo As DalviNia.DepoVirman = DalviNia.My.MyProject.Forms.DepoVirman
+                   Ui.Raise(depo.btnyeni, "Click")
+                   depo.cmbcikisdepo.Text = "MERKEZ DEPO"
+                   depo.cmbgirisdepo.Text = "ARAC 1"
+                   Ui.Raise(depo.btnbarkod, "Click")
+                   Okut(depo, "A1")
+                   depo.txtcarpan.Text = "2"
+                   Okut(depo, "K1")
+                   depo.txtcarpan.Text = "1"
+                   Okut(depo, "A1")
+                   Assert.Equal("2", depo.lblsatirsayisi.Text)
+                   Assert.False(depo.cmbcikisdepo.Enabled)
+                   ' The quantity of the first line through the keypad: 2 scanned, 3 keyed.
+                   depo.TBLSTOKHARDataGrid.CurrentCell = New DataGridCell(0, 3)
+                   Ui.Raise(depo.TBLSTOKHARDataGrid, "DoubleClick")
+                   Dim klavye As DalviNia.SayisalKlavye = DalviNia.My.MyProject.Forms.SayisalKlavye
+                   Assert.True(klavye.Visible)
+                   Ui.Raise(klavye.Button3, "Click")
+                   Ui.Raise(klavye.btntamam, "Click")
+                   Ui.Raise(depo.btnkaydet, "Click")
+               End Sub)
+        Assert.Empty(Ui.Boxes)
+        Assert.Equal("MERKEZ DEPO>ARAC 1", Db.Sql(Db.Local, "SELECT CikisDepo || '>' || GirisDepo FROM TBLDEPOHARDETBAG"))
+        Assert.Equal("A1 3 3 C|B1 24 2 C", Db.Sql(Db.Local, "SELECT group_concat(printf('%s %g %g %s', StokKodu, Miktar, FaturaMiktari, GC), '|') FROM (SELECT * FROM TBLSTOKHAR WHERE HareketTuru = 'V' ORDER BY StokKodu)"))
+        Assert.Equal("47|26", Db.Sql(Db.Local, "SELECT group_concat(printf('%g', StokAdedi), '|') FROM (SELECT StokAdedi FROM TBLSTOKKARTLARI ORDER BY StokKodu)"))
+    End Sub
+End Class
