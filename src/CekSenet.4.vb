@@ -79,7 +79,6 @@ Partial Public Class CekSenet
         TBLCEKSENETBindingSource.EndEdit()
         TBLCEKSENETTableAdapter.Update(Me.PocketDataSet.TBLCEKSENET)
         Me.PocketDataSet.AcceptChanges()
-        TBLCEKSENETTableAdapter.Fill(Me.PocketDataSet.TBLCEKSENET)
 
         Dim cevap As MsgBoxResult = MsgBox("Makbuz Yazdırılsın Mı?", MsgBoxStyle.YesNo)
         If cevap = MsgBoxResult.Yes Then
@@ -158,7 +157,9 @@ Partial Public Class CekSenet
 
         End If
 
-        ' The panel closes whether or not the receipt was printed.
+        ' The notes are read again only now: the receipt above reads the note row, which a refill
+        ' takes out of the table. The panel closes whether or not the receipt was printed.
+        TBLCEKSENETTableAdapter.Fill(Me.PocketDataSet.TBLCEKSENET)
         pnltahsilat.Visible = False
     End Sub
     Private Sub AltBilgiAl(ByVal CariKodu As String, ByVal CariAdi As String, ByVal TahsilatTutari As Double)
@@ -270,7 +271,7 @@ Partial Public Class CekSenet
         Try
             Cursor.Current = Cursors.WaitCursor
             BordroAktar()
-            CariHareketler.TBLCARIISLEMLERBindingSource.RemoveFilter()
+            CariIslemler.TBLCARIISLEMLERBindingSource.RemoveFilter()
             Cursor.Current = Cursors.Default
         Catch ex As Exception
             Cursor.Current = Cursors.Default
@@ -281,27 +282,21 @@ Partial Public Class CekSenet
     Private Sub BordroAktar()
         Dim BordroSayisi As Integer = TBLBORDROBindingSource.Count
         If BordroSayisi > 0 Then
-            TBLBORDROBindingSource.MoveFirst()
-            Dim i As Integer
-            ' The row count is taken once, and the loop walks from the first row with MoveNext.
-            ' CekSenetBordroYaz catches its own errors, so a failing row shows a message and the
-            ' loop continues with the next row.
-            For i = 1 To BordroSayisi
-                Dim drv As DataRowView
-                drv = TBLBORDROBindingSource.Current
-                MUSKOD = drv("CariKodu")
-                IslemNoAl()
-                SabitlerAl()
-                BordroNoAl()
-                ' A slip without a customer code is sent with MUSNO 0.
-                If MUSKOD <> "" Then
-                    CariBilgiAl()
-                Else
-                    MUSNO = 0
-                End If
-                CekSenetBordroYaz()
-                TBLBORDROBindingSource.MoveNext()
-            Next
+            ' Only the selected slip (the current row of the slip list) is sent. CekSenetBordroYaz
+            ' catches its own errors and shows a message.
+            Dim drv As DataRowView
+            drv = TBLBORDROBindingSource.Current
+            MUSKOD = drv("CariKodu")
+            IslemNoAl()
+            SabitlerAl()
+            BordroNoAl()
+            ' A slip without a customer code is sent with MUSNO 0.
+            If MUSKOD <> "" Then
+                CariBilgiAl()
+            Else
+                MUSNO = 0
+            End If
+            CekSenetBordroYaz()
         End If
     End Sub
     Private Sub CekSenetBordroYaz()
