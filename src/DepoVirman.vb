@@ -250,6 +250,9 @@ Public Class DepoVirman
 
 #Region "Form Acilis, Geri, Aktarim, Yenile Islemleri"
     Private Sub DepoVirman_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono's DataGrid refuses a change of position until its window is made, and the line grid
+        ' of the detail tab has none while the list is shown (printing walks its lines); made here.
+        Dim pencere As IntPtr = TBLSTOKHARDataGrid.Handle
         ' Both depot combos are bound to TBLGRUP filtered on Turu='D', so it must be filled first.
         Me.TBLGRUPTableAdapter.Fill(Me.PocketDataSet.TBLGRUP)
         ' IsRunTime keeps these queries from running in the designer.
@@ -338,9 +341,9 @@ Public Class DepoVirman
         islem = "düzelt"
         AktifIslemNo = drv.Item("PocketIslemNo")
         DataGirisModuAc()
-        ' islem is already "düzelt", so selecting tab 0 makes the tab handler switch back to tab
-        ' 1. That path is what loads the header fields and lines of the chosen slip.
-        Me.tabdepo.SelectedIndex = 0
+        ' islem is already "düzelt", so moving from the list to tab 1 makes the tab handler load
+        ' the header fields and lines of the chosen slip.
+        Me.tabdepo.SelectedIndex = 1
     End Sub
 
     Private Sub tabdepo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tabdepo.SelectedIndexChanged

@@ -2,8 +2,12 @@
 ' menu as the user runs them.
 Public Class StockTests
     Inherits ProgramTest
+    Implements IClassFixture(Of SerialPrinter)
+    Private ReadOnly Printer As SerialPrinter
 
-    Public Sub New()
+    Public Sub New(ByVal printer As SerialPrinter)
+        Me.Printer = printer
+        Db.Sql(Db.Local, "UPDATE TBLSABITLER SET YaziciPortu = @p0", printer.Port)
         Db.Sql(Db.Local, "INSERT INTO TBLKULLANICILAR (KullaniciNo, KullaniciAdi, Sifre) VALUES (@p0, @p1, @p2)", 7, "AYSE", "1")
     End Sub
 
@@ -111,5 +115,34 @@ Public Class StockTests
         Assert.Equal("MERKEZ DEPO>ARAC 1", Db.Sql(Db.Local, "SELECT CikisDepo || '>' || GirisDepo FROM TBLDEPOHARDETBAG"))
         Assert.Equal("A1 3 3 C|B1 24 2 C", Db.Sql(Db.Local, "SELECT group_concat(printf('%s %g %g %s', StokKodu, Miktar, FaturaMiktari, GC), '|') FROM (SELECT * FROM TBLSTOKHAR WHERE HareketTuru = 'V' ORDER BY StokKodu)"))
         Assert.Equal("47|26", Db.Sql(Db.Local, "SELECT group_concat(printf('%g', StokAdedi), '|') FROM (SELECT StokAdedi FROM TBLSTOKKARTLARI ORDER BY StokKodu)"))
+    End Sub
+
+    <Fact>
+    Public Sub S3_a_slip_printed_edited_and_deleted()
+        Db.Sql(Db.Local, "INSERT INTO TBLGRUP (GrupAdi, Turu) VALUES ('MERKEZ DEPO', 'D'), ('ARAC 1', 'D')")
+        Kart("A1", "ARMUT", "", "", 10)
+        Kart("B1", "BAL", "", "", 40)
+        Db.Sql(Db.Local, "INSERT INTO TBLDEPOHARDETBAG (Tarih, CikisDepo, GirisDepo, IslemTipi, FisNo, PocketIslemNo) VALUES ('2026-03-02 00:00:00', 'ARAC 1', 'MERKEZ DEPO', 'Depo Virman', 77, 5)")
+        Db.Sql(Db.Local, "INSERT INTO TBLSTOKHAR (FisNo, HareketTuru, StokKodu, StokAdi, Miktar, FaturaMiktari, Birim, GC, Depo, PocketIslemNo, ToplamOkutma) VALUES (77, 'V', 'A1', 'ARMUT', 4, 4, 'ADET', 'G', 'MERKEZ DEPO', 5, 1)")
+        Ui.Run(Sub()
+                   Ac("Stok", Function(m) m.lstStok, "Depo Virman")
+                   Dim depo As DalviNia.DepoVirman = DalviNia.My.MyProject.Forms.DepoVirman
+                   Ui.Raise(depo.btnyazdir, "Click")
+                   Ui.Raise(depo.btnduzelt, "Click")
+                   Assert.Equal("77", depo.txtfisno.Text)
+                   Assert.Equal("ARAC 1", depo.cmbcikisdepo.Text)
+                   Ui.Raise(depo.btnbarkod, "Click")
+                   Okut(depo, "B1")
+                   Ui.Raise(depo.btnkaydet, "Click")
+                   Assert.Equal("A1 4 G|B1 1 G", Db.Sql(Db.Local, "SELECT group_concat(printf('%s %g %s', StokKodu, Miktar, GC), '|') FROM (SELECT * FROM TBLSTOKHAR WHERE PocketIslemNo = 5 ORDER BY StokKodu)"))
+                   Assert.Equal("4|1", Db.Sql(Db.Local, "SELECT group_concat(printf('%g', StokAdedi), '|') FROM (SELECT StokAdedi FROM TBLSTOKKARTLARI ORDER BY StokKodu)"))
+                   Ui.Raise(depo.btnsil, "Click")
+               End Sub)
+        Assert.Equal({"Depo Virman İşlemi Silmek İstediğinize Emin Misiniz?"}, Ui.Boxes)
+        Assert.Equal(0L, Db.Sql(Db.Local, "SELECT (SELECT COUNT(*) FROM TBLDEPOHARDETBAG) + (SELECT COUNT(*) FROM TBLSTOKHAR)"))
+        Dim yazilan As String = Printer.Text
+        Assert.Contains("DEPO VIRMAN", yazilan)
+        Assert.Contains("Giris Depo: MERKEZ DEPO", yazilan)
+        Assert.Matches("A1 +ARMUT +4 +ADET", yazilan)
     End Sub
 End Class
