@@ -459,6 +459,9 @@ Public Class GelirGider
     
     Private Sub btnara_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnara.Click
         TBLGELIRGIDERTANIMDataGrid.Visible = True
+        ' Mono's DataGrid, hidden while Load filled its list, still counts the rows it had before;
+        ' told again here, or a tap on a later definition fails.
+        TBLGELIRGIDERTANIMBindingSource.ResetBindings(False)
     End Sub
 
  

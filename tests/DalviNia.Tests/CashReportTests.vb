@@ -1,0 +1,98 @@
+' R1 cash registers, G1 income and expense, P1 and P2 the purchase-sales reports, from the Login screen
+' through the menu as the user runs them.
+Public Class CashReportTests
+    Inherits ProgramTest
+    Implements IClassFixture(Of SerialPrinter)
+    Private ReadOnly Printer As SerialPrinter
+
+    Public Sub New(ByVal printer As SerialPrinter)
+        Me.Printer = printer
+        Db.Sql(Db.Local, "UPDATE TBLSABITLER SET YaziciPortu = @p0", printer.Port)
+        Db.Sql(Db.Local, "INSERT INTO TBLKULLANICILAR (KullaniciNo, KullaniciAdi, Sifre) VALUES (@p0, @p1, @p2)", 7, "AYSE", "1")
+        Db.Sql(Db.Local, "INSERT INTO TBLKASA (KasaKodu, KasaAdi, KasaTuru) VALUES ('01', 'MERKEZ', 'N'), ('02', 'POS', 'V'), ('03', 'BANKA', 'N')")
+    End Sub
+
+    Private Shared Sub KasaHareketi(ByVal kasa As String, ByVal cari As String, ByVal tipi As String, ByVal borc As Double, ByVal alacak As Double, Optional ByVal portfoyNo As Integer = 0)
+        Db.Sql(Db.Local, "INSERT INTO TBLKASAHAREKETLERI (KasaKodu, Tarih, CariKodu, CariAdi, Borc, Alacak, IslemTipi, PortfoyNo, PocketIslemNo) VALUES (@p0, @p1, @p2, @p2, @p3, @p4, @p5, @p6, 1)",
+               kasa, Date.Now, cari, borc, alacak, tipi, portfoyNo)
+    End Sub
+
+    <Fact>
+    Public Sub R1_registers_with_in_out_and_balance_and_a_note_collection_deleted()
+        KasaHareketi("01", "BAKKAL", "Tahsilat", 100, 0)
+        KasaHareketi("01", "BAKKAL", "Ödeme", 0, 30)
+        KasaHareketi("02", "MARKET", "Tahsilat", 50, 0)
+        ' A note of 300 of which 120 was collected in cash.
+        Db.Sql(Db.Local, "INSERT INTO TBLCEKSENET (PortfoyNo, EvrakTuru, CariKodu, CariAdi, Tutar, Parcali, ParcaliBakiye, Durum) VALUES (9, 'Senet', 'BAKKAL', 'BAKKAL', 300, 'Evet', 180, 'ST')")
+        KasaHareketi("01", "BAKKAL", "Senet Tahsil", 120, 0, 9)
+        Ui.Run(Sub()
+                   StockTests.Ac("Kasa", Function(m) m.lstKasa, "Kasa İşlemleri")
+                   Dim kasa As DalviNia.KasaIslemleri = DalviNia.My.MyProject.Forms.KasaIslemleri
+                   Assert.True(kasa.Visible)
+                   Assert.Equal({"01 220.00 30.00 190.00", "02 50.00 0.00 50.00"},
+                                kasa.TBLKASABindingSource.Cast(Of DataRowView)().Select(Function(r) String.Format("{0} {1:0.00} {2:0.00} {3:0.00}", r("KasaKodu"), r("Giren"), r("Cikan"), r("Bakiye"))))
+                   kasa.TBLKASABindingSource.Position = 1
+                   Assert.Equal("MARKET", kasa.TBLKASAHAREKETLERIBindingSource.Cast(Of DataRowView)().Single()("CariAdi"))
+                   kasa.TBLKASABindingSource.Position = 0
+                   Assert.Equal(3, kasa.TBLKASAHAREKETLERIBindingSource.Count)
+                   kasa.TBLKASAHAREKETLERIBindingSource.Position = 2
+                   Ui.Raise(kasa.btnsil, "Click")
+                   Assert.Equal(2, kasa.TBLKASAHAREKETLERIBindingSource.Count)
+               End Sub)
+        Assert.Equal({"Senet Tahsilatı Silinecek Emin Misiniz?"}, Ui.Boxes)
+        Assert.Equal(0L, Db.Sql(Db.Local, "SELECT COUNT(*) FROM TBLKASAHAREKETLERI WHERE IslemTipi = 'Senet Tahsil'"))
+        Assert.Equal(300.0, Db.Sql(Db.Local, "SELECT ParcaliBakiye FROM TBLCEKSENET"))
+    End Sub
+
+    ' Gelir-Gider İşlemleri, a new entry of the definition at the given row with its amount.
+    Private Shared Function YeniGelirGider(ByVal tanim As Integer, ByVal tutar As String) As DalviNia.GelirGider
+        StockTests.Ac("Gelir-Gider", Function(m) m.lstGelirGider, "Gelir-Gider İşlemleri")
+        Dim gg As DalviNia.GelirGider = DalviNia.My.MyProject.Forms.GelirGider
+        Ui.Raise(gg.btnyeni, "Click")
+        Ui.Raise(gg.btnara, "Click")
+        gg.TBLGELIRGIDERTANIMBindingSource.Position = tanim
+        Ui.Raise(gg.TBLGELIRGIDERTANIMDataGrid, "DoubleClick")
+        gg.TutarTextBox.Text = tutar
+        Return gg
+    End Function
+
+    <Fact>
+    Public Sub G1_an_expense_from_the_register_edited_then_deleted()
+        Db.Sql(Db.Local, "INSERT INTO TBLGELIRGIDERTANIM (GGKodu, GGAdi, Turu) VALUES ('Y01', 'YAKIT', 'Gider')")
+        Ui.Run(Sub()
+                   Dim gg As DalviNia.GelirGider = YeniGelirGider(0, "75")
+                   gg.rdkasa.Checked = True
+                   Assert.Equal("01", gg.HesapKoduTextBox.Text)
+                   Ui.Raise(gg.btnkaydet, "Click")
+                   Assert.Equal("Y01 75 0 Kasa 01|01 0 75 A Gider", Db.Sql(Db.Local, "SELECT (SELECT printf('%s %g %g %s %s', GGKodu, Borc, Alacak, KarsiHesap, KasaKodu) FROM TBLGELIRGIDER) || '|' || (SELECT printf('%s %g %g %s %s', KasaKodu, Borc, Alacak, BA, IslemTipi) FROM TBLKASAHAREKETLERI)"))
+                   Ui.Raise(gg.btnduzelt, "Click")
+                   Assert.Equal("75", gg.TutarTextBox.Text)
+                   gg.TutarTextBox.Text = "80"
+                   Ui.Raise(gg.btnkaydet, "Click")
+                   Assert.Equal("80|80", Db.Sql(Db.Local, "SELECT (SELECT printf('%g', Borc) FROM TBLGELIRGIDER) || '|' || (SELECT group_concat(printf('%g', Alacak)) FROM TBLKASAHAREKETLERI)"))
+                   Ui.Raise(gg.btnsil, "Click")
+               End Sub)
+        Assert.Equal({"Kayıt Silinecek Emin Misiniz?"}, Ui.Boxes)
+        Assert.Equal(0L, Db.Sql(Db.Local, "SELECT (SELECT COUNT(*) FROM TBLGELIRGIDER) + (SELECT COUNT(*) FROM TBLKASAHAREKETLERI)"))
+    End Sub
+
+    <Fact>
+    Public Sub G1_an_income_from_a_customer_with_the_cards_balance()
+        Db.Sql(Db.Local, "INSERT INTO TBLGELIRGIDERTANIM (GGKodu, GGAdi, Turu) VALUES ('Y01', 'YAKIT', 'Gider'), ('K01', 'KIRA', 'Gelir')")
+        Db.Sql(Db.Local, "INSERT INTO TBLCARIKARTLAR (CariNo, CariKodu, CariAdi, RutIci) VALUES (4, 'C1', 'BAKKAL', 'E')")
+        Ui.Run(Sub()
+                   Dim gg As DalviNia.GelirGider = YeniGelirGider(1, "40")
+                   gg.IslemTuruComboBox.SelectedIndex = 0
+                   Ui.Raise(gg.btncarisec, "Click")
+                   Dim cari As DalviNia.CariKartlar = DalviNia.My.MyProject.Forms.CariKartlar
+                   Assert.True(cari.Visible)
+                   Ui.Raise(cari.btngeri, "Click")
+                   Assert.Equal("C1", gg.HesapKoduTextBox.Text)
+                   Ui.Raise(gg.btnkaydet, "Click")
+               End Sub)
+        Assert.Empty(Ui.Boxes)
+        Assert.Equal("K01 Gelir 40 Cari C1", Db.Sql(Db.Local, "SELECT printf('%s %s %g %s %s', GGKodu, IslemTuru, Alacak, KarsiHesap, CariKodu) FROM TBLGELIRGIDER"))
+        Assert.Equal("4 C1 B 40 G.Virman", Db.Sql(Db.Local, "SELECT printf('%d %s %s %g %s', CariNo, CariKodu, BA, Borc, IslemTipi) FROM TBLCARIISLEMLER"))
+        Assert.Equal("40 0 40", Db.Sql(Db.Local, "SELECT printf('%g %g %g', Borc, Alacak, Bakiye) FROM TBLCARIKARTLAR"))
+    End Sub
+End Class
