@@ -12,9 +12,21 @@ Public Class CashReportTests
         Db.Sql(Db.Local, "INSERT INTO TBLKASA (KasaKodu, KasaAdi, KasaTuru) VALUES ('01', 'MERKEZ', 'N'), ('02', 'POS', 'V'), ('03', 'BANKA', 'N')")
     End Sub
 
-    Private Shared Sub KasaHareketi(ByVal kasa As String, ByVal cari As String, ByVal tipi As String, ByVal borc As Double, ByVal alacak As Double, Optional ByVal portfoyNo As Integer = 0)
-        Db.Sql(Db.Local, "INSERT INTO TBLKASAHAREKETLERI (KasaKodu, Tarih, CariKodu, CariAdi, Borc, Alacak, IslemTipi, PortfoyNo, PocketIslemNo) VALUES (@p0, @p1, @p2, @p2, @p3, @p4, @p5, @p6, 1)",
-               kasa, Date.Now, cari, borc, alacak, tipi, portfoyNo)
+    Private Shared Sub KasaHareketi(ByVal kasa As String, ByVal cari As String, ByVal tipi As String, ByVal borc As Double, ByVal alacak As Double, Optional ByVal portfoyNo As Integer = 0, Optional ByVal tahsilatTipi As String = "N")
+        Db.Sql(Db.Local, "INSERT INTO TBLKASAHAREKETLERI (KasaKodu, Tarih, CariKodu, CariAdi, Borc, Alacak, IslemTipi, TahsilatTipi, PortfoyNo, PocketIslemNo) VALUES (@p0, @p1, @p2, @p2, @p3, @p4, @p5, @p6, @p7, 1)",
+               kasa, Date.Now, cari, borc, alacak, tipi, tahsilatTipi, portfoyNo)
+    End Sub
+
+    ' Documents of today (and one of yesterday, out of the day's range) and today's cash: the figures
+    ' both reports show.
+    Private Shared Sub GununIslemleri()
+        For Each belge As Object() In {({"Satış", 120.5, 0}), ({"Alış", 80.0, 0}), ({"Alış İade", 30.0, 0}), ({"Satış İade", 5.25, 0}), ({"Satış", 1000.0, -1})}
+            Db.Sql(Db.Local, "INSERT INTO TBLSTOKHARDETBAG (HareketTuru, CariKodu, CariAdi, IslemTarihi, IslemTipi, GenelTutar, PocketIslemNo) VALUES ('F', 'C1', 'BAKKAL', @p0, @p1, @p2, 1)",
+                   Date.Now.AddDays(belge(2)), belge(0), belge(1))
+        Next
+        KasaHareketi("01", "BAKKAL", "Tahsilat", 200, 0)
+        KasaHareketi("01", "BAKKAL", "Ödeme", 0, 250)
+        KasaHareketi("02", "BAKKAL", "Tahsilat", 60, 0, 0, "V")
     End Sub
 
     <Fact>
@@ -94,5 +106,45 @@ Public Class CashReportTests
         Assert.Equal("K01 Gelir 40 Cari C1", Db.Sql(Db.Local, "SELECT printf('%s %s %g %s %s', GGKodu, IslemTuru, Alacak, KarsiHesap, CariKodu) FROM TBLGELIRGIDER"))
         Assert.Equal("4 C1 B 40 G.Virman", Db.Sql(Db.Local, "SELECT printf('%d %s %s %g %s', CariNo, CariKodu, BA, Borc, IslemTipi) FROM TBLCARIISLEMLER"))
         Assert.Equal("40 0 40", Db.Sql(Db.Local, "SELECT printf('%g %g %g', Borc, Alacak, Bakiye) FROM TBLCARIKARTLAR"))
+    End Sub
+
+    <Fact>
+    Public Sub P1_the_days_purchases_sales_and_cash_on_screen()
+        GununIslemleri()
+        Ui.Run(Sub()
+                   StockTests.Ac("Raporlar", Function(m) m.lstRapor, "Genel Alış-Satış")
+                   Dim rapor As DalviNia.AlisSatisRaporu = DalviNia.My.MyProject.Forms.AlisSatisRaporu
+                   Assert.True(rapor.Visible)
+                   Ui.Raise(rapor.btnrapor, "Click")
+                   Assert.Equal({"120.50", "30.00", "150.50", "80.00", "5.25", "85.25"}, {rapor.lblsatistoplam.Text, rapor.lblalisiade.Text, rapor.lblcikis.Text, rapor.lblalistoplam.Text, rapor.lblsatisiade.Text, rapor.lblgiris.Text})
+                   Assert.Equal({"200.00", "250.00", "-50.00", "60.00", "0.00", "60.00"}, {rapor.lblntahsilat.Text, rapor.lblnodeme.Text, rapor.lblnkalan.Text, rapor.lblvtahsilat.Text, rapor.lblvodeme.Text, rapor.lblvkalan.Text})
+               End Sub)
+        Assert.Empty(Ui.Boxes)
+    End Sub
+
+    <Fact>
+    Public Sub P2_the_detailed_report_printed_on_the_serial_printer()
+        GununIslemleri()
+        Db.Sql(Db.Local, "INSERT INTO TBLCARIKARTLAR (CariKodu, CariAdi, RutIci, Bakiye) VALUES ('C1', 'BAKKAL', 'E', 420.5)")
+        Db.Sql(Db.Local, "INSERT INTO TBLCARIISLEMLER (CariKodu, CariAdi, Tarih, IslemTipi, BA, Borc, Alacak, KasaTipi, PocketIslemNo) VALUES " &
+               "('C1', 'BAKKAL', @p0, 'Satış', 'B', 120.5, 0, '', 1), ('C1', 'BAKKAL', @p0, 'Tahsilat', 'A', 0, 200, 'N', 2)", Date.Now)
+        Db.Sql(Db.Local, "INSERT INTO TBLSTOKKARTLARI (StokKodu, StokAdi, YuklemeMiktari) VALUES ('A1', 'ARMUT', 50), ('B1', 'BAL', 10)")
+        Db.Sql(Db.Local, "INSERT INTO TBLSTOKHAR (HareketTuru, StokKodu, StokAdi, Miktar, GC, GenelTutar, PocketIslemNo) VALUES ('F', 'A1', 'ARMUT', 35, 'C', 700, 1), ('F', 'A1', 'ARMUT', 10, 'G', 0, 3)")
+        KasaHareketi("01", "BAKKAL", "Senet Tahsil", 75, 0, 9)
+        Ui.Run(Sub()
+                   StockTests.Ac("Raporlar", Function(m) m.lstRapor, "Detaylı Alış-Satış")
+                   Dim rapor As DalviNia.AlisSatisDetayRaporu = DalviNia.My.MyProject.Forms.AlisSatisDetayRaporu
+                   Assert.True(rapor.Visible)
+                   Ui.Raise(rapor.btnrapor, "Click")
+               End Sub)
+        Dim yazilan As String = Printer.Text
+        Assert.Empty(Ui.Boxes)
+        ' The program prints its figures without trailing zeros.
+        Assert.Matches("BAKKAL +120.5 +200 +0 +0 420.5", yazilan)
+        Assert.Matches("ARMUT +50 +10 +35 +25 +20 +700", yazilan)
+        Assert.DoesNotMatch("BAL +10", yazilan)
+        Assert.Matches("Satislar   Toplami : +120.50", yazilan)
+        Assert.Matches("Nakit     :   275 +250 +25", yazilan)
+        Assert.Matches("BAKKAL +9 +75", yazilan)
     End Sub
 End Class
