@@ -1063,7 +1063,7 @@ Public Class DepoVirman
         StokHDvrm.Item("TevkifatTutar") = 0
         StokHDvrm.Item("IstasyonKodu") = ""
         StokHDvrm.Item("Tarih") = Me.TarihDateTime.Text
-        ' SatirDuzelt finds the line again by this barcode.
+        ' The barcode the line was first scanned with.
         StokHDvrm.Item("Barkod") = Me.txtbarkodu.Text
         Me.TBLSTOKHARBindingSource.EndEdit()
     End Sub
@@ -1074,8 +1074,10 @@ Public Class DepoVirman
     Private Sub SatirDuzelt()
         'H ise okutulan barkodun miktarına göre miktar artılacak
         'toplamOkutma +1 olacak.
+        ' The line is found again by what UrunBul matched it on (slip, stock code and unit): a weighed
+        ' item's barcode carries its weight, so a second scan of it has another barcode.
         If txtbarkodu.Text <> "" Then
-            TBLSTOKHARBindingSource.Filter = "PocketIslemNo=" & AktifIslemNo & " And Barkod like'" & txtbarkodu.Text & "'"
+            TBLSTOKHARBindingSource.Filter = "PocketIslemNo=" & AktifIslemNo & " And StokKodu like '" & StokKodu & "' And Birim like'" & BulunanBirimAdi & "'"
         End If
         Dim Drvprm As DataRowView = Me.TBLSTOKHARBindingSource.Current
         Dim eskimiktar As Double = Drvprm.Item("FaturaMiktari")

@@ -145,6 +145,46 @@ Public Class StockTests
         Assert.Contains("Giris Depo: MERKEZ DEPO", yazilan)
         Assert.Matches("A1 +ARMUT +4 +ADET", yazilan)
     End Sub
+
+    <Fact>
+    Public Sub A_weighed_items_barcode_gives_its_own_quantity()
+        Db.Sql(Db.Local, "INSERT INTO TBLGRUP (GrupAdi, Turu) VALUES ('MERKEZ DEPO', 'D'), ('ARAC 1', 'D')")
+        Kart("2712345", "PEYNIR", "", "", 100)
+        Ui.Run(Sub()
+                   Ac("Stok", Function(m) m.lstStok, "Depo Virman")
+                   Dim depo As DalviNia.DepoVirman = DalviNia.My.MyProject.Forms.DepoVirman
+                   Ui.Raise(depo.btnyeni, "Click")
+                   depo.cmbcikisdepo.Text = "ARAC 1"
+                   depo.cmbgirisdepo.Text = "MERKEZ DEPO"
+                   Ui.Raise(depo.btnbarkod, "Click")
+                   ' Code 2712345, 01 and 234: 1.234 of the main unit.
+                   Okut(depo, "2712345012345")
+                   Okut(depo, "2712345002005")
+                   Ui.Raise(depo.btnkaydet, "Click")
+               End Sub)
+        Assert.Empty(Ui.Boxes)
+        Assert.Equal("1.434 1.434 G 2", Db.Sql(Db.Local, "SELECT printf('%g %g %s %d', Miktar, FaturaMiktari, GC, ToplamOkutma) FROM TBLSTOKHAR"))
+    End Sub
+
+    <Fact>
+    Public Sub A_transfer_within_one_depot_or_without_lines_is_refused()
+        Db.Sql(Db.Local, "INSERT INTO TBLGRUP (GrupAdi, Turu) VALUES ('MERKEZ DEPO', 'D'), ('ARAC 1', 'D')")
+        Ui.Run(Sub()
+                   Ac("Stok", Function(m) m.lstStok, "Depo Virman")
+                   Dim depo As DalviNia.DepoVirman = DalviNia.My.MyProject.Forms.DepoVirman
+                   Ui.Raise(depo.btnyeni, "Click")
+                   depo.cmbcikisdepo.Text = "ARAC 1"
+                   depo.cmbgirisdepo.Text = "ARAC 1"
+                   Ui.Raise(depo.btnkaydet, "Click")
+                   depo.cmbgirisdepo.Text = "MERKEZ DEPO"
+                   Ui.Raise(depo.btnbarkod, "Click")
+                   Okut(depo, "YOK")
+                   Ui.Raise(depo.btnkaydet, "Click")
+                   Assert.True(depo.btnkaydet.Visible)
+               End Sub)
+        Assert.Equal({"Giriş ve Çıkış Deposu Aynı Olamaz!", "Aradığınız Barkodlu Ürün Bulunamadı", "Boş Fiş Kayıt Edilemez!"}, Ui.Boxes)
+        Assert.Equal(0L, Db.Sql(Db.Local, "SELECT (SELECT COUNT(*) FROM TBLDEPOHARDETBAG) + (SELECT COUNT(*) FROM TBLSTOKHAR)"))
+    End Sub
 End Class
 
 ' S1 and S2 online: Login's "Online Bağlantı" ticked, against the central-server stand-in's catalog
