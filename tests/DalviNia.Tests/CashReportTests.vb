@@ -47,11 +47,13 @@ Public Class CashReportTests
                    Assert.Equal("MARKET", kasa.TBLKASAHAREKETLERIBindingSource.Cast(Of DataRowView)().Single()("CariAdi"))
                    kasa.TBLKASABindingSource.Position = 0
                    Assert.Equal(3, kasa.TBLKASAHAREKETLERIBindingSource.Count)
+                   ' Only a note collection is deleted here.
+                   Ui.Raise(kasa.btnsil, "Click")
                    kasa.TBLKASAHAREKETLERIBindingSource.Position = 2
                    Ui.Raise(kasa.btnsil, "Click")
                    Assert.Equal(2, kasa.TBLKASAHAREKETLERIBindingSource.Count)
                End Sub)
-        Assert.Equal({"Senet Tahsilatı Silinecek Emin Misiniz?"}, Ui.Boxes)
+        Assert.Equal({"Seçili İşlem Buradan Silinemez!", "Senet Tahsilatı Silinecek Emin Misiniz?"}, Ui.Boxes)
         Assert.Equal(0L, Db.Sql(Db.Local, "SELECT COUNT(*) FROM TBLKASAHAREKETLERI WHERE IslemTipi = 'Senet Tahsil'"))
         Assert.Equal(300.0, Db.Sql(Db.Local, "SELECT ParcaliBakiye FROM TBLCEKSENET"))
     End Sub
@@ -146,5 +148,30 @@ Public Class CashReportTests
         Assert.Matches("Satislar   Toplami : +120.50", yazilan)
         Assert.Matches("Nakit     :   275 +250 +25", yazilan)
         Assert.Matches("BAKKAL +9 +75", yazilan)
+    End Sub
+
+    <Fact>
+    Public Sub A_note_collection_is_not_deleted_without_the_right()
+        KasaHareketi("01", "BAKKAL", "Senet Tahsil", 120, 0, 9)
+        Db.Sql(Db.Local, "UPDATE TBLYETKILER SET TahsilatSil = 'H'")
+        Ui.Run(Sub()
+                   StockTests.Ac("Kasa", Function(m) m.lstKasa, "Kasa İşlemleri")
+                   Ui.Raise(DalviNia.My.MyProject.Forms.KasaIslemleri.btnsil, "Click")
+               End Sub)
+        Assert.Equal({"Cari İşlem Silme Yetkiniz Bulunmamaktadır!"}, Ui.Boxes)
+        Assert.Equal(1L, Db.Sql(Db.Local, "SELECT COUNT(*) FROM TBLKASAHAREKETLERI"))
+    End Sub
+
+    <Fact>
+    Public Sub An_entry_without_definition_amount_or_customer_is_not_saved()
+        Ui.Run(Sub()
+                   StockTests.Ac("Gelir-Gider", Function(m) m.lstGelirGider, "Gelir-Gider İşlemleri")
+                   Dim gg As DalviNia.GelirGider = DalviNia.My.MyProject.Forms.GelirGider
+                   Ui.Raise(gg.btnyeni, "Click")
+                   Ui.Raise(gg.btnkaydet, "Click")
+                   Assert.True(gg.btnkaydet.Visible)
+               End Sub)
+        Assert.Equal({"Lütfen Bir Gelir-Gider Seçiniz!", "Lütfen Tutar Giriniz!", "Lütfen Karşı Hesap Carisini Seçiniz!"}, Ui.Boxes)
+        Assert.Equal(0L, Db.Sql(Db.Local, "SELECT COUNT(*) FROM TBLGELIRGIDER"))
     End Sub
 End Class
