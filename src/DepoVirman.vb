@@ -378,9 +378,13 @@ Public Class DepoVirman
             Dim drv As DataRowView
             drv = Me.TBLDEPOHARDETBAGBindingSource.Current
             Dim deletedID As Integer = drv.Item("PocketIslemNo")
+            ' The slip's lines are read before they go, so that StokSonBakiyeYaz can write their
+            ' cards' balances without them (as Fatura's delete does).
+            Me.TBLSTOKHARTableAdapter.GetPocketIslemNo(Me.PocketDataSet.TBLSTOKHAR, deletedID)
             ' Lines are removed before the header, both selected by PocketIslemNo.
             Me.TBLSTOKHARTableAdapter.StokHareketleriniSil(deletedID)
             Me.TBLDEPOHARDETBAGTableAdapter.DepoHarDetBagSil(deletedID)
+            StokSonBakiyeYaz()
             Me.TBLSTOKHARTableAdapter.GetPocketIslemNo(Me.PocketDataSet.TBLSTOKHAR, deletedID)
             Me.TBLDEPOHARDETBAGTableAdapter.Fill(Me.PocketDataSet.TBLDEPOHARDETBAG)
         End If

@@ -140,6 +140,7 @@ Public Class StockTests
                End Sub)
         Assert.Equal({"Depo Virman İşlemi Silmek İstediğinize Emin Misiniz?"}, Ui.Boxes)
         Assert.Equal(0L, Db.Sql(Db.Local, "SELECT (SELECT COUNT(*) FROM TBLDEPOHARDETBAG) + (SELECT COUNT(*) FROM TBLSTOKHAR)"))
+        Assert.Equal("0|0", Db.Sql(Db.Local, "SELECT group_concat(printf('%g', StokAdedi), '|') FROM (SELECT StokAdedi FROM TBLSTOKKARTLARI ORDER BY StokKodu)"))
         Dim yazilan As String = Printer.Text
         Assert.Contains("DEPO VIRMAN", yazilan)
         Assert.Contains("Giris Depo: MERKEZ DEPO", yazilan)
