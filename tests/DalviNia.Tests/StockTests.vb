@@ -186,6 +186,20 @@ Public Class StockTests
         Assert.Equal({"Giriş ve Çıkış Deposu Aynı Olamaz!", "Aradığınız Barkodlu Ürün Bulunamadı", "Boş Fiş Kayıt Edilemez!"}, Ui.Boxes)
         Assert.Equal(0L, Db.Sql(Db.Local, "SELECT (SELECT COUNT(*) FROM TBLDEPOHARDETBAG) + (SELECT COUNT(*) FROM TBLSTOKHAR)"))
     End Sub
+
+    <Fact>
+    Public Sub A_slip_dated_before_the_server_date_goes_back_to_it_when_past_dates_are_barred()
+        Db.Sql(Db.Local, "UPDATE TBLYETKILER SET GecmisTarih = 'H', ServerTarih = @p0", Date.Today.AddHours(9))
+        Ui.Run(Sub()
+                   Ac("Stok", Function(m) m.lstStok, "Depo Virman")
+                   Dim depo As DalviNia.DepoVirman = DalviNia.My.MyProject.Forms.DepoVirman
+                   Ui.Raise(depo.btnyeni, "Click")
+                   depo.TarihDateTime.Value = Date.Today.AddDays(-3)
+                   Ui.Raise(depo.TarihDateTime, "LostFocus")
+                   Assert.Equal(Date.Today.AddHours(9), depo.TarihDateTime.Value)
+               End Sub)
+        Assert.Equal({"Eski tarihli giriş yapamazsınız !"}, Ui.Boxes)
+    End Sub
 End Class
 
 ' S1 and S2 online: Login's "Online Bağlantı" ticked, against the central-server stand-in's catalog
