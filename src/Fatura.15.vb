@@ -148,6 +148,8 @@ Partial Public Class Fatura
         sonuc = 0
         ' The filter is cleared so that Count reflects every row each query loads.
         StokKartlari.TBLSTOKKARTLARIBindingSource.RemoveFilter()
+        ' Online the card is brought from the server into the local table first.
+        If Login.chkonlineaktif.Checked = True Then OnlineStokGetir(UrunKodu)
         StokKartlari.TBLSTOKKARTLARITableAdapter.StokGetirBarkod1(StokKartlari.PocketDataSet.TBLSTOKKARTLARI, UrunKodu)
         sonuc = StokKartlari.TBLSTOKKARTLARIBindingSource.Count
         If sonuc > 0 Then
@@ -250,11 +252,12 @@ Partial Public Class Fatura
         YazilacakData("StokAdi") = StokKart.Item("StokAdi").ToString
         If UrunTipi = "24" Or UrunTipi = "27" Or UrunTipi = "28" Or UrunTipi = "29" Then
             ' Weighed items take their quantity from the barcode digits. For all other items the
-            ' quantity comes from txtcarpan.
+            ' quantity comes from txtcarpan, and Miktar is that quantity in main units (miktari
+            ' from BarkodHesapla), so a second-unit barcode moves the right stock.
             YazilacakData("Miktar") = UrunBarkodMiktariANA & "." & UrunBarkodMiktariKUSURAT
             YazilacakData("FaturaMiktari") = UrunBarkodMiktariANA & "." & UrunBarkodMiktariKUSURAT
         Else
-            YazilacakData("Miktar") = txtcarpan.Text
+            YazilacakData("Miktar") = miktari
             YazilacakData("FaturaMiktari") = txtcarpan.Text
         End If
         YazilacakData("Birim") = birimadi

@@ -85,6 +85,11 @@ Partial Public Class Fatura
         CariKartlar.Show()
         CariKartlar.Hide()
 
+        ' Each grid's table style is named as the grid names its list (Mono names a binding
+        ' source's list by its row type, not its table), so the columns, their widths and the line
+        ' edits' column numbers are the designed ones.
+        TBLSTOKHARDETBAGTableStyleDataGridTableStyle.MappingName = CType(TBLSTOKHARDETBAGBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
+        TBLSTOKHARTableStyleDataGridTableStyle.MappingName = CType(TBLSTOKHARBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
         AnaKolonlariOzellestir()
         DetayKolonlariOzellestir()
 
@@ -237,8 +242,7 @@ Partial Public Class Fatura
         lblsonmiktar.Text = ""
         lblsonbarkod.Text = ""
         txtirsaliyeno.Text = dr("INo")
-        ' Both Text and Value are set so the picker's display and its value agree.
-        dtirsaliyetarihi.Text = DateTime.Now
+        ' Value sets the picker's display as well (a Text of date and time is no short date).
         dtirsaliyetarihi.Value = DateTime.Now
 
         btnyukari.Visible = True
@@ -251,10 +255,8 @@ Partial Public Class Fatura
         ' With GecmisTarih "H", the document date follows the server date instead of the device
         ' clock. ServerTarih must convert to a date.
         If dryetki("GecmisTarih").ToString = "H" Then
-            TarihDateTime.Text = Convert.ToDateTime(dryetki("ServerTarih"))
             TarihDateTime.Value = Convert.ToDateTime(dryetki("ServerTarih"))
         Else
-            TarihDateTime.Text = DateTime.Now
             TarihDateTime.Value = DateTime.Now
         End If
 
@@ -272,8 +274,10 @@ Partial Public Class Fatura
     ''' </summary>
     Private Sub txtkodbul_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtkodbul.TextChanged
         AcikKalmaSn = 0
-        txtadibul.Text = ""
-        cmbtipibul.SelectedIndex = 0
+        ' The others are reset only by a search value, so the reset they answer with, which
+        ' empties this box or puts the type back to 0, does not wipe their own new value.
+        If txtkodbul.Text <> "" Then txtadibul.Text = ""
+        If txtkodbul.Text <> "" Then cmbtipibul.SelectedIndex = 0
         If FormTuru = "Fatura" Then
             If txtkodbul.Text = "" Then
                 TBLSTOKHARDETBAGBindingSource.Filter = "HareketTuru='F'"
@@ -305,8 +309,8 @@ Partial Public Class Fatura
 
     Private Sub txtadibul_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtadibul.TextChanged
         AcikKalmaSn = 0
-        txtkodbul.Text = ""
-        cmbtipibul.SelectedIndex = 0
+        If txtadibul.Text <> "" Then txtkodbul.Text = ""
+        If txtadibul.Text <> "" Then cmbtipibul.SelectedIndex = 0
         If FormTuru = "Fatura" Then
             If txtadibul.Text = "" Then
                 TBLSTOKHARDETBAGBindingSource.Filter = "HareketTuru='F'"
@@ -327,8 +331,8 @@ Partial Public Class Fatura
     Private Sub cmbtipibul_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbtipibul.TextChanged
         AcikKalmaSn = 0
 
-        txtkodbul.Text = ""
-        txtadibul.Text = ""
+        If cmbtipibul.SelectedIndex > 0 Then txtkodbul.Text = ""
+        If cmbtipibul.SelectedIndex > 0 Then txtadibul.Text = ""
         If FormTuru = "Fatura" Then
             ' Index 0 means no type restriction. Any other entry filters on its exact text.
             If cmbtipibul.SelectedIndex = 0 Then

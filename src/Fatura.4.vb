@@ -69,7 +69,7 @@ Partial Public Class Fatura
             drw("KasaAdi") = ""
             drw("IslemNo") = 0
             drw("PocketIslemNo") = FisIslemNo
-            CariIslemler.TBLCARIISLEMLERBindingSource.EndEdit()
+            drw.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
             ' The invoice is closed against a payment only when it is first saved, never on edit.
             If FaturaKapatilacak = "E" Then
                 If rdnakit.Checked = True Then
@@ -157,6 +157,9 @@ Partial Public Class Fatura
     ''' Updates the stock quantity of each invoice line's item.
     ''' </summary>
     Private Sub StokSonBakiyeYaz()
+        ' Online the local stock cards are emptied at login and the server keeps the stock, as
+        ' CariSonBakiyeYaz leaves the card's balance to it.
+        If Login.chkonlineaktif.Checked = True Then Exit Sub
         Dim Adet As Double
         Dim Giren As Double
         Dim Cikan As Double
@@ -195,11 +198,12 @@ Partial Public Class Fatura
                 dr("StokAdedi") = Adet
                 StokKartlari.TBLSTOKKARTLARIBindingSource.EndEdit()
             End If
+            ' Each card is saved before StokGetir refills the table for the next line.
+            StokKartlari.TBLSTOKKARTLARITableAdapter.Update(StokKartlari.PocketDataSet.TBLSTOKKARTLARI)
             TBLSTOKHARBindingSource.MoveNext()
         Next
 
 
-        StokKartlari.TBLSTOKKARTLARITableAdapter.Update(StokKartlari.PocketDataSet.TBLSTOKKARTLARI)
         StokKartlari.txtadibul.Text = ""
         StokKartlari.txtkodbul.Text = ""
         StokKartlari.PocketDataSet.AcceptChanges()
@@ -274,7 +278,8 @@ Partial Public Class Fatura
             drw("AcikKapali") = cmbak.Text
             drw("VadeGun") = txtvadegun.Text
             drw("IrsaliyeNo") = txtirsaliyeno.Text
-            drw("IrsaliyeTarihi") = dtirsaliyetarihi.Text
+            ' Value, as the picker sits on the Ek Bilgi tab and has no text until that tab is shown.
+            drw("IrsaliyeTarihi") = dtirsaliyetarihi.Value.Date
             drw("Aciklama1") = txtaciklama1.Text
             drw("Aciklama2") = txtaciklama2.Text
             drw("Aciklama3") = txtaciklama3.Text
@@ -305,6 +310,7 @@ Partial Public Class Fatura
             drw("Tevkifat") = txttevkifatorani.Text
             drw("TevkifatTutar") = txttevkifattutari.Text
             drw("AdresNo") = PckCariAdresNo
+            drw.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
         Else
             Dim ayarlar As DataRowView = Sabitler.TBLSABITLERBindingSource.Current
             Dim yetkiler As DataRowView = Sabitler.TBLYETKILERBindingSource.Current
@@ -326,7 +332,7 @@ Partial Public Class Fatura
             drw("AcikKapali") = cmbak.Text
             drw("VadeGun") = txtvadegun.Text
             drw("IrsaliyeNo") = txtirsaliyeno.Text
-            drw("IrsaliyeTarihi") = dtirsaliyetarihi.Text
+            drw("IrsaliyeTarihi") = dtirsaliyetarihi.Value.Date
             drw("Aciklama1") = txtaciklama1.Text
             drw("Aciklama2") = txtaciklama2.Text
             drw("Aciklama3") = txtaciklama3.Text

@@ -27,6 +27,11 @@ Partial Public Class Fatura
                 txtcarikodu.Text = metin
             End If
 
+            ' Online the card comes from the server first, as CariFiyatGrupAl has it.
+            If Login.chkonlineaktif.Checked = True Then
+                OnlineCariKodGetir(txtcarikodu.Text)
+            End If
+
             ' A permission row with RutDisi = "E" drops the route condition. Any other value
             ' limits the search to cards with RutIci 'E' or 'B'.
             If drv1("RutDisi") = "E" Then
@@ -273,8 +278,8 @@ Partial Public Class Fatura
         drv5("IslemNo") = 0
         drv5("PocketIslemNo") = FisIslemNo
 
-        CariIslemler.TBLCARIISLEMLERBindingSource.EndEdit()
-        KasaIslemleri.TBLKASAHAREKETLERIBindingSource.EndEdit()
+        drv.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
+        drv5.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
 
         KasaIslemleri.TBLKASAHAREKETLERITableAdapter.Update(KasaIslemleri.PocketDataSet.TBLKASAHAREKETLERI)
         KasaIslemleri.PocketDataSet.AcceptChanges()
@@ -341,8 +346,8 @@ Partial Public Class Fatura
         drv5("IslemNo") = 0
         drv5("PocketIslemNo") = FisIslemNo
 
-        CariIslemler.TBLCARIISLEMLERBindingSource.EndEdit()
-        KasaIslemleri.TBLKASAHAREKETLERIBindingSource.EndEdit()
+        drv.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
+        drv5.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
 
         KasaIslemleri.TBLKASAHAREKETLERITableAdapter.Update(KasaIslemleri.PocketDataSet.TBLKASAHAREKETLERI)
         KasaIslemleri.PocketDataSet.AcceptChanges()
@@ -386,7 +391,7 @@ Partial Public Class Fatura
         drv("IslemNo") = 0
         drv("PocketIslemNo") = NewIslemNo
 
-        CekSenet.TBLBORDROBindingSource.EndEdit()
+        drv.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
 
         Dim drv1 As DataRowView = CekSenet.TBLCEKSENETBindingSource.AddNew
         drv1("BordroNo") = NewNo
@@ -414,7 +419,7 @@ Partial Public Class Fatura
         drv1("ParcaliBakiye") = txtgeneltutar.Text
         drv1("IslemNo") = 0
         drv1("PocketIslemNo") = NewIslemNo
-        CekSenet.TBLCEKSENETBindingSource.EndEdit()
+        drv1.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
 
 
         ' The bordro table is written before the cheque table that refers to it by BordroNo.
@@ -442,7 +447,7 @@ Partial Public Class Fatura
         drv46("KasaAdi") = ""
         drv46("IslemNo") = 0
         drv46("PocketIslemNo") = NewIslemNo
-        CariIslemler.TBLCARIISLEMLERBindingSource.EndEdit()
+        drv46.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
 
         CariIslemler.TBLCARIISLEMLERTableAdapter.Update(CariIslemler.PocketDataSet.TBLCARIISLEMLER)
         CariIslemler.PocketDataSet.AcceptChanges()
