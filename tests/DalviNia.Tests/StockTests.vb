@@ -148,6 +148,33 @@ Public Class StockTests
     End Sub
 
     <Fact>
+    Public Sub S3_a_transfer_from_the_stock_list()
+        Db.Sql(Db.Local, "INSERT INTO TBLGRUP (GrupAdi, Turu) VALUES ('MERKEZ DEPO', 'D'), ('ARAC 1', 'D')")
+        Kart("A1", "ARMUT", "", "", 10)
+        Kart("B1", "BAL", "", "", 40)
+        Ui.Run(Sub()
+                   Ac("Stok", Function(m) m.lstStok, "Depo Virman")
+                   Dim depo As DalviNia.DepoVirman = DalviNia.My.MyProject.Forms.DepoVirman
+                   Ui.Raise(depo.btnyeni, "Click")
+                   depo.cmbcikisdepo.Text = "MERKEZ DEPO"
+                   depo.cmbgirisdepo.Text = "ARAC 1"
+                   Ui.Raise(depo.btnlistesatis, "Click")
+                   Dim liste As DalviNia.ListeSatis = DalviNia.My.MyProject.Forms.ListeSatis
+                   Assert.True(liste.Visible)
+                   ' The list runs by name: ARMUT, BAL; 3 of BAL in its main unit.
+                   liste.TBLSTOKKARTLARIBindingSource.Position = 1
+                   liste.cmbsatirbirim.SelectedIndex = 0
+                   Ui.Raise(liste.Button3, "Click")
+                   Ui.Raise(liste.btnaktar, "Click")
+                   Assert.Equal("1", depo.lblsatirsayisi.Text)
+                   Ui.Raise(depo.btnkaydet, "Click")
+               End Sub)
+        Assert.Empty(Ui.Boxes)
+        Assert.Equal("B1 3 3 ADET C", Db.Sql(Db.Local, "SELECT group_concat(printf('%s %g %g %s %s', StokKodu, Miktar, FaturaMiktari, Birim, GC), '|') FROM TBLSTOKHAR"))
+        Assert.Equal("-3", Db.Sql(Db.Local, "SELECT printf('%g', StokAdedi) FROM TBLSTOKKARTLARI WHERE StokKodu = 'B1'"))
+    End Sub
+
+    <Fact>
     Public Sub A_weighed_items_barcode_gives_its_own_quantity()
         Db.Sql(Db.Local, "INSERT INTO TBLGRUP (GrupAdi, Turu) VALUES ('MERKEZ DEPO', 'D'), ('ARAC 1', 'D')")
         Kart("2712345", "PEYNIR", "", "", 100)
