@@ -502,6 +502,7 @@ Public Class DepoVirman
             Drv.Item("IslemNo") = 0
             Drv.Item("PocketIslemNo") = AktifIslemNo
         End If
+        Drv.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
         Me.TBLDEPOHARDETBAGBindingSource.EndEdit()
         Me.TBLDEPOHARDETBAGTableAdapter.Update(Me.PocketDataSet.TBLDEPOHARDETBAG)
         Me.PocketDataSet.AcceptChanges()

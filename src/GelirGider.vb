@@ -201,6 +201,7 @@ Public Class GelirGider
             drv("PocketIslemNo") = AktifIslemNo
             drv("Aciklama") = AciklamaTextBox.Text
         End If
+        drv.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
         TBLGELIRGIDERBindingSource.EndEdit()
         'commit işlemi yani yeni veri kaynağına kayıt işlemi
         Me.TBLGELIRGIDERTableAdapter.Update(Me.PocketDataSet.TBLGELIRGIDER)
@@ -248,6 +249,7 @@ Public Class GelirGider
         ' The link back to the entry is PocketIslemNo; IslemNo is written as 0.
         drv("IslemNo") = 0
         drv("PocketIslemNo") = AktifIslemNo
+        drv.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
         CariIslemler.TBLCARIISLEMLERBindingSource.EndEdit()
         'commit işlemi yani yeni veri kaynağına kayıt işlemi
         CariIslemler.TBLCARIISLEMLERTableAdapter.Update(CariIslemler.PocketDataSet.TBLCARIISLEMLER)
@@ -334,6 +336,7 @@ Public Class GelirGider
         drv("IslemNo") = 0
         drv("PocketIslemNo") = AktifIslemNo
 
+        drv.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
         KasaIslemleri.TBLKASAHAREKETLERIBindingSource.EndEdit()
         'commit işlemi yani yeni veri kaynağına kayıt işlemi
         KasaIslemleri.TBLKASAHAREKETLERITableAdapter.Update(KasaIslemleri.PocketDataSet.TBLKASAHAREKETLERI)

@@ -73,21 +73,27 @@ Public Class CashReportTests
     <Fact>
     Public Sub G1_an_expense_from_the_register_edited_then_deleted()
         Db.Sql(Db.Local, "INSERT INTO TBLGELIRGIDERTANIM (GGKodu, GGAdi, Turu) VALUES ('Y01', 'YAKIT', 'Gider')")
+        ' An earlier expense of 5 from the register.
+        Db.Sql(Db.Local, "INSERT INTO TBLGELIRGIDER (GGKodu, GGAdi, IslemTuru, BA, Borc, KarsiHesap, KasaKodu, PocketIslemNo) VALUES ('Y01', 'YAKIT', 'Gider', 'B', 5, 'Kasa', '01', 1)")
+        KasaHareketi("01", "YAKIT", "Gider", 0, 5)
+        Const Yeni As String = " FROM TBLGELIRGIDER WHERE PocketIslemNo <> 1) || '|' || (SELECT "
         Ui.Run(Sub()
                    Dim gg As DalviNia.GelirGider = YeniGelirGider(0, "75")
                    gg.rdkasa.Checked = True
                    Assert.Equal("01", gg.HesapKoduTextBox.Text)
                    Ui.Raise(gg.btnkaydet, "Click")
-                   Assert.Equal("Y01 75 0 Kasa 01|01 0 75 A Gider", Db.Sql(Db.Local, "SELECT (SELECT printf('%s %g %g %s %s', GGKodu, Borc, Alacak, KarsiHesap, KasaKodu) FROM TBLGELIRGIDER) || '|' || (SELECT printf('%s %g %g %s %s', KasaKodu, Borc, Alacak, BA, IslemTipi) FROM TBLKASAHAREKETLERI)"))
+                   Assert.Equal("Y01 75 0 Kasa 01|01 0 75 A Gider", Db.Sql(Db.Local, "SELECT (SELECT printf('%s %g %g %s %s', GGKodu, Borc, Alacak, KarsiHesap, KasaKodu)" & Yeni & "printf('%s %g %g %s %s', KasaKodu, Borc, Alacak, BA, IslemTipi) FROM TBLKASAHAREKETLERI WHERE PocketIslemNo <> 1)"))
+                   gg.TBLGELIRGIDERBindingSource.Position = 1
                    Ui.Raise(gg.btnduzelt, "Click")
                    Assert.Equal("75", gg.TutarTextBox.Text)
                    gg.TutarTextBox.Text = "80"
                    Ui.Raise(gg.btnkaydet, "Click")
-                   Assert.Equal("80|80", Db.Sql(Db.Local, "SELECT (SELECT printf('%g', Borc) FROM TBLGELIRGIDER) || '|' || (SELECT group_concat(printf('%g', Alacak)) FROM TBLKASAHAREKETLERI)"))
+                   Assert.Equal("80|80", Db.Sql(Db.Local, "SELECT (SELECT printf('%g', Borc)" & Yeni & "group_concat(printf('%g', Alacak)) FROM TBLKASAHAREKETLERI WHERE PocketIslemNo <> 1)"))
+                   gg.TBLGELIRGIDERBindingSource.Position = 1
                    Ui.Raise(gg.btnsil, "Click")
                End Sub)
         Assert.Equal({"Kayıt Silinecek Emin Misiniz?"}, Ui.Boxes)
-        Assert.Equal(0L, Db.Sql(Db.Local, "SELECT (SELECT COUNT(*) FROM TBLGELIRGIDER) + (SELECT COUNT(*) FROM TBLKASAHAREKETLERI)"))
+        Assert.Equal("5|5", Db.Sql(Db.Local, "SELECT (SELECT group_concat(printf('%g', Borc)) FROM TBLGELIRGIDER) || '|' || (SELECT group_concat(printf('%g', Alacak)) FROM TBLKASAHAREKETLERI)"))
     End Sub
 
     <Fact>

@@ -88,6 +88,8 @@ Public Class StockTests
         Db.Sql(Db.Local, "UPDATE TBLSTOKKARTLARI SET IkinciBirim = 'KOLI', IkinciBirimMiktari = 12, IkinciBirimBarkodu = 'K1' WHERE StokKodu = 'B1'")
         ' Stock received earlier: 50 of each.
         Db.Sql(Db.Local, "INSERT INTO TBLSTOKHAR (HareketTuru, StokKodu, Miktar, GC, PocketIslemNo) VALUES ('F', 'A1', 50, 'G', 1), ('F', 'B1', 50, 'G', 2)")
+        ' An earlier slip in the list.
+        Db.Sql(Db.Local, "INSERT INTO TBLDEPOHARDETBAG (Tarih, CikisDepo, GirisDepo, IslemTipi, FisNo, PocketIslemNo) VALUES ('2026-03-02 00:00:00', 'ARAC 1', 'MERKEZ DEPO', 'Depo Virman', 77, 5)")
         Ui.Run(Sub()
                    Ac("Stok", Function(m) m.lstStok, "Depo Virman")
                    Dim depo As DalviNia.DepoVirman = DalviNia.My.MyProject.Forms.DepoVirman
@@ -112,7 +114,7 @@ Public Class StockTests
                    Ui.Raise(depo.btnkaydet, "Click")
                End Sub)
         Assert.Empty(Ui.Boxes)
-        Assert.Equal("MERKEZ DEPO>ARAC 1", Db.Sql(Db.Local, "SELECT CikisDepo || '>' || GirisDepo FROM TBLDEPOHARDETBAG"))
+        Assert.Equal("MERKEZ DEPO>ARAC 1", Db.Sql(Db.Local, "SELECT CikisDepo || '>' || GirisDepo FROM TBLDEPOHARDETBAG WHERE PocketIslemNo <> 5"))
         Assert.Equal("A1 3 3 C|B1 24 2 C", Db.Sql(Db.Local, "SELECT group_concat(printf('%s %g %g %s', StokKodu, Miktar, FaturaMiktari, GC), '|') FROM (SELECT * FROM TBLSTOKHAR WHERE HareketTuru = 'V' ORDER BY StokKodu)"))
         Assert.Equal("47|26", Db.Sql(Db.Local, "SELECT group_concat(printf('%g', StokAdedi), '|') FROM (SELECT StokAdedi FROM TBLSTOKKARTLARI ORDER BY StokKodu)"))
     End Sub
