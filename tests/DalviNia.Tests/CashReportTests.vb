@@ -100,6 +100,8 @@ Public Class CashReportTests
     Public Sub G1_an_income_from_a_customer_with_the_cards_balance()
         Db.Sql(Db.Local, "INSERT INTO TBLGELIRGIDERTANIM (GGKodu, GGAdi, Turu) VALUES ('Y01', 'YAKIT', 'Gider'), ('K01', 'KIRA', 'Gelir')")
         Db.Sql(Db.Local, "INSERT INTO TBLCARIKARTLAR (CariNo, CariKodu, CariAdi, RutIci) VALUES (4, 'C1', 'BAKKAL', 'E')")
+        ' A sale of 10 earlier.
+        Db.Sql(Db.Local, "INSERT INTO TBLCARIISLEMLER (CariNo, CariKodu, CariAdi, IslemTipi, BA, Borc, PocketIslemNo) VALUES (4, 'C1', 'BAKKAL', 'Satış', 'B', 10, 1)")
         Ui.Run(Sub()
                    Dim gg As DalviNia.GelirGider = YeniGelirGider(1, "40")
                    gg.IslemTuruComboBox.SelectedIndex = 0
@@ -112,8 +114,8 @@ Public Class CashReportTests
                End Sub)
         Assert.Empty(Ui.Boxes)
         Assert.Equal("K01 Gelir 40 Cari C1", Db.Sql(Db.Local, "SELECT printf('%s %s %g %s %s', GGKodu, IslemTuru, Alacak, KarsiHesap, CariKodu) FROM TBLGELIRGIDER"))
-        Assert.Equal("4 C1 B 40 G.Virman", Db.Sql(Db.Local, "SELECT printf('%d %s %s %g %s', CariNo, CariKodu, BA, Borc, IslemTipi) FROM TBLCARIISLEMLER"))
-        Assert.Equal("40 0 40", Db.Sql(Db.Local, "SELECT printf('%g %g %g', Borc, Alacak, Bakiye) FROM TBLCARIKARTLAR"))
+        Assert.Equal("4 C1 B 40 G.Virman", Db.Sql(Db.Local, "SELECT printf('%d %s %s %g %s', CariNo, CariKodu, BA, Borc, IslemTipi) FROM TBLCARIISLEMLER WHERE PocketIslemNo <> 1"))
+        Assert.Equal("50 0 50", Db.Sql(Db.Local, "SELECT printf('%g %g %g', Borc, Alacak, Bakiye) FROM TBLCARIKARTLAR"))
     End Sub
 
     <Fact>
