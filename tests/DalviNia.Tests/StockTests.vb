@@ -264,7 +264,8 @@ Public Class StockOnlineTests
         Db.Sql(katalog, "INSERT INTO Parametre (Param, Deger) VALUES ('Vardiya No', '7')")
         Db.Sql(katalog, "INSERT INTO STOKKARTI (StokNo, Kodu, StokAdi, GrupAdi, AnaBirim, F2Fiyat, StokAdedi) VALUES (21, 'S21', 'SEKER', 'GIDA', 'KG', 31.5, 140), (22, 'S22', 'SUCUK', 'GIDA', 'KG', 410, 12), (23, 'T23', 'TUZ', 'GIDA', 'KG', 9, 60)")
         Db.Sql(katalog, "INSERT INTO STOKHAR (IslemNo, IslemTuru, CariKodu, CariAdi, StokKodu, StokAdi, Miktar, FaturaMiktari, Birim, BirimFiyat, Kdv, Tutar, SatirIskTut, EkIskTutTop, KdvTutari, TopTutar, FaturaNo, Depo, KDVHD, Iskonto1, Iskonto2, Iskonto3, Iskonto4, AltIskYuzde1, AltIskYuzde2, AltIskYuzde3) VALUES " &
-               "(70, 'Satış', 'M011', 'DELTA', 'S22', 'SUCUK', 2, 2, 'KG', 400, 10, 800, 0, 0, 80, 880, 1205, '01', 'H', 0, 0, 0, 0, 0, 0, 0)")
+               "(70, 'Satış', 'M011', 'DELTA', 'S22', 'SUCUK', 2, 2, 'KG', 400, 10, 800, 0, 0, 80, 880, 1205, '01', 'H', 0, 0, 0, 0, 0, 0, 0), " &
+               "(71, 'Satış', 'M012', 'EPSILON', 'S22', 'SUCUK', 1, 1, 'KG', 400, 10, 400, 0, 0, 40, 440, 1206, '01', 'H', 0, 0, 0, 0, 0, 0, 0)")
     End Sub
 
     ' Starts the program and logs in as AHMET with "Online Bağlantı" ticked, then opens Stok Kartları.
@@ -298,8 +299,7 @@ Public Class StockOnlineTests
                    Assert.Equal("SUCUK", stok.StokAdiTextBox.Text)
                    Assert.Equal("410", stok.F2FiyatTextBox.Text)
                    stok.tabstokkartlari.SelectedIndex = 2
-                   Dim satir As DataRowView = stok.TBLSTOKHARBindingSource.Cast(Of DataRowView)().Single()
-                   Assert.Equal("1205|DELTA|2|880", satir("FisNo") & "|" & satir("CariAdi") & "|" & satir("Miktar") & "|" & satir("GenelTutar"))
+                   Assert.Equal({"1205|DELTA|2|880", "1206|EPSILON|1|440"}, stok.TBLSTOKHARBindingSource.Cast(Of DataRowView)().Select(Function(r) r("FisNo") & "|" & r("CariAdi") & "|" & r("Miktar") & "|" & r("GenelTutar")).OrderBy(Function(t) t))
                End Sub)
         Assert.Empty(Ui.Boxes)
     End Sub
