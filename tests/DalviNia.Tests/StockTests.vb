@@ -270,10 +270,9 @@ Public Class StockOnlineTests
 
     ' Starts the program and logs in as AHMET with "Online Bağlantı" ticked, then opens Stok Kartları.
     Private Function StokKartlari() As DalviNia.StokKartlari
+        ' The settings saved from Login's "<>" panel (its boxes are bound to TBLSABITLER).
+        Db.Sql(Db.Local, "UPDATE TBLSABITLER SET Sunucu = @p0, Firma = 'STOK', Online = 1", Server.Server)
         Dim login As DalviNia.Login = Ui.StartProgram()
-        login.chkonlineaktif.Checked = True
-        login.txtsunucu.Text = Server.Server
-        login.txtfirma.Text = "STOK"
         Ui.Raise(login.cmbkullanici, "GotFocus")
         login.txtsifre.Text = "1"
         Ui.Raise(login.btngiris, "Click")
