@@ -83,6 +83,7 @@ Partial Public Class CariKartlar
         Me.btnhareketler.Visible = False
         Me.btnrutici.Visible = False
         Me.btnrutdisi.Visible = False
+        Me.btnsil.Visible = False
         Me.btnkaydet.Visible = True
         Me.btniptal.Visible = True
         Me.btngeri.Visible = False
@@ -118,6 +119,7 @@ Partial Public Class CariKartlar
         Me.btnhareketler.Visible = True
         Me.btnrutici.Visible = True
         Me.btnrutdisi.Visible = True
+        Me.btnsil.Visible = True
         Me.btnkaydet.Visible = False
         Me.btniptal.Visible = False
         Me.btngeri.Visible = True

@@ -259,7 +259,7 @@ Partial Public Class CariKartlar
         End If
     End Sub
 
-    Private Sub btnsil_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnsil_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsil.Click
 
         Dim SIL1 As Integer
 
@@ -485,6 +485,7 @@ Partial Public Class CariKartlar
                 cek.Item("Bakiye") = CARIdr("Bakiye")
                 cek.Item("TaksitBakiye") = CARIdr("TaksitTutari")
                 cek.Item("PckCari") = "H"
+                cek.Item("AdresNo") = 1
                 TBLCARIKARTLARBindingSource.EndEdit()
 
             End While

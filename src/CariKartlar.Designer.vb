@@ -88,6 +88,7 @@ Partial Class CariKartlar
         Me.btnhareketler = New System.Windows.Forms.PictureBox
         Me.btnrutici = New System.Windows.Forms.PictureBox
         Me.btnrutdisi = New System.Windows.Forms.PictureBox
+        Me.btnsil = New System.Windows.Forms.PictureBox
         Me.klavye = New Microsoft.WindowsCE.Forms.InputPanel(Me.components)
         Me.Panel1 = New System.Windows.Forms.Panel
         Me.TBLCARICLUBKARTBindingSource = New System.Windows.Forms.BindingSource(Me.components)
@@ -854,12 +855,22 @@ Partial Class CariKartlar
         Me.btnrutdisi.Size = New System.Drawing.Size(40, 39)
         Me.btnrutdisi.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         '
+        'btnsil
+        '
+        Me.btnsil.Dock = System.Windows.Forms.DockStyle.Left
+        Me.btnsil.Image = CType(resources.GetObject("btnsil.Image"), System.Drawing.Image)
+        Me.btnsil.Location = New System.Drawing.Point(160, 0)
+        Me.btnsil.Name = "btnsil"
+        Me.btnsil.Size = New System.Drawing.Size(40, 39)
+        Me.btnsil.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        '
         'Panel1
         '
         Me.Panel1.BackColor = System.Drawing.Color.Black
         Me.Panel1.Controls.Add(Me.btngeri)
         Me.Panel1.Controls.Add(Me.btniptal)
         Me.Panel1.Controls.Add(Me.btnkaydet)
+        Me.Panel1.Controls.Add(Me.btnsil)
         Me.Panel1.Controls.Add(Me.btnrutdisi)
         Me.Panel1.Controls.Add(Me.btnrutici)
         Me.Panel1.Controls.Add(Me.btnhareketler)

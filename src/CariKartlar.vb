@@ -14,6 +14,7 @@ Partial Public Class CariKartlar
     Friend WithEvents btnhareketler As System.Windows.Forms.PictureBox
     Friend WithEvents btnrutici As System.Windows.Forms.PictureBox
     Friend WithEvents btnrutdisi As System.Windows.Forms.PictureBox
+    Friend WithEvents btnsil As System.Windows.Forms.PictureBox
     Friend WithEvents GunAyTextBox As System.Windows.Forms.ComboBox
     ''' <summary>
     ''' InputPanel controls the device's soft input panel.

@@ -99,7 +99,7 @@ Public Class Ziyaret
             MsgBox("Lütfen Bir Cari Kart Seçiniz!")
             Exit Sub
         End If
-        Dim ZiyaretSayisi As Integer = TBLZIYARETTableAdapter.ZiyaretSayisiAl(txtkodbul.Text)
+        Dim ZiyaretSayisi As Integer = TBLZIYARETTableAdapter.ZiyaretSayisiAl(CariKoduTextBox.Text)
         If ZiyaretSayisi > 0 Then
             MsgBox("Bu cari kart için daha önce ziyaret notur girilmiştir. Tekrar Girilemez.")
 
