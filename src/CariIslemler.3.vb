@@ -357,6 +357,7 @@ Partial Public Class CariIslemler
     Private Sub btncogalt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btncogalt.Click
         DataGirisModuAc()
         Dim Satir As DataRowView = TBLCARIISLEMLERBindingSource.Current
+        IslemCariNo = Satir.Item("CariNo")
         CariKoduTextBox.Text = Satir.Item("CariKodu")
         CariAdiTextBox.Text = Satir.Item("CariAdi")
         TarihDateTimePicker.Text = Satir.Item("Tarih")

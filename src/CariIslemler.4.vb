@@ -37,6 +37,11 @@ Partial Public Class CariIslemler
                 CariKartlar.GelenForm = "CariIslemler"
             Else
                 satirgetir = CariKartlar.TBLCARIKARTLARBindingSource.Current
+                If satirgetir("Kilitli") = "Açık" Then
+                    CariKilitli = "H"
+                Else
+                    CariKilitli = "E"
+                End If
                 IslemCariNo = satirgetir("CariNo")
                 CariKoduTextBox.Text = satirgetir("CariKodu")
                 CariAdiTextBox.Text = satirgetir("CariAdi")
