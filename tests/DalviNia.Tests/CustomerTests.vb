@@ -1,0 +1,146 @@
+Imports DalviNia.My.MyProject
+
+' C1-C10 offline: customer cards, movements, transactions, receipts and visits, from the Login screen
+' through AnaMenu's "Cari" items, with the serial printer stand-in on TBLSABITLER.YaziciPortu.
+Public Class CustomerTests
+    Inherits ProgramTest
+    Implements IClassFixture(Of SerialPrinter)
+
+    Private ReadOnly Printer As SerialPrinter
+
+    Public Sub New(ByVal printer As SerialPrinter)
+        Me.Printer = printer
+        Db.Sql(Db.Local, "UPDATE TBLSABITLER SET YaziciPortu = @p0", printer.Port)
+        Db.Sql(Db.Local, "INSERT INTO TBLKULLANICILAR (KullaniciNo, KullaniciAdi, Sifre) VALUES (1, 'AHMET', '1')")
+    End Sub
+
+    ' A card on the route (RutIci E), as the office sends them (PckCari H), with its address 1.
+    Private Shared Sub Card(ByVal kod As String, ByVal adi As String, Optional ByVal rutIci As String = "E", Optional ByVal pckCari As String = "H", Optional ByVal kilitli As String = "Açık", Optional ByVal risk As Double = 0)
+        Db.Sql(Db.Local, "INSERT INTO TBLCARIKARTLAR (CariNo, CariKodu, CariAdi, RutIci, PckCari, Kilitli, RiskLimiti, AdresNo) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, 1)",
+               CInt(Db.Sql(Db.Local, "SELECT COUNT(*) FROM TBLCARIKARTLAR")) + 100, kod, adi, rutIci, pckCari, kilitli, risk)
+    End Sub
+
+    ' Starts the program and logs in as AHMET, offline.
+    Friend Shared Sub Giris()
+        Dim login As DalviNia.Login = Forms.Login
+        Ui.StartProgram()
+        Ui.Raise(login.cmbkullanici, "GotFocus")
+        login.txtsifre.Text = "1"
+        Ui.Raise(login.btngiris, "Click")
+        Assert.True(Forms.AnaMenu.Visible)
+    End Sub
+
+    ' Activates an item of one of AnaMenu's lists, as a tap on it does.
+    Friend Shared Sub Menu(ByVal list As ListView, ByVal text As String)
+        list.FocusedItem = list.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = text)
+        Ui.Raise(list, "ItemActivate")
+    End Sub
+
+    Private Shared Function Kodlar(ByVal bs As BindingSource) As String()
+        Return bs.Cast(Of DataRowView)().Select(Function(r) CStr(r("CariKodu"))).ToArray()
+    End Function
+
+    ' C1: the route buttons switch between in-route and out-of-route cards; the search boxes filter by code and name.
+    <Fact>
+    Public Sub C1_Customer_list_by_route_code_and_name()
+        Card("C001", "ALFA MARKET")
+        Card("C002", "BETA BAKKAL")
+        Card("C003", "GAMA GIDA", rutIci:="H")
+        Ui.Run(Sub()
+                   Giris()
+                   Menu(Forms.AnaMenu.lstCari, "Cari Kartlar")
+                   Dim f As DalviNia.CariKartlar = Forms.CariKartlar
+                   Assert.Equal({"C001", "C002"}, Kodlar(f.TBLCARIKARTLARBindingSource))
+                   Ui.Raise(f.btnrutdisi, "Click")
+                   Assert.Equal({"C003"}, Kodlar(f.TBLCARIKARTLARBindingSource))
+                   Ui.Raise(f.btnrutici, "Click")
+                   f.txtkodbul.Text = "C00"
+                   f.txtadibul.Text = "BET"
+                   Assert.Equal({"C002"}, Kodlar(f.TBLCARIKARTLARBindingSource))
+               End Sub)
+    End Sub
+
+    ' C2: the detail tab shows the chosen card with its stored balances.
+    <Fact>
+    Public Sub C2_Card_detail_with_balances()
+        Card("C001", "ALFA MARKET")
+        Card("C002", "BETA BAKKAL")
+        Db.Sql(Db.Local, "UPDATE TBLCARIKARTLAR SET Borc = 150, Alacak = 40.5, Bakiye = 109.5, Tel1 = '5551234' WHERE CariKodu = 'C002'")
+        Ui.Run(Sub()
+                   Giris()
+                   Menu(Forms.AnaMenu.lstCari, "Cari Kartlar")
+                   Dim f As DalviNia.CariKartlar = Forms.CariKartlar
+                   f.TBLCARIKARTLARBindingSource.Position = 1
+                   f.tabcarikartlar.SelectedIndex = 1
+                   Assert.Equal("BETA BAKKAL", f.CariAdiTextBox.Text)
+                   Assert.Equal("5551234", f.Tel1TextBox.Text)
+                   Assert.Equal({"150.00", "40.50", "109.50"}, {f.BorcTextBox.Text, f.AlacakTextBox.Text, f.BakiyeTextBox.Text})
+               End Sub)
+    End Sub
+
+    ' C3: a new card is saved on the device (PckCari E) and, having no movements, deleted with btnsil.
+    <Fact>
+    Public Sub C3_Add_a_card_and_delete_it()
+        Ui.Run(Sub()
+                   Giris()
+                   Menu(Forms.AnaMenu.lstCari, "Cari Kartlar")
+                   Dim f As DalviNia.CariKartlar = Forms.CariKartlar
+                   Ui.Raise(f.btnyeni, "Click")
+                   f.CariKoduTextBox.Text = "Y001"
+                   f.CariAdiTextBox.Text = "YENİ MÜŞTERİ"
+                   f.Tel1TextBox.Text = "5550000"
+                   Ui.Raise(f.btnkaydet, "Click")
+                   Assert.Equal("YENİ MÜŞTERİ|5550000|E|E", Db.Sql(Db.Local, "SELECT CariAdi || '|' || Tel1 || '|' || PckCari || '|' || RutIci FROM TBLCARIKARTLAR WHERE CariKodu = 'Y001'"))
+                   Assert.Equal({"Y001"}, Kodlar(f.TBLCARIKARTLARBindingSource))
+                   Assert.True(f.btnsil.Visible)
+                   Ui.Raise(f.btnsil, "Click")
+                   Assert.Equal(0L, Db.Sql(Db.Local, "SELECT COUNT(*) FROM TBLCARIKARTLAR"))
+                   Assert.Empty(Kodlar(f.TBLCARIKARTLARBindingSource))
+               End Sub)
+    End Sub
+
+    ' btnsil keeps a card that has movements.
+    <Fact>
+    Public Sub A_card_with_movements_is_not_deleted()
+        Card("C001", "ALFA MARKET", pckCari:="E")
+        Db.Sql(Db.Local, "INSERT INTO TBLCARIISLEMLER (CariKodu, CariAdi, IslemTipi, BA, Borc, PocketIslemNo) VALUES ('C001', 'ALFA MARKET', 'Borç', 'B', 10, 1)")
+        Ui.Run(Sub()
+                   Giris()
+                   Menu(Forms.AnaMenu.lstCari, "Cari Kartlar")
+                   Ui.Raise(Forms.CariKartlar.btnsil, "Click")
+                   Assert.Contains("Seçili Cari Kart Silinemez!", Ui.Boxes)
+                   Assert.Equal(1L, Db.Sql(Db.Local, "SELECT COUNT(*) FROM TBLCARIKARTLAR"))
+               End Sub)
+    End Sub
+
+    ' C4: a card's movements with their running balance, a collection's cash row and a sale's lines as
+    ' its detail, and the statement printed to the serial printer.
+    <Fact>
+    Public Sub C4_Movements_their_detail_and_the_printed_statement()
+        Card("C001", "ÇAĞRI GIDA")
+        Db.Sql(Db.Local, "INSERT INTO TBLCARIISLEMLER (CariKodu, CariAdi, Tarih, IslemTipi, BA, Borc, Alacak, PocketIslemNo) VALUES ('C001', 'ÇAĞRI GIDA', '2024-03-01', 'Satış', 'B', 100, 0, 5), ('C001', 'ÇAĞRI GIDA', '2024-03-02', 'Tahsilat', 'A', 0, 30, 6)")
+        Db.Sql(Db.Local, "INSERT INTO TBLSTOKHAR (CariKodu, StokKodu, StokAdi, Miktar, PocketIslemNo) VALUES ('C001', 'S1', 'UN', 4, 5)")
+        Db.Sql(Db.Local, "INSERT INTO TBLKASAHAREKETLERI (CariKodu, KasaKodu, Borc, IslemTipi, PocketIslemNo) VALUES ('C001', '01', 30, 'Tahsilat', 6)")
+        Ui.Run(Sub()
+                   Giris()
+                   Menu(Forms.AnaMenu.lstCari, "Cari Kartlar")
+                   Ui.Raise(Forms.CariKartlar.btnhareketler, "Click")
+                   Dim h As DalviNia.CariHareketler = Forms.CariHareketler
+                   Assert.True(h.Visible)
+                   Assert.Equal({"100.00", "70.00"}, h.TBLCARIISLEMLERBindingSource.Cast(Of DataRowView)().Select(Function(r) Format(r("Bakiye"), "#0.00")).ToArray())
+                   h.TBLCARIISLEMLERBindingSource.Position = 0
+                   Ui.Raise(h.TBLCARIISLEMLERDataGrid, "Click")
+                   Assert.True(h.TBLSTOKHARDataGrid.Visible)
+                   Assert.Equal("UN", h.TBLSTOKHARBindingSource.Cast(Of DataRowView)().Single()("StokAdi"))
+                   h.TBLCARIISLEMLERBindingSource.Position = 1
+                   Ui.Raise(h.TBLCARIISLEMLERDataGrid, "Click")
+                   Assert.True(h.TBLKASAHAREKETLERIDataGrid.Visible)
+                   Assert.Equal(30.0, h.TBLKASAHAREKETLERIBindingSource.Cast(Of DataRowView)().Single()("Borc"))
+                   Ui.Raise(h.btnyazdir, "Click")
+                   Assert.Empty(Ui.Boxes)
+               End Sub)
+        Db.WaitFor(Function() Printer.Text.Contains("SON BAKIYE"), "The statement")
+        Assert.Contains("CARI ADI  : CAGRI GIDA", Printer.Text)
+        Assert.Contains("Tahsilat           0.00       30.00       70.00", Printer.Text)
+    End Sub
+End Class
