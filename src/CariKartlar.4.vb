@@ -313,7 +313,7 @@ Partial Public Class CariKartlar
                 If GPSSAY > 0 Then
                     Dim TblCariRow As DataRowView
                     TblCariRow = TBLCARICLUBKARTBindingSource.Current()
-                    If TblCariRow("Enlem") Is Nothing And Login.cmbkullanici.Text <> "Admin" Then
+                    If TblCariRow("Enlem").ToString() <> "" And Login.cmbkullanici.Text <> "Admin" Then
                         MsgBox("Belirtilen cariye koordinat ataması daha önce yapılmış tekrar yapamazsınız !")
 
                     Else

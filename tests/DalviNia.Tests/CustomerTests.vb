@@ -143,4 +143,41 @@ Public Class CustomerTests
         Assert.Contains("CARI ADI  : CAGRI GIDA", Printer.Text)
         Assert.Contains("Tahsilat           0.00       30.00       70.00", Printer.Text)
     End Sub
+
+    ' C5: "GPS Koordinat Al" in the list's context menu stores the receiver's position on the card's club card.
+    <Fact>
+    Public Sub C5_GPS_coordinates_for_a_card()
+        Card("C001", "ALFA MARKET")
+        Db.Sql(Db.Local, "INSERT INTO TBLCARICLUBKART (CariKodu, CariKartNo, AdresNo) VALUES ('C001', 'K1', 1)")
+        Environment.SetEnvironmentVariable("DALVINIA_GPS", "41.01,28.97")
+        Try
+            Ui.Run(Sub()
+                       Giris()
+                       Menu(Forms.AnaMenu.lstCari, "Cari Kartlar")
+                       Forms.CariKartlar.TBLCARIKARTLARDataGrid.ContextMenu.MenuItems.Cast(Of MenuItem)().Single(Function(m) m.Text = "GPS Koordinat Al").PerformClick()
+                   End Sub)
+        Finally
+            Environment.SetEnvironmentVariable("DALVINIA_GPS", Nothing)
+        End Try
+        Assert.Equal("41d 0 36|28d 58 12", Db.Sql(Db.Local, "SELECT Enlem || '|' || Boylam FROM TBLCARICLUBKART"))
+    End Sub
+
+    ' A club card that has its coordinates keeps them: only Admin may take them again.
+    <Fact>
+    Public Sub GPS_coordinates_are_taken_once()
+        Card("C001", "ALFA MARKET")
+        Db.Sql(Db.Local, "INSERT INTO TBLCARICLUBKART (CariKodu, Enlem, Boylam, AdresNo) VALUES ('C001', '40d 1 2', '29d 3 4', 1)")
+        Environment.SetEnvironmentVariable("DALVINIA_GPS", "41.01,28.97")
+        Try
+            Ui.Run(Sub()
+                       Giris()
+                       Menu(Forms.AnaMenu.lstCari, "Cari Kartlar")
+                       Forms.CariKartlar.GpsKoordinatAl.PerformClick()
+                       Assert.Contains("Belirtilen cariye koordinat ataması daha önce yapılmış tekrar yapamazsınız !", Ui.Boxes)
+                   End Sub)
+        Finally
+            Environment.SetEnvironmentVariable("DALVINIA_GPS", Nothing)
+        End Try
+        Assert.Equal("40d 1 2|29d 3 4", Db.Sql(Db.Local, "SELECT Enlem || '|' || Boylam FROM TBLCARICLUBKART"))
+    End Sub
 End Class
