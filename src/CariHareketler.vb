@@ -165,6 +165,7 @@ Public Class CariHareketler
             drv("StokAgirlik") = 0
             ' Commits each new row into the TBLSTOKHAR table before the next AddNew.
             TBLSTOKHARBindingSource.EndEdit()
+            drv.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
 
         End While
 

@@ -303,6 +303,7 @@ Partial Public Class CariIslemler
                 ' list filter here only shows rows with PocketIslemNo>0.
                 row("IslemNo") = 0
                 row("PocketIslemNo") = AktifIslemNo
+                row.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
                 ' Only new entries log a visit. Edits do not add one.
                 ZiyaretYaz()
             End If
@@ -428,6 +429,7 @@ Partial Public Class CariIslemler
         row("ZiyaretSaati") = DateTime.Now.Hour & ":" & DateTime.Now.Minute
         row("PocketIslemNo") = AktifIslemNo
         Ziyaret.TBLZIYARETBindingSource.EndEdit()
+        row.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
         Ziyaret.TBLZIYARETTableAdapter.Update(Ziyaret.PocketDataSet.TBLZIYARET)
         Ziyaret.PocketDataSet.AcceptChanges()
     End Sub

@@ -112,6 +112,7 @@ Partial Public Class CariIslemler
         ' PocketIslemNo is the key btnsil and edit mode use to find and delete this cash movement.
         yenikayit.Item("PocketIslemNo") = AktifIslemNo
         KasaIslemleri.TBLKASAHAREKETLERIBindingSource.EndEdit()
+        yenikayit.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
         KasaIslemleri.TBLKASAHAREKETLERITableAdapter.Update(KasaIslemleri.PocketDataSet.TBLKASAHAREKETLERI)
         KasaIslemleri.PocketDataSet.AcceptChanges()
     End Sub
@@ -153,7 +154,7 @@ Partial Public Class CariIslemler
                 Dim Satir As DataRowView = TBLCARIISLEMLERBindingSource.Current
                 CariKoduTextBox.Text = Satir.Item("CariKodu")
                 CariAdiTextBox.Text = Satir.Item("CariAdi")
-                TarihDateTimePicker.Text = Satir.Item("Tarih")
+                TarihDateTimePicker.Value = Satir.Item("Tarih")
                 IslemTuruComboBox.Text = Satir.Item("IslemTipi")
                 AciklamaTextBox.Text = Satir.Item("Aciklama")
                 If IslemTuruComboBox.Text = "Borç" Or IslemTuruComboBox.Text = "Ödeme" Then
@@ -360,7 +361,7 @@ Partial Public Class CariIslemler
         IslemCariNo = Satir.Item("CariNo")
         CariKoduTextBox.Text = Satir.Item("CariKodu")
         CariAdiTextBox.Text = Satir.Item("CariAdi")
-        TarihDateTimePicker.Text = Satir.Item("Tarih")
+        TarihDateTimePicker.Value = Satir.Item("Tarih")
         IslemTuruComboBox.Text = Satir.Item("IslemTipi")
         AciklamaTextBox.Text = Satir.Item("Aciklama")
         If IslemTuruComboBox.Text = "Borç" Or IslemTuruComboBox.Text = "Ödeme" Then

@@ -362,8 +362,9 @@ Partial Public Class CariIslemler
         ' entry then go through the handler.
         islem = "yeni"
         tabcariislemler.SelectedIndex = 1
-        ' Both Text and Value are set to the current time.
-        TarihDateTimePicker.Text = Date.Now
+        ' Text takes the date alone (Mono's picker reads Text only in its own date format); Value the
+        ' current time.
+        TarihDateTimePicker.Text = Date.Today
         TarihDateTimePicker.Value = Date.Now
 
     End Sub

@@ -37,7 +37,7 @@ Partial Public Class CariIslemler
         ' When GecmisTarih is "H", a date before ServerTarih is reset to ServerTarih.
         If (rowView("GecmisTarih").ToString() = "H" And TarihDateTimePicker.Value < Convert.ToDateTime(rowView("ServerTarih"))) Then
             MsgBox("Eski tarihli giriş yapamazsınız !")
-            TarihDateTimePicker.Text = Convert.ToDateTime(rowView("ServerTarih"))
+            TarihDateTimePicker.Text = Convert.ToDateTime(rowView("ServerTarih")).Date
             TarihDateTimePicker.Value = Convert.ToDateTime(rowView("ServerTarih"))
             Exit Sub
         End If

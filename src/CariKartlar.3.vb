@@ -102,6 +102,7 @@ Partial Public Class CariKartlar
             ' EndEdit commits the AddNew row into the table; without it, Update would not see the
             ' new card.
             TBLCARIKARTLARBindingSource.EndEdit()
+            NewRow.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
             TBLCARIKARTLARTableAdapter.Update(PocketDataSet.TBLCARIKARTLAR)
             ' AcceptChanges covers every table in PocketDataSet, so any other pending changes in
             ' it are also marked unchanged.
@@ -372,6 +373,7 @@ Partial Public Class CariKartlar
             Kayit.Item("PocketIslemNo") = 0
             Kayit.Item("Bakiye") = 0
             CariHareketler.TBLCARIISLEMLERBindingSource.EndEdit()
+            Kayit.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
         End While
         SqlOkuyucu.Close()
         MusBag.Close()

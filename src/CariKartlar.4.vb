@@ -487,6 +487,7 @@ Partial Public Class CariKartlar
                 cek.Item("PckCari") = "H"
                 cek.Item("AdresNo") = 1
                 TBLCARIKARTLARBindingSource.EndEdit()
+                cek.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
 
             End While
             CARIdr.Close()

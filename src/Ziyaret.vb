@@ -75,7 +75,7 @@ Public Class Ziyaret
         CariAdiTextBox.Text = ""
         ' The address number resets to 1 for every new entry.
         PckCariAdresNo = 1
-        TarihDateTimePicker.Text = Date.Now
+        TarihDateTimePicker.Text = Date.Today
         ' TimeOfDay prints as hh:mm:ss plus a fraction, so the first five characters give hours
         ' and minutes. For example, 09:05:33.12 becomes "09:05".
         SaatiTextBox.Text = Microsoft.VisualBasic.Left(Date.Now.TimeOfDay().ToString, 5)
@@ -122,6 +122,7 @@ Public Class Ziyaret
         CariKoduTextBox.Focus()
         ' EndEdit commits the AddNew row to the table. Until then Update does not see it.
         TBLZIYARETBindingSource.EndEdit()
+        yeniDr.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
 
 
         TBLZIYARETTableAdapter.Update(PocketDataSet.TBLZIYARET)
@@ -187,7 +188,7 @@ Public Class Ziyaret
             Dim dr As DataRowView = TBLZIYARETBindingSource.Current
             CariKoduTextBox.Text = dr("CariKodu")
             CariAdiTextBox.Text = dr("CariAdi")
-            TarihDateTimePicker.Text = dr("Tarih")
+            TarihDateTimePicker.Value = dr("Tarih")
             AciklamaTextBox.Text = dr("Aciklama")
             SaatiTextBox.Text = dr("ZiyaretSaati")
             PckCariAdresNo = dr("AdresNo")

@@ -180,4 +180,36 @@ Public Class CustomerTests
         End Try
         Assert.Equal("40d 1 2|29d 3 4", Db.Sql(Db.Local, "SELECT Enlem || '|' || Boylam FROM TBLCARICLUBKART"))
     End Sub
+
+    ' A new transaction on CariIslemler for the card picked from the list (btnara), not yet saved.
+    Private Shared Function YeniIslem(ByVal position As Integer, ByVal tur As String, ByVal tutar As String) As DalviNia.CariIslemler
+        Menu(Forms.AnaMenu.lstCari, "Cari İşlemler")
+        Dim f As DalviNia.CariIslemler = Forms.CariIslemler
+        Ui.Raise(f.btnyeni, "Click")
+        Ui.Raise(f.btnara, "Click")
+        Forms.CariKartlar.TBLCARIKARTLARBindingSource.Position = position
+        Ui.Raise(Forms.CariKartlar.btngeri, "Click")
+        f.IslemTuruComboBox.Text = tur
+        f.TutarTextBox.Text = tutar
+        Return f
+    End Function
+
+    ' C6: a collection in cash gives its customer row, cash row, visit row and the card's new balance.
+    <Fact>
+    Public Sub C6_Record_a_collection()
+        Card("C001", "ALFA MARKET")
+        Db.Sql(Db.Local, "INSERT INTO TBLCARIISLEMLER (CariKodu, CariAdi, IslemTipi, BA, Borc, PocketIslemNo) VALUES ('C001', 'ALFA MARKET', 'Borç', 'B', 400, 1)")
+        Ui.Run(Sub()
+                   Giris()
+                   Dim f As DalviNia.CariIslemler = YeniIslem(0, "Tahsilat", "250")
+                   f.AciklamaTextBox.Text = "NAKİT"
+                   Ui.Answers.Enqueue(DialogResult.No)
+                   Ui.Raise(f.btnkaydet, "Click")
+                   Assert.Equal({"Makbuz Yazdırılsın Mı?"}, Ui.Boxes)
+               End Sub)
+        Assert.Equal("100|A|250.0|N|01|NAKİT", Db.Sql(Db.Local, "SELECT CariNo || '|' || BA || '|' || Alacak || '|' || KasaTipi || '|' || KasaKodu || '|' || Aciklama FROM TBLCARIISLEMLER WHERE PocketIslemNo = 100 AND IslemTipi = 'Tahsilat'"))
+        Assert.Equal("C001|250.0|B|N", Db.Sql(Db.Local, "SELECT CariKodu || '|' || Borc || '|' || BA || '|' || TahsilatTipi FROM TBLKASAHAREKETLERI WHERE PocketIslemNo = 100"))
+        Assert.Equal("C001|Cari İşlem Girişi", Db.Sql(Db.Local, "SELECT CariKodu || '|' || Aciklama FROM TBLZIYARET WHERE PocketIslemNo = 100"))
+        Assert.Equal("400.0|250.0|150.0|B", Db.Sql(Db.Local, "SELECT Borc || '|' || Alacak || '|' || Bakiye || '|' || RutIci FROM TBLCARIKARTLAR"))
+    End Sub
 End Class
