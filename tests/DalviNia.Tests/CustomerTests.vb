@@ -212,4 +212,38 @@ Public Class CustomerTests
         Assert.Equal("C001|Cari İşlem Girişi", Db.Sql(Db.Local, "SELECT CariKodu || '|' || Aciklama FROM TBLZIYARET WHERE PocketIslemNo = 100"))
         Assert.Equal("400.0|250.0|150.0|B", Db.Sql(Db.Local, "SELECT Borc || '|' || Alacak || '|' || Bakiye || '|' || RutIci FROM TBLCARIKARTLAR"))
     End Sub
+
+    ' With RiskKontrol E a debit that takes the balance past the card's risk limit is refused.
+    <Fact>
+    Public Sub A_debit_past_the_risk_limit_is_refused()
+        Card("C001", "ALFA MARKET", risk:=100)
+        Db.Sql(Db.Local, "UPDATE TBLYETKILER SET RiskKontrol = 'E'")
+        Ui.Run(Sub()
+                   Giris()
+                   Dim f As DalviNia.CariIslemler = YeniIslem(0, "Borç", "150")
+                   Ui.Raise(f.btnkaydet, "Click")
+                   Assert.Equal({"Risk Limiti Aşılmaktadır.İşleme Devam Edilemez!"}, Ui.Boxes)
+               End Sub)
+        Assert.Equal(0L, Db.Sql(Db.Local, "SELECT COUNT(*) FROM TBLCARIISLEMLER"))
+    End Sub
+
+    ' A locked card typed by its code takes no debit.
+    <Fact>
+    Public Sub A_locked_card_found_by_code_takes_no_debit()
+        Card("C001", "ALFA MARKET", kilitli:="Kilitli")
+        Ui.Run(Sub()
+                   Giris()
+                   Menu(Forms.AnaMenu.lstCari, "Cari İşlemler")
+                   Dim f As DalviNia.CariIslemler = Forms.CariIslemler
+                   Ui.Raise(f.btnyeni, "Click")
+                   f.CariKoduTextBox.Text = "C001"
+                   Ui.Raise(f.CariKoduTextBox, "LostFocus")
+                   Assert.Equal("ALFA MARKET", f.CariAdiTextBox.Text)
+                   f.IslemTuruComboBox.Text = "Borç"
+                   f.TutarTextBox.Text = "50"
+                   Ui.Raise(f.btnkaydet, "Click")
+                   Assert.Equal({"Bu Cari Kart Kilitlidir.Sadece Tahsilat veya Alacak Hareketi Girebilirsiniz"}, Ui.Boxes)
+               End Sub)
+        Assert.Equal(0L, Db.Sql(Db.Local, "SELECT COUNT(*) FROM TBLCARIISLEMLER"))
+    End Sub
 End Class
