@@ -247,3 +247,72 @@ Public Class CustomerTests
         Assert.Equal(0L, Db.Sql(Db.Local, "SELECT COUNT(*) FROM TBLCARIISLEMLER"))
     End Sub
 End Class
+
+' C1, C2, C4 and C9 online: Login's "Online Bağlantı" ticked, against the central-server stand-in's
+' catalog Ent_TEST.
+Public Class CustomerOnlineTests
+    Inherits ProgramTest
+    Implements IClassFixture(Of CentralServer)
+
+    Private ReadOnly Server As CentralServer
+    Private ReadOnly Catalog As String
+
+    Public Sub New(ByVal server As CentralServer)
+        Me.Server = server
+        Catalog = server.Catalog("TEST")
+        For Each table As String In {"Kullanicilar", "KullaniciAyarlari", "AMUSTERI", "ACARI", "KASA", "Odeme", "STOKHAR", "DOVIZT", "Parametre", "KASAT"}
+            Db.Sql(Catalog, "DELETE FROM " & table)
+        Next
+        ' The user's settings that the online login reads: "1" allows, "0" refuses.
+        For Each ayar As String() In {({"Varsayılan Depo", "01"}), ({"Varsayılan Satıcı Kodu", "01"}), ({"Varsayilan Satıcı Adı", "SATICI"}),
+                                      ({"Varsayılan Kasa Kodu", "01"}), ({"Varsayılan Kasa Adi", "MERKEZ"}), ({"Varsayılan Visa Kasa Kodu", "02"}),
+                                      ({"Varsayılan Visa Kasa Adi", "POS"}), ({"Alış Fiyatı Görsün", "1"}), ({"Araç Adı", ""}), ({"Araç Km Takibi", "0"}),
+                                      ({"Araç Plaka", ""}), ({"CariKart Seçebilirmi", "1"}), ({"ET Peşin İskonto", "0"}), ({"Fatura Varsayılan Kdv", "H"}),
+                                      ({"Fiyat Değişikliği", "1"}), ({"Günü Geçen Tutar Risk Limitinden Düşsün", "0"}), ({"Iskonto Otomatik Uygulansın", "1"}),
+                                      ({"KDV Oran Değişikliği", "1"}), ({"Min/Maks", "0"}), ({"Müşteri Kartı Aktif", "1"}), ({"Petrol Satışı Uygulansın", "0"}),
+                                      ({"Petrol Yazar Kasa No", "1"}), ({"Risk Limiti Uygulansın", "0"}), ({"Risk Limiti Uygulansın Gecebilir", "1"}),
+                                      ({"Rut Dışına Çıkabilir", "1"}), ({"Satır İskontosu Aktif", "1"}), ({"Sipariş Varsayılan Kdv", "H"}), ({"Stok Kontrolü Yap", "0"}),
+                                      ({"Stok Seçimi Yapabilir", "1"}), ({"Stok Uyarısı geçebilsin", "1"}), ({"Tahsilat Silebilir", "1"}),
+                                      ({"Varsayılan Cari Fiyat Grubu", ""}), ({"Yazıcı Portu", "COM1"}), ({"Yazıcı Portu2", "COM2"}), ({"Yeni Cari Kart Açma", "1"})}
+            Db.Sql(Catalog, "INSERT INTO KullaniciAyarlari (KullaniciNo, Ayar, Deger) VALUES (1, @p0, @p1)", ayar(0), ayar(1))
+        Next
+        Db.Sql(Catalog, "INSERT INTO KASAT (KASAKODU, KASAADI, KasaPos) VALUES ('01', 'MERKEZ', 'N'), ('02', 'POS', 'V')")
+        Db.Sql(Catalog, "UPDATE ADIGSABITLER SET ISLEMNO = 500")
+        Db.Sql(Catalog, "INSERT INTO Kullanicilar (No, GirisAdi, AdsSifre) VALUES (1, 'AHMET', '1')")
+        Db.Sql(Catalog, "INSERT INTO DOVIZT (DovizKodu, GunFiyati) VALUES ('TL', 1)")
+        Db.Sql(Catalog, "INSERT INTO Parametre (Param, Deger) VALUES ('Vardiya No', '7')")
+        Db.Sql(Catalog, "INSERT INTO AMUSTERI (MUSNO, MUSKOD, MUSADI, MUSTEL) VALUES (11, 'M011', 'DELTA TİCARET', '2120000'), (12, 'M012', 'EPSİLON AŞ', '')")
+        Db.Sql(Catalog, "INSERT INTO ACARI (MUSNO, MUSKOD, MUSADI, TARIH, BA, BAACIKLA, BORC, ALACAK, ISLEMNO) VALUES (11, 'M011', 'DELTA TİCARET', '2024-02-01', 'B', 'Satış', 300, 0, 40)")
+    End Sub
+
+    ' Starts the program and logs in as AHMET with "Online Bağlantı" ticked.
+    Private Sub Giris()
+        Dim login As DalviNia.Login = Forms.Login
+        Ui.StartProgram()
+        login.chkonlineaktif.Checked = True
+        login.txtsunucu.Text = Server.Server
+        login.txtfirma.Text = "TEST"
+        Ui.Raise(login.cmbkullanici, "GotFocus")
+        login.txtsifre.Text = "1"
+        Ui.Raise(login.btngiris, "Click")
+        Assert.True(Forms.AnaMenu.Visible)
+    End Sub
+
+    ' C1 and C2 online: "Bul" brings the server's cards by code and name; the detail shows the server's balances.
+    <Fact>
+    Public Sub C1_C2_Cards_from_the_server_with_their_balances()
+        Ui.Run(Sub()
+                   Giris()
+                   CustomerTests.Menu(Forms.AnaMenu.lstCari, "Cari Kartlar")
+                   Dim f As DalviNia.CariKartlar = Forms.CariKartlar
+                   f.txtadibul.Text = "DEL"
+                   Ui.Raise(f.btnKayitGetir, "Click")
+                   Dim row As DataRowView = f.TBLCARIKARTLARBindingSource.Cast(Of DataRowView)().Single()
+                   Assert.Equal("M011|1", row("CariKodu") & "|" & row("AdresNo"))
+                   f.tabcarikartlar.SelectedIndex = 1
+                   Assert.Equal("2120000", f.Tel1TextBox.Text)
+                   Assert.Equal({"300", "0", "300"}, {f.BorcTextBox.Text, f.AlacakTextBox.Text, f.BakiyeTextBox.Text})
+                   Assert.Empty(Ui.Boxes)
+               End Sub)
+    End Sub
+End Class
