@@ -315,4 +315,53 @@ Public Class CustomerOnlineTests
                    Assert.Empty(Ui.Boxes)
                End Sub)
     End Sub
+
+    ' C4 online: the card's movements come from the server's ACARI, a sale's lines from its STOKHAR.
+    <Fact>
+    Public Sub C4_Movements_and_invoice_lines_from_the_server()
+        Db.Sql(Catalog, "INSERT INTO STOKHAR (IslemNo, IslemTuru, CariKodu, CariAdi, StokKodu, StokAdi, Miktar, FaturaMiktari, Birim, BirimFiyat, Iskonto1, Iskonto2, Iskonto3, Iskonto4, AltIskYuzde1, AltIskYuzde2, AltIskYuzde3, Kdv, Tutar, SatirIskTut, EkIskTutTop, KdvTutari, TopTutar, Depo, KDVHD, FaturaNo) " &
+               "VALUES (40, 'Satış', 'M011', 'DELTA TİCARET', 'S9', 'ŞEKER', 3, 3, 'KG', 100, 0, 0, 0, 0, 0, 0, 0, 0, 300, 0, 0, 0, 300, '01', 'H', 7)")
+        Ui.Run(Sub()
+                   Giris()
+                   CustomerTests.Menu(Forms.AnaMenu.lstCari, "Cari Kartlar")
+                   Dim f As DalviNia.CariKartlar = Forms.CariKartlar
+                   Ui.Raise(f.btnKayitGetir, "Click")
+                   Ui.Raise(f.btnhareketler, "Click")
+                   Dim h As DalviNia.CariHareketler = Forms.CariHareketler
+                   Assert.True(h.Visible)
+                   Dim row As DataRowView = h.TBLCARIISLEMLERBindingSource.Cast(Of DataRowView)().Single()
+                   Assert.Equal("Satış|300|40", row("IslemTipi") & "|" & row("Borc") & "|" & row("IslemNo"))
+                   Assert.True(h.TBLSTOKHARDataGrid.Visible)
+                   Assert.Equal("ŞEKER", h.TBLSTOKHARBindingSource.Cast(Of DataRowView)().Single()("StokAdi"))
+                   Assert.Empty(Ui.Boxes)
+                   Ui.Raise(h.btngeri, "Click")
+               End Sub)
+        Assert.Equal(0L, Db.Sql(Db.Local, "SELECT COUNT(*) FROM TBLCARIISLEMLER"))
+    End Sub
+
+    ' C9: a collection saved online is sent to the server (ACARI, KASA, Odeme) and leaves the device.
+    <Fact>
+    Public Sub C9_Transactions_sent_to_the_server()
+        Ui.Run(Sub()
+                   Giris()
+                   CustomerTests.Menu(Forms.AnaMenu.lstCari, "Cari İşlemler")
+                   Dim f As DalviNia.CariIslemler = Forms.CariIslemler
+                   Ui.Raise(f.btnyeni, "Click")
+                   Ui.Raise(f.btnara, "Click")
+                   Forms.CariKartlar.txtkodbul.Text = "M011"
+                   Ui.Raise(Forms.CariKartlar.btnKayitGetir, "Click")
+                   Ui.Raise(Forms.CariKartlar.btngeri, "Click")
+                   f.IslemTuruComboBox.Text = "Tahsilat"
+                   f.TutarTextBox.Text = "120"
+                   Ui.Answers.Enqueue(DialogResult.No)
+                   Ui.Answers.Enqueue(DialogResult.Yes)
+                   Ui.Raise(f.btnkaydet, "Click")
+                   Assert.Equal({"Makbuz Yazdırılsın Mı?", "Sunucuya Kayıtlar Aktarılsın Mı?"}, Ui.Boxes)
+               End Sub)
+        Assert.Equal("11|M011|120.0|A|Tahsilat|500|7", Db.Sql(Catalog, "SELECT MUSNO || '|' || MUSKOD || '|' || ALACAK || '|' || BA || '|' || BAACIKLA || '|' || ISLEMNO || '|' || VardiyaNo FROM ACARI WHERE ISLEMNO = 500"))
+        Assert.Equal("11|120.0|01|N|500", Db.Sql(Catalog, "SELECT MUSNO || '|' || BORC || '|' || KASAKODU || '|' || NakitVisa || '|' || ISLEMNO FROM KASA"))
+        Assert.Equal("11|120.0|T|500", Db.Sql(Catalog, "SELECT CariNo || '|' || Tutar || '|' || Durum || '|' || IslemNo FROM Odeme"))
+        Assert.Equal(501L, Db.Sql(Catalog, "SELECT ISLEMNO FROM ADIGSABITLER"))
+        Assert.Equal(0L, Db.Sql(Db.Local, "SELECT (SELECT COUNT(*) FROM TBLCARIISLEMLER) + (SELECT COUNT(*) FROM TBLKASAHAREKETLERI)"))
+    End Sub
 End Class
