@@ -246,7 +246,33 @@ Public Class CustomerTests
                End Sub)
         Assert.Equal(0L, Db.Sql(Db.Local, "SELECT COUNT(*) FROM TBLCARIISLEMLER"))
     End Sub
+
+    ' C7: a debit edited to a new amount, copied to a new transaction of the same customer, and the copy deleted;
+    ' the card's balance follows each step.
+    <Fact>
+    Public Sub C7_Edit_copy_and_delete_a_transaction()
+        Card("C001", "ALFA MARKET")
+        Db.Sql(Db.Local, "INSERT INTO TBLCARIISLEMLER (CariNo, CariKodu, CariAdi, Tarih, IslemTipi, BA, Borc, MakbuzNo, PocketIslemNo) VALUES (100, 'C001', 'ALFA MARKET', '2024-03-01', 'Borç', 'B', 100, 5, 1)")
+        Ui.Run(Sub()
+                   Giris()
+                   Menu(Forms.AnaMenu.lstCari, "Cari İşlemler")
+                   Dim f As DalviNia.CariIslemler = Forms.CariIslemler
+                   Ui.Raise(f.btnduzelt, "Click")
+                   Assert.Equal("100", f.TutarTextBox.Text)
+                   f.TutarTextBox.Text = "80"
+                   Ui.Raise(f.btnkaydet, "Click")
+                   Assert.Equal("80.0|80.0", Db.Sql(Db.Local, "SELECT (SELECT Borc FROM TBLCARIISLEMLER) || '|' || (SELECT Bakiye FROM TBLCARIKARTLAR)"))
+                   Ui.Raise(f.btncogalt, "Click")
+                   Ui.Raise(f.btnkaydet, "Click")
+                   Assert.Equal("100|C001|80.0|1|160.0", Db.Sql(Db.Local, "SELECT CariNo || '|' || CariKodu || '|' || Borc || '|' || MakbuzNo || '|' || (SELECT Bakiye FROM TBLCARIKARTLAR) FROM TBLCARIISLEMLER WHERE PocketIslemNo = 100"))
+                   f.TBLCARIISLEMLERBindingSource.Position = f.TBLCARIISLEMLERBindingSource.Find("PocketIslemNo", 100)
+                   Ui.Raise(f.btnsil, "Click")
+                   Assert.Empty(Ui.Boxes.Except({"Kayıt Silinecek Emin Misiniz?"}))
+               End Sub)
+        Assert.Equal("1|80.0", Db.Sql(Db.Local, "SELECT group_concat(PocketIslemNo) || '|' || (SELECT Bakiye FROM TBLCARIKARTLAR) FROM TBLCARIISLEMLER"))
+    End Sub
 End Class
+
 
 ' C1, C2, C4 and C9 online: Login's "Online Bağlantı" ticked, against the central-server stand-in's
 ' catalog Ent_TEST.
