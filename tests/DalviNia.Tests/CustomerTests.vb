@@ -271,6 +271,38 @@ Public Class CustomerTests
                End Sub)
         Assert.Equal("1|80.0", Db.Sql(Db.Local, "SELECT group_concat(PocketIslemNo) || '|' || (SELECT Bakiye FROM TBLCARIKARTLAR) FROM TBLCARIISLEMLER"))
     End Sub
+
+    ' C8: a collection's receipt, on the serial printer (btnyaz1) and on the built-in printer (Dahili Yazıcı).
+    <Fact>
+    Public Sub C8_Collection_receipt_on_both_printers()
+        Card("C001", "ÖZ GIDA")
+        Db.Sql(Db.Local, "UPDATE TBLCARIKARTLAR SET Borc = 200, Alacak = 50, Bakiye = 150")
+        Db.Sql(Db.Local, "INSERT INTO TBLCARIISLEMLER (CariNo, CariKodu, CariAdi, Tarih, IslemTipi, Aciklama, BA, Alacak, KasaTipi, PocketIslemNo) VALUES (100, 'C001', 'ÖZ GIDA', '2024-03-05', 'Tahsilat', 'NAKIT', 'A', 50, 'N', 1)")
+        Dim dahili As String = IO.Path.GetTempFileName()
+        Environment.SetEnvironmentVariable("DALVINIA_M3POS_FILE", dahili)
+        Try
+            Ui.Run(Sub()
+                       Giris()
+                       Menu(Forms.AnaMenu.lstCari, "Cari İşlemler")
+                       Dim f As DalviNia.CariIslemler = Forms.CariIslemler
+                       Ui.Raise(f.btnyazdir, "Click")
+                       Assert.True(f.pnlyaz.Visible)
+                       Ui.Raise(f.btnyaz1, "Click")
+                       Ui.Raise(f.btnyazdir, "Click")
+                       f.chkdahiliyazici.Checked = True
+                       Ui.Raise(f.btnyaz1, "Click")
+                       Assert.Equal({"Seçili İşlem Yazdırılsın Mı?", "Seçili İşlem Yazdırılsın Mı?"}, Ui.Boxes)
+                   End Sub)
+            For Each printed As String In {Printer.Text, IO.File.ReadAllText(dahili)}
+                For Each satir As String In {"Cari Adi   : OZ GIDA", "Eski Bakiye: 200", "Tahsilat T.: 50", "Son Bakiye : 150"}
+                    Assert.Contains(satir, printed)
+                Next
+            Next
+        Finally
+            Environment.SetEnvironmentVariable("DALVINIA_M3POS_FILE", Nothing)
+            IO.File.Delete(dahili)
+        End Try
+    End Sub
 End Class
 
 
