@@ -303,6 +303,57 @@ Public Class CustomerTests
             IO.File.Delete(dahili)
         End Try
     End Sub
+
+    ' A new visit on Ziyaret for the card picked from the list (btnara) with a reason from the list, saved.
+    Private Shared Sub ZiyaretKaydet(ByVal position As Integer, ByVal neden As String)
+        Dim z As DalviNia.Ziyaret = Forms.Ziyaret
+        Ui.Raise(z.btnyeni, "Click")
+        Ui.Raise(z.btnara, "Click")
+        Forms.CariKartlar.TBLCARIKARTLARBindingSource.Position = position
+        Ui.Raise(Forms.CariKartlar.btngeri, "Click")
+        z.ComboBox1.Text = neden
+        Ui.Raise(z.btnekle, "Click")
+        Ui.Raise(z.btnkaydet, "Click")
+    End Sub
+
+    ' C10: the visits are listed and searched; a visit is recorded with its reason and takes the card off the route.
+    <Fact>
+    Public Sub C10_Browse_and_record_visits()
+        Card("C001", "ALFA MARKET")
+        Card("C002", "BETA BAKKAL")
+        Db.Sql(Db.Local, "INSERT INTO TBLZIYARET (CariKodu, CariAdi, Tarih, Aciklama, ZiyaretSaati, AdresNo) VALUES ('C009', 'ZETA', '2024-03-01', 'Diğer', '09:30', 1)")
+        Ui.Run(Sub()
+                   Giris()
+                   Menu(Forms.AnaMenu.lstCari, "Ziyaret İşlemleri")
+                   Dim z As DalviNia.Ziyaret = Forms.Ziyaret
+                   Assert.True(z.Visible)
+                   ZiyaretKaydet(1, "İşyeri Kapalı")
+                   Assert.Equal(2, z.TBLZIYARETBindingSource.Count)
+                   z.txtadibul.Text = "BET"
+                   Assert.Equal("İşyeri Kapalı", z.TBLZIYARETBindingSource.Cast(Of DataRowView)().Single()("Aciklama"))
+                   Assert.Empty(Ui.Boxes)
+               End Sub)
+        Assert.Equal("C002|İşyeri Kapalı|1|100", Db.Sql(Db.Local, "SELECT CariKodu || '|' || Aciklama || '|' || AdresNo || '|' || PocketIslemNo FROM TBLZIYARET WHERE CariKodu <> 'C009'"))
+        Assert.Equal("E|B", Db.Sql(Db.Local, "SELECT group_concat(RutIci, '|') FROM (SELECT RutIci FROM TBLCARIKARTLAR ORDER BY CariKodu)"))
+    End Sub
+
+    ' A customer with a visit gets no second one, whatever the search box holds; another customer does.
+    <Fact>
+    Public Sub A_second_visit_of_a_customer_is_refused()
+        Card("C001", "ALFA MARKET")
+        Card("C002", "BETA BAKKAL")
+        Db.Sql(Db.Local, "INSERT INTO TBLZIYARET (CariKodu, CariAdi, Tarih, Aciklama, AdresNo) VALUES ('C001', 'ALFA MARKET', '2024-03-01', 'Diğer', 1)")
+        Ui.Run(Sub()
+                   Giris()
+                   Menu(Forms.AnaMenu.lstCari, "Ziyaret İşlemleri")
+                   Forms.Ziyaret.txtkodbul.Text = "C001"
+                   ZiyaretKaydet(1, "Diğer")
+                   Assert.Empty(Ui.Boxes)
+                   ZiyaretKaydet(0, "Diğer")
+                   Assert.Equal({"Bu cari kart için daha önce ziyaret notur girilmiştir. Tekrar Girilemez."}, Ui.Boxes)
+               End Sub)
+        Assert.Equal("C001,C002", Db.Sql(Db.Local, "SELECT group_concat(CariKodu) FROM (SELECT CariKodu FROM TBLZIYARET ORDER BY CariKodu)"))
+    End Sub
 End Class
 
 
