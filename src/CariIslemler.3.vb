@@ -53,9 +53,6 @@ Partial Public Class CariIslemler
         CariKartlar.TBLCARIKARTLARBindingSource.EndEdit()
         CariKartlar.TBLCARIKARTLARTableAdapter.Update(CariKartlar.PocketDataSet.TBLCARIKARTLAR)
         CariKartlar.PocketDataSet.AcceptChanges()
-        ' Read back, so a card first saved here (one "Bul" brought from the server) has the Noid the
-        ' database gave it, which its next update looks for.
-        CariKartlar.TBLCARIKARTLARTableAdapter.TumunuGetir(CariKartlar.PocketDataSet.TBLCARIKARTLAR, "%")
     End Sub
 
 

@@ -492,6 +492,10 @@ Partial Public Class CariKartlar
             End While
             CARIdr.Close()
             Login.sunucubaglantisi.Close()
+            ' Saved and read back at once, so each card holds the Noid the local database gives it,
+            ' which the updates of its balance, route or visit look for.
+            TBLCARIKARTLARTableAdapter.Update(PocketDataSet.TBLCARIKARTLAR)
+            TBLCARIKARTLARTableAdapter.TumunuGetir(PocketDataSet.TBLCARIKARTLAR, "%")
             TBLCARIKARTLARDataGrid.DataSource = TBLCARIKARTLARBindingSource
 
 
