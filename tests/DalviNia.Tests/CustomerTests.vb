@@ -81,6 +81,7 @@ Public Class CustomerTests
     ' C3: a new card is saved on the device (PckCari E) and, having no movements, deleted with btnsil.
     <Fact>
     Public Sub C3_Add_a_card_and_delete_it()
+        Card("C001", "ALFA MARKET")
         Ui.Run(Sub()
                    Giris()
                    Menu(Forms.AnaMenu.lstCari, "Cari Kartlar")
@@ -91,11 +92,12 @@ Public Class CustomerTests
                    f.Tel1TextBox.Text = "5550000"
                    Ui.Raise(f.btnkaydet, "Click")
                    Assert.Equal("YENİ MÜŞTERİ|5550000|E|E", Db.Sql(Db.Local, "SELECT CariAdi || '|' || Tel1 || '|' || PckCari || '|' || RutIci FROM TBLCARIKARTLAR WHERE CariKodu = 'Y001'"))
-                   Assert.Equal({"Y001"}, Kodlar(f.TBLCARIKARTLARBindingSource))
+                   Assert.Equal({"C001", "Y001"}, Kodlar(f.TBLCARIKARTLARBindingSource))
                    Assert.True(f.btnsil.Visible)
+                   f.TBLCARIKARTLARBindingSource.Position = 1
                    Ui.Raise(f.btnsil, "Click")
-                   Assert.Equal(0L, Db.Sql(Db.Local, "SELECT COUNT(*) FROM TBLCARIKARTLAR"))
-                   Assert.Empty(Kodlar(f.TBLCARIKARTLARBindingSource))
+                   Assert.Equal("C001", Db.Sql(Db.Local, "SELECT group_concat(CariKodu) FROM TBLCARIKARTLAR"))
+                   Assert.Equal({"C001"}, Kodlar(f.TBLCARIKARTLARBindingSource))
                End Sub)
     End Sub
 
@@ -441,6 +443,8 @@ Public Class CustomerOnlineTests
                    Dim row As DataRowView = h.TBLCARIISLEMLERBindingSource.Cast(Of DataRowView)().Single()
                    Assert.Equal("Satış|300|40", row("IslemTipi") & "|" & row("Borc") & "|" & row("IslemNo"))
                    Assert.True(h.TBLSTOKHARDataGrid.Visible)
+                   Assert.Equal("ŞEKER", h.TBLSTOKHARBindingSource.Cast(Of DataRowView)().Single()("StokAdi"))
+                   Ui.Raise(h.TBLCARIISLEMLERDataGrid, "Click")
                    Assert.Equal("ŞEKER", h.TBLSTOKHARBindingSource.Cast(Of DataRowView)().Single()("StokAdi"))
                    Assert.Empty(Ui.Boxes)
                    Ui.Raise(h.btngeri, "Click")
