@@ -323,12 +323,15 @@ Public Class CustomerTests
     Public Sub C10_Browse_and_record_visits()
         Card("C001", "ALFA MARKET")
         Card("C002", "BETA BAKKAL")
-        Db.Sql(Db.Local, "INSERT INTO TBLZIYARET (CariKodu, CariAdi, Tarih, Aciklama, ZiyaretSaati, AdresNo) VALUES ('C009', 'ZETA', '2024-03-01', 'Diğer', '09:30', 1)")
+        Db.Sql(Db.Local, "INSERT INTO TBLZIYARET (CariKodu, CariAdi, Tarih, Aciklama, ZiyaretSaati, AdresNo) VALUES ('C009', 'ZETA', '2024-03-01 09:30:00', 'Diğer', '09:30', 1)")
         Ui.Run(Sub()
                    Giris()
                    Menu(Forms.AnaMenu.lstCari, "Ziyaret İşlemleri")
                    Dim z As DalviNia.Ziyaret = Forms.Ziyaret
                    Assert.True(z.Visible)
+                   z.tabziyaretler.SelectedIndex = 1
+                   Assert.Equal("ZETA|Diğer|09:30", z.CariAdiTextBox.Text & "|" & z.AciklamaTextBox.Text & "|" & z.SaatiTextBox.Text)
+                   z.tabziyaretler.SelectedIndex = 0
                    ZiyaretKaydet(1, "İşyeri Kapalı")
                    Assert.Equal(2, z.TBLZIYARETBindingSource.Count)
                    z.txtadibul.Text = "BET"
