@@ -196,9 +196,10 @@ Public Class CustomerTests
         Return f
     End Function
 
-    ' C6: a collection in cash gives its customer row, cash row, visit row and the card's new balance.
+    ' C6: a collection and then a payment, in cash: each gives its customer row, cash row and visit row, and
+    ' the card's new balance.
     <Fact>
-    Public Sub C6_Record_a_collection()
+    Public Sub C6_Record_a_collection_and_a_payment()
         Card("C001", "ALFA MARKET")
         Db.Sql(Db.Local, "INSERT INTO TBLCARIISLEMLER (CariKodu, CariAdi, IslemTipi, BA, Borc, PocketIslemNo) VALUES ('C001', 'ALFA MARKET', 'Borç', 'B', 400, 1)")
         Ui.Run(Sub()
@@ -208,11 +209,20 @@ Public Class CustomerTests
                    Ui.Answers.Enqueue(DialogResult.No)
                    Ui.Raise(f.btnkaydet, "Click")
                    Assert.Equal({"Makbuz Yazdırılsın Mı?"}, Ui.Boxes)
+                   ' The visited card has left the route (RutIci B): this time it is typed by its code.
+                   Ui.Raise(f.btnyeni, "Click")
+                   f.CariKoduTextBox.Text = "C001"
+                   Ui.Raise(f.CariKoduTextBox, "LostFocus")
+                   f.IslemTuruComboBox.Text = "Ödeme"
+                   f.TutarTextBox.Text = "40"
+                   Ui.Raise(f.btnkaydet, "Click")
+                   Assert.Equal({"Makbuz Yazdırılsın Mı?"}, Ui.Boxes)
                End Sub)
         Assert.Equal("100|A|250.0|N|01|NAKİT", Db.Sql(Db.Local, "SELECT CariNo || '|' || BA || '|' || Alacak || '|' || KasaTipi || '|' || KasaKodu || '|' || Aciklama FROM TBLCARIISLEMLER WHERE PocketIslemNo = 100 AND IslemTipi = 'Tahsilat'"))
-        Assert.Equal("C001|250.0|B|N", Db.Sql(Db.Local, "SELECT CariKodu || '|' || Borc || '|' || BA || '|' || TahsilatTipi FROM TBLKASAHAREKETLERI WHERE PocketIslemNo = 100"))
-        Assert.Equal("C001|Cari İşlem Girişi", Db.Sql(Db.Local, "SELECT CariKodu || '|' || Aciklama FROM TBLZIYARET WHERE PocketIslemNo = 100"))
-        Assert.Equal("400.0|250.0|150.0|B", Db.Sql(Db.Local, "SELECT Borc || '|' || Alacak || '|' || Bakiye || '|' || RutIci FROM TBLCARIKARTLAR"))
+        Assert.Equal("100|B|40.0|N|01", Db.Sql(Db.Local, "SELECT CariNo || '|' || BA || '|' || Borc || '|' || KasaTipi || '|' || KasaKodu FROM TBLCARIISLEMLER WHERE PocketIslemNo = 101 AND IslemTipi = 'Ödeme'"))
+        Assert.Equal("250.0|B|N,40.0|A|N", Db.Sql(Db.Local, "SELECT group_concat((Borc + Alacak) || '|' || BA || '|' || TahsilatTipi) FROM (SELECT * FROM TBLKASAHAREKETLERI WHERE CariKodu = 'C001' ORDER BY PocketIslemNo)"))
+        Assert.Equal("100,101", Db.Sql(Db.Local, "SELECT group_concat(PocketIslemNo) FROM (SELECT PocketIslemNo FROM TBLZIYARET WHERE Aciklama = 'Cari İşlem Girişi' ORDER BY PocketIslemNo)"))
+        Assert.Equal("440.0|250.0|190.0", Db.Sql(Db.Local, "SELECT Borc || '|' || Alacak || '|' || Bakiye FROM TBLCARIKARTLAR"))
     End Sub
 
     ' With RiskKontrol E a debit that takes the balance past the card's risk limit is refused.
