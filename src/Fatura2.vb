@@ -101,7 +101,7 @@ Partial Public Class Fatura
             If tabfaturalar.SelectedIndex > 0 And islem <> "yeni" Then
                 Dim row As DataRowView = _
                     TBLSTOKHARDETBAGBindingSource.Current()
-                TarihDateTime.Text = row("IslemTarihi")
+                TarihDateTime.Value = row("IslemTarihi")
 
                 If row("KdvHD") = "H" Then
                     cmbkdv.SelectedIndex = 0
@@ -118,7 +118,7 @@ Partial Public Class Fatura
                 FisIslemNo = row("PocketIslemNo")
                 txtvadegun.Text = row("VadeGun")
                 txtirsaliyeno.Text = row("IrsaliyeNo")
-                dtirsaliyetarihi.Text = row("IrsaliyeTarihi")
+                dtirsaliyetarihi.Value = row("IrsaliyeTarihi")
                 txtaciklama1.Text = row("Aciklama1")
                 txtaciklama2.Text = row("Aciklama2")
                 txtaciklama3.Text = row("Aciklama3")
@@ -294,7 +294,7 @@ Partial Public Class Fatura
         ' Hour and minute are not zero padded. Example: 9:05 is stored as "9:5".
         row("ZiyaretSaati") = DateTime.Now.Hour & ":" & DateTime.Now.Minute
         row("PocketIslemNo") = FisIslemNo
-        Ziyaret.TBLZIYARETBindingSource.EndEdit()
+        row.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
         Ziyaret.TBLZIYARETTableAdapter.Update(Ziyaret.PocketDataSet.TBLZIYARET)
         ' AcceptChanges applies to the whole Ziyaret dataset, not just the visit table.
         Ziyaret.PocketDataSet.AcceptChanges()
@@ -431,6 +431,7 @@ Partial Public Class Fatura
         Dim SatirSayisi As Integer
         Dim Tutar, IskTutar, EkIskTutar, KdvTutar, GenelTutar As Double
         Dim EkIsk1, EkIsk2, EkIsk3 As Double
+        Dim EkIskToplam1, EkIskToplam2, EkIskToplam3 As Double
         SatirSayisi = TBLSTOKHARBindingSource.Count()
         TBLSTOKHARBindingSource.MoveFirst()
         For i = 1 To SatirSayisi
@@ -450,16 +451,19 @@ Partial Public Class Fatura
             ' after line discount, 10% then 5%: 100, then 45, leaving 855.
             Dim ekisk1hes = EkIsk1 / 100 * anainsk1
             Dim anaekisk1 = anainsk1 - ekisk1hes
-            ' These boxes keep only the values of the last line processed.
-            txtekisktutar1.Text = ekisk1hes
+            ' These boxes show the document's totals, as AltIskYuzdeYaz reads them back.
+            EkIskToplam1 += ekisk1hes
+            txtekisktutar1.Text = EkIskToplam1
 
             Dim ekisk2hes = EkIsk2 / 100 * anaekisk1
             Dim anaekisk2 = anaekisk1 - ekisk2hes
-            txtekisktutar2.Text = ekisk2hes
+            EkIskToplam2 += ekisk2hes
+            txtekisktutar2.Text = EkIskToplam2
 
             Dim ekisk3hes = EkIsk3 / 100 * anaekisk2
             Dim anaekisk3 = anaekisk2 - ekisk3hes
-            txtekisktutar3.Text = ekisk3hes
+            EkIskToplam3 += ekisk3hes
+            txtekisktutar3.Text = EkIskToplam3
 
             EkIskTutar = ekisk1hes + ekisk2hes + ekisk3hes
             ' Tax is added on the discounted amount. Example: 855 at 18% gives 1008.90, so

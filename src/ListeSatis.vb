@@ -27,6 +27,12 @@ Public Class ListeSatis
         ' Only rows of type 'G' are offered as groups.
         TBLGRUPBindingSource.Filter = "Turu='G'"
         Me.TBLKAMPANYATableAdapter.Fill(Me.PocketDataSet.TBLKAMPANYA)
+        ' The hidden quantity box gets its window here: Mono binds a control to its row only once
+        ' the control has one, and this box is the row's GonderAdet.
+        Dim AdetPenceresi As IntPtr = txtgonderadet.Handle
+        ' The grid's table style is named as the grid names its list (Mono names a binding
+        ' source's list by its row type), so the designed columns, the price one among them, show.
+        TBLSTOKKARTLARITableStyleDataGridTableStyle.MappingName = CType(TBLSTOKKARTLARIBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
         Yukleniyor = False
     End Sub
     Private Sub txtkodbul_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtkodbul.GotFocus
@@ -141,7 +147,9 @@ Public Class ListeSatis
     End Sub
     Private Sub KaydiTamamla(ByVal Kontrol As Boolean)
         ' The entered quantity is committed into the bound row and flagged for the next database
-        ' write. That write happens in KaydiTamamla() before a reload or transfer.
+        ' write. That write happens in KaydiTamamla() before a reload or transfer. The box is
+        ' written to the row here, as its binding writes by itself only when the box loses focus.
+        txtgonderadet.DataBindings("Text").WriteValue()
         TBLSTOKKARTLARIBindingSource.EndEdit()
         Kaydedildi = True
         If Kontrol = True Then
@@ -265,7 +273,7 @@ Public Class ListeSatis
         BirimFiyatBul(stokatt)
         ' The quantity is converted into main units with the multiplier of the selected unit.
         uisktutar = uisktutar * carpan
-        If GelenForm = "Satış" Then
+        If GelenForm = "Satis" Then
             ' The stock check runs only when the permissions row has StokKontrol "E" and the
             ' invoice type is Satış.
             If pvtt("StokKontrol") = "E" And My.Forms.Fatura.cmbturu.Text = "Satış" Then
@@ -275,7 +283,7 @@ Public Class ListeSatis
                     If pvtt("StokKontrolGec") = "E" Then
                         Dim cvp As MsgBoxResult = MsgBox("Ürün Adedi 0'ın altına düşmektedir.Mevcut Stok Adedi : " & stokatt("StokAdedi") & " İstenilen Stok Adedi : " & Convert.ToString(uisktutar), MsgBoxStyle.YesNo)
                         If cvp = MsgBoxResult.Yes Then
-                            txtgonderadet.Text = CStr(uisktutar)
+                            txtgonderadet.Text = CStr(uisktutar / carpan)
                         Else
                             txtgonderadet.Text = "0"
                         End If
@@ -285,7 +293,8 @@ Public Class ListeSatis
                         txtgonderadet.Text = "0"
                     End If
                 Else
-                    txtgonderadet.Text = CStr(uisktutar)
+                    ' The box keeps the quantity in the chosen unit; uisktutar is in main units.
+                    txtgonderadet.Text = CStr(uisktutar / carpan)
                 End If
             End If
 
@@ -330,7 +339,7 @@ Public Class ListeSatis
         TutarHesapla()
         Stokhar("FisNo") = My.Forms.Fatura.txtfisno.Text
         Stokhar("HareketTuru") = sfhareketturu
-        Stokhar("CariNo") = 0
+        Stokhar("CariNo") = My.Forms.Fatura.IslemCariNo
         Stokhar("CariKodu") = My.Forms.Fatura.txtcarikodu.Text
         Stokhar("CariAdi") = My.Forms.Fatura.txtcariadi.Text
         Stokhar("IslemTipi") = My.Forms.Fatura.cmbturu.Text
@@ -351,7 +360,7 @@ Public Class ListeSatis
         Stokhar("EkIsk1") = ekisk1
         Stokhar("EkIsk2") = ekisk2
         Stokhar("EkIsk3") = ekisk3
-        Stokhar("KdvOrani") = stokatt("SatisKdv")
+        Stokhar("KdvOrani") = kdvorani
         Stokhar("IsksizTutar") = isksiztutar
         Stokhar("SatirIskTutar") = satirisktutari
         Stokhar("EkIskTutar") = ekisktutari
@@ -501,22 +510,18 @@ Public Class ListeSatis
         If cmbsatirbirim.SelectedIndex = 0 Then
             carpan = 1
             birimfiyat = satir(ListeFiyatAdi)
-            birimfiyat = birimfiyat * carpan
         End If
         If cmbsatirbirim.SelectedIndex = 1 Then
             carpan = satir("IkinciBirimMiktari")
             birimfiyat = satir(ListeFiyatAdi)
-            birimfiyat = birimfiyat * carpan
         End If
         If cmbsatirbirim.SelectedIndex = 2 Then
             carpan = satir("UcuncuBirimMiktari")
             birimfiyat = satir(ListeFiyatAdi)
-            birimfiyat = birimfiyat * carpan
         End If
         If cmbsatirbirim.SelectedIndex = 3 Then
             carpan = satir("DorduncuBirimMiktari")
             birimfiyat = satir(ListeFiyatAdi)
-            birimfiyat = birimfiyat * carpan
         End If
         birim = cmbsatirbirim.Text
 
@@ -530,7 +535,7 @@ Public Class ListeSatis
             Else
                 kdvorani = satir("SatisKdv")
             End If
-            If fiyatkdvgrup = "H" Then
+            If satir(fiyatkdvgrup) = "H" Then
                 kdvsizbirimfiyat = birimfiyat
                 ' Here the list price excludes VAT. For example, 100 at 18% gives 118.
                 kdvlibirimfiyat = birimfiyat * (1 + kdvorani / 100)
@@ -571,6 +576,7 @@ Public Class ListeSatis
 
 
         End If
+        ' The unit prices are per main unit until here, and are multiplied once for the chosen unit.
         birimfiyat = birimfiyat * carpan
         kdvsizbirimfiyat = kdvsizbirimfiyat * carpan
         kdvlibirimfiyat = kdvlibirimfiyat * carpan
