@@ -250,6 +250,9 @@ Public Class DepoVirman
 
 #Region "Form Acilis, Geri, Aktarim, Yenile Islemleri"
     Private Sub DepoVirman_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono's DataGrid refuses a change of position until its window is made, and the line grid
+        ' of the detail tab has none while the list is shown (printing walks its lines); made here.
+        Dim pencere As IntPtr = TBLSTOKHARDataGrid.Handle
         ' Both depot combos are bound to TBLGRUP filtered on Turu='D', so it must be filled first.
         Me.TBLGRUPTableAdapter.Fill(Me.PocketDataSet.TBLGRUP)
         ' IsRunTime keeps these queries from running in the designer.
@@ -326,7 +329,7 @@ Public Class DepoVirman
         AktifIslemNo = Sabitler.IslemNoAl
         Me.txtfisno.Text = Sabitler.SiparisNoAl
         DataGirisModuAc()
-        Me.TarihDateTime.Text = Date.Now
+        Me.TarihDateTime.Text = Date.Today
         Me.TarihDateTime.Value = Date.Now
         Me.tabdepo.SelectedIndex = 1
         Sonsecilen = 0
@@ -338,9 +341,9 @@ Public Class DepoVirman
         islem = "düzelt"
         AktifIslemNo = drv.Item("PocketIslemNo")
         DataGirisModuAc()
-        ' islem is already "düzelt", so selecting tab 0 makes the tab handler switch back to tab
-        ' 1. That path is what loads the header fields and lines of the chosen slip.
-        Me.tabdepo.SelectedIndex = 0
+        ' islem is already "düzelt", so moving from the list to tab 1 makes the tab handler load
+        ' the header fields and lines of the chosen slip.
+        Me.tabdepo.SelectedIndex = 1
     End Sub
 
     Private Sub tabdepo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tabdepo.SelectedIndexChanged
@@ -354,7 +357,7 @@ Public Class DepoVirman
             ' row.
             If tabdepo.SelectedIndex > 0 And islem <> "yeni" Then
                 Dim Drv As DataRowView = Me.TBLDEPOHARDETBAGBindingSource.Current
-                Me.TarihDateTime.Text = Drv.Item("Tarih")
+                Me.TarihDateTime.Value = Drv.Item("Tarih")
                 Me.cmbcikisdepo.Text = Drv.Item("CikisDepo")
                 Me.cmbgirisdepo.Text = Drv.Item("GirisDepo")
                 Me.txtfisno.Text = Drv.Item("FisNo")
@@ -375,9 +378,13 @@ Public Class DepoVirman
             Dim drv As DataRowView
             drv = Me.TBLDEPOHARDETBAGBindingSource.Current
             Dim deletedID As Integer = drv.Item("PocketIslemNo")
+            ' The slip's lines are read before they go, so that StokSonBakiyeYaz can write their
+            ' cards' balances without them (as Fatura's delete does).
+            Me.TBLSTOKHARTableAdapter.GetPocketIslemNo(Me.PocketDataSet.TBLSTOKHAR, deletedID)
             ' Lines are removed before the header, both selected by PocketIslemNo.
             Me.TBLSTOKHARTableAdapter.StokHareketleriniSil(deletedID)
             Me.TBLDEPOHARDETBAGTableAdapter.DepoHarDetBagSil(deletedID)
+            StokSonBakiyeYaz()
             Me.TBLSTOKHARTableAdapter.GetPocketIslemNo(Me.PocketDataSet.TBLSTOKHAR, deletedID)
             Me.TBLDEPOHARDETBAGTableAdapter.Fill(Me.PocketDataSet.TBLDEPOHARDETBAG)
         End If
@@ -447,9 +454,9 @@ Public Class DepoVirman
             Drvstokkartlari = StokKartlari.TBLSTOKKARTLARIBindingSource.Current()
             Drvstokkartlari.Item("StokAdedi") = STOKADEDI
             StokKartlari.TBLSTOKKARTLARIBindingSource.EndEdit()
+            StokKartlari.TBLSTOKKARTLARITableAdapter.Update(StokKartlari.PocketDataSet.TBLSTOKKARTLARI)
             Me.TBLSTOKHARBindingSource.MoveNext()
         Next
-        StokKartlari.TBLSTOKKARTLARITableAdapter.Update(StokKartlari.PocketDataSet.TBLSTOKKARTLARI)
         StokKartlari.PocketDataSet.AcceptChanges()
         StokKartlari.TBLSTOKKARTLARIBindingSource.RemoveFilter()
     End Sub
@@ -495,6 +502,7 @@ Public Class DepoVirman
             Drv.Item("IslemNo") = 0
             Drv.Item("PocketIslemNo") = AktifIslemNo
         End If
+        Drv.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
         Me.TBLDEPOHARDETBAGBindingSource.EndEdit()
         Me.TBLDEPOHARDETBAGTableAdapter.Update(Me.PocketDataSet.TBLDEPOHARDETBAG)
         Me.PocketDataSet.AcceptChanges()
@@ -512,7 +520,7 @@ Public Class DepoVirman
         End If
     End Sub
 
-    Private Sub lblsatirsayisi_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lblsatirsayisi_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblsatirsayisi.TextChanged
         If islem <> "incele" Then
             If Me.lblsatirsayisi.Text <> "0" Then
                 Me.cmbcikisdepo.Enabled = False
@@ -563,7 +571,7 @@ Public Class DepoVirman
             Dim bolum As String = ""
             column = TBLSTOKHARDataGrid.CurrentCell.ColumnNumber
             bolum = ""
-            If column = 2 Then
+            If column = 3 Then
                 bolum = "FaturaMiktari"
                 Dim drskok As DataRowView
                 drskok = TBLSTOKHARBindingSource.Current
@@ -1060,7 +1068,7 @@ Public Class DepoVirman
         StokHDvrm.Item("TevkifatTutar") = 0
         StokHDvrm.Item("IstasyonKodu") = ""
         StokHDvrm.Item("Tarih") = Me.TarihDateTime.Text
-        ' SatirDuzelt finds the line again by this barcode.
+        ' The barcode the line was first scanned with.
         StokHDvrm.Item("Barkod") = Me.txtbarkodu.Text
         Me.TBLSTOKHARBindingSource.EndEdit()
     End Sub
@@ -1071,8 +1079,10 @@ Public Class DepoVirman
     Private Sub SatirDuzelt()
         'H ise okutulan barkodun miktarına göre miktar artılacak
         'toplamOkutma +1 olacak.
+        ' The line is found again by what UrunBul matched it on (slip, stock code and unit): a weighed
+        ' item's barcode carries its weight, so a second scan of it has another barcode.
         If txtbarkodu.Text <> "" Then
-            TBLSTOKHARBindingSource.Filter = "PocketIslemNo=" & AktifIslemNo & " And Barkod like'" & txtbarkodu.Text & "'"
+            TBLSTOKHARBindingSource.Filter = "PocketIslemNo=" & AktifIslemNo & " And StokKodu like '" & StokKodu & "' And Birim like'" & BulunanBirimAdi & "'"
         End If
         Dim Drvprm As DataRowView = Me.TBLSTOKHARBindingSource.Current
         Dim eskimiktar As Double = Drvprm.Item("FaturaMiktari")
@@ -1778,7 +1788,7 @@ Public Class DepoVirman
         ' are accepted.
         If drv.Item("GecmisTarih").ToString = "H" And TarihDateTime.Value < Convert.ToDateTime(drv.Item("ServerTarih")) Then
             MsgBox("Eski tarihli giriş yapamazsınız !")
-            Me.TarihDateTime.Text = Convert.ToDateTime(drv.Item("ServerTarih"))
+            Me.TarihDateTime.Text = Convert.ToDateTime(drv.Item("ServerTarih")).Date
             Me.TarihDateTime.Value = Convert.ToDateTime(drv.Item("ServerTarih"))
             Exit Sub
         End If

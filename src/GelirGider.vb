@@ -82,7 +82,7 @@ Public Class GelirGider
         GGKoduTextBox.Focus()
         GGKoduTextBox.Text = ("")
         GGAdiTextBox.Text = ("")
-        TarihDateTimePicker.Text = DateTime.Now
+        TarihDateTimePicker.Text = DateTime.Today
         TarihDateTimePicker.Value = DateTime.Now
         ' Index 1 is "Gider", so new entries default to expense.
         IslemTuruComboBox.SelectedIndex = 1
@@ -201,6 +201,7 @@ Public Class GelirGider
             drv("PocketIslemNo") = AktifIslemNo
             drv("Aciklama") = AciklamaTextBox.Text
         End If
+        drv.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
         TBLGELIRGIDERBindingSource.EndEdit()
         'commit işlemi yani yeni veri kaynağına kayıt işlemi
         Me.TBLGELIRGIDERTableAdapter.Update(Me.PocketDataSet.TBLGELIRGIDER)
@@ -248,6 +249,7 @@ Public Class GelirGider
         ' The link back to the entry is PocketIslemNo; IslemNo is written as 0.
         drv("IslemNo") = 0
         drv("PocketIslemNo") = AktifIslemNo
+        drv.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
         CariIslemler.TBLCARIISLEMLERBindingSource.EndEdit()
         'commit işlemi yani yeni veri kaynağına kayıt işlemi
         CariIslemler.TBLCARIISLEMLERTableAdapter.Update(CariIslemler.PocketDataSet.TBLCARIISLEMLER)
@@ -334,6 +336,7 @@ Public Class GelirGider
         drv("IslemNo") = 0
         drv("PocketIslemNo") = AktifIslemNo
 
+        drv.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
         KasaIslemleri.TBLKASAHAREKETLERIBindingSource.EndEdit()
         'commit işlemi yani yeni veri kaynağına kayıt işlemi
         KasaIslemleri.TBLKASAHAREKETLERITableAdapter.Update(KasaIslemleri.PocketDataSet.TBLKASAHAREKETLERI)
@@ -390,7 +393,7 @@ Public Class GelirGider
                 drv = TBLGELIRGIDERBindingSource.Current
                 GGKoduTextBox.Text = drv("GGKodu")
                 GGAdiTextBox.Text = drv("GGAdi")
-                TarihDateTimePicker.Text = drv("Tarih")
+                TarihDateTimePicker.Value = drv("Tarih")
                 IslemTuruComboBox.Text = drv("IslemTuru")
                 If IslemTuruComboBox.Text = "Gider" Then
                     TutarTextBox.Text = drv("Borc")
@@ -459,6 +462,9 @@ Public Class GelirGider
     
     Private Sub btnara_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnara.Click
         TBLGELIRGIDERTANIMDataGrid.Visible = True
+        ' Mono's DataGrid, hidden while Load filled its list, still counts the rows it had before;
+        ' told again here, or a tap on a later definition fails.
+        TBLGELIRGIDERTANIMBindingSource.ResetBindings(False)
     End Sub
 
  
