@@ -412,10 +412,9 @@ Public Class CustomerOnlineTests
     ' Starts the program and logs in as AHMET with "Online Bağlantı" ticked.
     Private Sub Giris()
         Dim login As DalviNia.Login = Forms.Login
+        ' The settings saved from Login's "<>" panel (its boxes are bound to TBLSABITLER).
+        Db.Sql(Db.Local, "UPDATE TBLSABITLER SET Sunucu = @p0, Firma = 'TEST', Online = 1", Server.Server)
         Ui.StartProgram()
-        login.chkonlineaktif.Checked = True
-        login.txtsunucu.Text = Server.Server
-        login.txtfirma.Text = "TEST"
         Ui.Raise(login.cmbkullanici, "GotFocus")
         login.txtsifre.Text = "1"
         Ui.Raise(login.btngiris, "Click")
