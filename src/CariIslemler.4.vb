@@ -37,6 +37,11 @@ Partial Public Class CariIslemler
                 CariKartlar.GelenForm = "CariIslemler"
             Else
                 satirgetir = CariKartlar.TBLCARIKARTLARBindingSource.Current
+                If satirgetir("Kilitli") = "Açık" Then
+                    CariKilitli = "H"
+                Else
+                    CariKilitli = "E"
+                End If
                 IslemCariNo = satirgetir("CariNo")
                 CariKoduTextBox.Text = satirgetir("CariKodu")
                 CariAdiTextBox.Text = satirgetir("CariAdi")
@@ -357,8 +362,9 @@ Partial Public Class CariIslemler
         ' entry then go through the handler.
         islem = "yeni"
         tabcariislemler.SelectedIndex = 1
-        ' Both Text and Value are set to the current time.
-        TarihDateTimePicker.Text = Date.Now
+        ' Text takes the date alone (Mono's picker reads Text only in its own date format); Value the
+        ' current time.
+        TarihDateTimePicker.Text = Date.Today
         TarihDateTimePicker.Value = Date.Now
 
     End Sub

@@ -273,7 +273,7 @@ Partial Public Class CariKartlar
         End If
     End Sub
 
-    Private Sub btnsil_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnsil_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsil.Click
 
         Dim SIL1 As Integer
 
@@ -327,7 +327,7 @@ Partial Public Class CariKartlar
                 If GPSSAY > 0 Then
                     Dim TblCariRow As DataRowView
                     TblCariRow = TBLCARICLUBKARTBindingSource.Current()
-                    If TblCariRow("Enlem") Is Nothing And Login.cmbkullanici.Text <> "Admin" Then
+                    If TblCariRow("Enlem").ToString() <> "" And Login.cmbkullanici.Text <> "Admin" Then
                         MsgBox("Belirtilen cariye koordinat ataması daha önce yapılmış tekrar yapamazsınız !")
 
                     Else
@@ -499,11 +499,17 @@ Partial Public Class CariKartlar
                 cek.Item("Bakiye") = CARIdr("Bakiye")
                 cek.Item("TaksitBakiye") = CARIdr("TaksitTutari")
                 cek.Item("PckCari") = "H"
+                cek.Item("AdresNo") = 1
                 TBLCARIKARTLARBindingSource.EndEdit()
+                cek.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
 
             End While
             CARIdr.Close()
             Login.sunucubaglantisi.Close()
+            ' Saved and read back at once, so each card holds the Noid the local database gives it,
+            ' which the updates of its balance, route or visit look for.
+            TBLCARIKARTLARTableAdapter.Update(PocketDataSet.TBLCARIKARTLAR)
+            TBLCARIKARTLARTableAdapter.TumunuGetir(PocketDataSet.TBLCARIKARTLAR, "%")
             TBLCARIKARTLARDataGrid.DataSource = TBLCARIKARTLARBindingSource
 
 

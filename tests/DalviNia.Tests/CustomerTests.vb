@@ -1,0 +1,492 @@
+Imports DalviNia.My.MyProject
+
+' C1-C10 offline: customer cards, movements, transactions, receipts and visits, from the Login screen
+' through AnaMenu's "Cari" items, with the serial printer stand-in on TBLSABITLER.YaziciPortu.
+Public Class CustomerTests
+    Inherits ProgramTest
+    Implements IClassFixture(Of SerialPrinter)
+
+    Private ReadOnly Printer As SerialPrinter
+
+    Public Sub New(ByVal printer As SerialPrinter)
+        Me.Printer = printer
+        Db.Sql(Db.Local, "UPDATE TBLSABITLER SET YaziciPortu = @p0", printer.Port)
+        Db.Sql(Db.Local, "INSERT INTO TBLKULLANICILAR (KullaniciNo, KullaniciAdi, Sifre) VALUES (1, 'AHMET', '1')")
+    End Sub
+
+    ' A card on the route (RutIci E), as the office sends them (PckCari H), with its address 1.
+    Private Shared Sub Card(ByVal kod As String, ByVal adi As String, Optional ByVal rutIci As String = "E", Optional ByVal pckCari As String = "H", Optional ByVal kilitli As String = "Açık", Optional ByVal risk As Double = 0)
+        Db.Sql(Db.Local, "INSERT INTO TBLCARIKARTLAR (CariNo, CariKodu, CariAdi, RutIci, PckCari, Kilitli, RiskLimiti, AdresNo) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, 1)",
+               CInt(Db.Sql(Db.Local, "SELECT COUNT(*) FROM TBLCARIKARTLAR")) + 100, kod, adi, rutIci, pckCari, kilitli, risk)
+    End Sub
+
+    ' Starts the program and logs in as AHMET, offline.
+    Friend Shared Sub Giris()
+        Dim login As DalviNia.Login = Forms.Login
+        Ui.StartProgram()
+        Ui.Raise(login.cmbkullanici, "GotFocus")
+        login.txtsifre.Text = "1"
+        Ui.Raise(login.btngiris, "Click")
+        Assert.True(Forms.AnaMenu.Visible)
+    End Sub
+
+    ' Activates an item of one of AnaMenu's lists, as a tap on it does.
+    Friend Shared Sub Menu(ByVal list As ListView, ByVal text As String)
+        list.FocusedItem = list.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = text)
+        Ui.Raise(list, "ItemActivate")
+    End Sub
+
+    Private Shared Function Kodlar(ByVal bs As BindingSource) As String()
+        Return bs.Cast(Of DataRowView)().Select(Function(r) CStr(r("CariKodu"))).ToArray()
+    End Function
+
+    ' C1: the route buttons switch between in-route and out-of-route cards; the search boxes filter by code and name.
+    <Fact>
+    Public Sub C1_Customer_list_by_route_code_and_name()
+        Card("C001", "ALFA MARKET")
+        Card("C002", "BETA BAKKAL")
+        Card("C003", "GAMA GIDA", rutIci:="H")
+        Ui.Run(Sub()
+                   Giris()
+                   Menu(Forms.AnaMenu.lstCari, "Cari Kartlar")
+                   Dim f As DalviNia.CariKartlar = Forms.CariKartlar
+                   Assert.Equal({"C001", "C002"}, Kodlar(f.TBLCARIKARTLARBindingSource))
+                   Ui.Raise(f.btnrutdisi, "Click")
+                   Assert.Equal({"C003"}, Kodlar(f.TBLCARIKARTLARBindingSource))
+                   Ui.Raise(f.btnrutici, "Click")
+                   f.txtkodbul.Text = "C00"
+                   f.txtadibul.Text = "BET"
+                   Assert.Equal({"C002"}, Kodlar(f.TBLCARIKARTLARBindingSource))
+               End Sub)
+    End Sub
+
+    ' C2: the detail tab shows the chosen card with its stored balances.
+    <Fact>
+    Public Sub C2_Card_detail_with_balances()
+        Card("C001", "ALFA MARKET")
+        Card("C002", "BETA BAKKAL")
+        Db.Sql(Db.Local, "UPDATE TBLCARIKARTLAR SET Borc = 150, Alacak = 40.5, Bakiye = 109.5, Tel1 = '5551234' WHERE CariKodu = 'C002'")
+        Ui.Run(Sub()
+                   Giris()
+                   Menu(Forms.AnaMenu.lstCari, "Cari Kartlar")
+                   Dim f As DalviNia.CariKartlar = Forms.CariKartlar
+                   f.TBLCARIKARTLARBindingSource.Position = 1
+                   f.tabcarikartlar.SelectedIndex = 1
+                   Assert.Equal("BETA BAKKAL", f.CariAdiTextBox.Text)
+                   Assert.Equal("5551234", f.Tel1TextBox.Text)
+                   Assert.Equal({"150.00", "40.50", "109.50"}, {f.BorcTextBox.Text, f.AlacakTextBox.Text, f.BakiyeTextBox.Text})
+               End Sub)
+    End Sub
+
+    ' C3: a new card is saved on the device (PckCari E) and, having no movements, deleted with btnsil.
+    <Fact>
+    Public Sub C3_Add_a_card_and_delete_it()
+        Card("C001", "ALFA MARKET")
+        Ui.Run(Sub()
+                   Giris()
+                   Menu(Forms.AnaMenu.lstCari, "Cari Kartlar")
+                   Dim f As DalviNia.CariKartlar = Forms.CariKartlar
+                   Ui.Raise(f.btnyeni, "Click")
+                   f.CariKoduTextBox.Text = "Y001"
+                   f.CariAdiTextBox.Text = "YENİ MÜŞTERİ"
+                   f.Tel1TextBox.Text = "5550000"
+                   Ui.Raise(f.btnkaydet, "Click")
+                   Assert.Equal("YENİ MÜŞTERİ|5550000|E|E", Db.Sql(Db.Local, "SELECT CariAdi || '|' || Tel1 || '|' || PckCari || '|' || RutIci FROM TBLCARIKARTLAR WHERE CariKodu = 'Y001'"))
+                   Assert.Equal({"C001", "Y001"}, Kodlar(f.TBLCARIKARTLARBindingSource))
+                   Assert.True(f.btnsil.Visible)
+                   f.TBLCARIKARTLARBindingSource.Position = 1
+                   Ui.Raise(f.btnsil, "Click")
+                   Assert.Equal("C001", Db.Sql(Db.Local, "SELECT group_concat(CariKodu) FROM TBLCARIKARTLAR"))
+                   Assert.Equal({"C001"}, Kodlar(f.TBLCARIKARTLARBindingSource))
+               End Sub)
+    End Sub
+
+    ' btnsil keeps a card that has movements.
+    <Fact>
+    Public Sub A_card_with_movements_is_not_deleted()
+        Card("C001", "ALFA MARKET", pckCari:="E")
+        Db.Sql(Db.Local, "INSERT INTO TBLCARIISLEMLER (CariKodu, CariAdi, IslemTipi, BA, Borc, PocketIslemNo) VALUES ('C001', 'ALFA MARKET', 'Borç', 'B', 10, 1)")
+        Ui.Run(Sub()
+                   Giris()
+                   Menu(Forms.AnaMenu.lstCari, "Cari Kartlar")
+                   Ui.Raise(Forms.CariKartlar.btnsil, "Click")
+                   Assert.Contains("Seçili Cari Kart Silinemez!", Ui.Boxes)
+                   Assert.Equal(1L, Db.Sql(Db.Local, "SELECT COUNT(*) FROM TBLCARIKARTLAR"))
+               End Sub)
+    End Sub
+
+    ' C4: a card's movements with their running balance, a collection's cash row and a sale's lines as
+    ' its detail, and the statement printed to the serial printer.
+    <Fact>
+    Public Sub C4_Movements_their_detail_and_the_printed_statement()
+        Card("C001", "ÇAĞRI GIDA")
+        Db.Sql(Db.Local, "INSERT INTO TBLCARIISLEMLER (CariKodu, CariAdi, Tarih, IslemTipi, BA, Borc, Alacak, PocketIslemNo) VALUES ('C001', 'ÇAĞRI GIDA', '2024-03-01', 'Satış', 'B', 100, 0, 5), ('C001', 'ÇAĞRI GIDA', '2024-03-02', 'Tahsilat', 'A', 0, 30, 6)")
+        Db.Sql(Db.Local, "INSERT INTO TBLSTOKHAR (CariKodu, StokKodu, StokAdi, Miktar, PocketIslemNo) VALUES ('C001', 'S1', 'UN', 4, 5)")
+        Db.Sql(Db.Local, "INSERT INTO TBLKASAHAREKETLERI (CariKodu, KasaKodu, Borc, IslemTipi, PocketIslemNo) VALUES ('C001', '01', 30, 'Tahsilat', 6)")
+        Ui.Run(Sub()
+                   Giris()
+                   Menu(Forms.AnaMenu.lstCari, "Cari Kartlar")
+                   Ui.Raise(Forms.CariKartlar.btnhareketler, "Click")
+                   Dim h As DalviNia.CariHareketler = Forms.CariHareketler
+                   Assert.True(h.Visible)
+                   Assert.Equal({"100.00", "70.00"}, h.TBLCARIISLEMLERBindingSource.Cast(Of DataRowView)().Select(Function(r) Format(r("Bakiye"), "#0.00")).ToArray())
+                   h.TBLCARIISLEMLERBindingSource.Position = 0
+                   Ui.Raise(h.TBLCARIISLEMLERDataGrid, "Click")
+                   Assert.True(h.TBLSTOKHARDataGrid.Visible)
+                   Assert.Equal("UN", h.TBLSTOKHARBindingSource.Cast(Of DataRowView)().Single()("StokAdi"))
+                   h.TBLCARIISLEMLERBindingSource.Position = 1
+                   Ui.Raise(h.TBLCARIISLEMLERDataGrid, "Click")
+                   Assert.True(h.TBLKASAHAREKETLERIDataGrid.Visible)
+                   Assert.Equal(30.0, h.TBLKASAHAREKETLERIBindingSource.Cast(Of DataRowView)().Single()("Borc"))
+                   Ui.Raise(h.btnyazdir, "Click")
+                   Assert.Empty(Ui.Boxes)
+               End Sub)
+        Db.WaitFor(Function() Printer.Text.Contains("SON BAKIYE"), "The statement")
+        Assert.Contains("CARI ADI  : CAGRI GIDA", Printer.Text)
+        Assert.Contains("Tahsilat           0.00       30.00       70.00", Printer.Text)
+    End Sub
+
+    ' C5: "GPS Koordinat Al" in the list's context menu stores the receiver's position on the card's club card.
+    <Fact>
+    Public Sub C5_GPS_coordinates_for_a_card()
+        Card("C001", "ALFA MARKET")
+        Db.Sql(Db.Local, "INSERT INTO TBLCARICLUBKART (CariKodu, CariKartNo, AdresNo) VALUES ('C001', 'K1', 1)")
+        Environment.SetEnvironmentVariable("DALVINIA_GPS", "41.01,28.97")
+        Try
+            Ui.Run(Sub()
+                       Giris()
+                       Menu(Forms.AnaMenu.lstCari, "Cari Kartlar")
+                       Forms.CariKartlar.TBLCARIKARTLARDataGrid.ContextMenu.MenuItems.Cast(Of MenuItem)().Single(Function(m) m.Text = "GPS Koordinat Al").PerformClick()
+                   End Sub)
+        Finally
+            Environment.SetEnvironmentVariable("DALVINIA_GPS", Nothing)
+        End Try
+        Assert.Equal("41d 0 36|28d 58 12", Db.Sql(Db.Local, "SELECT Enlem || '|' || Boylam FROM TBLCARICLUBKART"))
+    End Sub
+
+    ' A club card that has its coordinates keeps them: only Admin may take them again.
+    <Fact>
+    Public Sub GPS_coordinates_are_taken_once()
+        Card("C001", "ALFA MARKET")
+        Db.Sql(Db.Local, "INSERT INTO TBLCARICLUBKART (CariKodu, Enlem, Boylam, AdresNo) VALUES ('C001', '40d 1 2', '29d 3 4', 1)")
+        Environment.SetEnvironmentVariable("DALVINIA_GPS", "41.01,28.97")
+        Try
+            Ui.Run(Sub()
+                       Giris()
+                       Menu(Forms.AnaMenu.lstCari, "Cari Kartlar")
+                       Forms.CariKartlar.GpsKoordinatAl.PerformClick()
+                       Assert.Contains("Belirtilen cariye koordinat ataması daha önce yapılmış tekrar yapamazsınız !", Ui.Boxes)
+                   End Sub)
+        Finally
+            Environment.SetEnvironmentVariable("DALVINIA_GPS", Nothing)
+        End Try
+        Assert.Equal("40d 1 2|29d 3 4", Db.Sql(Db.Local, "SELECT Enlem || '|' || Boylam FROM TBLCARICLUBKART"))
+    End Sub
+
+    ' A new transaction on CariIslemler for the card picked from the list (btnara), not yet saved.
+    Private Shared Function YeniIslem(ByVal position As Integer, ByVal tur As String, ByVal tutar As String) As DalviNia.CariIslemler
+        Menu(Forms.AnaMenu.lstCari, "Cari İşlemler")
+        Dim f As DalviNia.CariIslemler = Forms.CariIslemler
+        Ui.Raise(f.btnyeni, "Click")
+        Ui.Raise(f.btnara, "Click")
+        Forms.CariKartlar.TBLCARIKARTLARBindingSource.Position = position
+        Ui.Raise(Forms.CariKartlar.btngeri, "Click")
+        f.IslemTuruComboBox.Text = tur
+        f.TutarTextBox.Text = tutar
+        Return f
+    End Function
+
+    ' C6: a collection and then a payment, in cash: each gives its customer row, cash row and visit row, and
+    ' the card's new balance.
+    <Fact>
+    Public Sub C6_Record_a_collection_and_a_payment()
+        Card("C001", "ALFA MARKET")
+        Db.Sql(Db.Local, "INSERT INTO TBLCARIISLEMLER (CariKodu, CariAdi, IslemTipi, BA, Borc, PocketIslemNo) VALUES ('C001', 'ALFA MARKET', 'Borç', 'B', 400, 1)")
+        Ui.Run(Sub()
+                   Giris()
+                   Dim f As DalviNia.CariIslemler = YeniIslem(0, "Tahsilat", "250")
+                   f.AciklamaTextBox.Text = "NAKİT"
+                   Ui.Answers.Enqueue(DialogResult.No)
+                   Ui.Raise(f.btnkaydet, "Click")
+                   Assert.Equal({"Makbuz Yazdırılsın Mı?"}, Ui.Boxes)
+                   ' The visited card has left the route (RutIci B): this time it is typed by its code.
+                   Ui.Raise(f.btnyeni, "Click")
+                   f.CariKoduTextBox.Text = "C001"
+                   Ui.Raise(f.CariKoduTextBox, "LostFocus")
+                   f.IslemTuruComboBox.Text = "Ödeme"
+                   f.TutarTextBox.Text = "40"
+                   Ui.Raise(f.btnkaydet, "Click")
+                   Assert.Equal({"Makbuz Yazdırılsın Mı?"}, Ui.Boxes)
+               End Sub)
+        Assert.Equal("100|A|250.0|N|01|NAKİT", Db.Sql(Db.Local, "SELECT CariNo || '|' || BA || '|' || Alacak || '|' || KasaTipi || '|' || KasaKodu || '|' || Aciklama FROM TBLCARIISLEMLER WHERE PocketIslemNo = 100 AND IslemTipi = 'Tahsilat'"))
+        Assert.Equal("100|B|40.0|N|01", Db.Sql(Db.Local, "SELECT CariNo || '|' || BA || '|' || Borc || '|' || KasaTipi || '|' || KasaKodu FROM TBLCARIISLEMLER WHERE PocketIslemNo = 101 AND IslemTipi = 'Ödeme'"))
+        Assert.Equal("250.0|B|N,40.0|A|N", Db.Sql(Db.Local, "SELECT group_concat((Borc + Alacak) || '|' || BA || '|' || TahsilatTipi) FROM (SELECT * FROM TBLKASAHAREKETLERI WHERE CariKodu = 'C001' ORDER BY PocketIslemNo)"))
+        Assert.Equal("100,101", Db.Sql(Db.Local, "SELECT group_concat(PocketIslemNo) FROM (SELECT PocketIslemNo FROM TBLZIYARET WHERE Aciklama = 'Cari İşlem Girişi' ORDER BY PocketIslemNo)"))
+        Assert.Equal("440.0|250.0|190.0", Db.Sql(Db.Local, "SELECT Borc || '|' || Alacak || '|' || Bakiye FROM TBLCARIKARTLAR"))
+    End Sub
+
+    ' With RiskKontrol E a debit that takes the balance past the card's risk limit is refused.
+    <Fact>
+    Public Sub A_debit_past_the_risk_limit_is_refused()
+        Card("C001", "ALFA MARKET", risk:=100)
+        Db.Sql(Db.Local, "UPDATE TBLYETKILER SET RiskKontrol = 'E'")
+        Ui.Run(Sub()
+                   Giris()
+                   Dim f As DalviNia.CariIslemler = YeniIslem(0, "Borç", "150")
+                   Ui.Raise(f.btnkaydet, "Click")
+                   Assert.Equal({"Risk Limiti Aşılmaktadır.İşleme Devam Edilemez!"}, Ui.Boxes)
+               End Sub)
+        Assert.Equal(0L, Db.Sql(Db.Local, "SELECT COUNT(*) FROM TBLCARIISLEMLER"))
+    End Sub
+
+    ' A locked card typed by its code takes no debit.
+    <Fact>
+    Public Sub A_locked_card_found_by_code_takes_no_debit()
+        Card("C001", "ALFA MARKET", kilitli:="Kilitli")
+        Ui.Run(Sub()
+                   Giris()
+                   Menu(Forms.AnaMenu.lstCari, "Cari İşlemler")
+                   Dim f As DalviNia.CariIslemler = Forms.CariIslemler
+                   Ui.Raise(f.btnyeni, "Click")
+                   f.CariKoduTextBox.Text = "C001"
+                   Ui.Raise(f.CariKoduTextBox, "LostFocus")
+                   Assert.Equal("ALFA MARKET", f.CariAdiTextBox.Text)
+                   f.IslemTuruComboBox.Text = "Borç"
+                   f.TutarTextBox.Text = "50"
+                   Ui.Raise(f.btnkaydet, "Click")
+                   Assert.Equal({"Bu Cari Kart Kilitlidir.Sadece Tahsilat veya Alacak Hareketi Girebilirsiniz"}, Ui.Boxes)
+               End Sub)
+        Assert.Equal(0L, Db.Sql(Db.Local, "SELECT COUNT(*) FROM TBLCARIISLEMLER"))
+    End Sub
+
+    ' C7: a debit edited to a new amount, copied to a new transaction of the same customer, and the copy deleted;
+    ' the card's balance follows each step.
+    <Fact>
+    Public Sub C7_Edit_copy_and_delete_a_transaction()
+        Card("C001", "ALFA MARKET")
+        Db.Sql(Db.Local, "INSERT INTO TBLCARIISLEMLER (CariNo, CariKodu, CariAdi, Tarih, IslemTipi, BA, Borc, MakbuzNo, PocketIslemNo) VALUES (100, 'C001', 'ALFA MARKET', '2024-03-01', 'Borç', 'B', 100, 5, 1)")
+        Ui.Run(Sub()
+                   Giris()
+                   Menu(Forms.AnaMenu.lstCari, "Cari İşlemler")
+                   Dim f As DalviNia.CariIslemler = Forms.CariIslemler
+                   Ui.Raise(f.btnduzelt, "Click")
+                   Assert.Equal("100", f.TutarTextBox.Text)
+                   f.TutarTextBox.Text = "80"
+                   Ui.Raise(f.btnkaydet, "Click")
+                   Assert.Equal("80.0|80.0", Db.Sql(Db.Local, "SELECT (SELECT Borc FROM TBLCARIISLEMLER) || '|' || (SELECT Bakiye FROM TBLCARIKARTLAR)"))
+                   Ui.Raise(f.btncogalt, "Click")
+                   Ui.Raise(f.btnkaydet, "Click")
+                   Assert.Equal("100|C001|80.0|1|160.0", Db.Sql(Db.Local, "SELECT CariNo || '|' || CariKodu || '|' || Borc || '|' || MakbuzNo || '|' || (SELECT Bakiye FROM TBLCARIKARTLAR) FROM TBLCARIISLEMLER WHERE PocketIslemNo = 100"))
+                   f.TBLCARIISLEMLERBindingSource.Position = f.TBLCARIISLEMLERBindingSource.Find("PocketIslemNo", 100)
+                   Ui.Raise(f.btnsil, "Click")
+                   Assert.Empty(Ui.Boxes.Except({"Kayıt Silinecek Emin Misiniz?"}))
+               End Sub)
+        Assert.Equal("1|80.0", Db.Sql(Db.Local, "SELECT group_concat(PocketIslemNo) || '|' || (SELECT Bakiye FROM TBLCARIKARTLAR) FROM TBLCARIISLEMLER"))
+    End Sub
+
+    ' C8: a collection's receipt, on the serial printer (btnyaz1) and on the built-in printer (Dahili Yazıcı).
+    <Fact>
+    Public Sub C8_Collection_receipt_on_both_printers()
+        Card("C001", "ÖZ GIDA")
+        Db.Sql(Db.Local, "UPDATE TBLCARIKARTLAR SET Borc = 200, Alacak = 50, Bakiye = 150")
+        Db.Sql(Db.Local, "INSERT INTO TBLCARIISLEMLER (CariNo, CariKodu, CariAdi, Tarih, IslemTipi, Aciklama, BA, Alacak, KasaTipi, PocketIslemNo) VALUES (100, 'C001', 'ÖZ GIDA', '2024-03-05', 'Tahsilat', 'NAKIT', 'A', 50, 'N', 1)")
+        Dim dahili As String = IO.Path.GetTempFileName()
+        Environment.SetEnvironmentVariable("DALVINIA_M3POS_FILE", dahili)
+        Try
+            Ui.Run(Sub()
+                       Giris()
+                       Menu(Forms.AnaMenu.lstCari, "Cari İşlemler")
+                       Dim f As DalviNia.CariIslemler = Forms.CariIslemler
+                       Ui.Raise(f.btnyazdir, "Click")
+                       Assert.True(f.pnlyaz.Visible)
+                       Ui.Raise(f.btnyaz1, "Click")
+                       Ui.Raise(f.btnyazdir, "Click")
+                       f.chkdahiliyazici.Checked = True
+                       Ui.Raise(f.btnyaz1, "Click")
+                       Assert.Equal({"Seçili İşlem Yazdırılsın Mı?", "Seçili İşlem Yazdırılsın Mı?"}, Ui.Boxes)
+                   End Sub)
+            For Each printed As String In {Printer.Text, IO.File.ReadAllText(dahili)}
+                For Each satir As String In {"Cari Adi   : OZ GIDA", "Eski Bakiye: 200", "Tahsilat T.: 50", "Son Bakiye : 150"}
+                    Assert.Contains(satir, printed)
+                Next
+            Next
+        Finally
+            Environment.SetEnvironmentVariable("DALVINIA_M3POS_FILE", Nothing)
+            IO.File.Delete(dahili)
+        End Try
+    End Sub
+
+    ' A new visit on Ziyaret for the card picked from the list (btnara) with a reason from the list, saved.
+    Private Shared Sub ZiyaretKaydet(ByVal position As Integer, ByVal neden As String)
+        Dim z As DalviNia.Ziyaret = Forms.Ziyaret
+        Ui.Raise(z.btnyeni, "Click")
+        Ui.Raise(z.btnara, "Click")
+        Forms.CariKartlar.TBLCARIKARTLARBindingSource.Position = position
+        Ui.Raise(Forms.CariKartlar.btngeri, "Click")
+        z.ComboBox1.Text = neden
+        Ui.Raise(z.btnekle, "Click")
+        Ui.Raise(z.btnkaydet, "Click")
+    End Sub
+
+    ' C10: the visits are listed and searched; a visit is recorded with its reason and takes the card off the route.
+    <Fact>
+    Public Sub C10_Browse_and_record_visits()
+        Card("C001", "ALFA MARKET")
+        Card("C002", "BETA BAKKAL")
+        Db.Sql(Db.Local, "INSERT INTO TBLZIYARET (CariKodu, CariAdi, Tarih, Aciklama, ZiyaretSaati, AdresNo) VALUES ('C009', 'ZETA', '2024-03-01 09:30:00', 'Diğer', '09:30', 1)")
+        Ui.Run(Sub()
+                   Giris()
+                   Menu(Forms.AnaMenu.lstCari, "Ziyaret İşlemleri")
+                   Dim z As DalviNia.Ziyaret = Forms.Ziyaret
+                   Assert.True(z.Visible)
+                   z.tabziyaretler.SelectedIndex = 1
+                   Assert.Equal("ZETA|Diğer|09:30", z.CariAdiTextBox.Text & "|" & z.AciklamaTextBox.Text & "|" & z.SaatiTextBox.Text)
+                   z.tabziyaretler.SelectedIndex = 0
+                   ZiyaretKaydet(1, "İşyeri Kapalı")
+                   Assert.Equal(2, z.TBLZIYARETBindingSource.Count)
+                   z.txtadibul.Text = "BET"
+                   Assert.Equal("İşyeri Kapalı", z.TBLZIYARETBindingSource.Cast(Of DataRowView)().Single()("Aciklama"))
+                   Assert.Empty(Ui.Boxes)
+               End Sub)
+        Assert.Equal("C002|İşyeri Kapalı|1|100", Db.Sql(Db.Local, "SELECT CariKodu || '|' || Aciklama || '|' || AdresNo || '|' || PocketIslemNo FROM TBLZIYARET WHERE CariKodu <> 'C009'"))
+        Assert.Equal("E|B", Db.Sql(Db.Local, "SELECT group_concat(RutIci, '|') FROM (SELECT RutIci FROM TBLCARIKARTLAR ORDER BY CariKodu)"))
+    End Sub
+
+    ' A customer with a visit gets no second one, whatever the search box holds; another customer does.
+    <Fact>
+    Public Sub A_second_visit_of_a_customer_is_refused()
+        Card("C001", "ALFA MARKET")
+        Card("C002", "BETA BAKKAL")
+        Db.Sql(Db.Local, "INSERT INTO TBLZIYARET (CariKodu, CariAdi, Tarih, Aciklama, AdresNo) VALUES ('C001', 'ALFA MARKET', '2024-03-01', 'Diğer', 1)")
+        Ui.Run(Sub()
+                   Giris()
+                   Menu(Forms.AnaMenu.lstCari, "Ziyaret İşlemleri")
+                   Forms.Ziyaret.txtkodbul.Text = "C001"
+                   ZiyaretKaydet(1, "Diğer")
+                   Assert.Empty(Ui.Boxes)
+                   ZiyaretKaydet(0, "Diğer")
+                   Assert.Equal({"Bu cari kart için daha önce ziyaret notur girilmiştir. Tekrar Girilemez."}, Ui.Boxes)
+               End Sub)
+        Assert.Equal("C001,C002", Db.Sql(Db.Local, "SELECT group_concat(CariKodu) FROM (SELECT CariKodu FROM TBLZIYARET ORDER BY CariKodu)"))
+    End Sub
+End Class
+
+
+' C1, C2, C4 and C9 online: Login's "Online Bağlantı" ticked, against the central-server stand-in's
+' catalog Ent_TEST.
+Public Class CustomerOnlineTests
+    Inherits ProgramTest
+    Implements IClassFixture(Of CentralServer)
+
+    Private ReadOnly Server As CentralServer
+    Private ReadOnly Catalog As String
+
+    Public Sub New(ByVal server As CentralServer)
+        Me.Server = server
+        Catalog = server.Catalog("TEST")
+        For Each table As String In {"Kullanicilar", "KullaniciAyarlari", "AMUSTERI", "ACARI", "KASA", "Odeme", "STOKHAR", "DOVIZT", "Parametre", "KASAT"}
+            Db.Sql(Catalog, "DELETE FROM " & table)
+        Next
+        ' The user's settings that the online login reads: "1" allows, "0" refuses.
+        For Each ayar As String() In {({"Varsayılan Depo", "01"}), ({"Varsayılan Satıcı Kodu", "01"}), ({"Varsayilan Satıcı Adı", "SATICI"}),
+                                      ({"Varsayılan Kasa Kodu", "01"}), ({"Varsayılan Kasa Adi", "MERKEZ"}), ({"Varsayılan Visa Kasa Kodu", "02"}),
+                                      ({"Varsayılan Visa Kasa Adi", "POS"}), ({"Alış Fiyatı Görsün", "1"}), ({"Araç Adı", ""}), ({"Araç Km Takibi", "0"}),
+                                      ({"Araç Plaka", ""}), ({"CariKart Seçebilirmi", "1"}), ({"ET Peşin İskonto", "0"}), ({"Fatura Varsayılan Kdv", "H"}),
+                                      ({"Fiyat Değişikliği", "1"}), ({"Günü Geçen Tutar Risk Limitinden Düşsün", "0"}), ({"Iskonto Otomatik Uygulansın", "1"}),
+                                      ({"KDV Oran Değişikliği", "1"}), ({"Min/Maks", "0"}), ({"Müşteri Kartı Aktif", "1"}), ({"Petrol Satışı Uygulansın", "0"}),
+                                      ({"Petrol Yazar Kasa No", "1"}), ({"Risk Limiti Uygulansın", "0"}), ({"Risk Limiti Uygulansın Gecebilir", "1"}),
+                                      ({"Rut Dışına Çıkabilir", "1"}), ({"Satır İskontosu Aktif", "1"}), ({"Sipariş Varsayılan Kdv", "H"}), ({"Stok Kontrolü Yap", "0"}),
+                                      ({"Stok Seçimi Yapabilir", "1"}), ({"Stok Uyarısı geçebilsin", "1"}), ({"Tahsilat Silebilir", "1"}),
+                                      ({"Varsayılan Cari Fiyat Grubu", ""}), ({"Yazıcı Portu", "COM1"}), ({"Yazıcı Portu2", "COM2"}), ({"Yeni Cari Kart Açma", "1"})}
+            Db.Sql(Catalog, "INSERT INTO KullaniciAyarlari (KullaniciNo, Ayar, Deger) VALUES (1, @p0, @p1)", ayar(0), ayar(1))
+        Next
+        Db.Sql(Catalog, "INSERT INTO KASAT (KASAKODU, KASAADI, KasaPos) VALUES ('01', 'MERKEZ', 'N'), ('02', 'POS', 'V')")
+        Db.Sql(Catalog, "UPDATE ADIGSABITLER SET ISLEMNO = 500")
+        Db.Sql(Catalog, "INSERT INTO Kullanicilar (No, GirisAdi, AdsSifre) VALUES (1, 'AHMET', '1')")
+        Db.Sql(Catalog, "INSERT INTO DOVIZT (DovizKodu, GunFiyati) VALUES ('TL', 1)")
+        Db.Sql(Catalog, "INSERT INTO Parametre (Param, Deger) VALUES ('Vardiya No', '7')")
+        Db.Sql(Catalog, "INSERT INTO AMUSTERI (MUSNO, MUSKOD, MUSADI, MUSTEL) VALUES (11, 'M011', 'DELTA TİCARET', '2120000'), (12, 'M012', 'EPSİLON AŞ', '')")
+        Db.Sql(Catalog, "INSERT INTO ACARI (MUSNO, MUSKOD, MUSADI, TARIH, BA, BAACIKLA, BORC, ALACAK, ISLEMNO) VALUES (11, 'M011', 'DELTA TİCARET', '2024-02-01', 'B', 'Satış', 300, 0, 40)")
+    End Sub
+
+    ' Starts the program and logs in as AHMET with "Online Bağlantı" ticked.
+    Private Sub Giris()
+        Dim login As DalviNia.Login = Forms.Login
+        ' The settings saved from Login's "<>" panel (its boxes are bound to TBLSABITLER).
+        Db.Sql(Db.Local, "UPDATE TBLSABITLER SET Sunucu = @p0, Firma = 'TEST', Online = 1", Server.Server)
+        Ui.StartProgram()
+        Ui.Raise(login.cmbkullanici, "GotFocus")
+        login.txtsifre.Text = "1"
+        Ui.Raise(login.btngiris, "Click")
+        Assert.True(Forms.AnaMenu.Visible)
+    End Sub
+
+    ' C1 and C2 online: "Bul" brings the server's cards by code and name; the detail shows the server's balances.
+    <Fact>
+    Public Sub C1_C2_Cards_from_the_server_with_their_balances()
+        Ui.Run(Sub()
+                   Giris()
+                   CustomerTests.Menu(Forms.AnaMenu.lstCari, "Cari Kartlar")
+                   Dim f As DalviNia.CariKartlar = Forms.CariKartlar
+                   f.txtadibul.Text = "DEL"
+                   Ui.Raise(f.btnKayitGetir, "Click")
+                   Dim row As DataRowView = f.TBLCARIKARTLARBindingSource.Cast(Of DataRowView)().Single()
+                   Assert.Equal("M011|1", row("CariKodu") & "|" & row("AdresNo"))
+                   f.tabcarikartlar.SelectedIndex = 1
+                   Assert.Equal("2120000", f.Tel1TextBox.Text)
+                   Assert.Equal({"300", "0", "300"}, {f.BorcTextBox.Text, f.AlacakTextBox.Text, f.BakiyeTextBox.Text})
+                   Assert.Empty(Ui.Boxes)
+               End Sub)
+    End Sub
+
+    ' C4 online: the card's movements come from the server's ACARI, a sale's lines from its STOKHAR.
+    <Fact>
+    Public Sub C4_Movements_and_invoice_lines_from_the_server()
+        Db.Sql(Catalog, "INSERT INTO STOKHAR (IslemNo, IslemTuru, CariKodu, CariAdi, StokKodu, StokAdi, Miktar, FaturaMiktari, Birim, BirimFiyat, Iskonto1, Iskonto2, Iskonto3, Iskonto4, AltIskYuzde1, AltIskYuzde2, AltIskYuzde3, Kdv, Tutar, SatirIskTut, EkIskTutTop, KdvTutari, TopTutar, Depo, KDVHD, FaturaNo) " &
+               "VALUES (40, 'Satış', 'M011', 'DELTA TİCARET', 'S9', 'ŞEKER', 3, 3, 'KG', 100, 0, 0, 0, 0, 0, 0, 0, 0, 300, 0, 0, 0, 300, '01', 'H', 7)")
+        Ui.Run(Sub()
+                   Giris()
+                   CustomerTests.Menu(Forms.AnaMenu.lstCari, "Cari Kartlar")
+                   Dim f As DalviNia.CariKartlar = Forms.CariKartlar
+                   Ui.Raise(f.btnKayitGetir, "Click")
+                   Ui.Raise(f.btnhareketler, "Click")
+                   Dim h As DalviNia.CariHareketler = Forms.CariHareketler
+                   Assert.True(h.Visible)
+                   Dim row As DataRowView = h.TBLCARIISLEMLERBindingSource.Cast(Of DataRowView)().Single()
+                   Assert.Equal("Satış|300|40", row("IslemTipi") & "|" & row("Borc") & "|" & row("IslemNo"))
+                   Assert.True(h.TBLSTOKHARDataGrid.Visible)
+                   Assert.Equal("ŞEKER", h.TBLSTOKHARBindingSource.Cast(Of DataRowView)().Single()("StokAdi"))
+                   Ui.Raise(h.TBLCARIISLEMLERDataGrid, "Click")
+                   Assert.Equal("ŞEKER", h.TBLSTOKHARBindingSource.Cast(Of DataRowView)().Single()("StokAdi"))
+                   Assert.Empty(Ui.Boxes)
+                   Ui.Raise(h.btngeri, "Click")
+               End Sub)
+        Assert.Equal(0L, Db.Sql(Db.Local, "SELECT COUNT(*) FROM TBLCARIISLEMLER"))
+    End Sub
+
+    ' C9: a collection saved online is sent to the server (ACARI, KASA, Odeme) and leaves the device.
+    <Fact>
+    Public Sub C9_Transactions_sent_to_the_server()
+        Ui.Run(Sub()
+                   Giris()
+                   CustomerTests.Menu(Forms.AnaMenu.lstCari, "Cari İşlemler")
+                   Dim f As DalviNia.CariIslemler = Forms.CariIslemler
+                   Ui.Raise(f.btnyeni, "Click")
+                   Ui.Raise(f.btnara, "Click")
+                   Forms.CariKartlar.txtkodbul.Text = "M011"
+                   Ui.Raise(Forms.CariKartlar.btnKayitGetir, "Click")
+                   Ui.Raise(Forms.CariKartlar.btngeri, "Click")
+                   f.IslemTuruComboBox.Text = "Tahsilat"
+                   f.TutarTextBox.Text = "120"
+                   Ui.Answers.Enqueue(DialogResult.No)
+                   Ui.Answers.Enqueue(DialogResult.Yes)
+                   Ui.Raise(f.btnkaydet, "Click")
+                   Assert.Equal({"Makbuz Yazdırılsın Mı?", "Sunucuya Kayıtlar Aktarılsın Mı?"}, Ui.Boxes)
+               End Sub)
+        Assert.Equal("11|M011|120.0|A|Tahsilat|500|7", Db.Sql(Catalog, "SELECT MUSNO || '|' || MUSKOD || '|' || ALACAK || '|' || BA || '|' || BAACIKLA || '|' || ISLEMNO || '|' || VardiyaNo FROM ACARI WHERE ISLEMNO = 500"))
+        Assert.Equal("11|120.0|01|N|500", Db.Sql(Catalog, "SELECT MUSNO || '|' || BORC || '|' || KASAKODU || '|' || NakitVisa || '|' || ISLEMNO FROM KASA"))
+        Assert.Equal("11|120.0|T|500", Db.Sql(Catalog, "SELECT CariNo || '|' || Tutar || '|' || Durum || '|' || IslemNo FROM Odeme"))
+        Assert.Equal(501L, Db.Sql(Catalog, "SELECT ISLEMNO FROM ADIGSABITLER"))
+        Assert.Equal(0L, Db.Sql(Db.Local, "SELECT (SELECT COUNT(*) FROM TBLCARIISLEMLER) + (SELECT COUNT(*) FROM TBLKASAHAREKETLERI)"))
+    End Sub
+End Class
