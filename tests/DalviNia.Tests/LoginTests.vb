@@ -253,6 +253,37 @@ Public Class LoginTests
     End Sub
 
     <Fact>
+    Public Sub L10_the_number_keypad_writes_back_to_each_box_that_opens_it()
+        Ui.Run(Sub()
+                   Giris("1")
+                   Dim f = DalviNia.My.MyProject.Forms
+                   Dim m As DalviNia.AnaMenu = f.AnaMenu
+                   Dim sayisal As DalviNia.SayisalKlavye = f.SayisalKlavye
+                   ' The entry screens take numbers once "Yeni" is pressed; the others at once.
+                   For Each kutu In {("Gelir-Gider", m.lstGelirGider, "Gelir-Gider İşlemleri", f.GelirGider.btnyeni, {f.GelirGider.TutarTextBox}),
+                                     ("Stok", m.lstStok, "Depo Virman", f.DepoVirman.btnyeni, {f.DepoVirman.txtfisno}),
+                                     ("Fatura", m.lstFatura, "Fatura İşlemleri", f.Fatura.btnyeni, {f.Fatura.txtfisno, f.Fatura.txtekisk1, f.Fatura.txtekisk2, f.Fatura.txtekisk3, f.Fatura.txtekisktutar1, f.Fatura.txtekisktutar2, f.Fatura.txtekisktutar3}),
+                                     ("Çek-Senet", m.lstBordrolar, "Çekler-Senetler", Nothing, {f.CekSenet.txttahsilattutar}),
+                                     ("Fatura", m.lstFatura, "Fatura İşlemleri", Nothing, {f.EvrakAktar.txttutar, f.PetrolSatis.lblmiktar, f.SatirAktar.txtsatirfaturamiktari}),
+                                     ("Cari", m.lstCari, "Cari İşlemler", f.CariIslemler.btnyeni, {f.CariIslemler.TutarTextBox, f.CariIslemler.BelgeNoTextBox})}
+                       m.Show()
+                       LoginTests.Menu(kutu.Item1, kutu.Item2, kutu.Item3)
+                       If kutu.Item4 IsNot Nothing Then Ui.Raise(kutu.Item4, "Click")
+                       For Each sayi As TextBox In kutu.Item5
+                           Ui.Raise(sayi, "GotFocus")
+                           Assert.True(sayisal.Visible, sayi.Name & " opens the keypad")
+                           Ui.Raise(sayisal.Button4, "Click")
+                           Ui.Raise(sayisal.Button2, "Click")
+                           Ui.Raise(sayisal.btntamam, "Click")
+                           Assert.False(sayisal.Visible)
+                           Assert.Equal(sayi.Name & " 42", sayi.Name & " " & sayi.Text)
+                           Ui.Raise(sayi, "LostFocus")
+                       Next
+                   Next
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub L11_the_letter_keyboard_types_into_the_box_it_was_opened_for()
         Db.Sql(Db.Local, "INSERT INTO TBLCARIKARTLAR (CariKodu, CariAdi, RutIci) VALUES ('C1', 'BAKKAL', 'E'), ('D2', 'MARKET', 'E')")
         Ui.Run(Sub()
@@ -267,7 +298,7 @@ Public Class LoginTests
                                      ("Fatura", m.lstFatura, "Fatura İşlemleri", f.Fatura.txtkodbul), ("Fatura", m.lstFatura, "Fatura İşlemleri", f.Fatura.txtadibul)}
                        m.Show()
                        LoginTests.Menu(kutu.Item1, kutu.Item2, kutu.Item3)
-                       If kutu.Item4 Is f.CariIslemler.AciklamaTextBox Then f.CariIslemler.islem = "yeni"
+                       If kutu.Item4 Is f.CariIslemler.AciklamaTextBox Then Ui.Raise(f.CariIslemler.btnyeni, "Click")
                        Ui.Raise(kutu.Item4, "GotFocus")
                        Assert.True(harf.Visible, kutu.Item4.Name & " opens the keyboard")
                        For Each tus As PictureBox In {harf.PictureBox41, harf.PictureBox35, harf.PictureBox2}
