@@ -27,23 +27,12 @@ Public Class ChequeTests
     ' Logs in as AHMET (online to the server's catalog Ent_<firma> when firma is given) and opens
     ' "Çek-Senet" > item of AnaMenu.
     Private Function Open(ByVal item As String, Optional ByVal firma As String = Nothing) As CekSenet
-        Dim login As Login = Forms.Login
-        ' The settings saved from Login's "<>" panel (its boxes are bound to TBLSABITLER).
-        If firma IsNot Nothing Then Db.Sql(Db.Local, "UPDATE TBLSABITLER SET Sunucu = @p0, Firma = @p1, Online = 1", Server.Server, firma)
-        Ui.StartProgram()
-        Ui.Raise(login.cmbkullanici, "GotFocus")
-        login.txtsifre.Text = "1"
-        Ui.Raise(login.btngiris, "Click")
+        If firma IsNot Nothing Then Steps.OnlineSettings(Server.Server, firma)
+        Steps.Login("1")
         Dim menu As AnaMenu = Forms.AnaMenu
-        Activate(menu.lstAna, "Çek-Senet")
-        Activate(menu.lstBordrolar, item)
+        Steps.Menu("Çek-Senet", menu.lstBordrolar, item)
         Return Forms.CekSenet
     End Function
-
-    Private Shared Sub Activate(ByVal list As ListView, ByVal text As String)
-        list.FocusedItem = list.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = text)
-        Ui.Raise(list, "ItemActivate")
-    End Sub
 
     ' "Yeni", the customer C001 picked from the customer list, and the line form opened.
     Private Function NewSlip(ByVal cek As CekSenet) As EvrakAktar
@@ -122,15 +111,13 @@ Public Class ChequeTests
     <Fact>
     Public Sub K4_the_selected_slip_goes_to_the_server_with_its_notes_customer_row_and_payment_plan()
         Dim ent As String = Server.Catalog("K4")
-        Db.Sql(ent, "INSERT INTO Kullanicilar (No, GirisAdi, AdsSifre) VALUES (1, 'AHMET', '1')")
         ' The settings an online login reads for its user: defaults '01', switches '0', and a few values.
-        For Each ayar As String In {"Varsayılan Depo", "Varsayılan Satıcı Kodu", "Varsayilan Satıcı Adı", "Varsayılan Kasa Kodu", "Varsayılan Kasa Adi", "Varsayılan Visa Kasa Kodu", "Varsayılan Visa Kasa Adi",
-                                    "Alış Fiyatı Görsün", "Araç Km Takibi", "CariKart Seçebilirmi", "ET Peşin İskonto", "Fiyat Değişikliği", "Günü Geçen Tutar Risk Limitinden Düşsün", "Iskonto Otomatik Uygulansın",
-                                    "KDV Oran Değişikliği", "Müşteri Kartı Aktif", "Petrol Satışı Uygulansın", "Risk Limiti Uygulansın", "Risk Limiti Uygulansın Gecebilir", "Rut Dışına Çıkabilir", "Satır İskontosu Aktif",
-                                    "Stok Kontrolü Yap", "Stok Seçimi Yapabilir", "Stok Uyarısı geçebilsin", "Tahsilat Silebilir", "Yeni Cari Kart Açma",
-                                    "Araç Adı", "Araç Plaka", "Fatura Varsayılan Kdv", "Sipariş Varsayılan Kdv", "Min/Maks", "Petrol Yazar Kasa No", "Varsayılan Cari Fiyat Grubu", "Yazıcı Portu", "Yazıcı Portu2"}
-            Db.Sql(ent, "INSERT INTO KullaniciAyarlari (KullaniciNo, Ayar, Deger) VALUES (1, @p0, @p1)", ayar, If(ayar.StartsWith("Var"), "01", "0"))
-        Next
+        Dim ayarlar As String() = {"Varsayılan Depo", "Varsayılan Satıcı Kodu", "Varsayilan Satıcı Adı", "Varsayılan Kasa Kodu", "Varsayılan Kasa Adi", "Varsayılan Visa Kasa Kodu", "Varsayılan Visa Kasa Adi",
+                                   "Alış Fiyatı Görsün", "Araç Km Takibi", "CariKart Seçebilirmi", "ET Peşin İskonto", "Fiyat Değişikliği", "Günü Geçen Tutar Risk Limitinden Düşsün", "Iskonto Otomatik Uygulansın",
+                                   "KDV Oran Değişikliği", "Müşteri Kartı Aktif", "Petrol Satışı Uygulansın", "Risk Limiti Uygulansın", "Risk Limiti Uygulansın Gecebilir", "Rut Dışına Çıkabilir", "Satır İskontosu Aktif",
+                                   "Stok Kontrolü Yap", "Stok Seçimi Yapabilir", "Stok Uyarısı geçebilsin", "Tahsilat Silebilir", "Yeni Cari Kart Açma",
+                                   "Araç Adı", "Araç Plaka", "Fatura Varsayılan Kdv", "Sipariş Varsayılan Kdv", "Min/Maks", "Petrol Yazar Kasa No", "Varsayılan Cari Fiyat Grubu", "Yazıcı Portu", "Yazıcı Portu2"}
+        Steps.AddUser(ent, ayarlar.Select(Function(ayar) {ayar, If(ayar.StartsWith("Var"), "01", "0")}))
         Db.Sql(ent, "INSERT INTO KASAT (KASAKODU, KASAADI, KasaPos) VALUES ('01', 'MERKEZ', 'N')")
         Db.Sql(ent, "INSERT INTO AMUSTERI (MUSNO, MUSKOD, MUSADI) VALUES (55, 'C002', 'AYŞE KAYA')")
         Db.Sql(ent, "INSERT INTO Parametre (Param, Deger) VALUES ('Vardiya No', '3')")

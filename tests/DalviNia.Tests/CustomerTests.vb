@@ -20,20 +20,10 @@ Public Class CustomerTests
                CInt(Db.Sql(Db.Local, "SELECT COUNT(*) FROM TBLCARIKARTLAR")) + 100, kod, adi, rutIci, pckCari, kilitli, risk)
     End Sub
 
-    ' Starts the program and logs in as AHMET, offline.
+    ' Starts the program and logs in as AHMET (offline unless the online settings are saved).
     Friend Shared Sub Giris()
-        Dim login As DalviNia.Login = Forms.Login
-        Ui.StartProgram()
-        Ui.Raise(login.cmbkullanici, "GotFocus")
-        login.txtsifre.Text = "1"
-        Ui.Raise(login.btngiris, "Click")
+        Steps.Login("1")
         Assert.True(Forms.AnaMenu.Visible)
-    End Sub
-
-    ' Activates an item of one of AnaMenu's lists, as a tap on it does.
-    Friend Shared Sub Menu(ByVal list As ListView, ByVal text As String)
-        list.FocusedItem = list.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = text)
-        Ui.Raise(list, "ItemActivate")
     End Sub
 
     Private Shared Function Kodlar(ByVal bs As BindingSource) As String()
@@ -48,7 +38,7 @@ Public Class CustomerTests
         Card("C003", "GAMA GIDA", rutIci:="H")
         Ui.Run(Sub()
                    Giris()
-                   Menu(Forms.AnaMenu.lstCari, "Cari Kartlar")
+                   Steps.Tap(Forms.AnaMenu.lstCari, "Cari Kartlar")
                    Dim f As DalviNia.CariKartlar = Forms.CariKartlar
                    Assert.Equal({"C001", "C002"}, Kodlar(f.TBLCARIKARTLARBindingSource))
                    Ui.Raise(f.btnrutdisi, "Click")
@@ -68,7 +58,7 @@ Public Class CustomerTests
         Db.Sql(Db.Local, "UPDATE TBLCARIKARTLAR SET Borc = 150, Alacak = 40.5, Bakiye = 109.5, Tel1 = '5551234' WHERE CariKodu = 'C002'")
         Ui.Run(Sub()
                    Giris()
-                   Menu(Forms.AnaMenu.lstCari, "Cari Kartlar")
+                   Steps.Tap(Forms.AnaMenu.lstCari, "Cari Kartlar")
                    Dim f As DalviNia.CariKartlar = Forms.CariKartlar
                    f.TBLCARIKARTLARBindingSource.Position = 1
                    f.tabcarikartlar.SelectedIndex = 1
@@ -84,7 +74,7 @@ Public Class CustomerTests
         Card("C001", "ALFA MARKET")
         Ui.Run(Sub()
                    Giris()
-                   Menu(Forms.AnaMenu.lstCari, "Cari Kartlar")
+                   Steps.Tap(Forms.AnaMenu.lstCari, "Cari Kartlar")
                    Dim f As DalviNia.CariKartlar = Forms.CariKartlar
                    Ui.Raise(f.btnyeni, "Click")
                    f.CariKoduTextBox.Text = "Y001"
@@ -108,7 +98,7 @@ Public Class CustomerTests
         Db.Sql(Db.Local, "INSERT INTO TBLCARIISLEMLER (CariKodu, CariAdi, IslemTipi, BA, Borc, PocketIslemNo) VALUES ('C001', 'ALFA MARKET', 'Borç', 'B', 10, 1)")
         Ui.Run(Sub()
                    Giris()
-                   Menu(Forms.AnaMenu.lstCari, "Cari Kartlar")
+                   Steps.Tap(Forms.AnaMenu.lstCari, "Cari Kartlar")
                    Ui.Raise(Forms.CariKartlar.btnsil, "Click")
                    Assert.Contains("Seçili Cari Kart Silinemez!", Ui.Boxes)
                    Assert.Equal(1L, Db.Sql(Db.Local, "SELECT COUNT(*) FROM TBLCARIKARTLAR"))
@@ -125,7 +115,7 @@ Public Class CustomerTests
         Db.Sql(Db.Local, "INSERT INTO TBLKASAHAREKETLERI (CariKodu, KasaKodu, Borc, IslemTipi, PocketIslemNo) VALUES ('C001', '01', 30, 'Tahsilat', 6)")
         Ui.Run(Sub()
                    Giris()
-                   Menu(Forms.AnaMenu.lstCari, "Cari Kartlar")
+                   Steps.Tap(Forms.AnaMenu.lstCari, "Cari Kartlar")
                    Ui.Raise(Forms.CariKartlar.btnhareketler, "Click")
                    Dim h As DalviNia.CariHareketler = Forms.CariHareketler
                    Assert.True(h.Visible)
@@ -155,7 +145,7 @@ Public Class CustomerTests
         Try
             Ui.Run(Sub()
                        Giris()
-                       Menu(Forms.AnaMenu.lstCari, "Cari Kartlar")
+                       Steps.Tap(Forms.AnaMenu.lstCari, "Cari Kartlar")
                        Forms.CariKartlar.TBLCARIKARTLARDataGrid.ContextMenu.MenuItems.Cast(Of MenuItem)().Single(Function(m) m.Text = "GPS Koordinat Al").PerformClick()
                    End Sub)
         Finally
@@ -173,7 +163,7 @@ Public Class CustomerTests
         Try
             Ui.Run(Sub()
                        Giris()
-                       Menu(Forms.AnaMenu.lstCari, "Cari Kartlar")
+                       Steps.Tap(Forms.AnaMenu.lstCari, "Cari Kartlar")
                        Forms.CariKartlar.GpsKoordinatAl.PerformClick()
                        Assert.Contains("Belirtilen cariye koordinat ataması daha önce yapılmış tekrar yapamazsınız !", Ui.Boxes)
                    End Sub)
@@ -185,7 +175,7 @@ Public Class CustomerTests
 
     ' A new transaction on CariIslemler for the card picked from the list (btnara), not yet saved.
     Private Shared Function YeniIslem(ByVal position As Integer, ByVal tur As String, ByVal tutar As String) As DalviNia.CariIslemler
-        Menu(Forms.AnaMenu.lstCari, "Cari İşlemler")
+        Steps.Tap(Forms.AnaMenu.lstCari, "Cari İşlemler")
         Dim f As DalviNia.CariIslemler = Forms.CariIslemler
         Ui.Raise(f.btnyeni, "Click")
         Ui.Raise(f.btnara, "Click")
@@ -245,7 +235,7 @@ Public Class CustomerTests
         Card("C001", "ALFA MARKET", kilitli:="Kilitli")
         Ui.Run(Sub()
                    Giris()
-                   Menu(Forms.AnaMenu.lstCari, "Cari İşlemler")
+                   Steps.Tap(Forms.AnaMenu.lstCari, "Cari İşlemler")
                    Dim f As DalviNia.CariIslemler = Forms.CariIslemler
                    Ui.Raise(f.btnyeni, "Click")
                    f.CariKoduTextBox.Text = "C001"
@@ -267,7 +257,7 @@ Public Class CustomerTests
         Db.Sql(Db.Local, "INSERT INTO TBLCARIISLEMLER (CariNo, CariKodu, CariAdi, Tarih, IslemTipi, BA, Borc, MakbuzNo, PocketIslemNo) VALUES (100, 'C001', 'ALFA MARKET', '2024-03-01', 'Borç', 'B', 100, 5, 1)")
         Ui.Run(Sub()
                    Giris()
-                   Menu(Forms.AnaMenu.lstCari, "Cari İşlemler")
+                   Steps.Tap(Forms.AnaMenu.lstCari, "Cari İşlemler")
                    Dim f As DalviNia.CariIslemler = Forms.CariIslemler
                    Ui.Raise(f.btnduzelt, "Click")
                    Assert.Equal("100", f.TutarTextBox.Text)
@@ -295,7 +285,7 @@ Public Class CustomerTests
         Try
             Ui.Run(Sub()
                        Giris()
-                       Menu(Forms.AnaMenu.lstCari, "Cari İşlemler")
+                       Steps.Tap(Forms.AnaMenu.lstCari, "Cari İşlemler")
                        Dim f As DalviNia.CariIslemler = Forms.CariIslemler
                        Ui.Raise(f.btnyazdir, "Click")
                        Assert.True(f.pnlyaz.Visible)
@@ -336,7 +326,7 @@ Public Class CustomerTests
         Db.Sql(Db.Local, "INSERT INTO TBLZIYARET (CariKodu, CariAdi, Tarih, Aciklama, ZiyaretSaati, AdresNo) VALUES ('C009', 'ZETA', '2024-03-01 09:30:00', 'Diğer', '09:30', 1)")
         Ui.Run(Sub()
                    Giris()
-                   Menu(Forms.AnaMenu.lstCari, "Ziyaret İşlemleri")
+                   Steps.Tap(Forms.AnaMenu.lstCari, "Ziyaret İşlemleri")
                    Dim z As DalviNia.Ziyaret = Forms.Ziyaret
                    Assert.True(z.Visible)
                    z.tabziyaretler.SelectedIndex = 1
@@ -360,7 +350,7 @@ Public Class CustomerTests
         Db.Sql(Db.Local, "INSERT INTO TBLZIYARET (CariKodu, CariAdi, Tarih, Aciklama, AdresNo) VALUES ('C001', 'ALFA MARKET', '2024-03-01', 'Diğer', 1)")
         Ui.Run(Sub()
                    Giris()
-                   Menu(Forms.AnaMenu.lstCari, "Ziyaret İşlemleri")
+                   Steps.Tap(Forms.AnaMenu.lstCari, "Ziyaret İşlemleri")
                    Forms.Ziyaret.txtkodbul.Text = "C001"
                    ZiyaretKaydet(1, "Diğer")
                    Assert.Empty(Ui.Boxes)
@@ -383,42 +373,16 @@ Public Class CustomerOnlineTests
 
     Public Sub New(ByVal server As CentralServer)
         Me.Server = server
-        Catalog = server.Catalog("TEST")
-        For Each table As String In {"Kullanicilar", "KullaniciAyarlari", "AMUSTERI", "ACARI", "KASA", "Odeme", "STOKHAR", "DOVIZT", "Parametre", "KASAT"}
-            Db.Sql(Catalog, "DELETE FROM " & table)
-        Next
-        ' The user's settings that the online login reads: "1" allows, "0" refuses.
-        For Each ayar As String() In {({"Varsayılan Depo", "01"}), ({"Varsayılan Satıcı Kodu", "01"}), ({"Varsayilan Satıcı Adı", "SATICI"}),
-                                      ({"Varsayılan Kasa Kodu", "01"}), ({"Varsayılan Kasa Adi", "MERKEZ"}), ({"Varsayılan Visa Kasa Kodu", "02"}),
-                                      ({"Varsayılan Visa Kasa Adi", "POS"}), ({"Alış Fiyatı Görsün", "1"}), ({"Araç Adı", ""}), ({"Araç Km Takibi", "0"}),
-                                      ({"Araç Plaka", ""}), ({"CariKart Seçebilirmi", "1"}), ({"ET Peşin İskonto", "0"}), ({"Fatura Varsayılan Kdv", "H"}),
-                                      ({"Fiyat Değişikliği", "1"}), ({"Günü Geçen Tutar Risk Limitinden Düşsün", "0"}), ({"Iskonto Otomatik Uygulansın", "1"}),
-                                      ({"KDV Oran Değişikliği", "1"}), ({"Min/Maks", "0"}), ({"Müşteri Kartı Aktif", "1"}), ({"Petrol Satışı Uygulansın", "0"}),
-                                      ({"Petrol Yazar Kasa No", "1"}), ({"Risk Limiti Uygulansın", "0"}), ({"Risk Limiti Uygulansın Gecebilir", "1"}),
-                                      ({"Rut Dışına Çıkabilir", "1"}), ({"Satır İskontosu Aktif", "1"}), ({"Sipariş Varsayılan Kdv", "H"}), ({"Stok Kontrolü Yap", "0"}),
-                                      ({"Stok Seçimi Yapabilir", "1"}), ({"Stok Uyarısı geçebilsin", "1"}), ({"Tahsilat Silebilir", "1"}),
-                                      ({"Varsayılan Cari Fiyat Grubu", ""}), ({"Yazıcı Portu", "COM1"}), ({"Yazıcı Portu2", "COM2"}), ({"Yeni Cari Kart Açma", "1"})}
-            Db.Sql(Catalog, "INSERT INTO KullaniciAyarlari (KullaniciNo, Ayar, Deger) VALUES (1, @p0, @p1)", ayar(0), ayar(1))
-        Next
-        Db.Sql(Catalog, "INSERT INTO KASAT (KASAKODU, KASAADI, KasaPos) VALUES ('01', 'MERKEZ', 'N'), ('02', 'POS', 'V')")
+        Catalog = Steps.ServerCatalog(server, "TEST", "AMUSTERI", "ACARI", "KASA", "Odeme", "STOKHAR")
         Db.Sql(Catalog, "UPDATE ADIGSABITLER SET ISLEMNO = 500")
-        Db.Sql(Catalog, "INSERT INTO Kullanicilar (No, GirisAdi, AdsSifre) VALUES (1, 'AHMET', '1')")
-        Db.Sql(Catalog, "INSERT INTO DOVIZT (DovizKodu, GunFiyati) VALUES ('TL', 1)")
-        Db.Sql(Catalog, "INSERT INTO Parametre (Param, Deger) VALUES ('Vardiya No', '7')")
         Db.Sql(Catalog, "INSERT INTO AMUSTERI (MUSNO, MUSKOD, MUSADI, MUSTEL) VALUES (11, 'M011', 'DELTA TİCARET', '2120000'), (12, 'M012', 'EPSİLON AŞ', '')")
         Db.Sql(Catalog, "INSERT INTO ACARI (MUSNO, MUSKOD, MUSADI, TARIH, BA, BAACIKLA, BORC, ALACAK, ISLEMNO) VALUES (11, 'M011', 'DELTA TİCARET', '2024-02-01', 'B', 'Satış', 300, 0, 40)")
     End Sub
 
     ' Starts the program and logs in as AHMET with "Online Bağlantı" ticked.
     Private Sub Giris()
-        Dim login As DalviNia.Login = Forms.Login
-        ' The settings saved from Login's "<>" panel (its boxes are bound to TBLSABITLER).
-        Db.Sql(Db.Local, "UPDATE TBLSABITLER SET Sunucu = @p0, Firma = 'TEST', Online = 1", Server.Server)
-        Ui.StartProgram()
-        Ui.Raise(login.cmbkullanici, "GotFocus")
-        login.txtsifre.Text = "1"
-        Ui.Raise(login.btngiris, "Click")
-        Assert.True(Forms.AnaMenu.Visible)
+        Steps.OnlineSettings(Server.Server, "TEST")
+        CustomerTests.Giris()
     End Sub
 
     ' C1 and C2 online: "Bul" brings the server's cards by code and name; the detail shows the server's balances.
@@ -426,7 +390,7 @@ Public Class CustomerOnlineTests
     Public Sub C1_C2_Cards_from_the_server_with_their_balances()
         Ui.Run(Sub()
                    Giris()
-                   CustomerTests.Menu(Forms.AnaMenu.lstCari, "Cari Kartlar")
+                   Steps.Tap(Forms.AnaMenu.lstCari, "Cari Kartlar")
                    Dim f As DalviNia.CariKartlar = Forms.CariKartlar
                    f.txtadibul.Text = "DEL"
                    Ui.Raise(f.btnKayitGetir, "Click")
@@ -446,7 +410,7 @@ Public Class CustomerOnlineTests
                "VALUES (40, 'Satış', 'M011', 'DELTA TİCARET', 'S9', 'ŞEKER', 3, 3, 'KG', 100, 0, 0, 0, 0, 0, 0, 0, 0, 300, 0, 0, 0, 300, '01', 'H', 7)")
         Ui.Run(Sub()
                    Giris()
-                   CustomerTests.Menu(Forms.AnaMenu.lstCari, "Cari Kartlar")
+                   Steps.Tap(Forms.AnaMenu.lstCari, "Cari Kartlar")
                    Dim f As DalviNia.CariKartlar = Forms.CariKartlar
                    Ui.Raise(f.btnKayitGetir, "Click")
                    Ui.Raise(f.btnhareketler, "Click")
@@ -469,7 +433,7 @@ Public Class CustomerOnlineTests
     Public Sub C9_Transactions_sent_to_the_server()
         Ui.Run(Sub()
                    Giris()
-                   CustomerTests.Menu(Forms.AnaMenu.lstCari, "Cari İşlemler")
+                   Steps.Tap(Forms.AnaMenu.lstCari, "Cari İşlemler")
                    Dim f As DalviNia.CariIslemler = Forms.CariIslemler
                    Ui.Raise(f.btnyeni, "Click")
                    Ui.Raise(f.btnara, "Click")

@@ -24,27 +24,17 @@ Public Class InvoiceTests
         End Get
     End Property
 
-    ' Logs in offline as AHMET and opens a main-menu module and its item (e.g. "Fatura", "Fatura İşlemleri").
+    ' Logs in as AHMET (offline unless the online settings are saved) and opens a main-menu module and its item (e.g. "Fatura", "Fatura İşlemleri").
     Friend Shared Function Ac(ByVal modul As String, ByVal islem As String) As Fatura
-        Dim login As Login = Forms.Login
-        Ui.StartProgram()
-        Ui.Raise(login.cmbkullanici, "GotFocus")
-        login.txtsifre.Text = "1"
-        Ui.Raise(login.btngiris, "Click")
+        Steps.Login("1")
         Return Menu(modul, islem)
     End Function
 
     Friend Shared Function Menu(ByVal modul As String, ByVal islem As String) As Fatura
         Dim m As AnaMenu = Forms.AnaMenu
-        Sec(m.lstAna, modul)
-        Sec(If(modul = "Fatura", m.lstFatura, m.lstSiparis), islem)
+        Steps.Menu(modul, If(modul = "Fatura", m.lstFatura, m.lstSiparis), islem)
         Return Forms.Fatura
     End Function
-
-    Private Shared Sub Sec(ByVal liste As ListView, ByVal metin As String)
-        liste.FocusedItem = liste.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = metin)
-        Ui.Raise(liste, "ItemActivate")
-    End Sub
 
     ' Keys a number into the open numeric keypad and confirms it.
     Friend Shared Sub Tus(ByVal sayi As String)
@@ -339,27 +329,7 @@ Public Class InvoiceOnlineTests
 
     Public Sub New(ByVal server As CentralServer)
         Me.Server = server
-        Catalog = server.Catalog("TEST")
-        For Each table As String In {"Kullanicilar", "KullaniciAyarlari", "KASAT", "DOVIZT", "Parametre", "CariFiyatlari", "AMUSTERI", "STOKKARTI", "STOKHARDETBAG", "STOKHAR", "ACARI", "KASA", "Odeme", "SIPARISHARDETBAG", "SIPARISHAR"}
-            Db.Sql(Catalog, "DELETE FROM " & table)
-        Next
-        ' The user's settings the online login reads ("1" allows, "0" refuses).
-        For Each ayar As String() In {({"Varsayılan Depo", "01"}), ({"Varsayılan Satıcı Kodu", "01"}), ({"Varsayilan Satıcı Adı", "SATICI"}),
-                                      ({"Varsayılan Kasa Kodu", "01"}), ({"Varsayılan Kasa Adi", "MERKEZ"}), ({"Varsayılan Visa Kasa Kodu", "02"}),
-                                      ({"Varsayılan Visa Kasa Adi", "POS"}), ({"Alış Fiyatı Görsün", "1"}), ({"Araç Adı", ""}), ({"Araç Km Takibi", "0"}),
-                                      ({"Araç Plaka", ""}), ({"CariKart Seçebilirmi", "1"}), ({"ET Peşin İskonto", "0"}), ({"Fatura Varsayılan Kdv", "H"}),
-                                      ({"Fiyat Değişikliği", "1"}), ({"Günü Geçen Tutar Risk Limitinden Düşsün", "0"}), ({"Iskonto Otomatik Uygulansın", "1"}),
-                                      ({"KDV Oran Değişikliği", "1"}), ({"Min/Maks", "0"}), ({"Müşteri Kartı Aktif", "1"}), ({"Petrol Satışı Uygulansın", "0"}),
-                                      ({"Petrol Yazar Kasa No", "1"}), ({"Risk Limiti Uygulansın", "0"}), ({"Risk Limiti Uygulansın Gecebilir", "1"}),
-                                      ({"Rut Dışına Çıkabilir", "1"}), ({"Satır İskontosu Aktif", "1"}), ({"Sipariş Varsayılan Kdv", "H"}), ({"Stok Kontrolü Yap", "0"}),
-                                      ({"Stok Seçimi Yapabilir", "1"}), ({"Stok Uyarısı geçebilsin", "1"}), ({"Tahsilat Silebilir", "1"}),
-                                      ({"Varsayılan Cari Fiyat Grubu", ""}), ({"Yazıcı Portu", "COM1"}), ({"Yazıcı Portu2", "COM2"}), ({"Yeni Cari Kart Açma", "1"})}
-            Db.Sql(Catalog, "INSERT INTO KullaniciAyarlari (KullaniciNo, Ayar, Deger) VALUES (1, @p0, @p1)", ayar(0), ayar(1))
-        Next
-        Db.Sql(Catalog, "INSERT INTO Kullanicilar (No, GirisAdi, AdsSifre) VALUES (1, 'AHMET', '1')")
-        Db.Sql(Catalog, "INSERT INTO KASAT (KASAKODU, KASAADI, KasaPos) VALUES ('01', 'MERKEZ', 'N'), ('02', 'POS', 'V')")
-        Db.Sql(Catalog, "INSERT INTO DOVIZT (DovizKodu, GunFiyati) VALUES ('TL', 1)")
-        Db.Sql(Catalog, "INSERT INTO Parametre (Param, Deger) VALUES ('Vardiya No', '7')")
+        Catalog = Steps.ServerCatalog(server, "TEST", "CariFiyatlari", "AMUSTERI", "STOKKARTI", "STOKHARDETBAG", "STOKHAR", "ACARI", "KASA", "Odeme", "SIPARISHARDETBAG", "SIPARISHAR")
         Db.Sql(Catalog, "UPDATE ADIGSABITLER SET ISLEMNO = 500")
         ' Customer M011 in price group BAYI (sales at F5); stock K5: barcode 555, second unit KOLI of 10
         ' with barcode 5550, F1 8.00, F2 10.00 and F5 12.00 without VAT at 8%.
@@ -371,14 +341,8 @@ Public Class InvoiceOnlineTests
 
     ' Starts the program, logs in as AHMET with "Online Bağlantı" ticked and opens the module's item.
     Private Function Ac(ByVal modul As String, ByVal islem As String) As Fatura
-        Dim login As Login = DalviNia.My.MyProject.Forms.Login
-        ' The settings saved from Login's "<>" panel (its boxes are bound to TBLSABITLER).
-        Db.Sql(Db.Local, "UPDATE TBLSABITLER SET Sunucu = @p0, Firma = 'TEST', Online = 1", Server.Server)
-        Ui.StartProgram()
-        Ui.Raise(login.cmbkullanici, "GotFocus")
-        login.txtsifre.Text = "1"
-        Ui.Raise(login.btngiris, "Click")
-        Return InvoiceTests.Menu(modul, islem)
+        Steps.OnlineSettings(Server.Server, "TEST")
+        Return InvoiceTests.Ac(modul, islem)
     End Function
 
     Private Function Sunucu(ByVal sql As String) As String

@@ -12,25 +12,6 @@ Public Class LoginTests
         Db.Sql(Db.Local, "INSERT INTO TBLKULLANICILAR (KullaniciNo, KullaniciAdi, Sifre) VALUES (@p0, @p1, @p2)", 7, "AYSE", "1")
     End Sub
 
-    ' The user list, the password, "Giriş" (the list is AYSE alone).
-    Friend Shared Sub Giris(ByVal sifre As String)
-        Dim login As DalviNia.Login = Ui.StartProgram()
-        Ui.Raise(login.cmbkullanici, "GotFocus")
-        login.txtsifre.Text = sifre
-        Ui.Raise(login.btngiris, "Click")
-    End Sub
-
-    ' A main-menu item, then (when given) an item of the list it shows, as a tap on each.
-    Friend Shared Sub Menu(ByVal modul As String, Optional ByVal liste As ListView = Nothing, Optional ByVal madde As String = Nothing)
-        Sec(DalviNia.My.MyProject.Forms.AnaMenu.lstAna, modul)
-        If liste IsNot Nothing Then Sec(liste, madde)
-    End Sub
-
-    Private Shared Sub Sec(ByVal liste As ListView, ByVal madde As String)
-        liste.FocusedItem = liste.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = madde)
-        Ui.Raise(liste, "ItemActivate")
-    End Sub
-
     ' Typing into a box and pressing a button as the user does: each takes the focus first, so a
     ' bound box hands its text to its row when the button is pressed.
     Friend Shared Sub Yaz(ByVal kutu As Control, ByVal metin As String)
@@ -78,7 +59,7 @@ Public Class LoginTests
     Public Sub L3_offline_login_opens_the_menu_with_the_customers_loaded()
         Db.Sql(Db.Local, "INSERT INTO TBLCARIKARTLAR (CariKodu, CariAdi, RutIci) VALUES ('C1', 'BAKKAL', 'E')")
         Ui.Run(Sub()
-                   Giris("1")
+                   Steps.Login("1")
                    Assert.True(DalviNia.My.MyProject.Forms.AnaMenu.Visible)
                    Assert.False(DalviNia.My.MyProject.Forms.Login.Visible)
                    ' Customer lookups elsewhere (CariIslemler, EvrakAktar) read CariKartlar's table.
@@ -90,7 +71,7 @@ Public Class LoginTests
     <Fact>
     Public Sub L3_a_wrong_password_is_refused()
         Ui.Run(Sub()
-                   Giris("2")
+                   Steps.Login("2")
                    Assert.True(DalviNia.My.MyProject.Forms.Login.Visible)
                End Sub)
         Assert.Equal({"Girmiş Olduğunuz Şifre Hatalı!"}, Ui.Boxes)
@@ -99,7 +80,7 @@ Public Class LoginTests
     <Fact>
     Public Sub L3_line_discounts_open_with_the_shipped_rights()
         Ui.Run(Sub()
-                   Giris("1")
+                   Steps.Login("1")
                    Assert.False(DalviNia.My.MyProject.Forms.SatirAktar.txtsatirisk1.ReadOnly)
                End Sub)
     End Sub
@@ -108,14 +89,14 @@ Public Class LoginTests
     Public Sub L5_start_km_after_login_and_end_km_on_exit()
         Db.Sql(Db.Local, "UPDATE TBLYETKILER SET KmTakibi = 'E'")
         Ui.Run(Sub()
-                   Giris("1")
+                   Steps.Login("1")
                    Dim sabitler As DalviNia.Sabitler = DalviNia.My.MyProject.Forms.Sabitler
                    Assert.True(sabitler.Visible)
                    Assert.Equal("Rut Başlangıç Km Giriniz", sabitler.Label1.Text)
                    sabitler.txtkm.Text = "12500"
                    Ui.Raise(sabitler.Button1, "Click")
                    Assert.True(DalviNia.My.MyProject.Forms.AnaMenu.Visible)
-                   Menu("Çıkış")
+                   Steps.Menu("Çıkış")
                    Assert.Equal("Rut Bitiş Km Giriniz", sabitler.Label1.Text)
                    sabitler.txtkm.Text = "12400"
                    Ui.Raise(sabitler.Button1, "Click")
@@ -131,13 +112,13 @@ Public Class LoginTests
     Public Sub L6_quit_saves_the_local_tables_first()
         Db.Sql(Db.Local, "INSERT INTO TBLCARIKARTLAR (CariKodu, CariAdi, RutIci) VALUES ('C1', 'BAKKAL', 'E')")
         Ui.Run(Sub()
-                   Giris("1")
+                   Steps.Login("1")
                    Dim menu As DalviNia.AnaMenu = DalviNia.My.MyProject.Forms.AnaMenu
                    ' A customer card changed on the device and not yet written.
                    Dim kart As BindingSource = DalviNia.My.MyProject.Forms.CariKartlar.TBLCARIKARTLARBindingSource
                    kart(0)("CariAdi") = "MARKET"
                    kart.EndEdit()
-                   LoginTests.Menu("Çıkış")
+                   Steps.Menu("Çıkış")
                    Assert.True(menu.IsDisposed)
                End Sub)
         Assert.Equal({"Çıkmak İstediğinize Emin Misiniz?"}, Ui.Boxes)
@@ -148,7 +129,7 @@ Public Class LoginTests
     Public Sub L6_the_logo_double_click_asks_and_No_stays()
         Ui.Answers.Enqueue(DialogResult.No)
         Ui.Run(Sub()
-                   Giris("1")
+                   Steps.Login("1")
                    Ui.Raise(DalviNia.My.MyProject.Forms.AnaMenu.PictureBox1, "DoubleClick")
                    Assert.True(DalviNia.My.MyProject.Forms.AnaMenu.Visible)
                End Sub)
@@ -160,7 +141,7 @@ Public Class LoginTests
         ' Kasa İşlemleri opens on the first register (the online login brings them).
         Db.Sql(Db.Local, "INSERT INTO TBLKASA (KasaKodu, KasaAdi, KasaTuru) VALUES ('01', 'MERKEZ', 'K')")
         Ui.Run(Sub()
-                   Giris("1")
+                   Steps.Login("1")
                    Dim m As DalviNia.AnaMenu = DalviNia.My.MyProject.Forms.AnaMenu
                    For Each madde In {("Cari", m.lstCari, "Cari Kartlar", "CariKartlar"), ("Cari", m.lstCari, "Cari İşlemler", "CariIslemler"),
                                       ("Cari", m.lstCari, "Ziyaret İşlemleri", "Ziyaret"), ("Stok", m.lstStok, "Stok Kartları", "StokKartlari"),
@@ -169,7 +150,7 @@ Public Class LoginTests
                                       ("Çek-Senet", m.lstBordrolar, "Bordrolar", "CekSenet"), ("Çek-Senet", m.lstBordrolar, "Çekler-Senetler", "CekSenet"),
                                       ("Gelir-Gider", m.lstGelirGider, "Gelir-Gider İşlemleri", "GelirGider"),
                                       ("Raporlar", m.lstRapor, "Genel Alış-Satış", "AlisSatisRaporu"), ("Raporlar", m.lstRapor, "Detaylı Alış-Satış", "AlisSatisDetayRaporu")}
-                       LoginTests.Menu(madde.Item1, madde.Item2, madde.Item3)
+                       Steps.Menu(madde.Item1, madde.Item2, madde.Item3)
                        Dim ekran As Form = Application.OpenForms(madde.Item4)
                        Assert.True(ekran IsNot Nothing AndAlso ekran.Visible, madde.Item3 & " opens " & madde.Item4)
                        ekran.Hide()
@@ -183,8 +164,8 @@ Public Class LoginTests
     Public Sub L7_Depo_Virman_needs_the_right()
         Db.Sql(Db.Local, "UPDATE TBLYETKILER SET VirmanYapabilir = 'H'")
         Ui.Run(Sub()
-                   Giris("1")
-                   LoginTests.Menu("Stok", DalviNia.My.MyProject.Forms.AnaMenu.lstStok, "Depo Virman")
+                   Steps.Login("1")
+                   Steps.Menu("Stok", DalviNia.My.MyProject.Forms.AnaMenu.lstStok, "Depo Virman")
                    Assert.True(DalviNia.My.MyProject.Forms.AnaMenu.Visible)
                End Sub)
         Assert.Equal({"Bu kısmı kullanmaya yetkiniz yok !"}, Ui.Boxes)
@@ -202,8 +183,8 @@ Public Class LoginTests
         File.Delete(ad(once))
         Try
             Ui.Run(Sub()
-                       Giris("1")
-                       LoginTests.Menu("Genel", DalviNia.My.MyProject.Forms.AnaMenu.lstSistem, "Yedek Al")
+                       Steps.Login("1")
+                       Steps.Menu("Genel", DalviNia.My.MyProject.Forms.AnaMenu.lstSistem, "Yedek Al")
                    End Sub)
             Assert.Equal({"Yedek Oluşturuldu"}, Ui.Boxes)
             Dim yedek As String = If(File.Exists(ad(once)), ad(once), ad(Now))
@@ -220,8 +201,8 @@ Public Class LoginTests
         Db.Sql(Db.Local, "UPDATE TBLSABITLER SET YaziciPortu = @p0", Printer.Port)
         Db.Sql(Db.Local, "INSERT INTO TBLSTOKKARTLARI (StokKodu, StokAdi, StokAdedi, AnaBirim) VALUES ('S1', 'ÇAY', 12, 'KG'), ('S2', 'ŞEKER', 0, 'KG')")
         Ui.Run(Sub()
-                   Giris("1")
-                   LoginTests.Menu("Genel", DalviNia.My.MyProject.Forms.AnaMenu.lstSistem, "İrsaliye Yazdır")
+                   Steps.Login("1")
+                   Steps.Menu("Genel", DalviNia.My.MyProject.Forms.AnaMenu.lstSistem, "İrsaliye Yazdır")
                End Sub)
         Db.WaitFor(Function() Printer.Text.Contains("TESLIM ALAN"), "The load list's footer")
         Assert.Contains("YUKLEME LISTESI", Printer.Text)
@@ -235,8 +216,8 @@ Public Class LoginTests
         Db.Sql(Db.Local, "UPDATE TBLSABITLER SET YaziciPortu = @p0", Printer.Port)
         Db.Sql(Db.Local, "UPDATE TBLYAZICIALTTASARIM SET AltBlokSayisi = 6, A23Veri = 'BLOK23', A23VeriUzunluk = 6, A24Veri = 'BLOK24', A24VeriUzunluk = 6 WHERE TasarimNo = 3")
         Ui.Run(Sub()
-                   Giris("1")
-                   LoginTests.Menu("Genel", DalviNia.My.MyProject.Forms.AnaMenu.lstSistem, "İrsaliye Yazdır")
+                   Steps.Login("1")
+                   Steps.Menu("Genel", DalviNia.My.MyProject.Forms.AnaMenu.lstSistem, "İrsaliye Yazdır")
                End Sub)
         Db.WaitFor(Function() Printer.Text.Contains("BLOK23"), "The footer's second group")
         Assert.Contains("BLOK23BLOK24", Printer.Text)
@@ -246,8 +227,8 @@ Public Class LoginTests
     Public Sub L9_no_printer_on_the_port_is_told()
         Db.Sql(Db.Local, "UPDATE TBLSABITLER SET YaziciPortu = 'COM00'")
         Ui.Run(Sub()
-                   Giris("1")
-                   LoginTests.Menu("Genel", DalviNia.My.MyProject.Forms.AnaMenu.lstSistem, "İrsaliye Yazdır")
+                   Steps.Login("1")
+                   Steps.Menu("Genel", DalviNia.My.MyProject.Forms.AnaMenu.lstSistem, "İrsaliye Yazdır")
                End Sub)
         Assert.Equal({"Yazıcı Bağlantısı Yok"}, Ui.Boxes)
     End Sub
@@ -255,7 +236,7 @@ Public Class LoginTests
     <Fact>
     Public Sub L10_the_number_keypad_writes_back_to_each_box_that_opens_it()
         Ui.Run(Sub()
-                   Giris("1")
+                   Steps.Login("1")
                    Dim f = DalviNia.My.MyProject.Forms
                    Dim m As DalviNia.AnaMenu = f.AnaMenu
                    Dim sayisal As DalviNia.SayisalKlavye = f.SayisalKlavye
@@ -267,7 +248,7 @@ Public Class LoginTests
                                      ("Fatura", m.lstFatura, "Fatura İşlemleri", Nothing, {f.EvrakAktar.txttutar, f.PetrolSatis.lblmiktar, f.SatirAktar.txtsatirfaturamiktari}),
                                      ("Cari", m.lstCari, "Cari İşlemler", f.CariIslemler.btnyeni, {f.CariIslemler.TutarTextBox, f.CariIslemler.BelgeNoTextBox})}
                        m.Show()
-                       LoginTests.Menu(kutu.Item1, kutu.Item2, kutu.Item3)
+                       Steps.Menu(kutu.Item1, kutu.Item2, kutu.Item3)
                        If kutu.Item4 IsNot Nothing Then Ui.Raise(kutu.Item4, "Click")
                        For Each sayi As TextBox In kutu.Item5
                            Ui.Raise(sayi, "GotFocus")
@@ -287,7 +268,7 @@ Public Class LoginTests
     Public Sub L11_the_letter_keyboard_types_into_the_box_it_was_opened_for()
         Db.Sql(Db.Local, "INSERT INTO TBLCARIKARTLAR (CariKodu, CariAdi, RutIci) VALUES ('C1', 'BAKKAL', 'E'), ('D2', 'MARKET', 'E')")
         Ui.Run(Sub()
-                   Giris("1")
+                   Steps.Login("1")
                    Dim f = DalviNia.My.MyProject.Forms
                    Dim m As DalviNia.AnaMenu = f.AnaMenu
                    Dim harf As DalviNia.HarfKlavye = f.HarfKlavye
@@ -297,7 +278,7 @@ Public Class LoginTests
                                      ("Cari", m.lstCari, "Cari İşlemler", f.CariIslemler.AciklamaTextBox),
                                      ("Fatura", m.lstFatura, "Fatura İşlemleri", f.Fatura.txtkodbul), ("Fatura", m.lstFatura, "Fatura İşlemleri", f.Fatura.txtadibul)}
                        m.Show()
-                       LoginTests.Menu(kutu.Item1, kutu.Item2, kutu.Item3)
+                       Steps.Menu(kutu.Item1, kutu.Item2, kutu.Item3)
                        If kutu.Item4 Is f.CariIslemler.AciklamaTextBox Then Ui.Raise(f.CariIslemler.btnyeni, "Click")
                        Ui.Raise(kutu.Item4, "GotFocus")
                        Assert.True(harf.Visible, kutu.Item4.Name & " opens the keyboard")
@@ -330,34 +311,27 @@ Public Class OnlineLoginTests
         Me.Server = server
     End Sub
 
-    ' The settings Login's "<>" panel saved: this server, the firma, Online ticked.
-    Private Sub OnlineAyarla(ByVal sunucu As String, ByVal firma As String)
-        Db.Sql(Db.Local, "UPDATE TBLSABITLER SET Sunucu = @p0, Firma = @p1, Online = 1", sunucu, firma)
-    End Sub
-
     <Fact>
     Public Sub L4_online_login_brings_the_users_settings_groups_and_registers_from_the_server()
         Dim ent As String = Server.Catalog("L4")
         Db.Sql(ent, "INSERT INTO Kullanicilar (No, GirisAdi, AdsSifre) VALUES (2, 'ALI', '5'), (3, 'MEHMET', '9')")
         ' The user's settings: defaults, switches and values as the server holds them.
-        For Each ayar As String() In {({"Varsayılan Depo", "D2"}), ({"Varsayılan Satıcı Kodu", "S7"}), ({"Varsayilan Satıcı Adı", "SATICI 7"}), ({"Varsayılan Kasa Kodu", "K1"}),
-                                      ({"Varsayılan Kasa Adi", "KASA 1"}), ({"Varsayılan Visa Kasa Kodu", "V1"}), ({"Varsayılan Visa Kasa Adi", "POS 1"}),
-                                      ({"Alış Fiyatı Görsün", "1"}), ({"Araç Km Takibi", "0"}), ({"CariKart Seçebilirmi", "1"}), ({"ET Peşin İskonto", "2"}), ({"Fiyat Değişikliği", "1"}),
-                                      ({"Günü Geçen Tutar Risk Limitinden Düşsün", "0"}), ({"Iskonto Otomatik Uygulansın", "0"}), ({"KDV Oran Değişikliği", "0"}), ({"Müşteri Kartı Aktif", "0"}),
-                                      ({"Petrol Satışı Uygulansın", "0"}), ({"Risk Limiti Uygulansın", "0"}), ({"Risk Limiti Uygulansın Gecebilir", "0"}), ({"Rut Dışına Çıkabilir", "1"}),
-                                      ({"Satır İskontosu Aktif", "0"}), ({"Stok Kontrolü Yap", "0"}), ({"Stok Seçimi Yapabilir", "1"}), ({"Stok Uyarısı geçebilsin", "0"}),
-                                      ({"Tahsilat Silebilir", "0"}), ({"Yeni Cari Kart Açma", "1"}), ({"Araç Adı", "KAMYONET"}), ({"Araç Plaka", "06 AB 123"}),
-                                      ({"Fatura Varsayılan Kdv", "E"}), ({"Sipariş Varsayılan Kdv", "H"}), ({"Min/Maks", "0"}), ({"Petrol Yazar Kasa No", ""}),
-                                      ({"Varsayılan Cari Fiyat Grubu", "TOPTAN"}), ({"Yazıcı Portu", "COM5:"}), ({"Yazıcı Portu2", "COM6:"}),
-                                      ({"Virman Yapabilir", "0"}), ({"Geçmiş Tarih", "0"}), ({"Fatura Zaman Aşımı", "5"}), ({"Fatura Mevcut Stok", "1"})}
-            Db.Sql(ent, "INSERT INTO KullaniciAyarlari (KullaniciNo, Ayar, Deger) VALUES (3, @p0, @p1)", ayar(0), ayar(1))
-        Next
+        Steps.AddSettings(ent, 3, {({"Varsayılan Depo", "D2"}), ({"Varsayılan Satıcı Kodu", "S7"}), ({"Varsayilan Satıcı Adı", "SATICI 7"}), ({"Varsayılan Kasa Kodu", "K1"}),
+                                  ({"Varsayılan Kasa Adi", "KASA 1"}), ({"Varsayılan Visa Kasa Kodu", "V1"}), ({"Varsayılan Visa Kasa Adi", "POS 1"}),
+                                  ({"Alış Fiyatı Görsün", "1"}), ({"Araç Km Takibi", "0"}), ({"CariKart Seçebilirmi", "1"}), ({"ET Peşin İskonto", "2"}), ({"Fiyat Değişikliği", "1"}),
+                                  ({"Günü Geçen Tutar Risk Limitinden Düşsün", "0"}), ({"Iskonto Otomatik Uygulansın", "0"}), ({"KDV Oran Değişikliği", "0"}), ({"Müşteri Kartı Aktif", "0"}),
+                                  ({"Petrol Satışı Uygulansın", "0"}), ({"Risk Limiti Uygulansın", "0"}), ({"Risk Limiti Uygulansın Gecebilir", "0"}), ({"Rut Dışına Çıkabilir", "1"}),
+                                  ({"Satır İskontosu Aktif", "0"}), ({"Stok Kontrolü Yap", "0"}), ({"Stok Seçimi Yapabilir", "1"}), ({"Stok Uyarısı geçebilsin", "0"}),
+                                  ({"Tahsilat Silebilir", "0"}), ({"Yeni Cari Kart Açma", "1"}), ({"Araç Adı", "KAMYONET"}), ({"Araç Plaka", "06 AB 123"}),
+                                  ({"Fatura Varsayılan Kdv", "E"}), ({"Sipariş Varsayılan Kdv", "H"}), ({"Min/Maks", "0"}), ({"Petrol Yazar Kasa No", ""}),
+                                  ({"Varsayılan Cari Fiyat Grubu", "TOPTAN"}), ({"Yazıcı Portu", "COM5:"}), ({"Yazıcı Portu2", "COM6:"}),
+                                  ({"Virman Yapabilir", "0"}), ({"Geçmiş Tarih", "0"}), ({"Fatura Zaman Aşımı", "5"}), ({"Fatura Mevcut Stok", "1"})})
         Db.Sql(ent, "UPDATE ADIGSABITLER SET FatSerNo = 'F', FATURANO = 120")
         Db.Sql(ent, "INSERT INTO Parametre (Param, Deger) VALUES ('Tevkifat Oranı', '5'), ('Fatura Satır Sayısı', '30')")
         Db.Sql(ent, "INSERT INTO CariFiyatlari (FiyatGrupAdi, AlisFiyati, SatisFiyati) VALUES ('TOPTAN', 'F1Fiyat', 'F3Fiyat')")
         Db.Sql(ent, "INSERT INTO GRUP (NoId, GrupAdi, Turu) VALUES (4, 'İÇECEK', 'G')")
         Db.Sql(ent, "INSERT INTO KASAT (KASAKODU, KASAADI, KasaPos) VALUES ('K1', 'KASA 1', 'N'), ('V1', 'POS 1', 'V')")
-        OnlineAyarla(Server.Server, "L4")
+        Steps.OnlineSettings(Server.Server, "L4")
         Ui.Run(Sub()
                    Dim login As DalviNia.Login = Ui.StartProgram()
                    Ui.Raise(login.cmbkullanici, "GotFocus")
@@ -380,7 +354,7 @@ Public Class OnlineLoginTests
 
     <Fact>
     Public Sub L4_no_server_is_told_when_the_user_list_is_opened()
-        OnlineAyarla("127.0.0.1,1", "L4")
+        Steps.OnlineSettings("127.0.0.1,1", "L4")
         Ui.Run(Sub()
                    Dim login As DalviNia.Login = Ui.StartProgram()
                    Ui.Raise(login.cmbkullanici, "GotFocus")

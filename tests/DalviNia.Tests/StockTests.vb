@@ -11,20 +11,10 @@ Public Class StockTests
         Db.Sql(Db.Local, "INSERT INTO TBLKULLANICILAR (KullaniciNo, KullaniciAdi, Sifre) VALUES (@p0, @p1, @p2)", 7, "AYSE", "1")
     End Sub
 
-    ' Offline login (the list is AYSE alone), then a main-menu item and an item of the list it shows.
+    ' The login (offline the list is AYSE alone), then a main-menu item and an item of the list it shows.
     Friend Shared Sub Ac(ByVal modul As String, ByVal liste As Func(Of DalviNia.AnaMenu, ListView), ByVal madde As String)
-        Dim login As DalviNia.Login = Ui.StartProgram()
-        Ui.Raise(login.cmbkullanici, "GotFocus")
-        login.txtsifre.Text = "1"
-        Ui.Raise(login.btngiris, "Click")
-        Dim menu As DalviNia.AnaMenu = DalviNia.My.MyProject.Forms.AnaMenu
-        Sec(menu.lstAna, modul)
-        Sec(liste(menu), madde)
-    End Sub
-
-    Private Shared Sub Sec(ByVal liste As ListView, ByVal madde As String)
-        liste.FocusedItem = liste.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = madde)
-        Ui.Raise(liste, "ItemActivate")
+        Steps.Login("1")
+        Steps.Menu(modul, liste(DalviNia.My.MyProject.Forms.AnaMenu), madde)
     End Sub
 
     Private Shared Sub Kart(ByVal kod As String, ByVal adi As String, ByVal grup As String, ByVal uretici As String, ByVal fiyat As Double)
@@ -240,28 +230,7 @@ Public Class StockOnlineTests
 
     Public Sub New(ByVal server As CentralServer)
         Me.Server = server
-        Dim katalog As String = server.Catalog("STOK")
-        For Each tablo As String In {"Kullanicilar", "KullaniciAyarlari", "STOKKARTI", "STOKHAR", "KASAT", "DOVIZT", "Parametre"}
-            Db.Sql(katalog, "DELETE FROM " & tablo)
-        Next
-        Db.Sql(katalog, "INSERT INTO Kullanicilar (No, GirisAdi, AdsSifre) VALUES (1, 'AHMET', '1')")
-        ' The user's settings that the online login reads ("1" allows, "0" refuses), its registers,
-        ' currency and shift.
-        For Each ayar As String() In {({"Varsayılan Depo", "01"}), ({"Varsayılan Satıcı Kodu", "01"}), ({"Varsayilan Satıcı Adı", "SATICI"}),
-                                      ({"Varsayılan Kasa Kodu", "01"}), ({"Varsayılan Kasa Adi", "MERKEZ"}), ({"Varsayılan Visa Kasa Kodu", "02"}),
-                                      ({"Varsayılan Visa Kasa Adi", "POS"}), ({"Alış Fiyatı Görsün", "1"}), ({"Araç Adı", ""}), ({"Araç Km Takibi", "0"}),
-                                      ({"Araç Plaka", ""}), ({"CariKart Seçebilirmi", "1"}), ({"ET Peşin İskonto", "0"}), ({"Fatura Varsayılan Kdv", "H"}),
-                                      ({"Fiyat Değişikliği", "1"}), ({"Günü Geçen Tutar Risk Limitinden Düşsün", "0"}), ({"Iskonto Otomatik Uygulansın", "1"}),
-                                      ({"KDV Oran Değişikliği", "1"}), ({"Min/Maks", "0"}), ({"Müşteri Kartı Aktif", "1"}), ({"Petrol Satışı Uygulansın", "0"}),
-                                      ({"Petrol Yazar Kasa No", "1"}), ({"Risk Limiti Uygulansın", "0"}), ({"Risk Limiti Uygulansın Gecebilir", "1"}),
-                                      ({"Rut Dışına Çıkabilir", "1"}), ({"Satır İskontosu Aktif", "1"}), ({"Sipariş Varsayılan Kdv", "H"}), ({"Stok Kontrolü Yap", "0"}),
-                                      ({"Stok Seçimi Yapabilir", "1"}), ({"Stok Uyarısı geçebilsin", "1"}), ({"Tahsilat Silebilir", "1"}),
-                                      ({"Varsayılan Cari Fiyat Grubu", ""}), ({"Yazıcı Portu", "COM1"}), ({"Yazıcı Portu2", "COM2"}), ({"Yeni Cari Kart Açma", "1"})}
-            Db.Sql(katalog, "INSERT INTO KullaniciAyarlari (KullaniciNo, Ayar, Deger) VALUES (1, @p0, @p1)", ayar(0), ayar(1))
-        Next
-        Db.Sql(katalog, "INSERT INTO KASAT (KASAKODU, KASAADI, KasaPos) VALUES ('01', 'MERKEZ', 'N'), ('02', 'POS', 'V')")
-        Db.Sql(katalog, "INSERT INTO DOVIZT (DovizKodu, GunFiyati) VALUES ('TL', 1)")
-        Db.Sql(katalog, "INSERT INTO Parametre (Param, Deger) VALUES ('Vardiya No', '7')")
+        Dim katalog As String = Steps.ServerCatalog(server, "STOK", "STOKKARTI", "STOKHAR")
         Db.Sql(katalog, "INSERT INTO STOKKARTI (StokNo, Kodu, StokAdi, GrupAdi, AnaBirim, F2Fiyat, StokAdedi) VALUES (21, 'S21', 'SEKER', 'GIDA', 'KG', 31.5, 140), (22, 'S22', 'SUCUK', 'GIDA', 'KG', 410, 12), (23, 'T23', 'TUZ', 'GIDA', 'KG', 9, 60)")
         Db.Sql(katalog, "INSERT INTO STOKHAR (IslemNo, IslemTuru, CariKodu, CariAdi, StokKodu, StokAdi, Miktar, FaturaMiktari, Birim, BirimFiyat, Kdv, Tutar, SatirIskTut, EkIskTutTop, KdvTutari, TopTutar, FaturaNo, Depo, KDVHD, Iskonto1, Iskonto2, Iskonto3, Iskonto4, AltIskYuzde1, AltIskYuzde2, AltIskYuzde3) VALUES " &
                "(70, 'Satış', 'M011', 'DELTA', 'S22', 'SUCUK', 2, 2, 'KG', 400, 10, 800, 0, 0, 80, 880, 1205, '01', 'H', 0, 0, 0, 0, 0, 0, 0), " &
@@ -270,17 +239,8 @@ Public Class StockOnlineTests
 
     ' Starts the program and logs in as AHMET with "Online Bağlantı" ticked, then opens Stok Kartları.
     Private Function StokKartlari() As DalviNia.StokKartlari
-        ' The settings saved from Login's "<>" panel (its boxes are bound to TBLSABITLER).
-        Db.Sql(Db.Local, "UPDATE TBLSABITLER SET Sunucu = @p0, Firma = 'STOK', Online = 1", Server.Server)
-        Dim login As DalviNia.Login = Ui.StartProgram()
-        Ui.Raise(login.cmbkullanici, "GotFocus")
-        login.txtsifre.Text = "1"
-        Ui.Raise(login.btngiris, "Click")
-        Dim menu As DalviNia.AnaMenu = DalviNia.My.MyProject.Forms.AnaMenu
-        menu.lstAna.FocusedItem = menu.lstAna.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = "Stok")
-        Ui.Raise(menu.lstAna, "ItemActivate")
-        menu.lstStok.FocusedItem = menu.lstStok.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = "Stok Kartları")
-        Ui.Raise(menu.lstStok, "ItemActivate")
+        Steps.OnlineSettings(Server.Server, "STOK")
+        StockTests.Ac("Stok", Function(m) m.lstStok, "Stok Kartları")
         Return DalviNia.My.MyProject.Forms.StokKartlari
     End Function
 
