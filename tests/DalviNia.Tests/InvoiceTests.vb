@@ -112,6 +112,29 @@ Public Class InvoiceTests
         Assert.Equal("Fatura İşlemi", Deger("SELECT Aciklama FROM TBLZIYARET"))
     End Sub
 
+    ' F2, a line from the stock list (SatirAktar): 3 of S1 at 18.00 with VAT is 54.00, and the
+    ' invoice's total includes it.
+    <Fact>
+    Public Sub F2_Line_from_the_stock_list()
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   Yeni(f, "C1")
+                   Ui.Raise(f.btnsatirekle, "Click")
+                   Dim s As StokKartlari = Forms.StokKartlari
+                   s.TBLSTOKKARTLARIBindingSource.Position = s.TBLSTOKKARTLARIBindingSource.Find("StokKodu", "S1")
+                   Ui.Raise(s.TBLSTOKKARTLARIDataGrid, "DoubleClick")
+                   Dim a As SatirAktar = Forms.SatirAktar
+                   Ui.Raise(a.txtsatirfaturamiktari, "GotFocus")
+                   Tus("3")
+                   Ui.Raise(a.txtsatirfaturamiktari, "LostFocus")
+                   Ui.Raise(a.btnaktar, "Click")
+                   Assert.Equal("1", f.lblsatirsayisi.Text)
+                   f.tabfaturalar.SelectedIndex = 2
+                   Assert.Equal("54.00", f.txtgeneltutar.Text)
+                   Assert.Empty(Ui.Boxes)
+               End Sub)
+    End Sub
+
     ' F2, list sale (ListeSatis): two boxes picked in the list's second unit are priced once for the
     ' unit (216.00 a box with VAT) and move 24 pieces.
     <Fact>
