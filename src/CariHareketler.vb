@@ -4,6 +4,13 @@ Imports System.IO.Ports
 Public Class CariHareketler
     Inherits System.Windows.Forms.Form
 
+    Private Sub CariHareketler_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Each grid's table style is named as the grid names its list (Mono names a binding
+        ' source's list by its row type, not its table), so the designed columns and widths show.
+        TBLCARIISLEMLERTableStyleDataGridTableStyle.MappingName = CType(TBLCARIISLEMLERBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
+        TBLKASAHAREKETLERITableStyleDataGridTableStyle.MappingName = CType(TBLKASAHAREKETLERIBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
+        TBLSTOKHARTableStyleDataGridTableStyle.MappingName = CType(TBLSTOKHARBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
+    End Sub
 
     ''' <summary>
     ''' Offline detail view. It needs a current transaction row, and with an empty list Current is

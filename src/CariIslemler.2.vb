@@ -6,6 +6,9 @@ Partial Public Class CariIslemler
         Me.TBLKASATableAdapter.Fill(Me.PocketDataSet.TBLKASA)
         ' The designer check keeps the fill from running at design time.
         If PocketDataSetUtil.DesignerUtil.IsRunTime = True Then Me.TBLCARIISLEMLERTableAdapter.Fill(Me.PocketDataSet.TBLCARIISLEMLER)
+        ' The grid's table style is named as the grid names its list (Mono names a binding
+        ' source's list by its row type, not its table), so the designed columns and widths show.
+        TBLCARIISLEMLERTableStyleDataGridTableStyle.MappingName = CType(TBLCARIISLEMLERBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
         KolonlariOzellestir()
         MsgWin = New MsgWindow(Me)
     End Sub

@@ -24,6 +24,9 @@ Partial Public Class CariKartlar
         Else
             TBLCARIKARTLARTableAdapter.TumunuGetir(PocketDataSet.TBLCARIKARTLAR, "%")
         End If
+        ' The grid's table style is named as the grid names its list (Mono names a binding
+        ' source's list by its row type, not its table), so the designed columns and widths show.
+        DataGridTableStyle1.MappingName = CType(TBLCARIKARTLARBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
         TBLGRUPTableAdapter.Fill(PocketDataSet.TBLGRUP)
         KolonlariOzellestir()
     End Sub

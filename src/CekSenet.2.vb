@@ -30,6 +30,11 @@ Partial Public Class CekSenet
         If PocketDataSetUtil.DesignerUtil.IsRunTime Then
             Me.TBLCEKSENETTableAdapter.Fill(Me.PocketDataSet.TBLCEKSENET)
         End If
+        ' Each grid's table style is named as the grid names its list (Mono names a binding
+        ' source's list by its row type, not its table), so the designed columns and widths show.
+        TBLBORDROTableStyleDataGridTableStyle.MappingName = CType(TBLBORDROBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
+        TBLCEKSENETTableStyleDataGridTableStyle.MappingName = CType(TBLCEKSENETBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
+        TBLCEKSENETTableStyleDataGridTableStyle1.MappingName = CType(TBLCEKSENETBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
 
     End Sub
 

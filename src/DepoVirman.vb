@@ -263,6 +263,10 @@ Public Class DepoVirman
         If PocketDataSetUtil.DesignerUtil.IsRunTime Then
             Me.TBLDEPOHARDETBAGTableAdapter.Fill(Me.PocketDataSet.TBLDEPOHARDETBAG)
         End If
+        ' Each grid's table style is named as the grid names its list (Mono names a binding
+        ' source's list by its row type, not its table), so the designed columns and widths show.
+        TBLDEPOHARDETBAGTableStyleDataGridTableStyle.MappingName = CType(TBLDEPOHARDETBAGBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
+        TBLSTOKHARTableStyleDataGridTableStyle.MappingName = CType(TBLSTOKHARBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
     End Sub
 
     Private Sub btngeri_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btngeri.Click

@@ -27,6 +27,10 @@ Public Class GelirGider
         If PocketDataSetUtil.DesignerUtil.IsRunTime Then
             Me.TBLGELIRGIDERTableAdapter.Fill(Me.PocketDataSet.TBLGELIRGIDER)
         End If
+        ' Each grid's table style is named as the grid names its list (Mono names a binding
+        ' source's list by its row type, not its table), so the designed columns and widths show.
+        TBLGELIRGIDERTableStyleDataGridTableStyle.MappingName = CType(TBLGELIRGIDERBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
+        TBLGELIRGIDERTANIMTableStyleDataGridTableStyle.MappingName = CType(TBLGELIRGIDERTANIMBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
     End Sub
     Public Sub DataGirisModuAc()
         'veri giriş bileşenlerini aktifleştir

@@ -1,4 +1,9 @@
 Public Class KampanyaliStokListesi
+    Private Sub KampanyaliStokListesi_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The grid's table style is named as the grid names its list (Mono names a binding
+        ' source's list by its row type, not its table), so the designed columns and widths show.
+        TBLKAMPANYALISTOKTableStyle1.MappingName = CType(TBLKAMPANYALISTOKBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
+    End Sub
     Public Sub FormAyarla()
         lblCariAlani.Text = Fatura.KampanyaCariAlanDegeri + " Ürün Fiyatları"
         Me.TBLKAMPANYALISTOKTableAdapter.Fill(Me.PocketDataSet.TBLKAMPANYALISTOK, Fatura.KampanyaCariAlanDegeri)

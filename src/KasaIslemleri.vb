@@ -12,6 +12,10 @@ Public Class KasaIslemleri
             Dim r As DataRowView = TBLKASABindingSource.Current
             TBLKASAHAREKETLERIBindingSource.Filter = "KasaKodu='" & r("KasaKodu") & "'"
         End If
+        ' Each grid's table style is named as the grid names its list (Mono names a binding
+        ' source's list by its row type, not its table), so the designed columns and widths show.
+        TBLKASATableStyleDataGridTableStyle.MappingName = CType(TBLKASABindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
+        TBLKASAHAREKETLERITableStyleDataGridTableStyle.MappingName = CType(TBLKASAHAREKETLERIBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
     End Sub
 
     Private Sub TBLKASABindingSource_PositionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBLKASABindingSource.PositionChanged

@@ -42,6 +42,10 @@ Partial Public Class StokKartlari
             F1FiyatTextBox.Visible = False
             F1KdvTextBox.Visible = False
         End If
+        ' Each grid's table style is named as the grid names its list (Mono names a binding
+        ' source's list by its row type, not its table), so the designed columns and widths show.
+        TBLSTOKKARTLARITableStyleDataGridTableStyle.MappingName = CType(TBLSTOKKARTLARIBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
+        TBLSTOKHARTableStyleDataGridTableStyle.MappingName = CType(TBLSTOKHARBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
         KolonlariOzellestir()
         Yukleniyor = False
     End Sub

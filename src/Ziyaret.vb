@@ -11,6 +11,9 @@ Public Class Ziyaret
         If PocketDataSetUtil.DesignerUtil.IsRunTime() Then
             Me.TBLZIYARETTableAdapter.Fill(Me.PocketDataSet.TBLZIYARET)
         End If
+        ' The grid's table style is named as the grid names its list (Mono names a binding
+        ' source's list by its row type, not its table), so the designed columns and widths show.
+        TBLZIYARETTableStyleDataGridTableStyle.MappingName = CType(TBLZIYARETBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
     End Sub
     Sub DataGirisModuAc()
         CariKoduTextBox.ReadOnly = False
