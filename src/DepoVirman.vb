@@ -300,10 +300,6 @@ Public Class DepoVirman
             ' lines.
             ListeSatis.TBLSTOKKARTLARIDataGrid.TableStyles(0).GridColumnStyles(2).MappingName = "F4Fiyat"
             ListeSatis.ListeFiyatAdi = ListeSatis.TBLSTOKKARTLARIDataGrid.TableStyles(0).GridColumnStyles(2).MappingName
-            ' The style is named again so the grid binds the price column to its new field (Mono
-            ' binds a shown style's columns only when the style is named).
-            ListeSatis.TBLSTOKKARTLARITableStyleDataGridTableStyle.MappingName = ""
-            ListeSatis.TBLSTOKKARTLARITableStyleDataGridTableStyle.MappingName = CType(ListeSatis.TBLSTOKKARTLARIBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
 
             ListeSatis.Show()
             ListeSatis.FiyatUygulandi = "DEPO"

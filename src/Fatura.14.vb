@@ -204,10 +204,6 @@ Partial Public Class Fatura
         ' This is set after the column mapping is chosen, so it names the price column actually
         ' shown.
         ListeSatis.ListeFiyatAdi = ListeSatis.TBLSTOKKARTLARIDataGrid.TableStyles(0).GridColumnStyles(2).MappingName
-        ' The style is named again so the grid binds the price column to its new field (Mono
-        ' binds a shown style's columns only when the style is named).
-        ListeSatis.TBLSTOKKARTLARITableStyleDataGridTableStyle.MappingName = ""
-        ListeSatis.TBLSTOKKARTLARITableStyleDataGridTableStyle.MappingName = CType(ListeSatis.TBLSTOKKARTLARIBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
         ' The FnKdv column that says whether that FnFiyat price includes VAT, as in BarkodHesapla.
         ListeSatis.fiyatkdvgrup = Replace(ListeSatis.ListeFiyatAdi, "Fiyat", "Kdv")
 

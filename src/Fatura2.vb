@@ -55,10 +55,6 @@ Partial Public Class Fatura
                     End If
                     ' Price column 3 is bound to whatever column name FiyatGrup holds.
                     StokKartlari.TBLSTOKKARTLARIDataGrid.TableStyles(0).GridColumnStyles(3).MappingName = FiyatGrup
-                    ' The style is named again so the grid binds the price column to its new field (Mono
-                    ' binds a shown style's columns only when the style is named).
-                    StokKartlari.TBLSTOKKARTLARITableStyleDataGridTableStyle.MappingName = ""
-                    StokKartlari.TBLSTOKKARTLARITableStyleDataGridTableStyle.MappingName = CType(StokKartlari.TBLSTOKKARTLARIBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
                     StokKartlari.tabstokkartlari.SelectedIndex = 0
                     StokKartlari.TBLSTOKKARTLARIBindingSource.RemoveFilter()
                     StokKartlari.txtkodbul.Text = ""

@@ -35,6 +35,14 @@ Public Class ListeSatis
         TBLSTOKKARTLARITableStyleDataGridTableStyle.MappingName = CType(TBLSTOKKARTLARIBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
         Yukleniyor = False
     End Sub
+    ' Each showing names the style again, so the grid binds the price column to the field its
+    ' caller chose this time (Mono binds a shown style's columns only when the style is named).
+    Private Sub ListeSatis_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
+        If Visible Then
+            TBLSTOKKARTLARITableStyleDataGridTableStyle.MappingName = ""
+            TBLSTOKKARTLARITableStyleDataGridTableStyle.MappingName = CType(TBLSTOKKARTLARIBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
+        End If
+    End Sub
     Private Sub txtkodbul_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtkodbul.GotFocus
         klavye.Enabled = True
     End Sub

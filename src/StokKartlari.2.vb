@@ -49,6 +49,14 @@ Partial Public Class StokKartlari
         KolonlariOzellestir()
         Yukleniyor = False
     End Sub
+    ' Each showing names the list's style again, so the grid binds the price column to the field
+    ' its caller chose this time (Mono binds a shown style's columns only when the style is named).
+    Private Sub StokKartlari_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
+        If Visible Then
+            TBLSTOKKARTLARITableStyleDataGridTableStyle.MappingName = ""
+            TBLSTOKKARTLARITableStyleDataGridTableStyle.MappingName = CType(TBLSTOKKARTLARIBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
+        End If
+    End Sub
     Private Sub KolonlariOzellestir()
         Try
             ' Only the third line of the file is used. Its first comma field is skipped, and
