@@ -363,10 +363,6 @@ Public Class Login
         Dim YeniCariKart As String
         Dim StokSecimiYapabilir As String
         Dim PetrolYazarKasaNo As String
-        Dim GecmisTarih As String
-        Dim VirmanYapabilir As String
-        Dim TimeOut As String
-        Dim MevcutStok As String
 
         Dim yoladigi As New SqlCommand("select * from dbo.Vuser_KullaniciAyarlariElTerm where KullaniciNo=@KullaniciNo order by Ayar", sunucubaglantisi)
         yoladigi.Parameters.Add(New SqlParameter("@KullaniciNo", cmbkullanici.SelectedValue))
@@ -521,29 +517,6 @@ Public Class Login
                 Else
                     YeniCariKart = "E"
                 End If
-            ElseIf yokuyucu("Ayar") = "Fatura Mevcut Stok" Then
-                MevcutStok = yokuyucu("Deger").ToString
-                If MevcutStok = "0" Then
-                    MevcutStok = "H"
-                Else
-                    MevcutStok = "E"
-                End If
-            ElseIf yokuyucu("Ayar") = "Fatura Zaman Aşımı" Then
-                TimeOut = yokuyucu("Deger").ToString
-            ElseIf yokuyucu("Ayar") = "Geçmiş Tarih" Then
-                GecmisTarih = yokuyucu("Deger").ToString
-                If GecmisTarih = "0" Then
-                    GecmisTarih = "H"
-                Else
-                    GecmisTarih = "E"
-                End If
-            ElseIf yokuyucu("Ayar") = "Virman Yapabilir" Then
-                VirmanYapabilir = yokuyucu("Deger").ToString
-                If VirmanYapabilir = "0" Then
-                    VirmanYapabilir = "H"
-                Else
-                    VirmanYapabilir = "E"
-                End If
             End If
         End While
         yokuyucu.Close()
@@ -592,11 +565,6 @@ Public Class Login
         YetkiYeri("AlisFiyatiGorsun") = AlisFiyatiGorsun.ToString
         YetkiYeri("MusteriKartiAktif") = MusteriKartiAktif.ToString
         YetkiYeri("StokSecimiYapabilir") = StokSecimiYapabilir.ToString
-        ' The settings below keep the shipped row's value when the server holds none.
-        If GecmisTarih <> "" Then YetkiYeri("GecmisTarih") = GecmisTarih
-        If VirmanYapabilir <> "" Then YetkiYeri("VirmanYapabilir") = VirmanYapabilir
-        If TimeOut <> "" Then YetkiYeri("FaturaTimeOut") = TimeOut
-        If MevcutStok <> "" Then YetkiYeri("FaturaMevcutStok") = MevcutStok
         YetkiYeri("ServerTarih") = New SqlCommand("SELECT GETDATE()", sunucubaglantisi).ExecuteScalar()
         Sabitler.TBLYETKILERBindingSource.EndEdit()
     End Sub

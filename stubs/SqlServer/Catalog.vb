@@ -1,9 +1,9 @@
 ' Stand-in for the company's central SQL Server, its database side: each catalog Ent_<Firma> is a
 ' SQLite file <data dir>/Ent_<Firma>.db (through Debian's Mono.Data.Sqlite), made from schema.sql
 ' when missing. The T-SQL the program sends is translated to SQLite's: TOP (n) and TOP n, ISNULL,
-' dbo. and [dbo]., [bracketed] names, + joining text, GETDATE(), CONVERT and CAST, @@IDENTITY and
-' SCOPE_IDENTITY(), N'text'; and text compares and matches LIKE without regard to case, Turkish
-' letters included, as under the server's Turkish_CI_AS collation.
+' dbo. and [dbo]., [bracketed] names, + joining text, GETDATE(), N'text'; and text compares and
+' matches LIKE without regard to case, Turkish letters included, as under the server's Turkish_CI_AS
+' collation.
 Imports System.Globalization
 Imports System.IO
 Imports System.Numerics
@@ -67,7 +67,6 @@ Friend Enum TokenKind
     Text
     Name
     Parameter
-    GlobalVariable
     Number
     Word
     Symbol
@@ -402,7 +401,7 @@ Friend Class Catalog
     End Function
 
     ' ---------------------------------------------------------------------------------------------
-    ' T-SQL text as tokens: 'text' (N'text' too), [name] and "name", @parameter, @@variable, numbers,
+    ' T-SQL text as tokens: 'text' (N'text' too), [name] and "name", @parameter, numbers,
     ' words, symbols; comments become space.
     Friend Shared Function Tokenize(ByVal sql As String) As List(Of SqlToken)
         Dim list As New List(Of SqlToken)
@@ -462,16 +461,11 @@ Friend Class Catalog
                 i += 1
                 list.Add(New SqlToken(TokenKind.Name, sb.ToString()))
             ElseIf c = "@"c Then
-                Dim kind As TokenKind = TokenKind.Parameter
                 i += 1
-                If i < n AndAlso sql(i) = "@"c Then
-                    kind = TokenKind.GlobalVariable
-                    i += 1
-                End If
                 While i < n AndAlso IsNameChar(sql(i))
                     i += 1
                 End While
-                list.Add(New SqlToken(kind, sql.Substring(start, i - start)))
+                list.Add(New SqlToken(TokenKind.Parameter, sql.Substring(start, i - start)))
             ElseIf Char.IsDigit(c) OrElse (c = "."c AndAlso i + 1 < n AndAlso Char.IsDigit(sql(i + 1))) Then
                 While i < n AndAlso (Char.IsDigit(sql(i)) OrElse sql(i) = "."c)
                     i += 1
@@ -506,7 +500,7 @@ Friend Class Catalog
     End Function
 
     ' A batch as statements: split at ";" and where a new statement begins without one, as T-SQL
-    ' allows ("INSERT ... VALUES (...) SELECT @@IDENTITY").
+    ' allows ("INSERT ... VALUES (...) SELECT ...").
     Friend Shared Function Split(ByVal tokens As List(Of SqlToken)) As List(Of List(Of SqlToken))
         Dim all As New List(Of List(Of SqlToken))
         Dim cur As New List(Of SqlToken)
@@ -557,8 +551,7 @@ Friend Class Catalog
     End Function
 
     ' One statement in SQLite's words; the parameters it uses go to used, each once.
-    Friend Shared Function Translate(ByVal tokens As List(Of SqlToken), ByVal values As Dictionary(Of String, Object), ByVal used As List(Of String)) As String
-        Dim t As List(Of SqlToken) = ConvertToCast(tokens)
+    Friend Shared Function Translate(ByVal t As List(Of SqlToken), ByVal values As Dictionary(Of String, Object), ByVal used As List(Of String)) As String
         Dim sb As New StringBuilder()
         ' LIMITs waiting for the end of their SELECT, by bracket depth.
         Dim limits As New Dictionary(Of Integer, String)
@@ -581,13 +574,6 @@ Friend Class Catalog
                     If TypeOf values(key) Is NotSupplied Then Throw New ServerError(8178, 16, String.Format("The parameterized query expects the parameter '{0}', which was not supplied.", key))
                     If Not used.Contains(key) Then used.Add(key)
                     sb.Append(key)
-                Case TokenKind.GlobalVariable
-                    Select Case tok.Value.ToUpperInvariant()
-                        Case "@@IDENTITY" : sb.Append("last_insert_rowid()")
-                        Case "@@ROWCOUNT" : sb.Append("changes()")
-                        Case "@@VERSION" : sb.Append("'Microsoft SQL Server (stand-in on SQLite ' || sqlite_version() || ')'")
-                        Case Else : Throw New ServerError(137, 15, String.Format("Must declare the scalar variable ""{0}"".", tok.Value))
-                    End Select
                 Case TokenKind.Word
                     Dim w As String = tok.Value.ToUpperInvariant()
                     If w = "DBO" AndAlso NextIs(t, i, ".") Then
@@ -595,16 +581,10 @@ Friend Class Catalog
                         Continue While
                     ElseIf w = "ISNULL" AndAlso NextIs(t, i, "(") Then
                         sb.Append("IFNULL")
-                    ElseIf (w = "GETDATE" OrElse w = "GETUTCDATE" OrElse w = "SYSDATETIME" OrElse w = "SCOPE_IDENTITY") AndAlso NextIs(t, i, "(") AndAlso NextIs(t, NextIndex(t, i), ")") Then
-                        If w = "SCOPE_IDENTITY" Then
-                            sb.Append("last_insert_rowid()")
-                        Else
-                            sb.Append("strftime('%Y-%m-%d %H:%M:%f','now'").Append(If(w = "GETUTCDATE", "", ",'localtime'")).Append(")")
-                        End If
+                    ElseIf w = "GETDATE" AndAlso NextIs(t, i, "(") AndAlso NextIs(t, NextIndex(t, i), ")") Then
+                        sb.Append("strftime('%Y-%m-%d %H:%M:%f','now','localtime')")
                         i = NextIndex(t, NextIndex(t, i)) + 1
                         Continue While
-                    ElseIf w = "TRAN" Then
-                        sb.Append("TRANSACTION")
                     ElseIf w = "TOP" AndAlso PrevIsWord(t, i, "SELECT", "DISTINCT", "ALL") Then
                         ' TOP (n) or TOP n: the count goes to a LIMIT at the end of this SELECT.
                         Dim j As Integer = NextIndex(t, i)
@@ -657,63 +637,6 @@ Friend Class Catalog
             sb.Append(" LIMIT ").Append(limits(d))
         Next
         Return sb.ToString()
-    End Function
-
-    ' CONVERT(type, value[, style]) as CAST(value AS type); a CAST to a date type keeps the value,
-    ' which SQLite holds as ISO text.
-    Private Shared Function ConvertToCast(ByVal t As List(Of SqlToken)) As List(Of SqlToken)
-        Dim output As New List(Of SqlToken)
-        Dim i As Integer = 0
-        While i < t.Count
-            Dim isConvert As Boolean = t(i).IsWord("CONVERT") AndAlso NextIs(t, i, "(")
-            Dim isCast As Boolean = t(i).IsWord("CAST") AndAlso NextIs(t, i, "(")
-            If Not isConvert AndAlso Not isCast Then
-                output.Add(t(i))
-                i += 1
-                Continue While
-            End If
-            ' The arguments, split at top-level commas (CONVERT) or at AS (CAST).
-            Dim args As New List(Of List(Of SqlToken)) From {New List(Of SqlToken)}
-            Dim k As Integer = NextIndex(t, i) + 1
-            Dim depth As Integer = 1
-            While k < t.Count
-                If t(k).IsSymbol("(") Then depth += 1
-                If t(k).IsSymbol(")") Then
-                    depth -= 1
-                    If depth = 0 Then Exit While
-                End If
-                If depth = 1 AndAlso ((isConvert AndAlso t(k).IsSymbol(",")) OrElse (isCast AndAlso t(k).IsWord("AS") AndAlso args.Count = 1)) Then
-                    args.Add(New List(Of SqlToken))
-                Else
-                    args(args.Count - 1).Add(t(k))
-                End If
-                k += 1
-            End While
-            If args.Count < 2 Then
-                output.Add(t(i))
-                i += 1
-                Continue While
-            End If
-            Dim typeTokens As List(Of SqlToken) = If(isConvert, args(0), args(1))
-            Dim value As List(Of SqlToken) = ConvertToCast(If(isConvert, args(1), args(0)))
-            Dim typeName As String = String.Join("", typeTokens.ConvertAll(Function(x) x.Value)).Trim().ToUpperInvariant()
-            output.Add(New SqlToken(TokenKind.Symbol, "("))
-            If typeName.Contains("DATE") OrElse typeName.Contains("TIME") Then
-                output.AddRange(value)
-            Else
-                output.Add(New SqlToken(TokenKind.Word, "CAST"))
-                output.Add(New SqlToken(TokenKind.Symbol, "("))
-                output.AddRange(value)
-                output.Add(New SqlToken(TokenKind.Space, " "))
-                output.Add(New SqlToken(TokenKind.Word, "AS"))
-                output.Add(New SqlToken(TokenKind.Space, " "))
-                output.AddRange(typeTokens)
-                output.Add(New SqlToken(TokenKind.Symbol, ")"))
-            End If
-            output.Add(New SqlToken(TokenKind.Symbol, ")"))
-            i = k + 1
-        End While
-        Return output
     End Function
 
     Private Shared Function FindKey(ByVal values As Dictionary(Of String, Object), ByVal name As String) As String

@@ -64,6 +64,8 @@ Public Class LoginTests
                    Assert.False(DalviNia.My.MyProject.Forms.Login.Visible)
                    ' Customer lookups elsewhere (CariIslemler, EvrakAktar) read CariKartlar's table.
                    Assert.Equal("BAKKAL", DalviNia.My.MyProject.Forms.CariKartlar.TBLCARIKARTLARBindingSource(0)("CariAdi"))
+                   ' The shipped rights open the line discounts.
+                   Assert.False(DalviNia.My.MyProject.Forms.SatirAktar.txtsatirisk1.ReadOnly)
                End Sub)
         Assert.Empty(Ui.Boxes)
     End Sub
@@ -75,14 +77,6 @@ Public Class LoginTests
                    Assert.True(DalviNia.My.MyProject.Forms.Login.Visible)
                End Sub)
         Assert.Equal({"Girmiş Olduğunuz Şifre Hatalı!"}, Ui.Boxes)
-    End Sub
-
-    <Fact>
-    Public Sub L3_line_discounts_open_with_the_shipped_rights()
-        Ui.Run(Sub()
-                   Steps.Login("1")
-                   Assert.False(DalviNia.My.MyProject.Forms.SatirAktar.txtsatirisk1.ReadOnly)
-               End Sub)
     End Sub
 
     <Fact>
@@ -200,27 +194,19 @@ Public Class LoginTests
     Public Sub L9_the_load_list_prints_the_stock_with_quantity()
         Db.Sql(Db.Local, "UPDATE TBLSABITLER SET YaziciPortu = @p0", Printer.Port)
         Db.Sql(Db.Local, "INSERT INTO TBLSTOKKARTLARI (StokKodu, StokAdi, StokAdedi, AnaBirim) VALUES ('S1', 'ÇAY', 12, 'KG'), ('S2', 'ŞEKER', 0, 'KG')")
-        Ui.Run(Sub()
-                   Steps.Login("1")
-                   Steps.Menu("Genel", DalviNia.My.MyProject.Forms.AnaMenu.lstSistem, "İrsaliye Yazdır")
-               End Sub)
-        Db.WaitFor(Function() Printer.Text.Contains("TESLIM ALAN"), "The load list's footer")
-        Assert.Contains("YUKLEME LISTESI", Printer.Text)
-        Assert.Matches("S1 +CAY +12 KG", Printer.Text)
-        Assert.DoesNotContain("SEKER", Printer.Text)
-        Assert.Empty(Ui.Boxes)
-    End Sub
-
-    <Fact>
-    Public Sub L9_footer_block_24_prints_its_own_text()
-        Db.Sql(Db.Local, "UPDATE TBLSABITLER SET YaziciPortu = @p0", Printer.Port)
+        ' A footer with its second group, whose last line ends in blocks 23 and 24.
         Db.Sql(Db.Local, "UPDATE TBLYAZICIALTTASARIM SET AltBlokSayisi = 6, A23Veri = 'BLOK23', A23VeriUzunluk = 6, A24Veri = 'BLOK24', A24VeriUzunluk = 6 WHERE TasarimNo = 3")
         Ui.Run(Sub()
                    Steps.Login("1")
                    Steps.Menu("Genel", DalviNia.My.MyProject.Forms.AnaMenu.lstSistem, "İrsaliye Yazdır")
                End Sub)
-        Db.WaitFor(Function() Printer.Text.Contains("BLOK23"), "The footer's second group")
+        Db.WaitFor(Function() Printer.Text.Contains("BLOK23"), "The load list's footer")
+        Assert.Contains("YUKLEME LISTESI", Printer.Text)
+        Assert.Contains("TESLIM ALAN", Printer.Text)
         Assert.Contains("BLOK23BLOK24", Printer.Text)
+        Assert.Matches("S1 +CAY +12 KG", Printer.Text)
+        Assert.DoesNotContain("SEKER", Printer.Text)
+        Assert.Empty(Ui.Boxes)
     End Sub
 
     <Fact>
@@ -324,8 +310,7 @@ Public Class OnlineLoginTests
                                   ({"Satır İskontosu Aktif", "0"}), ({"Stok Kontrolü Yap", "0"}), ({"Stok Seçimi Yapabilir", "1"}), ({"Stok Uyarısı geçebilsin", "0"}),
                                   ({"Tahsilat Silebilir", "0"}), ({"Yeni Cari Kart Açma", "1"}), ({"Araç Adı", "KAMYONET"}), ({"Araç Plaka", "06 AB 123"}),
                                   ({"Fatura Varsayılan Kdv", "E"}), ({"Sipariş Varsayılan Kdv", "H"}), ({"Min/Maks", "0"}), ({"Petrol Yazar Kasa No", ""}),
-                                  ({"Varsayılan Cari Fiyat Grubu", "TOPTAN"}), ({"Yazıcı Portu", "COM5:"}), ({"Yazıcı Portu2", "COM6:"}),
-                                  ({"Virman Yapabilir", "0"}), ({"Geçmiş Tarih", "0"}), ({"Fatura Zaman Aşımı", "5"}), ({"Fatura Mevcut Stok", "1"})})
+                                  ({"Varsayılan Cari Fiyat Grubu", "TOPTAN"}), ({"Yazıcı Portu", "COM5:"}), ({"Yazıcı Portu2", "COM6:"})})
         Db.Sql(ent, "UPDATE ADIGSABITLER SET FatSerNo = 'F', FATURANO = 120")
         Db.Sql(ent, "INSERT INTO Parametre (Param, Deger) VALUES ('Tevkifat Oranı', '5'), ('Fatura Satır Sayısı', '30')")
         Db.Sql(ent, "INSERT INTO CariFiyatlari (FiyatGrupAdi, AlisFiyati, SatisFiyati) VALUES ('TOPTAN', 'F1Fiyat', 'F3Fiyat')")
@@ -340,12 +325,10 @@ Public Class OnlineLoginTests
                    login.txtsifre.Text = "9"
                    Ui.Raise(login.btngiris, "Click")
                    Assert.True(DalviNia.My.MyProject.Forms.AnaMenu.Visible)
-                   Assert.Equal(5, login.FaturaTimeOut)
-                   Assert.True(login.FaturaMevcutStok)
                End Sub)
         Assert.Empty(Ui.Boxes)
         Assert.Equal("D2|S7|K1|V1|F|120|5|30|COM5:|KAMYONET", Db.Sql(Db.Local, "SELECT VDepoKodu || '|' || VSaticiKodu || '|' || VKasaKodu || '|' || VVisaKodu || '|' || FSeri || '|' || FNo || '|' || CAST(TevkifatOrani AS INT) || '|' || FaturaKalemSayisi || '|' || YaziciPortu || '|' || AracAdi FROM TBLSABITLER"))
-        Assert.Equal("E|P|E|H|H|5|E", Db.Sql(Db.Local, "SELECT FiyatDegistir || '|' || Iskontolar || '|' || RutDisi || '|' || VirmanYapabilir || '|' || GecmisTarih || '|' || FaturaTimeOut || '|' || FaturaMevcutStok FROM TBLYETKILER"))
+        Assert.Equal("E|P|E", Db.Sql(Db.Local, "SELECT FiyatDegistir || '|' || Iskontolar || '|' || RutDisi FROM TBLYETKILER"))
         Assert.Equal(Today, CDate(Db.Sql(Db.Local, "SELECT ServerTarih FROM TBLYETKILER")).Date)
         Assert.Equal("TOPTAN F1Fiyat F3Fiyat", Db.Sql(Db.Local, "SELECT FiyatGrupAdi || ' ' || AlisFiyat || ' ' || SatisFiyat FROM TBLFIYATGRUP"))
         Assert.Equal(1L, Db.Sql(Db.Local, "SELECT COUNT(*) FROM TBLGRUP WHERE GrupAdi = 'İÇECEK' AND Turu = 'G'"))
