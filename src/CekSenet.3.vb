@@ -144,6 +144,7 @@ Partial Public Class CekSenet
         Drv.Item("KasaAdi") = ""
         Drv.Item("IslemNo") = 0
         Drv.Item("PocketIslemNo") = AktifIslemNo
+        Drv.EndEdit()
         CariIslemler.TBLCARIISLEMLERBindingSource.EndEdit()
         CariIslemler.TBLCARIISLEMLERTableAdapter.Update(CariIslemler.PocketDataSet.TBLCARIISLEMLER)
         CariIslemler.PocketDataSet.AcceptChanges()
@@ -211,6 +212,7 @@ Partial Public Class CekSenet
         Drv.Item("Tutar") = lbltoplam.Text
         Drv.Item("IslemNo") = 0
         Drv.Item("PocketIslemNo") = AktifIslemNo
+        Drv.EndEdit()
         TBLBORDROBindingSource.EndEdit()
         TBLBORDROTableAdapter.Update(Me.PocketDataSet.TBLBORDRO)
         Me.PocketDataSet.AcceptChanges()
@@ -225,6 +227,7 @@ Partial Public Class CekSenet
         ' Hour and minute are not zero-padded, so 9:05 is stored as "9:5".
         Drv.Item("ZiyaretSaati") = Date.Now.Hour & ":" & Date.Now.Minute
         Drv.Item("PocketIslemNo") = AktifIslemNo
+        Drv.EndEdit()
         Ziyaret.TBLZIYARETBindingSource.EndEdit()
         Ziyaret.TBLZIYARETTableAdapter.Update(Ziyaret.PocketDataSet.TBLZIYARET)
         Ziyaret.PocketDataSet.AcceptChanges()

@@ -68,6 +68,7 @@ Partial Public Class CekSenet
 
         ' The cash movement is saved before the note row, so if the note update below throws, the
         ' movement already stays in the database.
+        kasadrv.EndEdit()
         KasaIslemleri.TBLKASAHAREKETLERIBindingSource.EndEdit()
         KasaIslemleri.TBLKASAHAREKETLERITableAdapter.Update(KasaIslemleri.PocketDataSet.TBLKASAHAREKETLERI)
         ' AcceptChanges here covers every table in the KasaIslemleri data set, not only the cash

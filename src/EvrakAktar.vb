@@ -199,6 +199,7 @@ Public Class EvrakAktar
         drv("ParcaliBakiye") = txttutar.Text
         drv("IslemNo") = 0
         drv("PocketIslemNo") = CekSenet.AktifIslemNo
+        drv.EndEdit()
         CekSenet.TBLCEKSENETBindingSource.EndEdit()
  
 

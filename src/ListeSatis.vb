@@ -380,6 +380,7 @@ Public Class ListeSatis
         Stokhar("KdvHD") = kdv
         Stokhar("IslemNo") = 0
         Stokhar("PocketIslemNo") = My.Forms.Fatura.FisIslemNo
+        Stokhar.EndEdit()
         My.Forms.Fatura.TBLSTOKHARBindingSource.EndEdit()
     End Sub
     Private Sub AktarDepo()
@@ -426,6 +427,7 @@ Public Class ListeSatis
         Stokhar("KdvHD") = "H"
         Stokhar("IslemNo") = 0
         Stokhar("PocketIslemNo") = My.Forms.DepoVirman.AktifIslemNo
+        Stokhar.EndEdit()
         My.Forms.DepoVirman.TBLSTOKHARBindingSource.EndEdit()
     End Sub
     Private Sub ToplamAl()

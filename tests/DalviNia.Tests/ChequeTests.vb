@@ -1,4 +1,4 @@
-Imports DalviNia
+﻿Imports DalviNia
 
 ' K1-K4: cheque and note slips (CekSenet, EvrakAktar), the portfolio with its note collections and sending a
 ' slip to the server.
@@ -53,10 +53,11 @@ Public Class ChequeTests
         Ui.Raise(cek.btnkaydet, "Click")
     End Sub
 
-    ' A note of C001 from the main system in the portfolio: portfolio no 40, 500 of which 500 is open.
-    Private Shared Sub PortfolioNote()
+    ' A note of C001 from the main system in the portfolio: portfolio no 40 (or the one given), 500 (or the
+    ' amount given), all of it open.
+    Private Shared Sub PortfolioNote(Optional ByVal portfoyNo As Integer = 40, Optional ByVal tutar As Double = 500)
         Db.Sql(Db.Local, "INSERT INTO TBLCEKSENET (BordroNo, EvrakNo, PortfoyNo, EvrakTuru, EvrakDurum, Tarih, CariKodu, CariAdi, VadeTarihi, Tutar, Durum, Parcali, ParcaliBakiye, IslemNo, PocketIslemNo) " &
-               "VALUES (3, 12, 40, 'Senet Girişi', 'Portföyde', '2024-01-10', 'C001', 'ALİ VELİ', '2024-06-10', 500, 'SG', 'Hayır', 500, 900, 0)")
+               "VALUES (3, 12, @p0, 'Senet Girişi', 'Portföyde', '2024-01-10', 'C001', 'ALİ VELİ', '2024-06-10', @p1, 'SG', 'Hayır', @p1, 900, 0)", portfoyNo, tutar)
     End Sub
 
     ' K3: "Tahsilat" on the portfolio's note with the amount given, in cash, "Kaydet".
@@ -69,16 +70,45 @@ Public Class ChequeTests
         Return cek
     End Function
 
+    ' A cheque line through "Satır Ekle": the amount and the bank details.
+    Private Sub AddCheque(ByVal cek As CekSenet, ByVal tutar As String)
+        Ui.Raise(cek.btnsatirekle, "Click")
+        Dim evrak As EvrakAktar = Forms.EvrakAktar
+        evrak.txttutar.Text = tutar
+        evrak.txtbanka.Text = "ZİRAAT"
+        evrak.txtodemeyeri.Text = "ANKARA"
+        evrak.txtsube.Text = "ULUS"
+        evrak.txthesapno.Text = "12345"
+        Ui.Raise(evrak.btnaktar, "Click")
+    End Sub
+
+    ' A user's first slip, a cheque slip of C001 with two cheques, then a second slip, a note of C002 (C001 has
+    ' left the route's list), when the lists already hold the first slip's rows.
     <Fact>
-    Public Sub K1_a_note_slip_is_saved_with_its_note_credit_row_balance_and_visit()
-        Ui.Run(Sub() EnterSlip(Open("Bordrolar")))
+    Public Sub K1_a_two_cheque_slip_and_a_second_slip_are_saved_with_every_line_credit_row_balance_and_visit()
+        Db.Sql(Db.Local, "INSERT INTO TBLCARIKARTLAR (CariNo, CariKodu, CariAdi, RutIci, Kilitli) VALUES (6, 'C002', 'AYŞE KAYA', 'E', 'Açık')")
+        Ui.Run(Sub()
+                   Dim cek As CekSenet = Open("Bordrolar")
+                   Ui.Raise(cek.btnyeni, "Click")
+                   cek.cmbturu.SelectedIndex = 0
+                   Ui.Raise(cek.btnara, "Click")
+                   Dim kartlar As CariKartlar = Forms.CariKartlar
+                   Ui.Raise(kartlar.TBLCARIKARTLARDataGrid, "DoubleClick")
+                   AddCheque(cek, "1250")
+                   AddCheque(cek, "750.50")
+                   Assert.Equal("2000.50", cek.lbltoplam.Text)
+                   Ui.Raise(cek.btnkaydet, "Click")
+                   EnterSlip(cek)
+               End Sub)
         Assert.Empty(Ui.Boxes)
-        Dim islem As Object = Db.Sql(Db.Local, "SELECT PocketIslemNo FROM TBLBORDRO WHERE CariKodu = 'C001' AND EvrakTuru = 'Senet Girişi' AND Tutar = 150")
-        Assert.NotNull(islem)
-        Assert.Equal(1L, Db.Sql(Db.Local, "SELECT COUNT(*) FROM TBLCEKSENET WHERE PocketIslemNo = @p0 AND EvrakNo = 77 AND Tutar = 150 AND Durum = 'SG'", islem))
-        Assert.Equal(1L, Db.Sql(Db.Local, "SELECT COUNT(*) FROM TBLCARIISLEMLER WHERE PocketIslemNo = @p0 AND CariKodu = 'C001' AND BA = 'A' AND Alacak = 150", islem))
-        Assert.Equal(1L, Db.Sql(Db.Local, "SELECT COUNT(*) FROM TBLZIYARET WHERE PocketIslemNo = @p0 AND CariKodu = 'C001'", islem))
-        Assert.Equal(-150.0, Db.Sql(Db.Local, "SELECT Bakiye FROM TBLCARIKARTLAR WHERE CariKodu = 'C001'"))
+        Assert.Equal("C001 Çek Girişi 2000.5|C002 Senet Girişi 150", Db.Sql(Db.Local, "SELECT group_concat(printf('%s %s %g', CariKodu, EvrakTuru, Tutar), '|') FROM (SELECT * FROM TBLBORDRO ORDER BY CariKodu)"))
+        For Each slip As Object() In {New Object() {"C001", "CG 1250|CG 750.5", 2000.5}, New Object() {"C002", "SG 150", 150.0}}
+            Dim islem As Object = Db.Sql(Db.Local, "SELECT PocketIslemNo FROM TBLBORDRO WHERE CariKodu = @p0", slip(0))
+            Assert.Equal(slip(1), Db.Sql(Db.Local, "SELECT group_concat(printf('%s %g', Durum, Tutar), '|') FROM (SELECT * FROM TBLCEKSENET WHERE PocketIslemNo = @p0 AND CariKodu = @p1 ORDER BY PortfoyNo)", islem, slip(0)))
+            Assert.Equal(1L, Db.Sql(Db.Local, "SELECT COUNT(*) FROM TBLCARIISLEMLER WHERE PocketIslemNo = @p0 AND CariKodu = @p1 AND BA = 'A' AND Alacak = @p2", islem, slip(0), slip(2)))
+            Assert.Equal(1L, Db.Sql(Db.Local, "SELECT COUNT(*) FROM TBLZIYARET WHERE PocketIslemNo = @p0 AND CariKodu = @p1", islem, slip(0)))
+            Assert.Equal(-CDbl(slip(2)), Db.Sql(Db.Local, "SELECT Bakiye FROM TBLCARIKARTLAR WHERE CariKodu = @p0", slip(0)))
+        Next
     End Sub
 
     <Fact>
@@ -95,14 +125,23 @@ Public Class ChequeTests
         Assert.Equal(0.0, Db.Sql(Db.Local, "SELECT Bakiye FROM TBLCARIKARTLAR WHERE CariKodu = 'C001'"))
     End Sub
 
+    ' A part collection, then a second note's full collection (by card, from the context menu) when the cash
+    ' list already holds the first one's row.
     <Fact>
-    Public Sub K3_a_part_collection_of_a_portfolio_note_books_the_cash_and_prints_its_receipt()
+    Public Sub K3_a_part_and_then_a_full_collection_of_portfolio_notes_book_their_cash_and_print_the_receipt()
         Db.Sql(Db.Local, "UPDATE TBLSABITLER SET YaziciPortu = @p0", Printer.Port)
         PortfolioNote()
-        Ui.Run(Sub() Collect("200"))
-        Assert.Equal({"Makbuz Yazdırılsın Mı?"}, Ui.Boxes)
-        Assert.Equal(1L, Db.Sql(Db.Local, "SELECT COUNT(*) FROM TBLKASAHAREKETLERI WHERE IslemTipi = 'Senet Tahsil' AND BA = 'B' AND Borc = 200 AND TahsilatTipi = 'N' AND PortfoyNo = 40 AND CariKodu = 'C001'"))
-        Assert.Equal(300.0, Db.Sql(Db.Local, "SELECT ParcaliBakiye FROM TBLCEKSENET WHERE PortfoyNo = 40 AND Durum = 'ST'"))
+        PortfolioNote(41, 300)
+        Ui.Run(Sub()
+                   Dim cek As CekSenet = Collect("200")
+                   cek.TBLCEKSENETBindingSource.Position = cek.TBLCEKSENETBindingSource.Find("PortfoyNo", 41)
+                   cek.MenuItem1.PerformClick()
+                   cek.rdvisa.Checked = True
+                   Ui.Raise(cek.Button1, "Click")
+               End Sub)
+        Assert.Equal({"Makbuz Yazdırılsın Mı?", "Makbuz Yazdırılsın Mı?"}, Ui.Boxes)
+        Assert.Equal("40 200 N|41 300 V", Db.Sql(Db.Local, "SELECT group_concat(printf('%d %g %s', PortfoyNo, Borc, TahsilatTipi), '|') FROM (SELECT * FROM TBLKASAHAREKETLERI WHERE IslemTipi = 'Senet Tahsil' AND BA = 'B' AND CariKodu = 'C001' ORDER BY PortfoyNo)"))
+        Assert.Equal("40 300|41 0", Db.Sql(Db.Local, "SELECT group_concat(printf('%d %g', PortfoyNo, ParcaliBakiye), '|') FROM (SELECT * FROM TBLCEKSENET WHERE Durum = 'ST' ORDER BY PortfoyNo)"))
         Assert.Contains("Cari Kodu  : C001", Printer.Text)
         Assert.Contains("Cari Adi   : ALI VELI", Printer.Text)
         Assert.Contains("Tahsilat T.: 200", Printer.Text)

@@ -140,7 +140,7 @@ Public Class StockTests
     End Sub
 
     <Fact>
-    Public Sub S3_a_transfer_from_the_stock_list()
+    Public Sub S3_a_two_line_transfer_from_the_stock_list()
         Db.Sql(Db.Local, "INSERT INTO TBLGRUP (GrupAdi, Turu) VALUES ('MERKEZ DEPO', 'D'), ('ARAC 1', 'D')")
         Kart("A1", "ARMUT", "", "", 10)
         Kart("B1", "BAL", "", "", 40)
@@ -153,17 +153,19 @@ Public Class StockTests
                    Ui.Raise(depo.btnlistesatis, "Click")
                    Dim liste As DalviNia.ListeSatis = DalviNia.My.MyProject.Forms.ListeSatis
                    Assert.True(liste.Visible)
-                   ' The list runs by name: ARMUT, BAL; 3 of BAL in its main unit.
+                   ' The list runs by name: ARMUT, BAL; 4 of ARMUT and 3 of BAL in their main unit.
+                   liste.cmbsatirbirim.SelectedIndex = 0
+                   Ui.Raise(liste.Button4, "Click")
                    liste.TBLSTOKKARTLARIBindingSource.Position = 1
                    liste.cmbsatirbirim.SelectedIndex = 0
                    Ui.Raise(liste.Button3, "Click")
                    Ui.Raise(liste.btnaktar, "Click")
-                   Assert.Equal("1", depo.lblsatirsayisi.Text)
+                   Assert.Equal("2", depo.lblsatirsayisi.Text)
                    Ui.Raise(depo.btnkaydet, "Click")
                End Sub)
         Assert.Empty(Ui.Boxes)
-        Assert.Equal("B1 3 3 ADET C", Db.Sql(Db.Local, "SELECT group_concat(printf('%s %g %g %s %s', StokKodu, Miktar, FaturaMiktari, Birim, GC), '|') FROM TBLSTOKHAR"))
-        Assert.Equal("-3", Db.Sql(Db.Local, "SELECT printf('%g', StokAdedi) FROM TBLSTOKKARTLARI WHERE StokKodu = 'B1'"))
+        Assert.Equal("A1 4 4 ADET C|B1 3 3 ADET C", Db.Sql(Db.Local, "SELECT group_concat(printf('%s %g %g %s %s', StokKodu, Miktar, FaturaMiktari, Birim, GC), '|') FROM (SELECT * FROM TBLSTOKHAR ORDER BY StokKodu)"))
+        Assert.Equal("-4|-3", Db.Sql(Db.Local, "SELECT group_concat(printf('%g', StokAdedi), '|') FROM (SELECT StokAdedi FROM TBLSTOKKARTLARI ORDER BY StokKodu)"))
     End Sub
 
     <Fact>
