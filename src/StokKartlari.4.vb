@@ -124,6 +124,7 @@ Partial Public Class StokKartlari
                 kayitsatiri("UcuncuBirimBarkodu") = cariokuma("UcuncuBirimBarkodu")
                 kayitsatiri("DorduncuBirimBarkodu") = cariokuma("DorduncuBirimBarkodu")
                 ' Commits the new row into the list before the next AddNew.
+                kayitsatiri.EndEdit()
                 Me.TBLSTOKKARTLARIBindingSource.EndEdit()
             End While
 
@@ -270,6 +271,7 @@ Partial Public Class StokKartlari
                 ' PocketIslemNo 0 marks the row as server-loaded, so the next reload's filter
                 ' clears it.
                 kayitsatiri("PocketIslemNo") = 0
+                kayitsatiri.EndEdit()
                 Me.TBLSTOKHARBindingSource.EndEdit()
             End While
             cariokuma.Close()

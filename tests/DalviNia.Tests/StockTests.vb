@@ -236,7 +236,8 @@ Public Class StockOnlineTests
         Db.Sql(katalog, "INSERT INTO STOKKARTI (StokNo, Kodu, StokAdi, GrupAdi, AnaBirim, F2Fiyat, StokAdedi) VALUES (21, 'S21', 'SEKER', 'GIDA', 'KG', 31.5, 140), (22, 'S22', 'SUCUK', 'GIDA', 'KG', 410, 12), (23, 'T23', 'TUZ', 'GIDA', 'KG', 9, 60)")
         Db.Sql(katalog, "INSERT INTO STOKHAR (IslemNo, IslemTuru, CariKodu, CariAdi, StokKodu, StokAdi, Miktar, FaturaMiktari, Birim, BirimFiyat, Kdv, Tutar, SatirIskTut, EkIskTutTop, KdvTutari, TopTutar, FaturaNo, Depo, KDVHD, Iskonto1, Iskonto2, Iskonto3, Iskonto4, AltIskYuzde1, AltIskYuzde2, AltIskYuzde3) VALUES " &
                "(70, 'Satış', 'M011', 'DELTA', 'S22', 'SUCUK', 2, 2, 'KG', 400, 10, 800, 0, 0, 80, 880, 1205, '01', 'H', 0, 0, 0, 0, 0, 0, 0), " &
-               "(71, 'Satış', 'M012', 'EPSILON', 'S22', 'SUCUK', 1, 1, 'KG', 400, 10, 400, 0, 0, 40, 440, 1206, '01', 'H', 0, 0, 0, 0, 0, 0, 0)")
+               "(71, 'Satış', 'M012', 'EPSILON', 'S22', 'SUCUK', 1, 1, 'KG', 400, 10, 400, 0, 0, 40, 440, 1206, '01', 'H', 0, 0, 0, 0, 0, 0, 0), " &
+               "(72, 'Satış', 'M012', 'EPSILON', 'S21', 'SEKER', 5, 5, 'KG', 30, 10, 150, 0, 0, 15, 165, 1207, '01', 'H', 0, 0, 0, 0, 0, 0, 0)")
     End Sub
 
     ' Starts the program and logs in as AHMET with "Online Bağlantı" ticked, then opens Stok Kartları.
@@ -246,13 +247,16 @@ Public Class StockOnlineTests
         Return DalviNia.My.MyProject.Forms.StokKartlari
     End Function
 
+    ' Each "Bul" and each card's movements replace the rows an earlier one left in the list.
     <Fact>
     Public Sub S1_S2_Bul_brings_the_servers_cards_and_a_cards_movements()
         Ui.Run(Sub()
                    Dim stok As DalviNia.StokKartlari = StokKartlari()
                    Assert.Equal(0, stok.TBLSTOKKARTLARIBindingSource.Count)
-                   stok.txtkodbul.Text = "S"
-                   Ui.Raise(stok.btnKayitGetir, "Click")
+                   For Each kod As String In {"S", "T", "S"}
+                       stok.txtkodbul.Text = kod
+                       Ui.Raise(stok.btnKayitGetir, "Click")
+                   Next
                    Assert.Equal({"S21", "S22"}, stok.TBLSTOKKARTLARIBindingSource.Cast(Of DataRowView)().Select(Function(r) r("StokKodu").ToString()).OrderBy(Function(k) k))
                    ' The list runs by name: SEKER, SUCUK.
                    stok.TBLSTOKKARTLARIBindingSource.Position = 1
@@ -261,6 +265,10 @@ Public Class StockOnlineTests
                    Assert.Equal("410", stok.F2FiyatTextBox.Text)
                    stok.tabstokkartlari.SelectedIndex = 2
                    Assert.Equal({"1205|DELTA|2|880", "1206|EPSILON|1|440"}, stok.TBLSTOKHARBindingSource.Cast(Of DataRowView)().Select(Function(r) r("FisNo") & "|" & r("CariAdi") & "|" & r("Miktar") & "|" & r("GenelTutar")).OrderBy(Function(t) t))
+                   stok.tabstokkartlari.SelectedIndex = 0
+                   stok.TBLSTOKKARTLARIBindingSource.Position = 0
+                   stok.tabstokkartlari.SelectedIndex = 2
+                   Assert.Equal("1207|EPSILON|5|165", stok.TBLSTOKHARBindingSource.Cast(Of DataRowView)().Select(Function(r) r("FisNo") & "|" & r("CariAdi") & "|" & r("Miktar") & "|" & r("GenelTutar")).Single())
                End Sub)
         Assert.Empty(Ui.Boxes)
     End Sub
