@@ -283,8 +283,7 @@ Partial Public Class Fatura
         CariIslemler.KasaAdiComboBox.Enabled = False
         CariIslemler.KasaTipiCombobox.SelectedIndex = 0
         CariIslemler.islem = "yeni"
-        ' Both Text and Value are set to now.
-        CariIslemler.TarihDateTimePicker.Text = Date.Now
+        CariIslemler.TarihDateTimePicker.Text = Date.Today
         CariIslemler.TarihDateTimePicker.Value = Date.Now
         CariIslemler.tabcariislemler.SelectedIndex = 1
         ' The lock flag is passed on so the collection screen can apply the same restriction.

@@ -278,7 +278,7 @@ Partial Public Class Fatura
 
         Ziyaret.CariAdiTextBox.Text = txtcariadi.Text
         Ziyaret.CariKoduTextBox.Text = txtcarikodu.Text
-        Ziyaret.TarihDateTimePicker.Text = Date.Now
+        Ziyaret.TarihDateTimePicker.Text = Date.Today
         ' The first five characters of the time of day give hours and minutes, e.g. "09:07:33.12"
         ' becomes "09:07".
         Ziyaret.SaatiTextBox.Text = Strings.Left(Date.Now.TimeOfDay.ToString, 5)

@@ -372,7 +372,7 @@ Partial Public Class Fatura
         CariIslemler.CariAdiTextBox.Text = ""
         ' A new document number is taken on every open of the entry screen.
         CariIslemler.BelgeNoTextBox.Text = Sabitler.BelgeNoAl()
-        CariIslemler.TarihDateTimePicker.Text = Date.Now
+        CariIslemler.TarihDateTimePicker.Text = Date.Today
         CariIslemler.IslemTuruComboBox.SelectedIndex = 2
         CariIslemler.AciklamaTextBox.Text = ""
         CariIslemler.TutarTextBox.Text = "0"

@@ -167,7 +167,7 @@ Partial Public Class Fatura
             CariIslemler.KasaAdiComboBox.Enabled = False
             CariIslemler.KasaTipiCombobox.SelectedIndex = 0
             CariIslemler.islem = "yeni"
-            CariIslemler.TarihDateTimePicker.Text = Date.Now
+            CariIslemler.TarihDateTimePicker.Text = Date.Today
             CariIslemler.TarihDateTimePicker.Value = Date.Now
             CariIslemler.tabcariislemler.SelectedIndex = 1
 

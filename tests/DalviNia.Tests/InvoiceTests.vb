@@ -198,6 +198,25 @@ Public Class InvoiceTests
         Assert.Equal("0", Deger("SELECT Bakiye FROM TBLCARIKARTLAR"))
     End Sub
 
+    ' F3/C6: the toolbar's collection button on the chosen invoice opens a collection from its customer
+    ' into the cash register, dated today, and it is saved.
+    <Fact>
+    Public Sub F3_Collection_from_the_chosen_invoices_customer()
+        Db.Sql(Db.Local, "INSERT INTO TBLSTOKHARDETBAG (FisNo, HareketTuru, CariNo, CariKodu, CariAdi, IslemTarihi, IslemTipi, KdvHD, AcikKapali, GenelTutar, PocketIslemNo, AdresNo) VALUES (11, 'F', 7, 'C1', 'ALI VELI', '2026-01-05 10:00:00', 'Satış', 'H', 'A', 118, 50, 1)")
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   Ui.Raise(f.btntahsilat, "Click")
+                   Dim c As CariIslemler = Forms.CariIslemler
+                   Assert.Equal({"ALI VELI", "Tahsilat", "01"}, {c.CariAdiTextBox.Text, c.IslemTuruComboBox.Text, c.KasaKoduComboBox.Text})
+                   Assert.Equal(Date.Today, c.TarihDateTimePicker.Value.Date)
+                   c.TutarTextBox.Text = "118"
+                   Ui.Answers.Enqueue(DialogResult.No)
+                   Ui.Raise(c.btnkaydet, "Click")
+               End Sub)
+        Assert.Equal({"Makbuz Yazdırılsın Mı?"}, Ui.Boxes)
+        Assert.Equal("C1 Tahsilat 118.0 01", Deger("SELECT CariKodu || ' ' || IslemTipi || ' ' || Alacak || ' ' || KasaKodu FROM TBLCARIISLEMLER"))
+    End Sub
+
     ' F4: an invoice's line quantity edited through the keypad, a new one cancelled, another deleted;
     ' the stock is what the van was loaded with less what stays sold.
     <Fact>
