@@ -230,7 +230,7 @@ Public Class StockOnlineTests
 
     Public Sub New(ByVal server As CentralServer)
         Me.Server = server
-        Dim katalog As String = Steps.ServerCatalog(server, "STOK", "STOKKARTI", "STOKHAR")
+        Dim katalog As String = Steps.ServerCatalog(server, "STOK", "STOKKARTI", "STOKHAR", "GRUP")
         Db.Sql(katalog, "INSERT INTO STOKKARTI (StokNo, Kodu, StokAdi, GrupAdi, AnaBirim, F2Fiyat, StokAdedi) VALUES (21, 'S21', 'SEKER', 'GIDA', 'KG', 31.5, 140), (22, 'S22', 'SUCUK', 'GIDA', 'KG', 410, 12), (23, 'T23', 'TUZ', 'GIDA', 'KG', 9, 60)")
         Db.Sql(katalog, "INSERT INTO STOKHAR (IslemNo, IslemTuru, CariKodu, CariAdi, StokKodu, StokAdi, Miktar, FaturaMiktari, Birim, BirimFiyat, Kdv, Tutar, SatirIskTut, EkIskTutTop, KdvTutari, TopTutar, FaturaNo, Depo, KDVHD, Iskonto1, Iskonto2, Iskonto3, Iskonto4, AltIskYuzde1, AltIskYuzde2, AltIskYuzde3) VALUES " &
                "(70, 'Satış', 'M011', 'DELTA', 'S22', 'SUCUK', 2, 2, 'KG', 400, 10, 800, 0, 0, 80, 880, 1205, '01', 'H', 0, 0, 0, 0, 0, 0, 0), " &
@@ -259,6 +259,19 @@ Public Class StockOnlineTests
                    Assert.Equal("410", stok.F2FiyatTextBox.Text)
                    stok.tabstokkartlari.SelectedIndex = 2
                    Assert.Equal({"1205|DELTA|2|880", "1206|EPSILON|1|440"}, stok.TBLSTOKHARBindingSource.Cast(Of DataRowView)().Select(Function(r) r("FisNo") & "|" & r("CariAdi") & "|" & r("Miktar") & "|" & r("GenelTutar")).OrderBy(Function(t) t))
+               End Sub)
+        Assert.Empty(Ui.Boxes)
+    End Sub
+
+    ' S1 online with groups on the server: the login brings them, their lists make Load bring the
+    ' server's cards, and the menu empties the list for "Bul".
+    <Fact>
+    Public Sub S1_Stock_cards_opened_with_the_servers_groups()
+        Db.Sql(Server.Catalog("STOK"), "INSERT INTO GRUP (NoId, GrupAdi, Turu) VALUES (1, 'GIDA', 'G'), (2, 'ACME', 'U')")
+        Ui.Run(Sub()
+                   Dim stok As DalviNia.StokKartlari = StokKartlari()
+                   Assert.True(stok.Visible)
+                   Assert.Equal(0, stok.TBLSTOKKARTLARIBindingSource.Count)
                End Sub)
         Assert.Empty(Ui.Boxes)
     End Sub
