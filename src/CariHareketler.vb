@@ -56,6 +56,9 @@ Public Class CariHareketler
                 TBLSTOKHARBindingSource.Filter = "PocketIslemNo=" & PocketislemNo
             End If
             TBLSTOKHARDataGrid.Visible = True
+            ' Mono's DataGrid, hidden while the filter changed, still counts the rows it had before;
+            ' told again here, or it shows too few lines and Down fails.
+            TBLSTOKHARBindingSource.ResetBindings(False)
             ' Takes 30% of the form height. A 320-pixel form gives a 96-pixel grid.
             TBLSTOKHARDataGrid.Height = Me.Height / 100 * 30
         End If

@@ -136,6 +136,25 @@ Public Class CustomerTests
         Assert.Contains("Tahsilat           0.00       30.00       70.00", Printer.Text)
     End Sub
 
+    ' C4: an office sale (PocketIslemNo 0) with two lines: its detail lists both, and the line grid
+    ' moves to the second (as Down does).
+    <Fact>
+    Public Sub C4_Detail_of_an_office_sale_with_two_lines()
+        Card("C001", "ALFA MARKET")
+        Db.Sql(Db.Local, "INSERT INTO TBLCARIISLEMLER (CariKodu, CariAdi, IslemTipi, IslemNo, BA, Borc, PocketIslemNo) VALUES ('C001', 'ALFA MARKET', 'Satış', 42, 'B', 100, 0)")
+        Db.Sql(Db.Local, "INSERT INTO TBLSTOKHAR (CariKodu, StokKodu, StokAdi, Miktar, IslemNo, PocketIslemNo) VALUES ('C001', 'S1', 'UN', 4, 42, 0), ('C001', 'S2', 'SU', 6, 42, 0)")
+        Ui.Run(Sub()
+                   Giris()
+                   Steps.Tap(Forms.AnaMenu.lstCari, "Cari Kartlar")
+                   Ui.Raise(Forms.CariKartlar.btnhareketler, "Click")
+                   Dim h As DalviNia.CariHareketler = Forms.CariHareketler
+                   Ui.Raise(h.TBLCARIISLEMLERDataGrid, "Click")
+                   h.TBLSTOKHARDataGrid.CurrentRowIndex = 1
+                   Assert.Equal("SU", CType(h.TBLSTOKHARBindingSource.Current, DataRowView)("StokAdi"))
+               End Sub)
+        Assert.Empty(Ui.Boxes)
+    End Sub
+
     ' C5: "GPS Koordinat Al" in the list's context menu stores the receiver's position on the card's club card.
     <Fact>
     Public Sub C5_GPS_coordinates_for_a_card()
