@@ -913,6 +913,9 @@ CREATE TABLE TBLCARIBARKODLARI (
 INSERT INTO TBLSABITLER (VDepoKodu, VDepoAdi, VSaticiKodu, VSaticiAdi, VDovizKodu, VDovizAdi, VKasaKodu, VKasaAdi, VVisaKodu, VVisaAdi, SSeri, SNo, ISeri, INo, FSeri, FNo, BordroNo, PortfoyNo, BelgeNo, YaziciPortu, FaturaKdv, SiparisKdv, PetrolSistemi, AdminSifre, PocketIslemNo, RutKodu, RutAdi, TevkifatOrani, RutBaslangicKm, RutBitisKm, AracAdi, AracPlaka, FaturaKalemSayisi, PesinIskonto, Online, Sunucu, Firma, CariSonUpdate, StokSonUpdate, GrupSonNoid, YaziciPortu2, DepartmanKodu, DepartmanAdi, DepartmanDuzeyi, DusukBellek, TicaretSicilNo, KampanyaCariAlani, KampanyaStkGoster)
 VALUES ('01', 'MERKEZ DEPO', '01', 'SATICI', 'TL', 'TÜRK LİRASI', '01', 'MERKEZ', '02', 'POS', 'S', 1, 'I', 1, 'F', 1, 1, 1, 1, 'COM1', 'H', 'H', 'H', '123456', 100, '', '', 0, 0, 0, '', '', 100, 0, 0, '', '', '2000-01-01 00:00:00', '2000-01-01 00:00:00', 0, 'COM2', '01', 'ŞİRKET', '01000000', 0, '', '', 0);
 
+-- The registers the constants row names: 01 MERKEZ for cash (N), 02 POS for cards (V).
+INSERT INTO TBLKASA (KasaKodu, KasaAdi, KasaTuru) VALUES ('01', 'MERKEZ', 'N'), ('02', 'POS', 'V');
+
 -- The rights row: E allows, H refuses (Iskontolar: A allows, P refuses); no odometer, no stock check, no risk check.
 INSERT INTO TBLYETKILER (YeniCariKart, FiyatDegistir, Iskontolar, RutDisi, RiskKontrol, FiyatGrup, YazarKasaNo, StokKontrol, StokKontrolGec, KmTakibi, CariSec, KdvDegistir, TahsilatSil, VadeRisk, RiskGecebilir, AlisFiyatiGorsun, MusteriKartiAktif, StokSecimiYapabilir, GecmisTarih, ServerTarih, VirmanYapabilir, FaturaTimeOut, FaturaMevcutStok)
 VALUES ('E', 'E', 'A', 'E', 'H', '', 0, 'H', 'E', 'H', 'E', 'E', 'E', 'H', 'E', 'E', 'E', 'E', 'E', '2000-01-01 00:00:00', 'E', 10, 'H');

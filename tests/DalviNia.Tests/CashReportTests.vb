@@ -9,7 +9,7 @@ Public Class CashReportTests
         Me.Printer = printer
         Db.Sql(Db.Local, "UPDATE TBLSABITLER SET YaziciPortu = @p0", printer.Port)
         Db.Sql(Db.Local, "INSERT INTO TBLKULLANICILAR (KullaniciNo, KullaniciAdi, Sifre) VALUES (@p0, @p1, @p2)", 7, "AYSE", "1")
-        Db.Sql(Db.Local, "INSERT INTO TBLKASA (KasaKodu, KasaAdi, KasaTuru) VALUES ('01', 'MERKEZ', 'N'), ('02', 'POS', 'V'), ('03', 'BANKA', 'N')")
+        Db.Sql(Db.Local, "INSERT INTO TBLKASA (KasaKodu, KasaAdi, KasaTuru) VALUES ('03', 'BANKA', 'N')")
     End Sub
 
     Private Shared Sub KasaHareketi(ByVal kasa As String, ByVal cari As String, ByVal tipi As String, ByVal borc As Double, ByVal alacak As Double, Optional ByVal portfoyNo As Integer = 0, Optional ByVal tahsilatTipi As String = "N")
@@ -156,6 +156,17 @@ Public Class CashReportTests
         Assert.Matches("Satislar   Toplami : +120.50", yazilan)
         Assert.Matches("Nakit     :   275 +250 +25", yazilan)
         Assert.Matches("BAKKAL +9 +75", yazilan)
+    End Sub
+
+    ' R1 on a new handheld: the registers its settings name, 01 MERKEZ for cash and 02 POS for cards.
+    <Fact>
+    Public Sub R1_a_new_handhelds_registers()
+        Ui.Run(Sub()
+                   StockTests.Ac("Kasa", Function(m) m.lstKasa, "Kasa İşlemleri")
+                   Dim kasa As DalviNia.KasaIslemleri = DalviNia.My.MyProject.Forms.KasaIslemleri
+                   Assert.Equal({"01 MERKEZ N 0.00", "02 POS V 0.00"}, kasa.TBLKASABindingSource.Cast(Of DataRowView)().Select(Function(r) String.Format("{0} {1} {2} {3:0.00}", r("KasaKodu"), r("KasaAdi"), r("KasaTuru"), r("Bakiye"))))
+               End Sub)
+        Assert.Empty(Ui.Boxes)
     End Sub
 
     <Fact>
