@@ -245,12 +245,12 @@ Public Class AnaMenu
             StokKartlari.GelenForm = "AnaMenu"
             StokKartlari.Show()
             If Login.chkonlineaktif.Checked = True Then
-                ' Every stock row visible through the binding source is removed before the filter is
-                ' cleared. Count is read before each pass: the last card Load brought is still pending
-                ' (Mono's AddNew) and leaves with the row before it, so a bound read once ran over.
-                Do While StokKartlari.TBLSTOKKARTLARIBindingSource.Count > 0
+                StokKartlari.TBLSTOKKARTLARIBindingSource.MoveFirst()
+                ' The bound is evaluated once, as in the customer list above, so every stock row
+                ' visible through the binding source is removed before the filter is cleared.
+                For i = 1 To StokKartlari.TBLSTOKKARTLARIBindingSource.Count
                     StokKartlari.TBLSTOKKARTLARIBindingSource.RemoveCurrent()
-                Loop
+                Next
             End If
             StokKartlari.TBLSTOKKARTLARIBindingSource.RemoveFilter()
             Me.Hide()

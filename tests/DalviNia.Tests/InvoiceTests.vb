@@ -328,10 +328,10 @@ Public Class InvoiceTests
     <Fact>
     Public Sub Sending_without_a_server_keeps_the_invoice()
         Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
                    Dim login As Login = Forms.Login
                    login.txtsunucu.Text = "127.0.0.1,1"
                    login.txtfirma.Text = "TEST"
-                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
                    Yeni(f, "C1")
                    Okut(f, "1", "111")
                    Ui.Raise(f.btnkaydet, "Click")
