@@ -2,7 +2,12 @@ Namespace My
 
     ' The start: Login's default instance is the main form, so the other forms reach the running
     ' login through Login.<member>.
+    ' On the handheld each form shown comes to the front. Under Mono on X with no window manager a form is
+    ' shown where its window stands, behind the windows made after it. So from the first message this
+    ' filter sees for a form (a window made on top needs none before), each Show of it brings it to the
+    ' front, once its window is mapped (BeginInvoke: VisibleChanged comes before the mapping).
     Partial Friend Class MyApplication
+        Implements IMessageFilter
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Public Sub New()
@@ -11,6 +16,21 @@ Namespace My
             Me.EnableVisualStyles = True
             Me.SaveMySettingsOnExit = False
             Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
+            Global.System.Windows.Forms.Application.AddMessageFilter(Me)
+        End Sub
+
+        Private Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
+            Dim Ekran As Form = TryCast(Control.FromHandle(m.HWnd), Form)
+            If Ekran IsNot Nothing Then
+                RemoveHandler Ekran.VisibleChanged, AddressOf OneGetir
+                AddHandler Ekran.VisibleChanged, AddressOf OneGetir
+            End If
+            Return False
+        End Function
+
+        Private Sub OneGetir(ByVal sender As Object, ByVal e As EventArgs)
+            Dim Ekran As Form = sender
+            If Ekran.Visible Then Ekran.BeginInvoke(New MethodInvoker(AddressOf Ekran.BringToFront))
         End Sub
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
