@@ -476,8 +476,10 @@ Public Class ListeSatis
             If stokatt("IkinciBirim") <> "" Then cmbsatirbirim.Items.Add(stokatt("IkinciBirim"))
             If stokatt("UcuncuBirim") <> "" Then cmbsatirbirim.Items.Add(stokatt("UcuncuBirim"))
             If stokatt("DorduncuBirim") <> "" Then cmbsatirbirim.Items.Add(stokatt("DorduncuBirim"))
-            ' The unit stored on the row is reselected. If it is not in the list, IndexOf gives -1
-            ' and nothing is selected.
+            ' The unit stored on the row is reselected. A card with no unit picked yet is in its
+            ' main unit, the first in the list. A stored unit not in the list gives -1 and nothing
+            ' is selected.
+            If stokatt("GonderBirim").ToString = "" Then stokatt("GonderBirim") = stokatt("AnaBirim")
             cmbsatirbirim.SelectedIndex = cmbsatirbirim.Items.IndexOf(stokatt("GonderBirim").ToString)
             BirimYukleniyor = False
         End If
@@ -515,8 +517,9 @@ Public Class ListeSatis
 
     End Sub
     Private Sub BirimFiyatBul(ByVal satir As DataRowView)
-        ' The index follows the order in which CurrentChanged adds units. When nothing is selected
-        ' (-1), carpan and birimfiyat keep their previous values.
+        ' The index follows the order in which CurrentChanged adds units, which selects the main
+        ' unit for a card with none picked. When nothing is selected (-1), carpan and birimfiyat
+        ' keep their previous values.
         If cmbsatirbirim.SelectedIndex = 0 Then
             carpan = 1
             birimfiyat = satir(ListeFiyatAdi)

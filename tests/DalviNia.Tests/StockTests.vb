@@ -168,6 +168,35 @@ Public Class StockTests
         Assert.Equal("-4|-3", Db.Sql(Db.Local, "SELECT group_concat(printf('%g', StokAdedi), '|') FROM (SELECT StokAdedi FROM TBLSTOKKARTLARI ORDER BY StokKodu)"))
     End Sub
 
+    ' A line whose unit is never picked goes in its main unit, not in the unit of the line before.
+    <Fact>
+    Public Sub S3_a_list_line_with_no_unit_picked_goes_in_its_main_unit()
+        Db.Sql(Db.Local, "INSERT INTO TBLGRUP (GrupAdi, Turu) VALUES ('MERKEZ DEPO', 'D'), ('ARAC 1', 'D')")
+        Kart("A1", "ARMUT", "", "", 10)
+        Kart("B1", "BAL", "", "", 40)
+        Db.Sql(Db.Local, "UPDATE TBLSTOKKARTLARI SET AnaBirim = 'KG' WHERE StokKodu = 'A1'")
+        Db.Sql(Db.Local, "UPDATE TBLSTOKKARTLARI SET IkinciBirim = 'KOLI', IkinciBirimMiktari = 12 WHERE StokKodu = 'B1'")
+        Ui.Run(Sub()
+                   Ac("Stok", Function(m) m.lstStok, "Depo Virman")
+                   Dim depo As DalviNia.DepoVirman = DalviNia.My.MyProject.Forms.DepoVirman
+                   Ui.Raise(depo.btnyeni, "Click")
+                   depo.cmbcikisdepo.Text = "MERKEZ DEPO"
+                   depo.cmbgirisdepo.Text = "ARAC 1"
+                   Ui.Raise(depo.btnlistesatis, "Click")
+                   Dim liste As DalviNia.ListeSatis = DalviNia.My.MyProject.Forms.ListeSatis
+                   ' 2 KOLI of BAL, then 4 of ARMUT with its unit left as it is.
+                   liste.TBLSTOKKARTLARIBindingSource.Position = 1
+                   liste.cmbsatirbirim.SelectedIndex = 1
+                   Ui.Raise(liste.Button2, "Click")
+                   liste.TBLSTOKKARTLARIBindingSource.Position = 0
+                   Ui.Raise(liste.Button4, "Click")
+                   Ui.Raise(liste.btnaktar, "Click")
+                   Ui.Raise(depo.btnkaydet, "Click")
+               End Sub)
+        Assert.Empty(Ui.Boxes)
+        Assert.Equal("A1 4 4 KG|B1 24 2 KOLI", Db.Sql(Db.Local, "SELECT group_concat(printf('%s %g %g %s', StokKodu, Miktar, FaturaMiktari, Birim), '|') FROM (SELECT * FROM TBLSTOKHAR ORDER BY StokKodu)"))
+    End Sub
+
     <Fact>
     Public Sub A_weighed_items_barcode_gives_its_own_quantity()
         Db.Sql(Db.Local, "INSERT INTO TBLGRUP (GrupAdi, Turu) VALUES ('MERKEZ DEPO', 'D'), ('ARAC 1', 'D')")
