@@ -73,6 +73,7 @@ Partial Class AlisSatisRaporu
         '
         'btnrapor
         '
+        Me.btnrapor.BackColor = System.Drawing.SystemColors.Control
         Me.btnrapor.Location = New System.Drawing.Point(184, 4)
         Me.btnrapor.Name = "btnrapor"
         Me.btnrapor.Size = New System.Drawing.Size(50, 49)

@@ -391,6 +391,7 @@ Partial Class CariKartlar
         '
         'btnKayitGetir
         '
+        Me.btnKayitGetir.BackColor = System.Drawing.SystemColors.Control
         Me.btnKayitGetir.Dock = System.Windows.Forms.DockStyle.Fill
         Me.btnKayitGetir.Location = New System.Drawing.Point(170, 0)
         Me.btnKayitGetir.Name = "btnKayitGetir"

@@ -486,6 +486,7 @@ Partial Class ListeSatis
         '
         'btnYenile
         '
+        Me.btnYenile.BackColor = System.Drawing.SystemColors.Control
         Me.btnYenile.Location = New System.Drawing.Point(21, 60)
         Me.btnYenile.Name = "btnYenile"
         Me.btnYenile.Size = New System.Drawing.Size(123, 82)

@@ -868,6 +868,7 @@ Partial Class StokKartlari
         '
         'btnKayitGetir
         '
+        Me.btnKayitGetir.BackColor = System.Drawing.SystemColors.Control
         Me.btnKayitGetir.Dock = System.Windows.Forms.DockStyle.Fill
         Me.btnKayitGetir.Location = New System.Drawing.Point(170, 0)
         Me.btnKayitGetir.Name = "btnKayitGetir"
