@@ -238,14 +238,14 @@ Partial Public Class CariIslemler
             If islem = "yeni" Then
                 Bakiye = CariBakiye + TutarTextBox.Text
             End If
-            'dğilse eski kaydı tut işlem yap bakiyeyi arttır
+            'değilse eski kaydın tutarını bakiyeden çıkar, yeni tutarla bakiyeyi arttır
             If islem <> "yeni" Then
                 Dim row As DataRowView
                 row = TBLCARIISLEMLERBindingSource.Current()
                 If row("BA") = "B" Then
-                    Bakiye = CariBakiye + row("Borc")
+                    Bakiye = CariBakiye - row("Borc")
                 Else
-                    Bakiye = CariBakiye - row("Alacak")
+                    Bakiye = CariBakiye + row("Alacak")
                 End If
                 Bakiye = Bakiye + TutarTextBox.Text
             End If

@@ -293,6 +293,29 @@ Public Class CustomerTests
         Assert.Equal("1|80.0", Db.Sql(Db.Local, "SELECT group_concat(PocketIslemNo) || '|' || (SELECT Bakiye FROM TBLCARIKARTLAR) FROM TBLCARIISLEMLER"))
     End Sub
 
+    ' With RiskKontrol E a debit edited down is checked on the balance without its old amount: 190 - 150 + 100
+    ' is 140, under the limit of 200, and is saved.
+    <Fact>
+    Public Sub A_debit_edited_down_under_the_risk_limit_is_saved()
+        Card("K500", "ALFA MARKET", risk:=200)
+        Db.Sql(Db.Local, "UPDATE TBLCARIKARTLAR SET Borc = 190, Alacak = 0, Bakiye = 190")
+        Db.Sql(Db.Local, "UPDATE TBLYETKILER SET RiskKontrol = 'E'")
+        Db.Sql(Db.Local, "INSERT INTO TBLCARIISLEMLER (CariNo, CariKodu, CariAdi, Tarih, IslemTipi, BA, Borc, MakbuzNo, PocketIslemNo) VALUES (100, 'K500', 'ALFA MARKET', '2024-03-01', 'Borç', 'B', 40, 4, 1)")
+        Db.Sql(Db.Local, "INSERT INTO TBLCARIISLEMLER (CariNo, CariKodu, CariAdi, Tarih, IslemTipi, BA, Borc, MakbuzNo, PocketIslemNo) VALUES (100, 'K500', 'ALFA MARKET', '2024-03-02', 'Borç', 'B', 150, 5, 2)")
+        Ui.Run(Sub()
+                   Giris()
+                   Steps.Tap(Forms.AnaMenu.lstCari, "Cari İşlemler")
+                   Dim f As DalviNia.CariIslemler = Forms.CariIslemler
+                   f.TBLCARIISLEMLERBindingSource.Position = f.TBLCARIISLEMLERBindingSource.Find("PocketIslemNo", 2)
+                   Ui.Raise(f.btnduzelt, "Click")
+                   Assert.Equal("150", f.TutarTextBox.Text)
+                   f.TutarTextBox.Text = "100"
+                   Ui.Raise(f.btnkaydet, "Click")
+                   Assert.Empty(Ui.Boxes)
+               End Sub)
+        Assert.Equal("40.0,100.0|140.0", Db.Sql(Db.Local, "SELECT group_concat(Borc) || '|' || (SELECT Bakiye FROM TBLCARIKARTLAR) FROM (SELECT Borc FROM TBLCARIISLEMLER ORDER BY PocketIslemNo)"))
+    End Sub
+
     ' C8: a collection's receipt, on the serial printer (btnyaz1) and on the built-in printer (Dahili Yazıcı).
     <Fact>
     Public Sub C8_Collection_receipt_on_both_printers()
