@@ -384,8 +384,10 @@ Partial Public Class Fatura
         ' runs AltIskHesap.
         txttutar.Focus()
         DataGirisModuKapat()
-        ' RejectChanges discards every unsaved change in the dataset, including line items.
+        ' RejectChanges discards every unsaved change in the dataset, including line items; every
+        ' document's lines are loaded again, as Yeni and Düzelt loaded this document's alone.
         PocketDataSet.RejectChanges()
+        TBLSTOKHARTableAdapter.Fill(PocketDataSet.TBLSTOKHAR)
         islem = "incele"
         tabfaturalar.SelectedIndex = 0
     End Sub

@@ -324,6 +324,29 @@ Public Class InvoiceTests
         End Try
     End Sub
 
+    ' F7 after İptal: a new invoice cancelled, the saved one still shows its line on Bilgi and prints it.
+    <Fact>
+    Public Sub F7_Lines_printed_after_a_new_invoice_is_cancelled()
+        Db.Sql(Db.Local, "UPDATE TBLSABITLER SET YaziciPortu = @p0", Yazici.Port)
+        Dim once As Integer = Yazici.Text.Length
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   Yeni(f, "C1")
+                   Okut(f, "2", "111")
+                   Ui.Raise(f.btnkaydet, "Click")
+                   Yeni(f, "C1")
+                   Ui.Raise(f.btniptal, "Click")
+                   f.tabfaturalar.SelectedIndex = 1
+                   Assert.Equal("1", f.lblsatirsayisi.Text)
+                   f.tabfaturalar.SelectedIndex = 0
+                   Ui.Raise(f.btnyazdir, "Click")
+                   f.rdsiparis.Checked = True
+                   Ui.Raise(f.btnyaz1, "Click")
+                   Assert.Equal({"İşlem İptal Edilecek. Emin Misiniz?"}, Ui.Boxes)
+               End Sub)
+        Assert.Matches("S1 +SU +2 ADET +18 +15\.25 +36\.00", Yazici.Text.Substring(once))
+    End Sub
+
     ' "Server Aktarma(Online)" with no server reachable keeps the invoice on the handheld.
     <Fact>
     Public Sub Sending_without_a_server_keeps_the_invoice()
