@@ -6,6 +6,10 @@ Namespace My
     ' shown where its window stands, behind the windows made after it. So from the first message this
     ' filter sees for a form (a window made on top needs none before), each Show of it brings it to the
     ' front, once its window is mapped (BeginInvoke: VisibleChanged comes before the mapping).
+    ' On the handheld a list edits nothing in place. Mono's DataGrid puts an edit box over the current cell,
+    ' which takes the taps and keys and writes its text into the row: it is hidden and read-only from the
+    ' first message for it. A tap on the grid's "*" add row is dropped (a ReadOnly grid has no such row, but
+    ' loses its list's position when the emptied list is filled again).
     Partial Friend Class MyApplication
         Implements IMessageFilter
 
@@ -24,6 +28,16 @@ Namespace My
             If Ekran IsNot Nothing Then
                 RemoveHandler Ekran.VisibleChanged, AddressOf OneGetir
                 AddHandler Ekran.VisibleChanged, AddressOf OneGetir
+            End If
+            Dim Kutu As DataGridTextBox = TryCast(Control.FromHandle(m.HWnd), DataGridTextBox)
+            If Kutu IsNot Nothing Then
+                Kutu.ReadOnly = True
+                Kutu.Visible = False
+            End If
+            Dim Liste As DataGrid = TryCast(Control.FromHandle(m.HWnd), DataGrid)
+            If Liste IsNot Nothing AndAlso (m.Msg = &H201 OrElse m.Msg = &H203 OrElse m.Msg = &H204) Then
+                Dim Satir As Integer = Liste.HitTest(m.LParam.ToInt32() And &HFFFF, m.LParam.ToInt32() >> 16).Row
+                If Satir >= 0 AndAlso Satir = Liste.BindingContext(Liste.DataSource, Liste.DataMember).Count Then Return True
             End If
             Return False
         End Function

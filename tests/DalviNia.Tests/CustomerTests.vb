@@ -234,6 +234,35 @@ Public Class CustomerTests
         Assert.Equal("440.0|250.0|190.0", Db.Sql(Db.Local, "SELECT Borc || '|' || Alacak || '|' || Bakiye FROM TBLCARIKARTLAR"))
     End Sub
 
+    ' Each saved transaction takes its card out of the picker's route list. K400's row is tapped (twice, on
+    ' its name) and taken with the back arrow for a credit; then K100, now in the first row, tapped and
+    ' taken as well, gets its credit with its own name.
+    <Fact>
+    Public Sub A_card_tapped_in_the_picker_after_a_saved_transaction()
+        Card("K100", "KARTAL MARKET")
+        Card("K400", "KIRMIZI KILITLI", kilitli:="Kilitli")
+        Ui.Run(Sub()
+                   Giris()
+                   Steps.Tap(Forms.AnaMenu.lstCari, "Cari İşlemler")
+                   Dim f As DalviNia.CariIslemler = Forms.CariIslemler
+                   Dim liste As DataGrid = Forms.CariKartlar.TBLCARIKARTLARDataGrid
+                   For Each islem As Integer() In {({1, 2, 50}), ({0, 1, 150})} ' row, taps on its name, amount
+                       Ui.Raise(f.btnyeni, "Click")
+                       Ui.Raise(f.btnara, "Click")
+                       Dim ad As Drawing.Rectangle = liste.GetCellBounds(islem(0), 1)
+                       For i As Integer = 1 To islem(1)
+                           Ui.Tap(liste, ad.Location + New Drawing.Size(10 * i, ad.Height \ 2))
+                       Next
+                       Ui.Raise(Forms.CariKartlar.btngeri, "Click")
+                       f.IslemTuruComboBox.Text = "Alacak"
+                       f.TutarTextBox.Text = islem(2)
+                       Ui.Raise(f.btnkaydet, "Click")
+                   Next
+               End Sub)
+        Assert.Equal("K400|KIRMIZI KILITLI|50.0,K100|KARTAL MARKET|150.0", Db.Sql(Db.Local, "SELECT group_concat(CariKodu || '|' || CariAdi || '|' || Alacak) FROM (SELECT * FROM TBLCARIISLEMLER ORDER BY PocketIslemNo)"))
+        Assert.Equal("KARTAL MARKET|150.0", Db.Sql(Db.Local, "SELECT CariAdi || '|' || Alacak FROM TBLCARIKARTLAR WHERE CariKodu = 'K100'"))
+    End Sub
+
     ' With RiskKontrol E a debit that takes the balance past the card's risk limit is refused.
     <Fact>
     Public Sub A_debit_past_the_risk_limit_is_refused()

@@ -97,6 +97,42 @@ Public NotInheritable Class Ui
         Return main
     End Function
 
+    Private Declare Function XOpenDisplay Lib "libX11" (ByVal name As IntPtr) As IntPtr
+    Private Declare Function XDefaultRootWindow Lib "libX11" (ByVal d As IntPtr) As IntPtr
+    Private Declare Function XTranslateCoordinates Lib "libX11" (ByVal d As IntPtr, ByVal src As IntPtr, ByVal dest As IntPtr, ByVal x As Integer, ByVal y As Integer, ByRef dx As Integer, ByRef dy As Integer, ByRef child As IntPtr) As Integer
+    Private Declare Function XSendEvent Lib "libX11" (ByVal d As IntPtr, ByVal w As IntPtr, ByVal propagate As Integer, ByVal mask As IntPtr, ByVal e As Byte()) As Integer
+    Private Declare Function XSync Lib "libX11" (ByVal d As IntPtr, ByVal discard As Integer) As Integer
+    Private Shared Display As IntPtr
+
+    ' A tap at point p of control c as the display gives it: the left button pressed and released on the
+    ' window in front at that point (X events, taken by the program's message loop: DoEvents).
+    Public Shared Sub Tap(ByVal c As Control, ByVal p As Drawing.Point)
+        If Display = IntPtr.Zero Then Display = XOpenDisplay(IntPtr.Zero)
+        Dim root As IntPtr = XDefaultRootWindow(Display), w As IntPtr = root, child As IntPtr, rx, ry, x, y As Integer
+        XTranslateCoordinates(Display, c.Handle, root, p.X, p.Y, rx, ry, child)
+        Do
+            XTranslateCoordinates(Display, root, w, rx, ry, x, y, child)
+            If child = IntPtr.Zero Then Exit Do
+            w = child
+        Loop
+        For Each type As Integer In {4, 5} ' ButtonPress, ButtonRelease (its state: button 1 down)
+            Dim e(191) As Byte ' an XEvent holding an XButtonEvent
+            BitConverter.GetBytes(type).CopyTo(e, 0)
+            BitConverter.GetBytes(w.ToInt64()).CopyTo(e, 32)
+            BitConverter.GetBytes(root.ToInt64()).CopyTo(e, 40)
+            BitConverter.GetBytes(CLng(Environment.TickCount And Integer.MaxValue)).CopyTo(e, 56)
+            For Each field As Integer() In {({64, x}), ({68, y}), ({72, rx}), ({76, ry}), ({80, If(type = 5, 256, 0)}), ({84, 1}), ({88, 1})}
+                BitConverter.GetBytes(field(1)).CopyTo(e, field(0))
+            Next
+            XSendEvent(Display, w, 0, IntPtr.Zero, e)
+            XSync(Display, 0)
+            For i As Integer = 1 To 5
+                Thread.Sleep(20)
+                Application.DoEvents()
+            Next
+        Next
+    End Sub
+
     ' Raises a control's event as the user's action does, e.g. Raise(Login.btngiris, "Click") (a PictureBox
     ' button has no PerformClick).
     Public Shared Sub Raise(ByVal c As Control, ByVal eventName As String, Optional ByVal e As EventArgs = Nothing)
