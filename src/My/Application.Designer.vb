@@ -9,7 +9,8 @@ Namespace My
     ' On the handheld a list edits nothing in place. Mono's DataGrid puts an edit box over the current cell,
     ' which takes the taps and keys and writes its text into the row: it is hidden and read-only from the
     ' first message for it. A tap on the grid's "*" add row is dropped (a ReadOnly grid has no such row, but
-    ' loses its list's position when the emptied list is filled again).
+    ' loses its list's position when the emptied list is filled again), and of the keys only the handheld's
+    ' Up and Down reach a list, Down not past its last row (Down, Enter or Page Down there made a new row).
     Partial Friend Class MyApplication
         Implements IMessageFilter
 
@@ -34,10 +35,13 @@ Namespace My
                 Kutu.ReadOnly = True
                 Kutu.Visible = False
             End If
-            Dim Liste As DataGrid = TryCast(Control.FromHandle(m.HWnd), DataGrid)
+            Dim Liste As DataGrid = If(Kutu IsNot Nothing, Kutu.Parent, TryCast(Control.FromHandle(m.HWnd), DataGrid))
             If Liste IsNot Nothing AndAlso (m.Msg = &H201 OrElse m.Msg = &H203 OrElse m.Msg = &H204) Then
                 Dim Satir As Integer = Liste.HitTest(m.LParam.ToInt32() And &HFFFF, m.LParam.ToInt32() >> 16).Row
                 If Satir >= 0 AndAlso Satir = Liste.BindingContext(Liste.DataSource, Liste.DataMember).Count Then Return True
+            End If
+            If Liste IsNot Nothing AndAlso m.Msg = &H100 AndAlso m.WParam.ToInt32() <> Keys.Up Then
+                If m.WParam.ToInt32() <> Keys.Down OrElse Liste.CurrentRowIndex + 1 >= Liste.BindingContext(Liste.DataSource, Liste.DataMember).Count Then Return True
             End If
             Return False
         End Function

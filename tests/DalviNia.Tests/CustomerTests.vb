@@ -263,6 +263,26 @@ Public Class CustomerTests
         Assert.Equal("KARTAL MARKET|150.0", Db.Sql(Db.Local, "SELECT CariAdi || '|' || Alacak FROM TBLCARIKARTLAR WHERE CariKodu = 'K100'"))
     End Sub
 
+    ' In the card list the keys move as the handheld's do: Down to the next card, and no further than the
+    ' last (where Down, Enter and Page Down made a new, empty card).
+    <Fact>
+    Public Sub Keys_move_in_the_card_list_and_add_no_card()
+        Card("C001", "ALFA MARKET")
+        Card("C002", "BETA BAKKAL")
+        Ui.Run(Sub()
+                   Giris()
+                   Steps.Tap(Forms.AnaMenu.lstCari, "Cari Kartlar")
+                   Dim f As DalviNia.CariKartlar = Forms.CariKartlar
+                   Dim ad As Drawing.Rectangle = f.TBLCARIKARTLARDataGrid.GetCellBounds(0, 1)
+                   Ui.Tap(f.TBLCARIKARTLARDataGrid, ad.Location + New Drawing.Size(10, ad.Height \ 2))
+                   For Each tus As Integer In {&HFF54, &HFF54, &HFF0D, &HFF56} ' Down, Down, Enter, Page Down
+                       Ui.Key(f.TBLCARIKARTLARDataGrid, tus)
+                   Next
+                   Assert.Equal(1, f.TBLCARIKARTLARBindingSource.Position)
+                   Assert.Equal(2, f.TBLCARIKARTLARBindingSource.Count)
+               End Sub)
+    End Sub
+
     ' With RiskKontrol E a debit that takes the balance past the card's risk limit is refused.
     <Fact>
     Public Sub A_debit_past_the_risk_limit_is_refused()

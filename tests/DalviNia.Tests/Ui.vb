@@ -102,6 +102,7 @@ Public NotInheritable Class Ui
     Private Declare Function XTranslateCoordinates Lib "libX11" (ByVal d As IntPtr, ByVal src As IntPtr, ByVal dest As IntPtr, ByVal x As Integer, ByVal y As Integer, ByRef dx As Integer, ByRef dy As Integer, ByRef child As IntPtr) As Integer
     Private Declare Function XSendEvent Lib "libX11" (ByVal d As IntPtr, ByVal w As IntPtr, ByVal propagate As Integer, ByVal mask As IntPtr, ByVal e As Byte()) As Integer
     Private Declare Function XSync Lib "libX11" (ByVal d As IntPtr, ByVal discard As Integer) As Integer
+    Private Declare Function XKeysymToKeycode Lib "libX11" (ByVal d As IntPtr, ByVal keysym As IntPtr) As Byte
     Private Shared Display As IntPtr
 
     ' A tap at point p of control c as the display gives it: the left button pressed and released on the
@@ -115,21 +116,36 @@ Public NotInheritable Class Ui
             If child = IntPtr.Zero Then Exit Do
             w = child
         Loop
-        For Each type As Integer In {4, 5} ' ButtonPress, ButtonRelease (its state: button 1 down)
-            Dim e(191) As Byte ' an XEvent holding an XButtonEvent
-            BitConverter.GetBytes(type).CopyTo(e, 0)
-            BitConverter.GetBytes(w.ToInt64()).CopyTo(e, 32)
-            BitConverter.GetBytes(root.ToInt64()).CopyTo(e, 40)
-            BitConverter.GetBytes(CLng(Environment.TickCount And Integer.MaxValue)).CopyTo(e, 56)
-            For Each field As Integer() In {({64, x}), ({68, y}), ({72, rx}), ({76, ry}), ({80, If(type = 5, 256, 0)}), ({84, 1}), ({88, 1})}
-                BitConverter.GetBytes(field(1)).CopyTo(e, field(0))
-            Next
-            XSendEvent(Display, w, 0, IntPtr.Zero, e)
-            XSync(Display, 0)
-            For i As Integer = 1 To 5
-                Thread.Sleep(20)
-                Application.DoEvents()
-            Next
+        Gonder(w, root, 4, {x, y, rx, ry, 0, 1}) ' ButtonPress, ButtonRelease (its state: button 1 down)
+        Gonder(w, root, 5, {x, y, rx, ry, 256, 1})
+    End Sub
+
+    ' A key (its X keysym, e.g. &HFF54 Down) pressed and released on the window of the form that holds c,
+    ' as the keyboard gives it to the control in focus there.
+    Public Shared Sub Key(ByVal c As Control, ByVal keysym As Integer)
+        If Display = IntPtr.Zero Then Display = XOpenDisplay(IntPtr.Zero)
+        Dim kod As Integer = XKeysymToKeycode(Display, New IntPtr(keysym))
+        Gonder(c.FindForm().Handle, XDefaultRootWindow(Display), 2, {0, 0, 0, 0, 0, kod}) ' KeyPress, KeyRelease
+        Gonder(c.FindForm().Handle, XDefaultRootWindow(Display), 3, {0, 0, 0, 0, 0, kod})
+    End Sub
+
+    ' Sends window w an XEvent of the type given, as an XButtonEvent or XKeyEvent: x, y, x_root, y_root,
+    ' state and button or keycode.
+    Private Shared Sub Gonder(ByVal w As IntPtr, ByVal root As IntPtr, ByVal type As Integer, ByVal alanlar As Integer())
+        Dim e(191) As Byte
+        BitConverter.GetBytes(type).CopyTo(e, 0)
+        BitConverter.GetBytes(w.ToInt64()).CopyTo(e, 32)
+        BitConverter.GetBytes(root.ToInt64()).CopyTo(e, 40)
+        BitConverter.GetBytes(CLng(Environment.TickCount And Integer.MaxValue)).CopyTo(e, 56)
+        For i As Integer = 0 To 5
+            BitConverter.GetBytes(alanlar(i)).CopyTo(e, 64 + 4 * i)
+        Next
+        BitConverter.GetBytes(1).CopyTo(e, 88) ' same_screen
+        XSendEvent(Display, w, 0, IntPtr.Zero, e)
+        XSync(Display, 0)
+        For i As Integer = 1 To 5
+            Thread.Sleep(20)
+            Application.DoEvents()
         Next
     End Sub
 
