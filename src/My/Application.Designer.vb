@@ -25,17 +25,18 @@ Namespace My
         End Sub
 
         Private Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
-            Dim Ekran As Form = TryCast(Control.FromHandle(m.HWnd), Form)
+            Dim Denetim As Control = Control.FromHandle(m.HWnd)
+            Dim Ekran As Form = TryCast(Denetim, Form)
             If Ekran IsNot Nothing Then
                 RemoveHandler Ekran.VisibleChanged, AddressOf OneGetir
                 AddHandler Ekran.VisibleChanged, AddressOf OneGetir
             End If
-            Dim Kutu As DataGridTextBox = TryCast(Control.FromHandle(m.HWnd), DataGridTextBox)
+            Dim Kutu As DataGridTextBox = TryCast(Denetim, DataGridTextBox)
             If Kutu IsNot Nothing Then
                 Kutu.ReadOnly = True
                 Kutu.Visible = False
             End If
-            Dim Liste As DataGrid = If(Kutu IsNot Nothing, Kutu.Parent, TryCast(Control.FromHandle(m.HWnd), DataGrid))
+            Dim Liste As DataGrid = If(Kutu IsNot Nothing, Kutu.Parent, TryCast(Denetim, DataGrid))
             If Liste IsNot Nothing AndAlso (m.Msg = &H201 OrElse m.Msg = &H203 OrElse m.Msg = &H204) Then
                 Dim Satir As Integer = Liste.HitTest(m.LParam.ToInt32() And &HFFFF, m.LParam.ToInt32() >> 16).Row
                 If Satir >= 0 AndAlso Satir = Liste.BindingContext(Liste.DataSource, Liste.DataMember).Count Then Return True
