@@ -139,18 +139,24 @@ Public Class StockTests
         Assert.Matches("A1 +ARMUT +4 +ADET", yazilan)
     End Sub
 
+    ' A new transfer from MERKEZ DEPO to ARAC 1 with the stock list opened from it.
+    Private Shared Function VirmanListesiAc() As DalviNia.DepoVirman
+        Ac("Stok", Function(m) m.lstStok, "Depo Virman")
+        Dim depo As DalviNia.DepoVirman = DalviNia.My.MyProject.Forms.DepoVirman
+        Ui.Raise(depo.btnyeni, "Click")
+        depo.cmbcikisdepo.Text = "MERKEZ DEPO"
+        depo.cmbgirisdepo.Text = "ARAC 1"
+        Ui.Raise(depo.btnlistesatis, "Click")
+        Return depo
+    End Function
+
     <Fact>
     Public Sub S3_a_two_line_transfer_from_the_stock_list()
         Db.Sql(Db.Local, "INSERT INTO TBLGRUP (GrupAdi, Turu) VALUES ('MERKEZ DEPO', 'D'), ('ARAC 1', 'D')")
         Kart("A1", "ARMUT", "", "", 10)
         Kart("B1", "BAL", "", "", 40)
         Ui.Run(Sub()
-                   Ac("Stok", Function(m) m.lstStok, "Depo Virman")
-                   Dim depo As DalviNia.DepoVirman = DalviNia.My.MyProject.Forms.DepoVirman
-                   Ui.Raise(depo.btnyeni, "Click")
-                   depo.cmbcikisdepo.Text = "MERKEZ DEPO"
-                   depo.cmbgirisdepo.Text = "ARAC 1"
-                   Ui.Raise(depo.btnlistesatis, "Click")
+                   Dim depo As DalviNia.DepoVirman = VirmanListesiAc()
                    Dim liste As DalviNia.ListeSatis = DalviNia.My.MyProject.Forms.ListeSatis
                    Assert.True(liste.Visible)
                    ' The list runs by name: ARMUT, BAL; 4 of ARMUT and 3 of BAL in their main unit.
@@ -177,12 +183,7 @@ Public Class StockTests
         Db.Sql(Db.Local, "UPDATE TBLSTOKKARTLARI SET AnaBirim = 'KG' WHERE StokKodu = 'A1'")
         Db.Sql(Db.Local, "UPDATE TBLSTOKKARTLARI SET IkinciBirim = 'KOLI', IkinciBirimMiktari = 12 WHERE StokKodu = 'B1'")
         Ui.Run(Sub()
-                   Ac("Stok", Function(m) m.lstStok, "Depo Virman")
-                   Dim depo As DalviNia.DepoVirman = DalviNia.My.MyProject.Forms.DepoVirman
-                   Ui.Raise(depo.btnyeni, "Click")
-                   depo.cmbcikisdepo.Text = "MERKEZ DEPO"
-                   depo.cmbgirisdepo.Text = "ARAC 1"
-                   Ui.Raise(depo.btnlistesatis, "Click")
+                   Dim depo As DalviNia.DepoVirman = VirmanListesiAc()
                    Dim liste As DalviNia.ListeSatis = DalviNia.My.MyProject.Forms.ListeSatis
                    ' 2 KOLI of BAL, then 4 of ARMUT with its unit left as it is.
                    liste.TBLSTOKKARTLARIBindingSource.Position = 1

@@ -124,9 +124,10 @@ Public NotInheritable Class Ui
     ' as the keyboard gives it to the control in focus there.
     Public Shared Sub Key(ByVal c As Control, ByVal keysym As Integer)
         If Display = IntPtr.Zero Then Display = XOpenDisplay(IntPtr.Zero)
+        Dim w As IntPtr = c.FindForm().Handle, root As IntPtr = XDefaultRootWindow(Display)
         Dim kod As Integer = XKeysymToKeycode(Display, New IntPtr(keysym))
-        Gonder(c.FindForm().Handle, XDefaultRootWindow(Display), 2, {0, 0, 0, 0, 0, kod}) ' KeyPress, KeyRelease
-        Gonder(c.FindForm().Handle, XDefaultRootWindow(Display), 3, {0, 0, 0, 0, 0, kod})
+        Gonder(w, root, 2, {0, 0, 0, 0, 0, kod}) ' KeyPress, KeyRelease
+        Gonder(w, root, 3, {0, 0, 0, 0, 0, kod})
     End Sub
 
     ' Sends window w an XEvent of the type given, as an XButtonEvent or XKeyEvent: x, y, x_root, y_root,
