@@ -347,6 +347,24 @@ Public Class InvoiceTests
         Assert.Matches("S1 +SU +2 ADET +18 +15\.25 +36\.00", Yazici.Text.Substring(once))
     End Sub
 
+    ' F7 in a second unit: one KOLI of 12 prints as 1 KOLI (its FaturaMiktari), not 12 KOLI.
+    <Fact>
+    Public Sub F7_A_line_in_a_second_unit_printed_in_that_unit()
+        Db.Sql(Db.Local, "UPDATE TBLSABITLER SET YaziciPortu = @p0", Yazici.Port)
+        Dim once As Integer = Yazici.Text.Length
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   Yeni(f, "C1")
+                   Okut(f, "1", "222")
+                   Ui.Raise(f.btnkaydet, "Click")
+                   Ui.Raise(f.btnyazdir, "Click")
+                   f.rdfatura.Checked = True
+                   Ui.Raise(f.btnyaz1, "Click")
+                   Assert.Empty(Ui.Boxes)
+               End Sub)
+        Assert.Matches("S1 +SU +1 KOLI +18 +183\.05 +216\.00", Yazici.Text.Substring(once))
+    End Sub
+
     ' "Server Aktarma(Online)" with no server reachable keeps the invoice on the handheld.
     <Fact>
     Public Sub Sending_without_a_server_keeps_the_invoice()
