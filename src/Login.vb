@@ -63,6 +63,7 @@ Public Class Login
 
             Sabitler.TBLSABITLERTableAdapter.Update(Sabitler.PocketDataSet.TBLSABITLER)
             PocketDataSet.AcceptChanges()
+            cmbkullanici.SelectedIndex = cmbkullanici.Items.IndexOf(TBLKULLANICILARBindingSource.Current) ' Mono's list drops its pick at AcceptChanges
             Sabitler.TBLYETKILERTableAdapter.Update(Sabitler.PocketDataSet.TBLYETKILER)
             Sabitler.PocketDataSet.AcceptChanges()
             Sabitler.TBLSABITLERTableAdapter.Fill(Sabitler.PocketDataSet.TBLSABITLER)
@@ -230,6 +231,7 @@ Public Class Login
         Me.TBLSABITLERBindingSource.EndEdit()
         Me.TBLSABITLERTableAdapter.Update(Me.PocketDataSet.TBLSABITLER)
         PocketDataSet.AcceptChanges()
+        cmbkullanici.SelectedIndex = cmbkullanici.Items.IndexOf(TBLKULLANICILARBindingSource.Current) ' Mono's list drops its pick at AcceptChanges
         pnlonline.Visible = False
     End Sub
 

@@ -178,10 +178,10 @@ Public Class ChequeTests
                End Sub)
         Assert.Empty(Ui.Boxes)
         Assert.Equal(1L, Db.Sql(ent, "SELECT COUNT(*) FROM BORDRO"))
-        Assert.Equal(1L, Db.Sql(ent, "SELECT COUNT(*) FROM BORDRO WHERE BORDRONO = 41 AND MUSKODU = 'C002' AND MUSNO = 55 AND TUTAR = 150 AND DURUM = 'SG' AND ISLEMNO = 900"))
-        Assert.Equal(1L, Db.Sql(ent, "SELECT COUNT(*) FROM CEK WHERE BORDRONO = 41 AND PORTFOYNO = 300 AND CEKNO = 77 AND MUSKODU = 'C002' AND TUTAR = 150 AND ISLEMNO = 900"))
-        Assert.Equal(1L, Db.Sql(ent, "SELECT COUNT(*) FROM ACARI WHERE MUSKOD = 'C002' AND MUSNO = 55 AND ALACAK = 150 AND BA = 'A' AND ISLEMNO = 900"))
-        Assert.Equal(1L, Db.Sql(ent, "SELECT COUNT(*) FROM Odeme WHERE CariKodu = 'C002' AND CariNo = 55 AND Alacak = 150 AND IslemNo = 900"))
+        Assert.Equal(1L, Db.Sql(ent, "SELECT COUNT(*) FROM BORDRO WHERE BORDRONO = 41 AND MUSKODU = 'C002' AND MUSNO = 55 AND TUTAR = 150 AND DURUM = 'SG' AND ISLEMNO = 900 AND KULNO = 2"))
+        Assert.Equal(1L, Db.Sql(ent, "SELECT COUNT(*) FROM CEK WHERE BORDRONO = 41 AND PORTFOYNO = 300 AND CEKNO = 77 AND MUSKODU = 'C002' AND TUTAR = 150 AND ISLEMNO = 900 AND KULNO = 2"))
+        Assert.Equal(1L, Db.Sql(ent, "SELECT COUNT(*) FROM ACARI WHERE MUSKOD = 'C002' AND MUSNO = 55 AND ALACAK = 150 AND BA = 'A' AND ISLEMNO = 900 AND KULNO = 2"))
+        Assert.Equal(1L, Db.Sql(ent, "SELECT COUNT(*) FROM Odeme WHERE CariKodu = 'C002' AND CariNo = 55 AND Alacak = 150 AND IslemNo = 900 AND KULNO = 2"))
     End Sub
 
     <Fact>

@@ -518,7 +518,7 @@ Public Class CustomerOnlineTests
         Assert.Equal(0L, Db.Sql(Db.Local, "SELECT COUNT(*) FROM TBLCARIISLEMLER"))
     End Sub
 
-    ' C9: a collection saved online is sent to the server (ACARI, KASA, Odeme) and leaves the device.
+    ' C9: a collection saved online is sent to the server (ACARI, KASA, Odeme, with the user's number) and leaves the device.
     <Fact>
     Public Sub C9_Transactions_sent_to_the_server()
         Ui.Run(Sub()
@@ -537,9 +537,9 @@ Public Class CustomerOnlineTests
                    Ui.Raise(f.btnkaydet, "Click")
                    Assert.Equal({"Makbuz Yazdırılsın Mı?", "Sunucuya Kayıtlar Aktarılsın Mı?"}, Ui.Boxes)
                End Sub)
-        Assert.Equal("11|M011|120.0|A|Tahsilat|500|7", Db.Sql(Catalog, "SELECT MUSNO || '|' || MUSKOD || '|' || ALACAK || '|' || BA || '|' || BAACIKLA || '|' || ISLEMNO || '|' || VardiyaNo FROM ACARI WHERE ISLEMNO = 500"))
-        Assert.Equal("11|120.0|01|N|500", Db.Sql(Catalog, "SELECT MUSNO || '|' || BORC || '|' || KASAKODU || '|' || NakitVisa || '|' || ISLEMNO FROM KASA"))
-        Assert.Equal("11|120.0|T|500", Db.Sql(Catalog, "SELECT CariNo || '|' || Tutar || '|' || Durum || '|' || IslemNo FROM Odeme"))
+        Assert.Equal("11|M011|120.0|A|Tahsilat|500|7|2", Db.Sql(Catalog, "SELECT MUSNO || '|' || MUSKOD || '|' || ALACAK || '|' || BA || '|' || BAACIKLA || '|' || ISLEMNO || '|' || VardiyaNo || '|' || KULNO FROM ACARI WHERE ISLEMNO = 500"))
+        Assert.Equal("11|120.0|01|N|500|2", Db.Sql(Catalog, "SELECT MUSNO || '|' || BORC || '|' || KASAKODU || '|' || NakitVisa || '|' || ISLEMNO || '|' || KULNO FROM KASA"))
+        Assert.Equal("11|120.0|T|500|2", Db.Sql(Catalog, "SELECT CariNo || '|' || Tutar || '|' || Durum || '|' || IslemNo || '|' || KULNO FROM Odeme"))
         Assert.Equal(501L, Db.Sql(Catalog, "SELECT ISLEMNO FROM ADIGSABITLER"))
         Assert.Equal(0L, Db.Sql(Db.Local, "SELECT (SELECT COUNT(*) FROM TBLCARIISLEMLER) + (SELECT COUNT(*) FROM TBLKASAHAREKETLERI)"))
     End Sub

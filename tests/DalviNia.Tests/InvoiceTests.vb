@@ -415,7 +415,7 @@ Public Class InvoiceOnlineTests
     End Function
 
     ' F8: a sale settled in cash and an order, each sent with "Server Aktarma(Online)" from its list's
-    ' menu, land in the server's tables and leave the handheld.
+    ' menu, land in the server's tables with the user's number and leave the handheld.
     <Fact>
     Public Sub F8_Invoice_and_order_sent_to_the_server()
         Ui.Run(Sub()
@@ -437,12 +437,12 @@ Public Class InvoiceOnlineTests
                    Assert.Equal(0, f.TBLSTOKHARDETBAGBindingSource.Count)
                    Assert.Empty(Ui.Boxes)
                End Sub)
-        Assert.Equal("500 Satış M011 21.6 F C 1", Sunucu("SELECT IslemNo || ' ' || IslemTuru || ' ' || CariKodu || ' ' || Tutar || ' ' || FisTuru || ' ' || GC || ' ' || FaturaNo FROM STOKHARDETBAG"))
-        Assert.Equal("500 K5 2.0 21.6 7", Sunucu("SELECT IslemNo || ' ' || StokKodu || ' ' || Miktar || ' ' || TopTutar || ' ' || VardiyaNo FROM STOKHAR"))
-        Assert.Equal("Satış B 21.6;Tahsilat A 21.6", Sunucu("SELECT group_concat(BAACIKLA || ' ' || BA || ' ' || (BORC + ALACAK), ';') FROM ACARI WHERE ISLEMNO = 500"))
-        Assert.Equal("01 N 21.6", Sunucu("SELECT KASAKODU || ' ' || NakitVisa || ' ' || BORC FROM KASA"))
-        Assert.Equal("T 21.6;B 21.6", Sunucu("SELECT group_concat(Durum || ' ' || Tutar, ';') FROM Odeme"))
-        Assert.Equal("501 Alınan 43.2 A;K5 4", Sunucu("SELECT IslemNo || ' ' || IslemTuru || ' ' || Tutar || ' ' || FisTuru || ';' || (SELECT StokKodu || ' ' || Miktar FROM SIPARISHAR) FROM SIPARISHARDETBAG"))
+        Assert.Equal("500 Satış M011 21.6 F C 1 2", Sunucu("SELECT IslemNo || ' ' || IslemTuru || ' ' || CariKodu || ' ' || Tutar || ' ' || FisTuru || ' ' || GC || ' ' || FaturaNo || ' ' || KULNO FROM STOKHARDETBAG"))
+        Assert.Equal("500 K5 2.0 21.6 7 2", Sunucu("SELECT IslemNo || ' ' || StokKodu || ' ' || Miktar || ' ' || TopTutar || ' ' || VardiyaNo || ' ' || KULNO FROM STOKHAR"))
+        Assert.Equal("Satış B 21.6 2;Tahsilat A 21.6 2", Sunucu("SELECT group_concat(BAACIKLA || ' ' || BA || ' ' || (BORC + ALACAK) || ' ' || KULNO, ';') FROM ACARI WHERE ISLEMNO = 500"))
+        Assert.Equal("01 N 21.6 2", Sunucu("SELECT KASAKODU || ' ' || NakitVisa || ' ' || BORC || ' ' || KULNO FROM KASA"))
+        Assert.Equal("T 21.6 2;B 21.6 2", Sunucu("SELECT group_concat(Durum || ' ' || Tutar || ' ' || KULNO, ';') FROM Odeme"))
+        Assert.Equal("501 Alınan 43.2 A 2;K5 4 2", Sunucu("SELECT IslemNo || ' ' || IslemTuru || ' ' || Tutar || ' ' || FisTuru || ' ' || KULNO || ';' || (SELECT StokKodu || ' ' || Miktar || ' ' || KULNO FROM SIPARISHAR) FROM SIPARISHARDETBAG"))
     End Sub
 
     ' F9: the customer by its code, the stock by its second unit's barcode and the price of the

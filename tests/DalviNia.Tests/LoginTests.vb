@@ -322,6 +322,10 @@ Public Class OnlineLoginTests
                    Ui.Raise(login.cmbkullanici, "GotFocus")
                    Assert.Equal({"ALI", "MEHMET"}, login.cmbkullanici.Items.Cast(Of Object)().Select(AddressOf login.cmbkullanici.GetItemText))
                    login.cmbkullanici.SelectedIndex = 1
+                   ' Online ticked and saved again from the "<>" panel, then Giriş.
+                   Ui.Raise(login.btnonline, "Click")
+                   Assert.True(login.chkonlineaktif.Checked)
+                   LoginTests.Bas(login.btnkaydet)
                    login.txtsifre.Text = "9"
                    Ui.Raise(login.btngiris, "Click")
                    Assert.True(DalviNia.My.MyProject.Forms.AnaMenu.Visible)

@@ -2,11 +2,11 @@
 ' online with the settings Login's "<>" panel saves), taps on AnaMenu's lists, and the central-server
 ' stand-in's catalog made ready for an online login.
 Public NotInheritable Class Steps
-    ' Starts the program, opens the user list, types the password and presses "Giriş" (the list's first
-    ' user is the one taken).
+    ' Starts the program, opens the user list, picks its last user, types the password and presses "Giriş".
     Public Shared Sub Login(ByVal sifre As String)
         Dim login As DalviNia.Login = Ui.StartProgram()
         Ui.Raise(login.cmbkullanici, "GotFocus")
+        login.cmbkullanici.SelectedIndex = login.cmbkullanici.Items.Count - 1
         login.txtsifre.Text = sifre
         Ui.Raise(login.btngiris, "Click")
     End Sub
@@ -48,10 +48,10 @@ Public NotInheritable Class Steps
         Next
     End Sub
 
-    ' The user AHMET (No 1, password 1) in a server catalog, with his settings.
+    ' The users ZEHRA (No 1) and AHMET (No 2, password 1, the list's second) in a server catalog, AHMET with his settings.
     Public Shared Sub AddUser(ByVal catalog As String, ByVal ayarlar As IEnumerable(Of String()))
-        Db.Sql(catalog, "INSERT INTO Kullanicilar (No, GirisAdi, AdsSifre) VALUES (1, 'AHMET', '1')")
-        AddSettings(catalog, 1, ayarlar)
+        Db.Sql(catalog, "INSERT INTO Kullanicilar (No, GirisAdi, AdsSifre) VALUES (1, 'ZEHRA', '5'), (2, 'AHMET', '1')")
+        AddSettings(catalog, 2, ayarlar)
     End Sub
 
     ' The server's catalog Ent_<firma> made ready for AHMET's online login (a test class keeps its
