@@ -195,9 +195,6 @@ Public Class AlisSatisDetayRaporu
         CekSenet.Hide()
         KasaIslemleri.Show()
         KasaIslemleri.Hide()
-        ' Mono's DataGrid refuses a change of position until its window is made, and Fatura's line
-        ' grid sits on a tab not yet shown; the stock section walks its lines, so it is made here.
-        Dim pencere As IntPtr = Fatura.TBLSTOKHARDataGrid.Handle
         ' The printer port name comes from the current row of the constants table.
         Dim drow As DataRowView = Sabitler.TBLSABITLERBindingSource.Current
         Dim stokmiktari As String

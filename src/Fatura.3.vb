@@ -56,6 +56,9 @@ Partial Public Class Fatura
 
 
     Private Sub Fatura_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono's DataGrid refuses a change of position until its window is made, and the line grid
+        ' of Bilgi has none before that tab is shown (the type's handler walks its lines); made here.
+        Dim pencere As IntPtr = TBLSTOKHARDataGrid.Handle
         If PocketDataSetUtil.DesignerUtil.IsRunTime Then
             Me.TBLSTOKHARTableAdapter.Fill(Me.PocketDataSet.TBLSTOKHAR)
         End If

@@ -248,6 +248,31 @@ Public Class InvoiceTests
         Assert.Equal("54.0 97.0", Deger("SELECT (SELECT CAST(Bakiye AS REAL) FROM TBLCARIKARTLAR) || ' ' || StokAdedi FROM TBLSTOKKARTLARI WHERE StokKodu = 'S1'"))
     End Sub
 
+    ' F4 after a restart (every form made anew): "Düzelt" on a saved invoice of two lines before Bilgi
+    ' was ever shown, a line's quantity edited through the keypad and saved.
+    <Fact>
+    Public Sub F4_Edited_first_after_the_start()
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   Yeni(f, "C1")
+                   Okut(f, "5", "111")
+                   Okut(f, "1", "2712345012503")
+                   Ui.Raise(f.btnkaydet, "Click")
+               End Sub)
+        Ui.Run(AddressOf Ui.Reset)
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   Ui.Raise(f.btnduzelt, "Click")
+                   f.TBLSTOKHARDataGrid.CurrentCell = New DataGridCell(0, 2)
+                   Ui.Raise(f.TBLSTOKHARDataGrid, "DoubleClick")
+                   Tus("3")
+                   Ui.Raise(f.btnkaydet, "Click")
+                   Assert.Empty(Ui.Boxes)
+               End Sub)
+        ' 3 of S1 at 18.00 with VAT is 54.00, the 1.250 kg of S2 stays at 135.00.
+        Assert.Equal("S1 3.0 54.0,S2 1.25 135.0;1 189.0;189.0", Deger("SELECT (SELECT group_concat(StokKodu || ' ' || Miktar || ' ' || round(GenelTutar, 2)) FROM TBLSTOKHAR) || ';' || (SELECT FisNo || ' ' || round(GenelTutar, 2) FROM TBLSTOKHARDETBAG) || ';' || (SELECT group_concat(Borc) FROM TBLCARIISLEMLER)"))
+    End Sub
+
     ' F5: an order (Alınan) takes the order number and moves neither the customer nor the stock.
     <Fact>
     Public Sub F5_Order_saved()
