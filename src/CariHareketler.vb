@@ -10,6 +10,8 @@ Public Class CariHareketler
         TBLCARIISLEMLERTableStyleDataGridTableStyle.MappingName = CType(TBLCARIISLEMLERBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
         TBLKASAHAREKETLERITableStyleDataGridTableStyle.MappingName = CType(TBLKASAHAREKETLERIBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
         TBLSTOKHARTableStyleDataGridTableStyle.MappingName = CType(TBLSTOKHARBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
+        ' The handheld's DataGrid has no caption bar; Mono's would take the 55-pixel cash grid's row.
+        TBLKASAHAREKETLERIDataGrid.CaptionVisible = False
     End Sub
 
     ''' <summary>

@@ -313,6 +313,7 @@ Partial Public Class CariIslemler
             ' With no movements the other screen is not loaded or shown.
             Dim HareketSayisi As Integer = CariHareketler.TBLCARIISLEMLERTableAdapter.HareketSayisiAl(CariKoduTextBox.Text)
             If HareketSayisi > 0 Then
+                CariHareketler.TBLCARIISLEMLERBindingSource.Filter = "CariKodu='" & CariKoduTextBox.Text.Replace("'", "''") & "'"
                 CariHareketler.TBLCARIISLEMLERTableAdapter.CariHareketGetir(CariHareketler.PocketDataSet.TBLCARIISLEMLER, CariKoduTextBox.Text)
                 CariHareketler.TBLKASAHAREKETLERITableAdapter.KasaHareketleriGetir(CariHareketler.PocketDataSet.TBLKASAHAREKETLERI, CariKoduTextBox.Text)
                 CariHareketler.TBLSTOKHARTableAdapter.CarininStokHarGetir(CariHareketler.PocketDataSet.TBLSTOKHAR, CariKoduTextBox.Text)
@@ -331,6 +332,7 @@ Partial Public Class CariIslemler
                     CariHareketler.TBLCARIISLEMLERBindingSource.EndEdit()
                     CariHareketler.TBLCARIISLEMLERBindingSource.MoveNext()
                 Next
+                CariHareketler.TBLCARIISLEMLERBindingSource.MoveFirst() ' back on the row whose detail shows
             Else
                 MsgBox("Seçili Cari Kart Üzerinde Hareket Bulunmamaktadır.")
             End If

@@ -314,6 +314,7 @@ Partial Public Class CariKartlar
                     CariHareketler.TBLCARIISLEMLERBindingSource.EndEdit()
                     CariHareketler.TBLCARIISLEMLERBindingSource.MoveNext()
                 Next
+                CariHareketler.TBLCARIISLEMLERBindingSource.MoveFirst() ' back on the row whose detail shows
                 CariHareketler.Show()
                 Cursor.Current = Cursors.Default
             Else

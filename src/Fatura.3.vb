@@ -471,6 +471,7 @@ Partial Public Class Fatura
 
                     My.Forms.CariHareketler.TBLCARIISLEMLERBindingSource.MoveNext()
                 Next
+                My.Forms.CariHareketler.TBLCARIISLEMLERBindingSource.MoveFirst() ' back on the row whose detail shows
 
                 CariHareketler.Show()
                 Cursor.Current = Cursors.Default

@@ -155,6 +155,72 @@ Public Class CustomerTests
         Assert.Empty(Ui.Boxes)
     End Sub
 
+    ' Two cards, each with a sale (its line S1 or S2) and then a collection (its cash row on register 01).
+    Private Shared Sub SatisVeTahsilat()
+        Card("C001", "ALFA MARKET")
+        Card("C002", "BETA BAKKAL")
+        Db.Sql(Db.Local, "INSERT INTO TBLCARIISLEMLER (CariKodu, CariAdi, IslemTipi, BA, Borc, Alacak, PocketIslemNo) VALUES ('C001', 'ALFA MARKET', 'Satış', 'B', 100, 0, 5), ('C001', 'ALFA MARKET', 'Tahsilat', 'A', 0, 30, 6), ('C002', 'BETA BAKKAL', 'Satış', 'B', 200, 0, 7), ('C002', 'BETA BAKKAL', 'Tahsilat', 'A', 0, 45, 8)")
+        Db.Sql(Db.Local, "INSERT INTO TBLSTOKHAR (CariKodu, StokKodu, StokAdi, Miktar, PocketIslemNo) VALUES ('C001', 'S1', 'UN', 4, 5), ('C002', 'S2', 'SU', 6, 7)")
+        Db.Sql(Db.Local, "INSERT INTO TBLKASAHAREKETLERI (CariKodu, KasaKodu, Borc, IslemTipi, PocketIslemNo) VALUES ('C001', '01', 30, 'Tahsilat', 6), ('C002', '01', 45, 'Tahsilat', 8)")
+    End Sub
+
+    ' What CariHareketler shows: the type of the movement marked in its grid and the first row of the detail below it.
+    Private Shared Function Isaretli(ByVal h As DalviNia.CariHareketler) As String
+        Dim g As DataGrid = h.TBLCARIISLEMLERDataGrid
+        Return g(g.CurrentRowIndex, 1) & " " & If(h.TBLSTOKHARDataGrid.Visible, h.TBLSTOKHARDataGrid(0, 0), If(h.TBLKASAHAREKETLERIDataGrid.Visible, h.TBLKASAHAREKETLERIDataGrid(0, 0), ""))
+    End Function
+
+    ' C4: the movements opened from Cari Kartlar, then (another card) from Cari İşlemler's "Cari Hareketler" and
+    ' from an invoice's: each shows its card's movements, the first marked, with that sale's line below it.
+    <Fact>
+    Public Sub C4_Movements_from_each_screen_mark_the_row_whose_detail_shows()
+        SatisVeTahsilat()
+        Ui.Run(Sub()
+                   Giris()
+                   Steps.Tap(Forms.AnaMenu.lstCari, "Cari Kartlar")
+                   Ui.Raise(Forms.CariKartlar.btnhareketler, "Click")
+                   Dim h As DalviNia.CariHareketler = Forms.CariHareketler
+                   Assert.Equal("Satış S1", Isaretli(h))
+                   Ui.Raise(h.btngeri, "Click")
+                   Ui.Raise(Forms.CariKartlar.btngeri, "Click")
+                   Steps.Tap(Forms.AnaMenu.lstCari, "Cari İşlemler")
+                   Dim f As DalviNia.CariIslemler = Forms.CariIslemler
+                   Ui.Raise(f.btnyeni, "Click")
+                   f.CariKoduTextBox.Text = "C002"
+                   Ui.Raise(f.CariKoduTextBox, "LostFocus")
+                   Ui.Raise(f.LinkHareketler, "Click")
+                   Assert.Empty(Ui.Boxes)
+                   Assert.Equal({"C002", "C002"}, Kodlar(h.TBLCARIISLEMLERBindingSource))
+                   Assert.Equal("Satış S2", Isaretli(h))
+                   Ui.Raise(h.btngeri, "Click")
+                   Dim fatura As DalviNia.Fatura = InvoiceTests.Menu("Fatura", "Fatura İşlemleri")
+                   Ui.Raise(fatura.btnyeni, "Click")
+                   fatura.txtcarikodu.Text = "C001"
+                   Ui.Raise(fatura.txtcarikodu, "LostFocus")
+                   Ui.Raise(fatura.LinkHareketler, "Click")
+                   Assert.Equal("Satış S1", Isaretli(h))
+               End Sub)
+    End Sub
+
+    ' C4: a collection tapped in the movements shows its cash row in the grid below it.
+    <Fact>
+    Public Sub C4_A_collection_tapped_shows_its_cash_row()
+        SatisVeTahsilat()
+        Ui.Run(Sub()
+                   Giris()
+                   Steps.Tap(Forms.AnaMenu.lstCari, "Cari Kartlar")
+                   Ui.Raise(Forms.CariKartlar.btnhareketler, "Click")
+                   Dim h As DalviNia.CariHareketler = Forms.CariHareketler
+                   Application.DoEvents()
+                   Dim tahsilat As Drawing.Rectangle = h.TBLCARIISLEMLERDataGrid.GetCellBounds(1, 1)
+                   Ui.Tap(h.TBLCARIISLEMLERDataGrid, New Drawing.Point(tahsilat.X + 5, tahsilat.Y + 5))
+                   Assert.Equal("Tahsilat 01", Isaretli(h))
+                   Dim k As DataGrid = h.TBLKASAHAREKETLERIDataGrid ' its rows end where its horizontal scroll bar begins
+                   Dim alt As Integer = k.Controls.OfType(Of HScrollBar)().Where(Function(s) s.Visible).Select(Function(s) s.Top).DefaultIfEmpty(k.ClientSize.Height).Min()
+                   Assert.True(k.GetCellBounds(0, 0).Bottom <= alt, "the cash row is under the grid's scroll bar")
+               End Sub)
+    End Sub
+
     ' C5: "GPS Koordinat Al" in the list's context menu stores the receiver's position on the card's club card.
     <Fact>
     Public Sub C5_GPS_coordinates_for_a_card()
