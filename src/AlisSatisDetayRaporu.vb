@@ -223,7 +223,9 @@ Public Class AlisSatisDetayRaporu
         yaziciportu.ReadTimeout = 500
         yaziciportu.WriteTimeout = 500
 
-        ' The filter is removed before counting, so the stock loop visits every stock card.
+        ' The table is refilled and the filter removed before counting, so the stock loop visits
+        ' every stock card (stock searches and saves leave only some of the cards in the table).
+        StokKartlari.TBLSTOKKARTLARITableAdapter.Fill(StokKartlari.PocketDataSet.TBLSTOKKARTLARI)
         StokKartlari.TBLSTOKKARTLARIBindingSource.RemoveFilter()
         StokToplami = StokKartlari.TBLSTOKKARTLARIBindingSource.Count
         Dim ortmiktari, tutarmiktari As String

@@ -215,7 +215,7 @@ Partial Public Class Fatura
     ''' purchase returns are out ("C").
     ''' </summary>
     Private Sub StokHareketleriniYaz()
-        Dim GC As String
+        Dim GC As String = ""
 
         Dim satirsayi As Integer = 0
         satirsayi = TBLSTOKHARBindingSource.Count

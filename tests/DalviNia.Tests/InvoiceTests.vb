@@ -288,6 +288,27 @@ Public Class InvoiceTests
         Assert.Equal("2 0 100.0 Sipariş İşlemi", Deger("SELECT SNo || ' ' || (SELECT count(*) FROM TBLCARIISLEMLER) || ' ' || (SELECT StokAdedi FROM TBLSTOKKARTLARI WHERE StokKodu = 'S1') || ' ' || (SELECT Aciklama FROM TBLZIYARET) FROM TBLSABITLER"))
     End Sub
 
+    ' F5 then P2: a saved order's lines, which move no stock, leave the detailed report whole, with
+    ' every stock card under "Tüm Stok Kartları" (the order's 72.00 in its card's amount).
+    <Fact>
+    Public Sub F5_An_order_saved_then_the_detailed_report_printed()
+        Db.Sql(Db.Local, "UPDATE TBLSABITLER SET YaziciPortu = @p0", Yazici.Port)
+        Dim once As Integer = Yazici.Text.Length
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Sipariş", "Sipariş İşlemleri")
+                   Yeni(f, "C1")
+                   Okut(f, "4", "111")
+                   Ui.Raise(f.btnkaydet, "Click")
+                   Steps.Menu("Raporlar", DalviNia.My.MyProject.Forms.AnaMenu.lstRapor, "Detaylı Alış-Satış")
+                   DalviNia.My.MyProject.Forms.AlisSatisDetayRaporu.rdtum.Checked = True
+                   Ui.Raise(DalviNia.My.MyProject.Forms.AlisSatisDetayRaporu.btnrapor, "Click")
+               End Sub)
+        Assert.Empty(Ui.Boxes)
+        Db.WaitFor(Function() Yazici.Text.Substring(once).Contains("Satislar   Toplami"), "The report's totals")
+        Assert.Matches("SU +0 +0 +0 +0 +0 +72", Yazici.Text.Substring(once))
+        Assert.Matches("PEYNIR +0 +0 +0 +0 +0 +0", Yazici.Text.Substring(once))
+    End Sub
+
     ' F6: a customer with fixtures gets their barcode check, and one in a campaign its campaign list,
     ' from which a line is taken with its quantity before the list lets go.
     <Fact>

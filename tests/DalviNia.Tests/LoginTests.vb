@@ -209,6 +209,23 @@ Public Class LoginTests
         Assert.Empty(Ui.Boxes)
     End Sub
 
+    ' L9 after a stock search that found one card: every card with stock is still printed.
+    <Fact>
+    Public Sub L9_the_load_list_after_a_stock_search()
+        Db.Sql(Db.Local, "UPDATE TBLSABITLER SET YaziciPortu = @p0", Printer.Port)
+        Db.Sql(Db.Local, "INSERT INTO TBLSTOKKARTLARI (StokKodu, StokAdi, StokAdedi, AnaBirim) VALUES ('K1', 'KAHVE', 3, 'KG'), ('K2', 'PIRINC', 45.75, 'KG')")
+        Dim once As Integer = Printer.Text.Length
+        Ui.Run(Sub()
+                   Steps.Login("1")
+                   Steps.Menu("Stok", DalviNia.My.MyProject.Forms.AnaMenu.lstStok, "Stok Kartları")
+                   DalviNia.My.MyProject.Forms.StokKartlari.txtkodbul.Text = "K1"
+                   Steps.Menu("Genel", DalviNia.My.MyProject.Forms.AnaMenu.lstSistem, "İrsaliye Yazdır")
+               End Sub)
+        Db.WaitFor(Function() Printer.Text.Substring(once).Contains("TESLIM ALAN"), "The load list's footer")
+        Assert.Matches("K1 +KAHVE +3 KG", Printer.Text.Substring(once))
+        Assert.Matches("K2 +PIRINC +45.75 KG", Printer.Text.Substring(once))
+    End Sub
+
     <Fact>
     Public Sub L9_no_printer_on_the_port_is_told()
         Db.Sql(Db.Local, "UPDATE TBLSABITLER SET YaziciPortu = 'COM00'")
