@@ -224,8 +224,8 @@ Public Class AlisSatisDetayRaporu
         yaziciportu.WriteTimeout = 500
 
         ' The table is refilled and the filter removed before counting, so the stock loop visits
-        ' every stock card (stock searches and saves leave only some of the cards in the table).
-        StokKartlari.TBLSTOKKARTLARITableAdapter.Fill(StokKartlari.PocketDataSet.TBLSTOKKARTLARI)
+        ' every stock card (offline, stock searches and saves leave only some of the cards in the table).
+        If Not Login.chkonlineaktif.Checked Then StokKartlari.TBLSTOKKARTLARITableAdapter.Fill(StokKartlari.PocketDataSet.TBLSTOKKARTLARI)
         StokKartlari.TBLSTOKKARTLARIBindingSource.RemoveFilter()
         StokToplami = StokKartlari.TBLSTOKKARTLARIBindingSource.Count
         Dim ortmiktari, tutarmiktari As String

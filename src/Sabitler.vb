@@ -228,8 +228,8 @@ Public Class Sabitler
             SayfaKalemSayisi = 0
             ' Only items with StokAdedi above 0 are printed. The count is taken after filtering,
             ' and the filter stays on until RemoveFilter after the footer. The table is refilled
-            ' first, since stock searches and saves leave only some of the cards in it.
-            StokKartlari.TBLSTOKKARTLARITableAdapter.Fill(StokKartlari.PocketDataSet.TBLSTOKKARTLARI)
+            ' first offline, since stock searches and saves leave only some of the cards in it.
+            If Not Login.chkonlineaktif.Checked Then StokKartlari.TBLSTOKKARTLARITableAdapter.Fill(StokKartlari.PocketDataSet.TBLSTOKKARTLARI)
             StokKartlari.TBLSTOKKARTLARIBindingSource.Filter = "StokAdedi>0"
             KalemSayisi = StokKartlari.TBLSTOKKARTLARIBindingSource.Count
             StokKartlari.TBLSTOKKARTLARIBindingSource.MoveFirst()
