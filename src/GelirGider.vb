@@ -148,7 +148,7 @@ Public Class GelirGider
                 drv("KasaKodu") = ""
                 drv("KasaAdi") = ""
                 CariIslemYaz()
-                CariSonBakiyeYaz()
+                CariSonBakiyeYaz(HesapKoduTextBox.Text, HesapAdiTextBox.Text)
             End If
             If rdkasa.Checked Then
                 drv("KarsiHesap") = "Kasa"
@@ -168,6 +168,7 @@ Public Class GelirGider
             ' Editing keeps the existing number so the old linked movements can be found, deleted
             ' and rewritten.
             AktifIslemNo = drv("PocketIslemNo")
+            Dim EskiCariKodu As String = drv("CariKodu"), EskiCariAdi As String = drv("CariAdi")
             drv("GGKodu") = GGKoduTextBox.Text
             drv("GGAdi") = GGAdiTextBox.Text
             drv("Tarih") = TarihDateTimePicker.Text
@@ -191,7 +192,7 @@ Public Class GelirGider
                 drv("KasaKodu") = ""
                 drv("KasaAdi") = ""
                 CariIslemYaz()
-                CariSonBakiyeYaz()
+                CariSonBakiyeYaz(HesapKoduTextBox.Text, HesapAdiTextBox.Text)
             End If
             If rdkasa.Checked Then
                 drv("KarsiHesap") = "Kasa"
@@ -201,6 +202,8 @@ Public Class GelirGider
                 drv("KasaAdi") = HesapAdiTextBox.Text
                 KasaIslemYaz()
             End If
+            ' The customer the entry was on before, when it is another now, gets its balance again.
+            If EskiCariKodu <> "" And (EskiCariKodu <> drv("CariKodu") Or EskiCariAdi <> drv("CariAdi")) Then CariSonBakiyeYaz(EskiCariKodu, EskiCariAdi)
             drv("IslemNo") = AktifIslemNo
             drv("PocketIslemNo") = AktifIslemNo
             drv("Aciklama") = AciklamaTextBox.Text
@@ -219,12 +222,14 @@ Public Class GelirGider
     End Sub
     Private Sub CariIslemYaz()
 
-        ' Old movements with this PocketIslemNo are removed first, so re-saving an edit does not
-        ' duplicate them.
+        ' Old movements with this PocketIslemNo are removed first, the register's too (an entry
+        ' edited from Kasa to Cari), so re-saving an edit does not duplicate them.
         If islem = "duzelt" Then
             'bu makbuz daha önceden kaydedilmiş ise önce işlemlerdeki kayıtlar silinir
             CariIslemler.TBLCARIISLEMLERTableAdapter.IslemNoSil(AktifIslemNo)
             CariIslemler.TBLCARIISLEMLERTableAdapter.Fill(CariIslemler.PocketDataSet.TBLCARIISLEMLER)
+            KasaIslemleri.TBLKASAHAREKETLERITableAdapter.Sil(AktifIslemNo)
+            KasaIslemleri.TBLKASAHAREKETLERITableAdapter.Fill(KasaIslemleri.PocketDataSet.TBLKASAHAREKETLERI)
 
         End If
         Dim drv As DataRowView
@@ -265,15 +270,15 @@ Public Class GelirGider
     ''' Recomputes the card totals from its movements in the database. It must run after
     ''' CariIslemYaz so the new movement is counted.
     ''' </summary>
-    Private Sub CariSonBakiyeYaz()
+    Private Sub CariSonBakiyeYaz(ByVal CariKodu As String, ByVal CariAdi As String)
         'öncelikle daha önceden bir fatura varmı diye bakılıyor.
         'eğer hiç fatura yok ise müşteri carisi sıfırlanacak
         Dim Sonborc, SonAlacak, SonBakiye As Double, HareketSayisi As Integer
-        HareketSayisi = CariIslemler.TBLCARIISLEMLERTableAdapter.HareketSayisiAl(HesapKoduTextBox.Text)
+        HareketSayisi = CariIslemler.TBLCARIISLEMLERTableAdapter.HareketSayisiAl(CariKodu)
         ' With no movements, the card's Borc, Alacak and Bakiye are all set to 0.
         If HareketSayisi > 0 Then
-            Sonborc = CariIslemler.TBLCARIISLEMLERTableAdapter.SonBorcAl(HesapKoduTextBox.Text)
-            SonAlacak = CariIslemler.TBLCARIISLEMLERTableAdapter.SonAlacakAl(HesapKoduTextBox.Text)
+            Sonborc = CariIslemler.TBLCARIISLEMLERTableAdapter.SonBorcAl(CariKodu)
+            SonAlacak = CariIslemler.TBLCARIISLEMLERTableAdapter.SonAlacakAl(CariKodu)
             ' Balance is debit minus credit, for example Borc 1500 and Alacak 400 give Bakiye
             ' 1100.
             SonBakiye = Sonborc - SonAlacak
@@ -286,7 +291,7 @@ Public Class GelirGider
 
         ' The card is matched on both code and name. Single quotes are doubled so names containing
         ' them stay valid in the filter expression.
-        CariKartlar.TBLCARIKARTLARBindingSource.Filter = "CariKodu='" & HesapKoduTextBox.Text.Replace("'", "''") & "' and CariAdi='" & HesapAdiTextBox.Text.Replace("'", "''") & "'"
+        CariKartlar.TBLCARIKARTLARBindingSource.Filter = "CariKodu='" & CariKodu.Replace("'", "''") & "' and CariAdi='" & CariAdi.Replace("'", "''") & "'"
         Dim drvcarikart As DataRowView
         drvcarikart = CariKartlar.TBLCARIKARTLARBindingSource.Current
 
@@ -310,6 +315,9 @@ Public Class GelirGider
             'bu makbuz daha önceden kaydedilmiş ise önce işlemlerdeki kayıtlar silinir
             KasaIslemleri.TBLKASAHAREKETLERITableAdapter.Sil(AktifIslemNo)
             KasaIslemleri.TBLKASAHAREKETLERITableAdapter.Fill(KasaIslemleri.PocketDataSet.TBLKASAHAREKETLERI)
+            ' The customer's movement too, for an entry edited from Cari to Kasa.
+            CariIslemler.TBLCARIISLEMLERTableAdapter.IslemNoSil(AktifIslemNo)
+            CariIslemler.TBLCARIISLEMLERTableAdapter.Fill(CariIslemler.PocketDataSet.TBLCARIISLEMLER)
         End If
         'KASA İŞLEMLERİNE HAREKET EKLENDİ
         Dim drv As DataRowView
@@ -531,6 +539,7 @@ Public Class GelirGider
 
             CariIslemler.TBLCARIISLEMLERTableAdapter.IslemNoSil(AktifIslemNo)
             CariIslemler.TBLCARIISLEMLERTableAdapter.Fill(CariIslemler.PocketDataSet.TBLCARIISLEMLER)
+            If drv("KarsiHesap") = "Cari" Then CariSonBakiyeYaz(drv("CariKodu"), drv("CariAdi"))
 
             TBLGELIRGIDERTableAdapter.Sil(AktifIslemNo)
             TBLGELIRGIDERTableAdapter.Fill(PocketDataSet.TBLGELIRGIDER)

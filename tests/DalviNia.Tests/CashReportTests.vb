@@ -118,6 +118,70 @@ Public Class CashReportTests
         Assert.Equal("50 0 50", Db.Sql(Db.Local, "SELECT printf('%g %g %g', Borc, Alacak, Bakiye) FROM TBLCARIKARTLAR"))
     End Sub
 
+    ' Two customers, each with a sale; C1 also with a rent income of 30 saved here earlier (its card 130).
+    Private Shared Sub IkiCari()
+        Db.Sql(Db.Local, "INSERT INTO TBLGELIRGIDERTANIM (GGKodu, GGAdi, Turu) VALUES ('K01', 'KIRA', 'Gelir')")
+        Db.Sql(Db.Local, "INSERT INTO TBLCARIKARTLAR (CariNo, CariKodu, CariAdi, RutIci, Borc, Bakiye) VALUES (4, 'C1', 'BAKKAL', 'E', 130, 130), (5, 'C2', 'MARKET', 'E', 50, 50)")
+        Db.Sql(Db.Local, "INSERT INTO TBLCARIISLEMLER (CariNo, CariKodu, CariAdi, IslemTipi, BA, Borc, PocketIslemNo) VALUES (4, 'C1', 'BAKKAL', 'Satış', 'B', 100, 1), (5, 'C2', 'MARKET', 'Satış', 'B', 50, 3), (4, 'C1', 'BAKKAL', 'G.Virman', 'B', 30, 2)")
+        Db.Sql(Db.Local, "INSERT INTO TBLGELIRGIDER (GGKodu, GGAdi, Tarih, IslemTuru, BA, Alacak, KarsiHesap, CariKodu, CariAdi, PocketIslemNo) VALUES ('K01', 'KIRA', @p0, 'Gelir', 'A', 30, 'Cari', 'C1', 'BAKKAL', 2)", Date.Now)
+    End Sub
+
+    Private Const Kartlar As String = "SELECT group_concat(printf('%s %g %g %g', CariKodu, Borc, Alacak, Bakiye), '|') FROM TBLCARIKARTLAR"
+
+    <Fact>
+    Public Sub G1_a_customers_income_deleted_with_the_cards_balance()
+        IkiCari()
+        Ui.Run(Sub()
+                   StockTests.Ac("Gelir-Gider", Function(m) m.lstGelirGider, "Gelir-Gider İşlemleri")
+                   Ui.Raise(DalviNia.My.MyProject.Forms.GelirGider.btnsil, "Click")
+               End Sub)
+        Assert.Equal({"Kayıt Silinecek Emin Misiniz?"}, Ui.Boxes)
+        Assert.Equal("C1 100 0 100|C2 50 0 50", Db.Sql(Db.Local, Kartlar))
+    End Sub
+
+    <Fact>
+    Public Sub G1_a_customers_income_edited_onto_another_customer_with_both_cards_balances()
+        IkiCari()
+        Ui.Run(Sub()
+                   StockTests.Ac("Gelir-Gider", Function(m) m.lstGelirGider, "Gelir-Gider İşlemleri")
+                   Dim gg As DalviNia.GelirGider = DalviNia.My.MyProject.Forms.GelirGider
+                   Ui.Raise(gg.btnduzelt, "Click")
+                   Ui.Raise(gg.btncarisec, "Click")
+                   Dim cari As DalviNia.CariKartlar = DalviNia.My.MyProject.Forms.CariKartlar
+                   cari.TBLCARIKARTLARBindingSource.Position = 1
+                   Ui.Raise(cari.btngeri, "Click")
+                   Assert.Equal("C2", gg.HesapKoduTextBox.Text)
+                   Ui.Raise(gg.btnkaydet, "Click")
+               End Sub)
+        Assert.Empty(Ui.Boxes)
+        Assert.Equal("C2 5 30", Db.Sql(Db.Local, "SELECT printf('%s %d %g', CariKodu, CariNo, Borc) FROM TBLCARIISLEMLER WHERE PocketIslemNo = 2"))
+        Assert.Equal("C1 100 0 100|C2 80 0 80", Db.Sql(Db.Local, Kartlar))
+    End Sub
+
+    <Fact>
+    Public Sub G1_a_customers_income_edited_onto_the_register_and_back_onto_a_customer()
+        IkiCari()
+        Const Hareketler As String = "SELECT (SELECT count(*) FROM TBLCARIISLEMLER WHERE PocketIslemNo = 2) || '|' || (SELECT count(*) FROM TBLKASAHAREKETLERI WHERE PocketIslemNo = 2)"
+        Ui.Run(Sub()
+                   StockTests.Ac("Gelir-Gider", Function(m) m.lstGelirGider, "Gelir-Gider İşlemleri")
+                   Dim gg As DalviNia.GelirGider = DalviNia.My.MyProject.Forms.GelirGider
+                   Ui.Raise(gg.btnduzelt, "Click")
+                   gg.rdkasa.Checked = True
+                   Ui.Raise(gg.btnkaydet, "Click")
+                   Assert.Equal("0|1", Db.Sql(Db.Local, Hareketler))
+                   Assert.Equal("C1 100 0 100|C2 50 0 50", Db.Sql(Db.Local, Kartlar))
+                   Ui.Raise(gg.btnduzelt, "Click")
+                   gg.rdcari.Checked = True
+                   Ui.Raise(gg.btncarisec, "Click")
+                   Ui.Raise(DalviNia.My.MyProject.Forms.CariKartlar.btngeri, "Click")
+                   Assert.Equal("C2", gg.HesapKoduTextBox.Text)
+                   Ui.Raise(gg.btnkaydet, "Click")
+               End Sub)
+        Assert.Empty(Ui.Boxes)
+        Assert.Equal("1|0", Db.Sql(Db.Local, Hareketler))
+        Assert.Equal("C1 100 0 100|C2 80 0 80", Db.Sql(Db.Local, Kartlar))
+    End Sub
+
     <Fact>
     Public Sub P1_the_days_purchases_sales_and_cash_on_screen()
         GununIslemleri()
