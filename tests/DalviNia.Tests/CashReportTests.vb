@@ -118,6 +118,29 @@ Public Class CashReportTests
         Assert.Equal("50 0 50", Db.Sql(Db.Local, "SELECT printf('%g %g %g', Borc, Alacak, Bakiye) FROM TBLCARIKARTLAR"))
     End Sub
 
+    ' The keypad opens at each tap on the amount box once the box was left: after one use and its
+    ' Tamam (the amount takes the focus back and keeps it shut), a tap on Açıklama and one on the amount
+    ' open it again (taps as the display gives them, each at its own point: two taps at one point in a
+    ' short time are a double tap).
+    <Fact>
+    Public Sub G1_the_keypad_opens_again_on_the_amount_after_one_use()
+        Ui.Run(Sub()
+                   StockTests.Ac("Gelir-Gider", Function(m) m.lstGelirGider, "Gelir-Gider İşlemleri")
+                   Dim gg As DalviNia.GelirGider = DalviNia.My.MyProject.Forms.GelirGider
+                   Dim k As DalviNia.SayisalKlavye = DalviNia.My.MyProject.Forms.SayisalKlavye
+                   Ui.Raise(gg.btnyeni, "Click")
+                   Ui.Tap(gg.TutarTextBox, New Drawing.Point(5, 5))
+                   Assert.True(k.Visible)
+                   Ui.Tap(k.Button2, New Drawing.Point(6, 6))
+                   Ui.Tap(k.btntamam, New Drawing.Point(7, 7))
+                   Assert.False(k.Visible)
+                   Assert.Equal("2", gg.TutarTextBox.Text)
+                   Ui.Tap(gg.AciklamaTextBox, New Drawing.Point(8, 8))
+                   Ui.Tap(gg.TutarTextBox, New Drawing.Point(9, 9))
+                   Assert.True(k.Visible, "the keypad opens on the second use")
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub P1_the_days_purchases_sales_and_cash_on_screen()
         GununIslemleri()

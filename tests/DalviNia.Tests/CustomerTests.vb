@@ -432,6 +432,23 @@ Public Class CustomerTests
         Assert.Equal("E|B", Db.Sql(Db.Local, "SELECT group_concat(RutIci, '|') FROM (SELECT RutIci FROM TBLCARIKARTLAR ORDER BY CariKodu)"))
     End Sub
 
+    ' A code typed key by key into Ziyaret's search box keeps every key and filters the list.
+    <Fact>
+    Public Sub C10_A_code_typed_into_the_visit_search_box()
+        Db.Sql(Db.Local, "INSERT INTO TBLZIYARET (CariKodu, CariAdi, Tarih, Aciklama, AdresNo) VALUES ('C001', 'ALFA MARKET', '2024-03-01', 'Diğer', 1), ('C002', 'BETA BAKKAL', '2024-03-01', 'Diğer', 1)")
+        Ui.Run(Sub()
+                   Giris()
+                   Steps.Tap(Forms.AnaMenu.lstCari, "Ziyaret İşlemleri")
+                   Dim z As DalviNia.Ziyaret = Forms.Ziyaret
+                   Ui.Tap(z.txtkodbul, New Drawing.Point(5, 5))
+                   For Each tus As Char In "c002"
+                       Ui.Key(z.txtkodbul, AscW(tus))
+                   Next
+                   Assert.Equal("c002", z.txtkodbul.Text)
+                   Assert.Equal("BETA BAKKAL", z.TBLZIYARETBindingSource.Cast(Of DataRowView)().Single()("CariAdi"))
+               End Sub)
+    End Sub
+
     ' A customer with a visit gets no second one, whatever the search box holds; another customer does.
     <Fact>
     Public Sub A_second_visit_of_a_customer_is_refused()
