@@ -209,6 +209,7 @@ Public Class CustomerTests
         Ui.Run(Sub()
                    Giris()
                    Steps.Tap(Forms.AnaMenu.lstCari, "Cari Kartlar")
+                   Application.DoEvents() ' the list on screen before the tap on Hareketler
                    Ui.Raise(Forms.CariKartlar.btnhareketler, "Click")
                    Dim h As DalviNia.CariHareketler = Forms.CariHareketler
                    Application.DoEvents()
