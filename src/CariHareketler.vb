@@ -59,8 +59,10 @@ Public Class CariHareketler
             End If
             TBLSTOKHARDataGrid.Visible = True
             ' Mono's DataGrid, hidden while the filter changed, still counts the rows it had before;
-            ' told again here, or it shows too few lines and Down fails.
+            ' told again here, or it shows too few lines and Down fails. One left shown (a sale after
+            ' a sale) is not drawn again with the new lines until it is invalidated.
             TBLSTOKHARBindingSource.ResetBindings(False)
+            TBLSTOKHARDataGrid.Invalidate()
             ' Takes 30% of the form height. A 320-pixel form gives a 96-pixel grid.
             TBLSTOKHARDataGrid.Height = Me.Height / 100 * 30
         End If

@@ -222,6 +222,44 @@ Public Class CustomerTests
                End Sub)
     End Sub
 
+    ' C4: a second sale tapped after the first redraws the lines below with its own.
+    <Fact>
+    Public Sub C4_A_second_sale_tapped_shows_its_lines()
+        Card("C001", "ALFA MARKET")
+        Db.Sql(Db.Local, "INSERT INTO TBLCARIISLEMLER (CariKodu, CariAdi, IslemTipi, BA, Borc, Alacak, PocketIslemNo) VALUES ('C001', 'ALFA MARKET', 'Satış', 'B', 100, 0, 5), ('C001', 'ALFA MARKET', 'Satış', 'B', 200, 0, 9)")
+        Db.Sql(Db.Local, "INSERT INTO TBLSTOKHAR (CariKodu, StokKodu, StokAdi, Miktar, PocketIslemNo) VALUES ('C001', 'S1', 'UN', 4, 5), ('C001', 'S2', 'SU', 6, 9)")
+        Ui.Run(Sub()
+                   Giris()
+                   Steps.Tap(Forms.AnaMenu.lstCari, "Cari Kartlar")
+                   Application.DoEvents()
+                   Ui.Raise(Forms.CariKartlar.btnhareketler, "Click")
+                   Dim h As DalviNia.CariHareketler = Forms.CariHareketler
+                   Dim Bekle As Action = Sub()
+                                             For i As Integer = 1 To 10
+                                                 Application.DoEvents()
+                                                 Threading.Thread.Sleep(20)
+                                             Next
+                                         End Sub
+                   Bekle()
+                   Dim ilk As Byte() = Ekrandaki(h.TBLSTOKHARDataGrid)
+                   Dim ikinci As Drawing.Rectangle = h.TBLCARIISLEMLERDataGrid.GetCellBounds(1, 1)
+                   Ui.Tap(h.TBLCARIISLEMLERDataGrid, New Drawing.Point(ikinci.X + 5, ikinci.Y + 5))
+                   Bekle()
+                   Assert.Equal("Satış S2", Isaretli(h))
+                   Assert.NotEqual(ilk, Ekrandaki(h.TBLSTOKHARDataGrid)) ' the first line's cell drawn again, with S2
+               End Sub)
+    End Sub
+
+    ' The pixels the screen shows in a list's first cell.
+    Private Shared Function Ekrandaki(ByVal g As DataGrid) As Byte()
+        Dim r As Drawing.Rectangle = g.RectangleToScreen(g.GetCellBounds(0, 0))
+        Using b As New Drawing.Bitmap(r.Width, r.Height), c As Drawing.Graphics = Drawing.Graphics.FromImage(b), m As New IO.MemoryStream()
+            c.CopyFromScreen(r.Location, Drawing.Point.Empty, r.Size)
+            b.Save(m, Drawing.Imaging.ImageFormat.Bmp)
+            Return m.ToArray()
+        End Using
+    End Function
+
     ' C5: "GPS Koordinat Al" in the list's context menu stores the receiver's position on the card's club card.
     <Fact>
     Public Sub C5_GPS_coordinates_for_a_card()
