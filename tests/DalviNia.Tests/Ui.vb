@@ -72,7 +72,8 @@ Public NotInheritable Class Ui
     End Function
 
     ' Between tests (on the UI thread): every default instance disposed and set to Nothing, any other
-    ' open form disposed, Boxes and Answers emptied.
+    ' open form disposed and what they leave finalized now (libgdiplus can abort the run finalizing many
+    ' fonts while the test domain unloads), Boxes and Answers emptied.
     Friend Shared Sub Reset()
         Dim forms As Object = DalviNia.My.MyProject.Forms
         For Each p As PropertyInfo In forms.GetType().GetProperties()
@@ -82,6 +83,8 @@ Public NotInheritable Class Ui
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             f.Dispose()
         Next
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
         Boxes.Clear()
         Answers.Clear()
     End Sub
