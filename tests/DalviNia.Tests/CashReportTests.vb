@@ -58,10 +58,15 @@ Public Class CashReportTests
         Assert.Equal(300.0, Db.Sql(Db.Local, "SELECT ParcaliBakiye FROM TBLCEKSENET"))
     End Sub
 
+    ' Gelir-Gider İşlemleri opened from AnaMenu.
+    Private Shared Function GelirGiderAc() As DalviNia.GelirGider
+        StockTests.Ac("Gelir-Gider", Function(m) m.lstGelirGider, "Gelir-Gider İşlemleri")
+        Return DalviNia.My.MyProject.Forms.GelirGider
+    End Function
+
     ' Gelir-Gider İşlemleri, a new entry of the definition at the given row with its amount.
     Private Shared Function YeniGelirGider(ByVal tanim As Integer, ByVal tutar As String) As DalviNia.GelirGider
-        StockTests.Ac("Gelir-Gider", Function(m) m.lstGelirGider, "Gelir-Gider İşlemleri")
-        Dim gg As DalviNia.GelirGider = DalviNia.My.MyProject.Forms.GelirGider
+        Dim gg As DalviNia.GelirGider = GelirGiderAc()
         Ui.Raise(gg.btnyeni, "Click")
         Ui.Raise(gg.btnara, "Click")
         gg.TBLGELIRGIDERTANIMBindingSource.Position = tanim
@@ -132,8 +137,7 @@ Public Class CashReportTests
     Public Sub G1_a_customers_income_deleted_with_the_cards_balance()
         IkiCari()
         Ui.Run(Sub()
-                   StockTests.Ac("Gelir-Gider", Function(m) m.lstGelirGider, "Gelir-Gider İşlemleri")
-                   Ui.Raise(DalviNia.My.MyProject.Forms.GelirGider.btnsil, "Click")
+                   Ui.Raise(GelirGiderAc().btnsil, "Click")
                End Sub)
         Assert.Equal({"Kayıt Silinecek Emin Misiniz?"}, Ui.Boxes)
         Assert.Equal("C1 100 0 100|C2 50 0 50", Db.Sql(Db.Local, Kartlar))
@@ -143,8 +147,7 @@ Public Class CashReportTests
     Public Sub G1_a_customers_income_edited_onto_another_customer_with_both_cards_balances()
         IkiCari()
         Ui.Run(Sub()
-                   StockTests.Ac("Gelir-Gider", Function(m) m.lstGelirGider, "Gelir-Gider İşlemleri")
-                   Dim gg As DalviNia.GelirGider = DalviNia.My.MyProject.Forms.GelirGider
+                   Dim gg As DalviNia.GelirGider = GelirGiderAc()
                    Ui.Raise(gg.btnduzelt, "Click")
                    Ui.Raise(gg.btncarisec, "Click")
                    Dim cari As DalviNia.CariKartlar = DalviNia.My.MyProject.Forms.CariKartlar
@@ -163,8 +166,7 @@ Public Class CashReportTests
         IkiCari()
         Const Hareketler As String = "SELECT (SELECT count(*) FROM TBLCARIISLEMLER WHERE PocketIslemNo = 2) || '|' || (SELECT count(*) FROM TBLKASAHAREKETLERI WHERE PocketIslemNo = 2)"
         Ui.Run(Sub()
-                   StockTests.Ac("Gelir-Gider", Function(m) m.lstGelirGider, "Gelir-Gider İşlemleri")
-                   Dim gg As DalviNia.GelirGider = DalviNia.My.MyProject.Forms.GelirGider
+                   Dim gg As DalviNia.GelirGider = GelirGiderAc()
                    Ui.Raise(gg.btnduzelt, "Click")
                    gg.rdkasa.Checked = True
                    Ui.Raise(gg.btnkaydet, "Click")
@@ -189,8 +191,7 @@ Public Class CashReportTests
     <Fact>
     Public Sub G1_the_keypad_opens_again_on_the_amount_after_one_use()
         Ui.Run(Sub()
-                   StockTests.Ac("Gelir-Gider", Function(m) m.lstGelirGider, "Gelir-Gider İşlemleri")
-                   Dim gg As DalviNia.GelirGider = DalviNia.My.MyProject.Forms.GelirGider
+                   Dim gg As DalviNia.GelirGider = GelirGiderAc()
                    Dim k As DalviNia.SayisalKlavye = DalviNia.My.MyProject.Forms.SayisalKlavye
                    Ui.Raise(gg.btnyeni, "Click")
                    Ui.Tap(gg.TutarTextBox, New Drawing.Point(5, 5))
@@ -271,8 +272,7 @@ Public Class CashReportTests
     <Fact>
     Public Sub An_entry_without_definition_amount_or_customer_is_not_saved()
         Ui.Run(Sub()
-                   StockTests.Ac("Gelir-Gider", Function(m) m.lstGelirGider, "Gelir-Gider İşlemleri")
-                   Dim gg As DalviNia.GelirGider = DalviNia.My.MyProject.Forms.GelirGider
+                   Dim gg As DalviNia.GelirGider = GelirGiderAc()
                    Ui.Raise(gg.btnyeni, "Click")
                    Ui.Raise(gg.btnkaydet, "Click")
                    Assert.True(gg.btnkaydet.Visible)

@@ -202,19 +202,29 @@ Public Class CustomerTests
                End Sub)
     End Sub
 
+    ' The movements of Cari Kartlar's first card, opened as a user does (the list on screen first).
+    Private Shared Function HareketlerAc() As DalviNia.CariHareketler
+        Giris()
+        Steps.Tap(Forms.AnaMenu.lstCari, "Cari Kartlar")
+        Application.DoEvents()
+        Ui.Raise(Forms.CariKartlar.btnhareketler, "Click")
+        Ui.Bekle()
+        Return Forms.CariHareketler
+    End Function
+
+    ' A tap on the movements' second row.
+    Private Shared Sub IkinciyeDokun(ByVal h As DalviNia.CariHareketler)
+        Dim ikinci As Drawing.Rectangle = h.TBLCARIISLEMLERDataGrid.GetCellBounds(1, 1)
+        Ui.Tap(h.TBLCARIISLEMLERDataGrid, New Drawing.Point(ikinci.X + 5, ikinci.Y + 5))
+    End Sub
+
     ' C4: a collection tapped in the movements shows its cash row in the grid below it.
     <Fact>
     Public Sub C4_A_collection_tapped_shows_its_cash_row()
         SatisVeTahsilat()
         Ui.Run(Sub()
-                   Giris()
-                   Steps.Tap(Forms.AnaMenu.lstCari, "Cari Kartlar")
-                   Application.DoEvents() ' the list on screen before the tap on Hareketler
-                   Ui.Raise(Forms.CariKartlar.btnhareketler, "Click")
-                   Dim h As DalviNia.CariHareketler = Forms.CariHareketler
-                   Application.DoEvents()
-                   Dim tahsilat As Drawing.Rectangle = h.TBLCARIISLEMLERDataGrid.GetCellBounds(1, 1)
-                   Ui.Tap(h.TBLCARIISLEMLERDataGrid, New Drawing.Point(tahsilat.X + 5, tahsilat.Y + 5))
+                   Dim h As DalviNia.CariHareketler = HareketlerAc()
+                   IkinciyeDokun(h)
                    Assert.Equal("Tahsilat 01", Isaretli(h))
                    Dim k As DataGrid = h.TBLKASAHAREKETLERIDataGrid ' its rows end where its horizontal scroll bar begins
                    Dim alt As Integer = k.Controls.OfType(Of HScrollBar)().Where(Function(s) s.Visible).Select(Function(s) s.Top).DefaultIfEmpty(k.ClientSize.Height).Min()
@@ -229,22 +239,9 @@ Public Class CustomerTests
         Db.Sql(Db.Local, "INSERT INTO TBLCARIISLEMLER (CariKodu, CariAdi, IslemTipi, BA, Borc, Alacak, PocketIslemNo) VALUES ('C001', 'ALFA MARKET', 'Satış', 'B', 100, 0, 5), ('C001', 'ALFA MARKET', 'Satış', 'B', 200, 0, 9)")
         Db.Sql(Db.Local, "INSERT INTO TBLSTOKHAR (CariKodu, StokKodu, StokAdi, Miktar, PocketIslemNo) VALUES ('C001', 'S1', 'UN', 4, 5), ('C001', 'S2', 'SU', 6, 9)")
         Ui.Run(Sub()
-                   Giris()
-                   Steps.Tap(Forms.AnaMenu.lstCari, "Cari Kartlar")
-                   Application.DoEvents()
-                   Ui.Raise(Forms.CariKartlar.btnhareketler, "Click")
-                   Dim h As DalviNia.CariHareketler = Forms.CariHareketler
-                   Dim Bekle As Action = Sub()
-                                             For i As Integer = 1 To 10
-                                                 Application.DoEvents()
-                                                 Threading.Thread.Sleep(20)
-                                             Next
-                                         End Sub
-                   Bekle()
+                   Dim h As DalviNia.CariHareketler = HareketlerAc()
                    Dim ilk As Byte() = Ekrandaki(h.TBLSTOKHARDataGrid)
-                   Dim ikinci As Drawing.Rectangle = h.TBLCARIISLEMLERDataGrid.GetCellBounds(1, 1)
-                   Ui.Tap(h.TBLCARIISLEMLERDataGrid, New Drawing.Point(ikinci.X + 5, ikinci.Y + 5))
-                   Bekle()
+                   IkinciyeDokun(h)
                    Assert.Equal("Satış S2", Isaretli(h))
                    Assert.NotEqual(ilk, Ekrandaki(h.TBLSTOKHARDataGrid)) ' the first line's cell drawn again, with S2
                End Sub)

@@ -147,6 +147,11 @@ Public NotInheritable Class Ui
         BitConverter.GetBytes(1).CopyTo(e, 88) ' same_screen
         XSendEvent(Display, w, 0, IntPtr.Zero, e)
         XSync(Display, 0)
+        Bekle()
+    End Sub
+
+    ' A tenth of a second of the program's message loop: what was sent or shown is taken and drawn.
+    Public Shared Sub Bekle()
         For i As Integer = 1 To 5
             Thread.Sleep(20)
             Application.DoEvents()
