@@ -1074,6 +1074,7 @@ Public Class DepoVirman
         StokHDvrm.Item("Tarih") = Me.TarihDateTime.Text
         ' The barcode the line was first scanned with.
         StokHDvrm.Item("Barkod") = Me.txtbarkodu.Text
+        StokHDvrm.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
         Me.TBLSTOKHARBindingSource.EndEdit()
     End Sub
 

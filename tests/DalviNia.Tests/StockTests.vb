@@ -110,6 +110,33 @@ Public Class StockTests
     End Sub
 
     <Fact>
+    Public Sub S3_three_products_read_one_after_another_each_on_its_own_line()
+        Db.Sql(Db.Local, "INSERT INTO TBLGRUP (GrupAdi, Turu) VALUES ('MERKEZ DEPO', 'D'), ('ANA DEPO', 'D')")
+        Kart("A1", "SU", "", "", 10)
+        Kart("B1", "CAY", "", "", 40)
+        Kart("C1", "SEKER", "", "", 20)
+        Db.Sql(Db.Local, "UPDATE TBLSTOKKARTLARI SET IkinciBirim = 'KOLI', IkinciBirimMiktari = 12, IkinciBirimBarkodu = 'K' || StokKodu WHERE StokKodu <> 'C1'")
+        Ui.Run(Sub()
+                   Ac("Stok", Function(m) m.lstStok, "Depo Virman")
+                   Dim depo As DalviNia.DepoVirman = DalviNia.My.MyProject.Forms.DepoVirman
+                   Ui.Raise(depo.btnyeni, "Click")
+                   depo.cmbcikisdepo.Text = "ANA DEPO"
+                   depo.cmbgirisdepo.Text = "MERKEZ DEPO"
+                   Ui.Raise(depo.btnbarkod, "Click")
+                   depo.txtcarpan.Text = "3"
+                   Okut(depo, "KA1")
+                   depo.txtcarpan.Text = "2"
+                   Okut(depo, "KB1")
+                   depo.txtcarpan.Text = "10"
+                   Okut(depo, "C1")
+                   Assert.Equal("3", depo.lblsatirsayisi.Text)
+                   Ui.Raise(depo.btnkaydet, "Click")
+               End Sub)
+        Assert.Empty(Ui.Boxes)
+        Assert.Equal("A1 36 3 KOLI|B1 24 2 KOLI|C1 10 10 ADET", Db.Sql(Db.Local, "SELECT group_concat(printf('%s %g %g %s', StokKodu, Miktar, FaturaMiktari, Birim), '|') FROM (SELECT * FROM TBLSTOKHAR ORDER BY StokKodu)"))
+    End Sub
+
+    <Fact>
     Public Sub S3_a_slip_printed_edited_and_deleted()
         Db.Sql(Db.Local, "INSERT INTO TBLGRUP (GrupAdi, Turu) VALUES ('MERKEZ DEPO', 'D'), ('ARAC 1', 'D')")
         Kart("A1", "ARMUT", "", "", 10)
