@@ -294,7 +294,7 @@ Partial Public Class Fatura
         YazilacakData("Barkod") = ""
 
         ' Commits the new row to the binding source.
-        TBLSTOKHARBindingSource.EndEdit()
+        YazilacakData.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
 
     End Sub
     Private Sub btnbarkod_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnbarkod.Click

@@ -159,7 +159,7 @@ Public Class SatirAktar
         Satir("IstasyonKodu") = ""
         Satir("Tarih") = Fatura.TarihDateTime.Value
         Satir("Barkod") = ""
-        Fatura.TBLSTOKHARBindingSource.EndEdit()
+        Satir.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
     End Sub
 
     Private Sub btnaktar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnaktar.Click

@@ -135,6 +135,34 @@ Public Class InvoiceTests
                End Sub)
     End Sub
 
+    ' F2, a repeat read goes onto its product's line past the first: tea (S3) picked from the stock
+    ' list (searched by its code) then read by barcode, and a weighed S2 read twice (1.250 and 0.500 kg).
+    <Fact>
+    Public Sub F2_Repeat_reads_onto_the_line_of_a_list_or_barcode_line()
+        Db.Sql(Db.Local, "INSERT INTO TBLSTOKKARTLARI (StokNo, StokKodu, StokAdi, Barkodu, AnaBirim, F2Fiyat, F2Kdv, SatisKdv, AlisKdv, StokAdedi) VALUES (3, 'S3', 'CAY', '333', 'ADET', 10, 'D', 18, 18, 100)")
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   Yeni(f, "C1")
+                   Okut(f, "1", "111")
+                   Ui.Raise(f.btnsatirekle, "Click")
+                   Dim s As StokKartlari = Forms.StokKartlari
+                   s.txtkodbul.Text = "S3"
+                   Ui.Raise(s.TBLSTOKKARTLARIDataGrid, "DoubleClick")
+                   Dim a As SatirAktar = Forms.SatirAktar
+                   Ui.Raise(a.txtsatirfaturamiktari, "GotFocus")
+                   Tus("2")
+                   Ui.Raise(a.txtsatirfaturamiktari, "LostFocus")
+                   Ui.Raise(a.btnaktar, "Click")
+                   Okut(f, "1", "333")
+                   Okut(f, "1", "2712345012503")
+                   Okut(f, "1", "2712345005002")
+                   Assert.Equal("3", f.lblsatirsayisi.Text)
+                   Ui.Raise(f.btnkaydet, "Click")
+                   Assert.Empty(Ui.Boxes)
+               End Sub)
+        Assert.Equal("S1 1.0;S3 3.0;S2 1.75", Deger("SELECT group_concat(StokKodu || ' ' || Miktar, ';') FROM TBLSTOKHAR"))
+    End Sub
+
     ' F2, list sale (ListeSatis): two boxes picked in the list's second unit are priced once for the
     ' unit (216.00 a box with VAT) and move 24 pieces.
     <Fact>
