@@ -295,6 +295,7 @@ Partial Public Class Fatura
 
         ' Commits the new row to the binding source.
         YazilacakData.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
+        TBLSTOKHARBindingSource.EndEdit()
 
     End Sub
     Private Sub btnbarkod_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnbarkod.Click

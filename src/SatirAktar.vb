@@ -160,6 +160,7 @@ Public Class SatirAktar
         Satir("Tarih") = Fatura.TarihDateTime.Value
         Satir("Barkod") = ""
         Satir.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
+        Fatura.TBLSTOKHARBindingSource.EndEdit()
     End Sub
 
     Private Sub btnaktar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnaktar.Click
