@@ -34,6 +34,7 @@ Partial Public Class Fatura
             ' ListedeVarmi to E or H.
             If TBLSTOKHARBindingSource.Count > 0 Then
                 sonuc1 = TBLSTOKHARBindingSource.Find("StokKodu", StokKodu)
+                If sonuc1 > -1 Then TBLSTOKHARBindingSource.Position = sonuc1 ' the unit checked below is the found line's
                 Dim drv As DataRowView = TBLSTOKHARBindingSource.Current
                 If drv.Item("Birim") = BulunanBirimAdi Then
                     sonuc = sonuc1
@@ -63,6 +64,7 @@ Partial Public Class Fatura
             StokKoduAl(txtbarkodu.Text)
             If TBLSTOKHARBindingSource.Count > 0 Then
                 sonuc1 = TBLSTOKHARBindingSource.Find("StokKodu", StokKodu)
+                If sonuc1 > -1 Then TBLSTOKHARBindingSource.Position = sonuc1 ' the unit checked below is the found line's
                 Dim drv As DataRowView = TBLSTOKHARBindingSource.Current
                 If drv.Item("Birim") = BulunanBirimAdi Then
                     sonuc = sonuc1

@@ -165,6 +165,22 @@ Public Class InvoiceTests
 
     ' F2, list sale (ListeSatis): two boxes picked in the list's second unit are priced once for the
     ' unit (216.00 a box with VAT) and move 24 pieces.
+    ' F2, a read in the main unit after the same product's box and another product's piece: its own line.
+    <Fact>
+    Public Sub F2_A_piece_read_after_its_box_and_another_piece_is_not_added_to_the_box()
+        Db.Sql(Db.Local, "INSERT INTO TBLSTOKKARTLARI (StokNo, StokKodu, StokAdi, Barkodu, AnaBirim, F2Fiyat, F2Kdv, SatisKdv, AlisKdv, StokAdedi) VALUES (3, 'S3', 'CAY', '333', 'ADET', 10, 'D', 18, 18, 100)")
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   Yeni(f, "C1")
+                   Okut(f, "1", "222")
+                   Okut(f, "1", "333")
+                   Okut(f, "1", "111")
+                   Ui.Raise(f.btnkaydet, "Click")
+                   Assert.Empty(Ui.Boxes)
+               End Sub)
+        Assert.Equal("S1 1.0 KOLI;S3 1.0 ADET;S1 1.0 ADET", Deger("SELECT group_concat(StokKodu || ' ' || FaturaMiktari || ' ' || Birim, ';') FROM TBLSTOKHAR"))
+    End Sub
+
     <Fact>
     Public Sub F2_List_sale_in_a_second_unit()
         Ui.Run(Sub()
