@@ -267,7 +267,7 @@ Public Class PetrolSatis
         ' Clears the stock card filter before returning to the invoice, as the Aktar path also
         ' does.
         StokKartlari.TBLSTOKKARTLARIBindingSource.RemoveFilter()
-        txtsatirstokkodu.Focus()
+        TextBox1.Focus() ' as Aktar does
         Fatura.Show()
         Me.Hide()
     End Sub
@@ -285,7 +285,10 @@ Public Class PetrolSatis
         ' its own error and does not stop Aktar from running.
         Hesapla()
         Aktar()
-        txtsatirstokkodu.Focus()
+        ' The focus leaves the litre box before the form hides (its LostFocus lets the next line's tap
+        ' open the keypad) for TextBox1, where PetrolSatisaGonder also puts it: Mono gives none to the
+        ' hidden stock code box, and its next Show gave it back to the litre box, opening the keypad.
+        TextBox1.Focus()
         ' Counted after EndEdit, so the new row is included.
         Fatura.lblsatirsayisi.Text = Fatura.TBLSTOKHARBindingSource.Count
         Fatura.Show()

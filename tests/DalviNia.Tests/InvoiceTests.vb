@@ -182,6 +182,36 @@ Public Class InvoiceTests
         Assert.Equal("7 24.0 2.0 KOLI 216.0 432.0", Deger("SELECT CariNo || ' ' || Miktar || ' ' || FaturaMiktari || ' ' || Birim || ' ' || round(KdvliBirimFiyat, 2) || ' ' || round(GenelTutar, 2) FROM TBLSTOKHAR"))
     End Sub
 
+    ' F2, fuel sale (PetrolSatis): three lines from the stock list, each one's litres keyed on the keypad
+    ' opened by a tap on Verilen Litre (taps as the display gives them), go to their lines; the keypad
+    ' stays shut until the tap.
+    <Fact>
+    Public Sub F2_Fuel_lines_each_keyed_on_the_keypad()
+        Db.Sql(Db.Local, "UPDATE TBLSABITLER SET PetrolSistemi = 'E'")
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   Yeni(f, "C1")
+                   Dim s As StokKartlari = Forms.StokKartlari
+                   Dim p As PetrolSatis = Forms.PetrolSatis
+                   Dim k As SayisalKlavye = Forms.SayisalKlavye
+                   For litre As Integer = 2 To 4
+                       Ui.Raise(f.btnsatirekle, "Click")
+                       s.TBLSTOKKARTLARIBindingSource.Position = s.TBLSTOKKARTLARIBindingSource.Find("StokKodu", "S1")
+                       Ui.Raise(s.TBLSTOKKARTLARIDataGrid, "DoubleClick")
+                       Ui.Bekle()
+                       Assert.False(k.Visible, "the keypad is shut before the tap on line " & litre)
+                       Ui.Tap(p.lblmiktar, New Drawing.Point(litre, 5))
+                       Assert.True(k.Visible, "the keypad opens on line " & litre)
+                       Ui.Tap(k.Controls.Find("Button" & litre, True)(0), New Drawing.Point(6, 6))
+                       Ui.Tap(k.btntamam, New Drawing.Point(7, 7))
+                       Ui.Tap(p.btnaktar, New Drawing.Point(8, 8))
+                   Next
+                   Ui.Raise(f.btnkaydet, "Click")
+               End Sub)
+        Assert.Empty(Ui.Boxes)
+        Assert.Equal("S1 2.0;S1 3.0;S1 4.0", Deger("SELECT group_concat(StokKodu || ' ' || FaturaMiktari, ';') FROM TBLSTOKHAR"))
+    End Sub
+
     ' F2, extra discount typed as an amount: 20.00 off 2 kg at 100.00 is 10% (AltIskYuzdeYaz), taken from
     ' the line before its 8% VAT.
     <Fact>
