@@ -11,6 +11,10 @@ Namespace My
     ' keypad shut until it is left); here no window is activated and the focus stayed in the hidden form,
     ' so the forms are kept in the order they came to the front (a form on its first message, when shown:
     ' it was made on top) and the last one gets the focus. A message box (modal) is left as it was.
+    ' On the handheld a tapped button takes the focus; Mono gives none to a tapped PictureBox (the port's
+    ' picture buttons, e.g. Fatura's Satır Ekle), so the box left before it took the focus back when the
+    ' form came in front again (Fatura's customer box, telling after each line that the customer cannot be
+    ' changed): a tap on a PictureBox gives it the focus.
     ' On the handheld a list edits nothing in place. Mono's DataGrid puts an edit box over the current cell,
     ' which takes the taps and keys and writes its text into the row: it is hidden and read-only from the
     ' first message for it. Mono's DataGrid also gives that box the focus each time its current cell is set
@@ -41,6 +45,7 @@ Namespace My
                 AddHandler Ekran.VisibleChanged, AddressOf OneGetir
                 If Ekran.Visible AndAlso Not Onde.Contains(Ekran) Then Onde.Add(Ekran)
             End If
+            If m.Msg = &H201 AndAlso TypeOf Denetim Is PictureBox Then Denetim.Focus()
             Dim Kutu As DataGridTextBox = TryCast(Denetim, DataGridTextBox)
             If Kutu IsNot Nothing Then
                 Kutu.ReadOnly = True

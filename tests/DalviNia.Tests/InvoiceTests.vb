@@ -228,6 +228,27 @@ Public Class InvoiceTests
         Assert.Equal("S1 2.0;S1 3.0;S1 4.0", Deger("SELECT group_concat(StokKodu || ' ' || FaturaMiktari, ';') FROM TBLSTOKHAR"))
     End Sub
 
+    ' F2: the customer's code typed into its box (tapped), then a line from the stock list (Satır Ekle and
+    ' the line form's Aktar tapped): no message that the customer cannot be changed.
+    <Fact>
+    Public Sub F2_A_list_line_after_the_typed_customer_gives_no_message()
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   Dim s As StokKartlari = Forms.StokKartlari
+                   Dim a As SatirAktar = Forms.SatirAktar
+                   Ui.Raise(f.btnyeni, "Click")
+                   Ui.Tap(f.txtcarikodu, New Drawing.Point(5, 5))
+                   f.txtcarikodu.Text = "C1"
+                   Ui.Tap(f.btnsatirekle, New Drawing.Point(6, 6))
+                   s.TBLSTOKKARTLARIBindingSource.Position = s.TBLSTOKKARTLARIBindingSource.Find("StokKodu", "S1")
+                   Ui.Raise(s.TBLSTOKKARTLARIDataGrid, "DoubleClick")
+                   Ui.Bekle()
+                   Ui.Tap(a.btnaktar, New Drawing.Point(7, 7))
+                   Assert.Equal({"ALI VELI", "1"}, {f.txtcariadi.Text, f.lblsatirsayisi.Text})
+               End Sub)
+        Assert.Empty(Ui.Boxes)
+    End Sub
+
     ' F2, extra discount typed as an amount: 20.00 off 2 kg at 100.00 is 10% (AltIskYuzdeYaz), taken from
     ' the line before its 8% VAT.
     <Fact>
