@@ -36,6 +36,10 @@ Partial Public Class StokKartlari
         ' Two binding sources over the same TBLGRUP table, each filtered to a single Turu value.
         TBLGRUPBindingSource.Filter = "Turu='G'"
         TBLGRUPBindingSource1.Filter = "Turu='U'"
+        ' A list the filter leaves empty shows "" on the handheld; Mono keeps its first table row's
+        ' text, which StokFiltrele would then search as a group or maker.
+        If TBLGRUPBindingSource.Count = 0 Then cmbstokdurum.Text = ""
+        If TBLGRUPBindingSource1.Count = 0 Then cmburetici.Text = ""
         Dim drowv1 As System.Data.DataRowView = Sabitler.TBLYETKILERBindingSource.Current
         ' Only "H" hides the purchase price; any other value leaves it visible.
         If drowv1("AlisFiyatiGorsun") = "H" Then

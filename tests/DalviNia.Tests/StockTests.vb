@@ -46,6 +46,21 @@ Public Class StockTests
         Assert.Empty(Ui.Boxes)
     End Sub
 
+    ' S1 on a device whose TBLGRUP holds depots alone: the empty group and maker lists ask for no group.
+    <Fact>
+    Public Sub S1_a_code_search_with_no_stock_groups_or_makers_finds_the_cards()
+        Db.Sql(Db.Local, "INSERT INTO TBLGRUP (GrupAdi, Turu) VALUES ('ANA DEPO', 'D'), ('MERKEZ DEPO', 'D')")
+        Kart("S1", "SU", "", "", 1)
+        Kart("S2", "CAY", "", "", 2)
+        Ui.Run(Sub()
+                   Ac("Stok", Function(m) m.lstStok, "Stok Kartları")
+                   Dim stok As DalviNia.StokKartlari = DalviNia.My.MyProject.Forms.StokKartlari
+                   stok.txtkodbul.Text = "S"
+                   Assert.Equal(2, stok.TBLSTOKKARTLARIBindingSource.Count)
+               End Sub)
+        Assert.Empty(Ui.Boxes)
+    End Sub
+
     <Fact>
     Public Sub S2_the_invoice_lines_of_a_card_under_its_movements()
         Kart("A1", "ARMUT", "", "", 12.5)
