@@ -232,6 +232,7 @@ Public Class AlisSatisDetayRaporu
         Dim kalanmiktari, ortfiyati, yuklememiktari As String
         ' Everything that is printed must stay between this Open and the Close below.
         yaziciportu.Open()
+        Try
         ' Day and month are printed without zero padding.
         yaziciportu.WriteLine(Space(40) & "Tarih : " & DateTime.Now.Day & "." & DateTime.Now.Month & "." & DateTime.Now.Year)
         If chkcari.Checked = True Then
@@ -273,7 +274,7 @@ Public Class AlisSatisDetayRaporu
                 Dim Drow1 As DataRowView = StokKartlari.TBLSTOKKARTLARIBindingSource.Current
                 ' Restricts movements to the current stock card. The inner loop walks that
                 ' filtered list with Current and MoveNext.
-                Fatura.TBLSTOKHARBindingSource.Filter = "StokKodu='" & Drow1.Item("StokKodu") & "'"
+                Fatura.TBLSTOKHARBindingSource.Filter = "StokKodu='" & Drow1.Item("StokKodu").ToString().Replace("'", "''") & "'"
                 SayiSayisi = Fatura.TBLSTOKHARBindingSource.Count()
                 Fatura.TBLSTOKHARBindingSource.MoveFirst()
                 StokGirisi = 0
@@ -293,10 +294,9 @@ Public Class AlisSatisDetayRaporu
                     If Drow2.Item("GC") = "C" And Drow2.Item("HareketTuru") = "F" Then
                         StokCikisi = StokCikisi + Drow2.Item("Miktar")
                         StokKalani = StokKalani - Drow2.Item("Miktar")
+                        ' GenelTutar is summed over the outgoing "F" movement rows of the item.
+                        stoktutarrakam = stoktutarrakam + Drow2.Item("GenelTutar")
                     End If
-                    ' GenelTutar is summed over every movement row of the item, whatever its GC or
-                    ' HareketTuru.
-                    stoktutarrakam = stoktutarrakam + Drow2.Item("GenelTutar")
                     Fatura.TBLSTOKHARBindingSource.MoveNext()
                 Next
                 ' The average price is the total amount divided by the outgoing quantity, for
@@ -634,7 +634,9 @@ Public Class AlisSatisDetayRaporu
                 KasaIslemleri.TBLKASAHAREKETLERIBindingSource.MoveNext()
             Next
         End If
-        yaziciportu.Close()
+        Finally
+            yaziciportu.Close()
+        End Try
         ' Removes the filters and position set while printing the stock section.
         StokKartlari.TBLSTOKKARTLARIBindingSource.RemoveFilter()
         StokKartlari.TBLSTOKKARTLARIBindingSource.MoveFirst()
@@ -697,7 +699,7 @@ Public Class AlisSatisDetayRaporu
         Dim bak As DataRowView
         Dim cekirdek As String
         cekirdek = Drow4.Item("CariKodu")
-        TBLCARIKARTLARBindingSource.Filter = "CariKodu='" & cekirdek & "'"
+        TBLCARIKARTLARBindingSource.Filter = "CariKodu='" & cekirdek.Replace("'", "''") & "'"
         bak = TBLCARIKARTLARBindingSource.Current
         CariBakiye = bak.Item("Bakiye")
 
@@ -840,7 +842,7 @@ Public Class AlisSatisDetayRaporu
         sozcuk = sozcuk.Replace("ö", "o")
         sozcuk = sozcuk.Replace("ç", "c")
 
-        sozcuk = sozcuk.Replace("İ", "i")
+        sozcuk = sozcuk.Replace("İ", "I")
         sozcuk = sozcuk.Replace("Ğ", "G")
         sozcuk = sozcuk.Replace("Ü", "U")
         sozcuk = sozcuk.Replace("Ş", "S")

@@ -384,7 +384,8 @@ Public Class InvoiceTests
     End Sub
 
     ' F5 then P2: a saved order's lines, which move no stock, leave the detailed report whole, with
-    ' every stock card under "Tüm Stok Kartları" (the order's 72.00 in its card's amount).
+    ' every stock card under "Tüm Stok Kartları" (the order's 72.00 not in its card's amount, which
+    ' is that of its outgoing invoice lines).
     <Fact>
     Public Sub F5_An_order_saved_then_the_detailed_report_printed()
         Db.Sql(Db.Local, "UPDATE TBLSABITLER SET YaziciPortu = @p0", Yazici.Port)
@@ -400,7 +401,7 @@ Public Class InvoiceTests
                End Sub)
         Assert.Empty(Ui.Boxes)
         Db.WaitFor(Function() Yazici.Text.Substring(once).Contains("Satislar   Toplami"), "The report's totals")
-        Assert.Matches("SU +0 +0 +0 +0 +0 +72", Yazici.Text.Substring(once))
+        Assert.Matches("SU +0 +0 +0 +0 +0 +0", Yazici.Text.Substring(once))
         Assert.Matches("PEYNIR +0 +0 +0 +0 +0 +0", Yazici.Text.Substring(once))
     End Sub
 
