@@ -376,10 +376,11 @@ Public Class AnaMenu
                 KasaIslemleri.TBLKASABindingSource.MoveNext()
             Next
             ' Returns to the first register and limits the movement list to its code, so the grids
-            ' open on a consistent pair.
+            ' open on a consistent pair. With none of the user's registers the list is left
+            ' unfiltered, as the form's Load leaves it.
             KasaIslemleri.TBLKASABindingSource.MoveFirst()
             Dim drv As DataRowView = KasaIslemleri.TBLKASABindingSource.Current
-            KasaIslemleri.TBLKASAHAREKETLERIBindingSource.Filter = "KasaKodu='" & drv("KasaKodu") & "'"
+            If drv IsNot Nothing Then KasaIslemleri.TBLKASAHAREKETLERIBindingSource.Filter = "KasaKodu='" & drv("KasaKodu") & "'" Else KasaIslemleri.TBLKASAHAREKETLERIBindingSource.RemoveFilter()
         End If
         Cursor.Current = Cursors.Default
     End Sub
@@ -416,10 +417,10 @@ Public Class AnaMenu
         ElseIf lstSistem.FocusedItem.Text = "Yedek Al" Then
             Try
                 Cursor.Current = Cursors.WaitCursor
-                ' Day, month, hour and minute are joined without zero padding, so 3 December at
-                ' 9:05 gives "Ent_312_95.sdf". File.Copy does not overwrite, so a second backup
+                ' Day, month, hour and minute are each padded to two digits, so 3 December at
+                ' 9:05 gives "Ent_0312_0905.sdf". File.Copy does not overwrite, so a second backup
                 ' within the same minute throws and shows the failure message.
-                Dim yedek As String = "Storage Card\Entegre\Ent_" & Date.Now.Day.ToString & Date.Now.Month.ToString & "_" & Date.Now.Hour.ToString & Date.Now.Minute.ToString & ".sdf"
+                Dim yedek As String = "Storage Card\Entegre\Ent_" & Date.Now.Day.ToString("00") & Date.Now.Month.ToString("00") & "_" & Date.Now.Hour.ToString("00") & Date.Now.Minute.ToString("00") & ".sdf"
                 System.IO.File.Copy("FlashDisk\Entegre\PocketData.sdf", yedek)
                 Cursor.Current = Cursors.Default
                 MsgBox("Yedek Oluşturuldu")

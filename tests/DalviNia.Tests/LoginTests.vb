@@ -171,8 +171,8 @@ Public Class LoginTests
         Dim veri As String = "/FlashDisk/Entegre/PocketData.sdf"
         Dim kopya As Boolean = Not File.Exists(veri)
         If kopya Then File.Copy(Db.Local, veri)
-        ' Ent_<day><month>_<hour><minute>.sdf, for the minute the backup is taken in.
-        Dim ad As Func(Of Date, String) = Function(t) "/Storage Card/Entegre/Ent_" & t.Day & t.Month & "_" & t.Hour & t.Minute & ".sdf"
+        ' Ent_<day><month>_<hour><minute>.sdf, each two digits, for the minute the backup is taken in.
+        Dim ad As Func(Of Date, String) = Function(t) "/Storage Card/Entegre/Ent_" & t.ToString("ddMM_HHmm") & ".sdf"
         Dim once As Date = Now
         File.Delete(ad(once))
         Try
