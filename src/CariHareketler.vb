@@ -15,8 +15,8 @@ Public Class CariHareketler
     End Sub
 
     ''' <summary>
-    ''' Offline detail view. It needs a current transaction row, and with an empty list Current is
-    ''' Nothing.
+    ''' Offline detail view of the current transaction row. With an empty list Current is Nothing
+    ''' and nothing changes.
     ''' </summary>
     Public Sub KayitDetayGetir()
 
@@ -26,6 +26,7 @@ Public Class CariHareketler
 
         Dim drv As DataRowView
         drv = CType(TBLCARIISLEMLERBindingSource.Current, DataRowView)
+        If drv Is Nothing Then Exit Sub
 
         IslemTipi = drv("IslemTipi")
         PocketislemNo = drv("PocketIslemNo")
@@ -129,6 +130,7 @@ Public Class CariHareketler
         baglanti = New SqlConnection("Data Source=" & Login.txtsunucu.Text & ";persist security info=True;uid=YOUR_USER;password=YOUR_PASSWORD;initial catalog=Ent_" & Login.txtfirma.Text & ";")
         Dim fatsor As New SqlCommand("select * from STOKHAR Where IslemNo=@IslemNo", baglanti)
         fatsor.Parameters.Add("@IslemNo", SqlDbType.Int).Value = IslemNo
+        Try
         baglanti.Open()
         fatbas = fatsor.ExecuteReader
 
@@ -183,8 +185,10 @@ Public Class CariHareketler
 
         End While
 
-        fatbas.Close()
+        Finally
+        If fatbas IsNot Nothing Then fatbas.Close()
         baglanti.Close()
+        End Try
 
     End Sub
 
