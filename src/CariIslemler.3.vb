@@ -16,7 +16,7 @@ Partial Public Class CariIslemler
         Dim Borculari As Double = 0.0
         Dim Alacaklari As Double = 0.0
         'Daha sonra Seçili Cariye ait tüm kayıtları tur
-        TBLCARIISLEMLERBindingSource.Filter = "CariKodu='" & CariKoduTextBox.Text & "'"
+        TBLCARIISLEMLERBindingSource.Filter = "CariKodu='" & CariKoduTextBox.Text.Replace("'", "''") & "'"
         TBLCARIISLEMLERBindingSource.MoveFirst()
         ' Kayit is never read; the loop only runs once per filtered row while Current and MoveNext
         ' walk the rows, so the sums come from Current.
@@ -35,7 +35,7 @@ Partial Public Class CariIslemler
 
         'Sonra cari kart dosyasını oku ve yeni bakiyeleri göster.
         'Filitre verdiğimiz CariKodu kayıtlarını getir.
-        CariKartlar.TBLCARIKARTLARBindingSource.Filter = "CariKodu='" & CariKoduTextBox.Text & "' and CariAdi='" & CariAdiTextBox.Text & "'"
+        CariKartlar.TBLCARIKARTLARBindingSource.Filter = "CariKodu='" & CariKoduTextBox.Text.Replace("'", "''") & "' and CariAdi='" & CariAdiTextBox.Text.Replace("'", "''") & "'"
         Dim CariSatir As DataRowView = CariKartlar.TBLCARIKARTLARBindingSource.Current
         CariSatir.Item("Borc") = Borculari
         CariSatir.Item("Alacak") = Alacaklari
@@ -199,6 +199,10 @@ Partial Public Class CariIslemler
         End If
 
         Dim HareketSatir As DataRowView = TBLCARIISLEMLERBindingSource.Current
+        If HareketSatir Is Nothing Then
+            MsgBox("Seçili İşlem Buradan Düzeltilemez!")
+            Exit Sub
+        End If
         ' Only the four manual types without an invoice (FaturaNo 0) may be changed here.
         If (HareketSatir.Item("IslemTipi") = "Borç" Or HareketSatir.Item("IslemTipi") = "Alacak" Or HareketSatir.Item("IslemTipi") = "Tahsilat" Or HareketSatir.Item("IslemTipi") = "Ödeme") And HareketSatir.Item("FaturaNo") = 0 Then
             ' The tab is switched while islem still has its old value, so the handler loads the
@@ -231,6 +235,10 @@ Partial Public Class CariIslemler
 
 
         Dim HareketSatir As DataRowView = TBLCARIISLEMLERBindingSource.Current
+        If HareketSatir Is Nothing Then
+            MsgBox("Seçili İşlem Buradan Silinemez!")
+            Exit Sub
+        End If
         If (HareketSatir.Item("IslemTipi") = "Borç" Or HareketSatir.Item("IslemTipi") = "Alacak" Or HareketSatir.Item("IslemTipi") = "Tahsilat" Or HareketSatir.Item("IslemTipi") = "Ödeme") And HareketSatir.Item("FaturaNo") = 0 Then
             Dim Sonuc As MsgBoxResult = MsgBox("Kayıt Silinecek Emin Misiniz?", MsgBoxStyle.YesNo)
             If Sonuc = MsgBoxResult.Yes Then
@@ -271,7 +279,7 @@ Partial Public Class CariIslemler
                 End If
                 'Sonra cari kart dosyasını oku ve yeni bakiyeleri göster.
                 'Filitre verdiğimiz CariKodu kayıtlarını getir.
-                CariKartlar.TBLCARIKARTLARBindingSource.Filter = "CariKodu='" & CariTmp & "'and CariAdi='" & CariAdiTmp & "'"
+                CariKartlar.TBLCARIKARTLARBindingSource.Filter = "CariKodu='" & CariTmp.Replace("'", "''") & "'and CariAdi='" & CariAdiTmp.Replace("'", "''") & "'"
                 Dim CariSatir As DataRowView = CariKartlar.TBLCARIKARTLARBindingSource.Current
                 CariSatir.Item("Borc") = Borculari
                 CariSatir.Item("Alacak") = Alacakları
@@ -295,7 +303,7 @@ Partial Public Class CariIslemler
 
     Private Sub CariBilgiGetir()
         ' This filter uses only the code, not the name as SonBakiyeYaz does.
-        CariKartlar.TBLCARIKARTLARBindingSource.Filter = "CariKodu ='" & CariKoduTextBox.Text & "'"
+        CariKartlar.TBLCARIKARTLARBindingSource.Filter = "CariKodu ='" & CariKoduTextBox.Text.Replace("'", "''") & "'"
         Dim Satir As DataRowView = CariKartlar.TBLCARIKARTLARBindingSource.Current
         txtborc.Text = Format(Satir.Item("Borc"), "#0.00")
         txtalacak.Text = Format(Satir.Item("Alacak"), "#0.00")
@@ -358,6 +366,7 @@ Partial Public Class CariIslemler
 
 #Region "Aynı İşlem Yap"
     Private Sub btncogalt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btncogalt.Click
+        If TBLCARIISLEMLERBindingSource.Current Is Nothing Then Exit Sub
         DataGirisModuAc()
         Dim Satir As DataRowView = TBLCARIISLEMLERBindingSource.Current
         IslemCariNo = Satir.Item("CariNo")
