@@ -4,6 +4,8 @@ Imports M3PosDllNet
 Partial Public Class CariIslemler
     Inherits System.Windows.Forms.Form
 
+    Private altbilgitamam As Boolean
+
     Private Sub CariKoduTextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles CariKoduTextBox.LostFocus
         Dim kayitsayisi As Integer = 0
         ' This hides the soft keyboard when the code field is left.
@@ -16,12 +18,12 @@ Partial Public Class CariIslemler
                 ' With RutDisi "E" any card can be chosen by code. Otherwise only cards with
                 ' RutIci "E" or "B" are found. Lookups from the Fatura form skip this restriction.
                 If satiryetki("RutDisi") = "E" Then
-                    CariKartlar.TBLCARIKARTLARBindingSource.Filter = "CariKodu='" & CariKoduTextBox.Text & "'"
+                    CariKartlar.TBLCARIKARTLARBindingSource.Filter = "CariKodu='" & CariKoduTextBox.Text.Replace("'", "''") & "'"
                 Else
-                    CariKartlar.TBLCARIKARTLARBindingSource.Filter = "CariKodu='" & CariKoduTextBox.Text & "' and (RutIci='E' or RutIci='B')"
+                    CariKartlar.TBLCARIKARTLARBindingSource.Filter = "CariKodu='" & CariKoduTextBox.Text.Replace("'", "''") & "' and (RutIci='E' or RutIci='B')"
                 End If
             Else
-                CariKartlar.TBLCARIKARTLARBindingSource.Filter = "CariKodu='" & CariKoduTextBox.Text & "'"
+                CariKartlar.TBLCARIKARTLARBindingSource.Filter = "CariKodu='" & CariKoduTextBox.Text.Replace("'", "''") & "'"
             End If
             ' When nothing matches, the card picker is opened. With several matches, the Current
             ' row of the filtered view is used.
@@ -103,7 +105,7 @@ Partial Public Class CariIslemler
         Dim satirgetir As DataRowView
         satirgetir = TBLCARIISLEMLERBindingSource.Current
         ' Only rows with IslemTipi "Tahsilat" can be printed.
-        If satirgetir("IslemTipi") = "Tahsilat" Then
+        If satirgetir IsNot Nothing AndAlso satirgetir("IslemTipi") = "Tahsilat" Then
             Dim yazsorgu As MsgBoxResult
             ' Style 4 shows Yes and No buttons. Only a Yes answer reveals the print panel.
             yazsorgu = MsgBox("Seçili İşlem Yazdırılsın Mı?", 4)
@@ -127,6 +129,10 @@ Partial Public Class CariIslemler
             ' This must run before anything is spooled, because it fills oncekibakiye and bakiye,
             ' which the receipt lines print.
             AltBilgiAl()
+            If Not altbilgitamam Then
+                Cursor.Current = Cursors.Default
+                Exit Sub
+            End If
             ' Either internal-printer box takes precedence. Yazici only picks the serial port,
             ' with 1 using YaziciPortu and any other value using YaziciPortu2.
             If chkdahiliyazici.Checked = True Or chkdahiliyazici2.Checked = True Then
@@ -151,6 +157,7 @@ Partial Public Class CariIslemler
                     Do While Not Login.dllPrinter.IsReady()
                         System.Threading.Thread.Sleep(100)
                         If (CheckStatus() = -1) Then
+                            Login.dllPrinter.Deinit()
                             Exit Sub
                         End If
                     Loop
@@ -184,6 +191,7 @@ Partial Public Class CariIslemler
                     Do While Not Login.dllPrinter.IsReady()
                         System.Threading.Thread.Sleep(100)
                         If (CheckStatus() = -1) Then
+                            Login.dllPrinter.Deinit()
                             Exit Sub
                         End If
                     Loop
@@ -261,13 +269,14 @@ Partial Public Class CariIslemler
         End Try
     End Sub
     Private Sub AltBilgiAl()
+        altbilgitamam = False
         Try
             Dim satirgetir2 As DataRowView
             Dim satirgetir As DataRowView
             satirgetir = TBLCARIISLEMLERBindingSource.Current
             ' The card is matched on both code and name, and Current of the filtered view is taken
             ' as the match.
-            CariKartlar.TBLCARIKARTLARBindingSource.Filter = "CariKodu='" & satirgetir("CariKodu") & "' and CariAdi='" & satirgetir("CariAdi") & "'"
+            CariKartlar.TBLCARIKARTLARBindingSource.Filter = "CariKodu='" & satirgetir("CariKodu").ToString.Replace("'", "''") & "' and CariAdi='" & satirgetir("CariAdi").ToString.Replace("'", "''") & "'"
 
             satirgetir2 = CariKartlar.TBLCARIKARTLARBindingSource.Current
 
@@ -289,7 +298,9 @@ Partial Public Class CariIslemler
             ' This leaves the card list unfiltered, not reset to RutIci='E' as the lookup handler
             ' leaves it.
             CariKartlar.TBLCARIKARTLARBindingSource.RemoveFilter()
+            altbilgitamam = True
         Catch ex As Exception
+            CariKartlar.TBLCARIKARTLARBindingSource.RemoveFilter()
             MessageBox.Show("AltBilgiAl : " & ex.ToString)
         End Try
     End Sub
@@ -320,7 +331,7 @@ Partial Public Class CariIslemler
         If CariKoduTextBox.Text = "" Or CariAdiTextBox.Text = "" Then
             MsgBox("Lütfen son bakiye getirmek için bir cari kart seçiniz!")
         Else
-            CariKartlar.TBLCARIKARTLARBindingSource.Filter = "CariKodu ='" + CariKoduTextBox.Text + "'"
+            CariKartlar.TBLCARIKARTLARBindingSource.Filter = "CariKodu ='" + CariKoduTextBox.Text.Replace("'", "''") + "'"
             Dim satirgetir As DataRowView
             satirgetir = CariKartlar.TBLCARIKARTLARBindingSource.Current
             Dim bakiye As Double = Format(satirgetir("Bakiye"), "#0.00")
