@@ -3,6 +3,8 @@ Imports System.Data.SqlClient
 Partial Public Class CariIslemler
     Inherits System.Windows.Forms.Form
 
+    Private IslemNoAlindi As Boolean
+
     Private Sub CariHareketYaz()
 
         Try
@@ -38,13 +40,13 @@ Partial Public Class CariIslemler
 
             ' The foreign amount is the local amount divided by DovizKuru. For example, Borc 350
             ' at a rate of 35 gives 10. A row with Borc of zero or less is treated as a credit and
-            ' uses Alacak.
+            ' uses Alacak. With no rate read (DovizKuru 0) the foreign amounts stay 0.
             If HRow.Item("Borc") > 0 Then
-                DovTutar = HRow.Item("Borc") / DovizKuru
+                If DovizKuru <> 0 Then DovTutar = HRow.Item("Borc") / DovizKuru
                 DovBorc = DovTutar
                 DovAlacak = 0.0
             Else
-                DovTutar = HRow.Item("Alacak") / DovizKuru
+                If DovizKuru <> 0 Then DovTutar = HRow.Item("Alacak") / DovizKuru
                 DovAlacak = DovTutar
                 DovBorc = 0.0
             End If
@@ -54,7 +56,7 @@ Partial Public Class CariIslemler
             CMD.Parameters.Add("@DOVIZKODU", SqlDbType.VarChar).Value = SRow.Item("VDovizKodu")
             CMD.Parameters.Add("@BELGENO", SqlDbType.Int).Value = HRow.Item("MakbuzNo")
             CMD.Parameters.Add("@KULNO", SqlDbType.Int).Value = Login.cmbkullanici.SelectedValue
-            CMD.Parameters.Add("@KULADI", SqlDbType.VarChar).Value = Login.cmbkullanici.SelectedText
+            CMD.Parameters.Add("@KULADI", SqlDbType.VarChar).Value = Login.cmbkullanici.Text
             CMD.Parameters.Add("@SaticiKodu", SqlDbType.VarChar).Value = SRow.Item("VSaticiKodu")
             CMD.Parameters.Add("@SaticiAdi", SqlDbType.VarChar).Value = SRow.Item("VSaticiAdi")
             CMD.Parameters.Add("@CariOPlanGunu", SqlDbType.Int).Value = 0
@@ -122,6 +124,10 @@ Partial Public Class CariIslemler
         'Verilerin Güncellenmesi
         CariKartlar.TBLCARIKARTLARBindingSource.Filter = "CariKodu='" & Replace(CariKodu, "'", "''") & "' and CariAdi='" & Replace(CariAdi, "'", "''") & "'"
         Dim RW As DataRowView = CariKartlar.TBLCARIKARTLARBindingSource.Current
+        If RW Is Nothing Then
+            CariKartlar.TBLCARIKARTLARBindingSource.RemoveFilter()
+            Exit Sub
+        End If
         RW.Item("Borc") = SonBorc
         RW.Item("Alacak") = SonAlacak
         RW.Item("Bakiye") = Format(SonBakiye, "#0.00")
@@ -131,6 +137,7 @@ Partial Public Class CariIslemler
         ' marks the whole dataset as unchanged.
         CariKartlar.TBLCARIKARTLARTableAdapter.Update(CariKartlar.PocketDataSet.TBLCARIKARTLAR)
         CariKartlar.PocketDataSet.AcceptChanges()
+        CariKartlar.TBLCARIKARTLARBindingSource.RemoveFilter()
     End Sub
     ''' <summary>
     ''' Each reader keeps the last row it reads. If a query returns no rows, the field keeps its
@@ -184,11 +191,11 @@ Partial Public Class CariIslemler
             ' Unlike the ACARI row, the cash-box row puts a Borc amount into DovizAlacak and an
             ' Alacak amount into DovizBorc, so the two inserts mirror each other.
             If HRow.Item("Borc") > 0 Then
-                Tutar = HRow.Item("Borc") / DovizKuru
+                If DovizKuru <> 0 Then Tutar = HRow.Item("Borc") / DovizKuru
                 DovBorc = 0.0
                 DovAlacak = Tutar
             Else
-                Tutar = HRow.Item("Alacak") / DovizKuru
+                If DovizKuru <> 0 Then Tutar = HRow.Item("Alacak") / DovizKuru
                 DovAlacak = 0.0
                 DovBorc = Tutar
             End If
@@ -198,7 +205,7 @@ Partial Public Class CariIslemler
             CMD.Parameters.Add("@DovizKodu", SqlDbType.VarChar).Value = SRow.Item("VDovizKodu")
             CMD.Parameters.Add("@BelgeNo", SqlDbType.Int).Value = 0
             CMD.Parameters.Add("@KULNO", SqlDbType.Int).Value = Login.cmbkullanici.SelectedValue
-            CMD.Parameters.Add("@KULADI", SqlDbType.VarChar).Value = Login.cmbkullanici.SelectedText
+            CMD.Parameters.Add("@KULADI", SqlDbType.VarChar).Value = Login.cmbkullanici.Text
             CMD.Parameters.Add("@NakitVisa", SqlDbType.VarChar).Value = HRow.Item("TahsilatTipi")
             CMD.Parameters.Add("@SaticiKodu", SqlDbType.VarChar).Value = SRow.Item("VSaticiKodu")
             CMD.Parameters.Add("@SaticiAdi", SqlDbType.VarChar).Value = SRow.Item("VSaticiAdi")
@@ -253,7 +260,7 @@ Partial Public Class CariIslemler
             End If
 
             CMD.Parameters.Add("@KULNO", SqlDbType.Int).Value = Login.cmbkullanici.SelectedValue
-            CMD.Parameters.Add("@KULADI", SqlDbType.VarChar).Value = Login.cmbkullanici.SelectedText
+            CMD.Parameters.Add("@KULADI", SqlDbType.VarChar).Value = Login.cmbkullanici.Text
             Dim BAAcikla As String
             If HRow.Item("IslemTipi") = "Tahsilat" And HRow.Item("KasaTipi") = "V" Then
                 BAAcikla = "KK.Tahsilat"
@@ -273,6 +280,7 @@ Partial Public Class CariIslemler
     ''' holds 501. If the read throws, the increment is never run.
     ''' </summary>
     Private Sub IslemNoAl()
+        IslemNoAlindi = False
         Try
             Dim CMD4 As New SqlCommand("select ISLEMNO from ADIGSABITLER", sqlbaglanti)
             Dim RDR As SqlDataReader = CMD4.ExecuteReader
@@ -283,6 +291,7 @@ Partial Public Class CariIslemler
             'Sonra Yeni İşlem No kayıtla işlemek için ADIGSABITLER ISLEMNO=ISLEMNO+1 yapılır.
             Dim CMD5 As New SqlCommand("UPDATE ADIGSABITLER SET ISLEMNO=ISLEMNO+1", sqlbaglanti)
             CMD5.ExecuteNonQuery()
+            IslemNoAlindi = True
 
         Catch ex As Exception
             MsgBox("Yeni kayıt için gerekli İşlem Numarası alınamadı. SQL Server ile bağlantı kesilmediğinden emin olunuz.")
