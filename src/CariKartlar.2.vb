@@ -206,7 +206,7 @@ Partial Public Class CariKartlar
                 Fatura.txtvadegun.Text = SeciliCariRowView.Item("VadeGun")
 
                 'FİYATGRUP SEÇİMİ
-                If SeciliCariRowView.Item("FiyatGrup") = "" Then
+                If SeciliCariRowView.Item("FiyatGrup").ToString() = "" Then
                     If Fatura.cmbturu.Text = "Alış" Or Fatura.cmbturu.Text = "Alış İade" Or Fatura.cmbturu.Text = "Verilen" Then
                         CariFiyat = "F1Fiyat"
                     End If
@@ -217,7 +217,7 @@ Partial Public Class CariKartlar
                     ' The filter stays on the shared Sabitler binding source after this method, so
                     ' later users of TBLFIYATGRUPBindingSource see only this group until someone
                     ' changes it.
-                    Sabitler.TBLFIYATGRUPBindingSource.Filter = "FiyatGrupAdi='" & SeciliCariRowView.Item("FiyatGrup") & "'"
+                    Sabitler.TBLFIYATGRUPBindingSource.Filter = "FiyatGrupAdi='" & SeciliCariRowView.Item("FiyatGrup").ToString().Replace("'", "''") & "'"
                     Dim sayac As Int32 = Sabitler.TBLFIYATGRUPBindingSource.Count
                     If sayac > 0 Then
                         Dim SeciliGrupRowView As DataRowView
