@@ -154,7 +154,7 @@ Partial Public Class CariKartlar
         'Cariyi Fatura Yapacak Formdan Geliyorsa Faturayı Doldurma İşlemini Yap
         'Seçili Cari Karttan Bilgiler Alınıp İlgili Ekranlar Dolduruyor
         Dim SeciliMusteri As DataRowView = TBLCARIKARTLARBindingSource.Current
-        If SeciliMusteri.Item("CariKodu") = "" Then
+        If SeciliMusteri Is Nothing OrElse SeciliMusteri.Item("CariKodu") = "" Then
             MsgBox("Lütfen Bir Cari Kart Seçiniz!")
             Exit Sub
         End If
@@ -216,7 +216,7 @@ Partial Public Class CariKartlar
             Fatura.txtrisklimiti.Text = SeciliMusteri.Item("RiskLimiti")
             Fatura.txtvadegun.Text = SeciliMusteri.Item("VadeGun")
             'Eğer Carinin Fiyat Grubu Yoksa Alış İçin Fiyat1 Faturaya Aktar Satışsa Fiyat2 Aktar
-            If SeciliMusteri.Item("FiyatGrup") = "" Then
+            If SeciliMusteri.Item("FiyatGrup").ToString() = "" Then
                 If Fatura.cmbturu.Text = "Alış" Or Fatura.cmbturu.Text = "Alış İade" Or Fatura.cmbturu.Text = "Verilen" Then
                     CariFiyat = "F1Fiyat"
                 End If
@@ -350,6 +350,7 @@ Partial Public Class CariKartlar
         ' convert to Int.
         MusCom.Parameters.Add("@MUSNO", SqlDbType.Int).Value = SeciliCari.Item("CariNo")
         MusBag.Open()
+        Try
         SqlOkuyucu = MusCom.ExecuteReader
         While SqlOkuyucu.Read
             ' Each server row becomes a new local row. Fields the server query does not supply get
@@ -376,8 +377,10 @@ Partial Public Class CariKartlar
             CariHareketler.TBLCARIISLEMLERBindingSource.EndEdit()
             Kayit.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
         End While
-        SqlOkuyucu.Close()
+        Finally
+        If SqlOkuyucu IsNot Nothing Then SqlOkuyucu.Close()
         MusBag.Close()
+        End Try
         'İşlemi Bitirmek İçin Cihazdaki Veritabanına Yeni Eklenen Kayıtları
         'Güncellemek İçin Kayıt Et
         CariHareketler.TBLCARIISLEMLERTableAdapter.Update(CariHareketler.PocketDataSet.TBLCARIISLEMLER)
