@@ -175,6 +175,7 @@ Partial Public Class CekSenet
         ' an apostrophe stay valid in the filter expression.
         CariKartlar.TBLCARIKARTLARBindingSource.Filter = "CariKodu='" & Replace(txtcarikodu.Text, "'", "''") & "' and CariAdi='" & Replace(txtcariadi.Text, "'", "''") & "'"
         Dim Drv As DataRowView = CariKartlar.TBLCARIKARTLARBindingSource.Current
+        If Drv Is Nothing Then Exit Sub
         Drv.Item("Borc") = SonBorc
         Drv.Item("Alacak") = SonAlacak
         Drv.Item("Bakiye") = Format(SonBakiye, "#0.00")
@@ -186,7 +187,7 @@ Partial Public Class CekSenet
         Dim Drv As DataRowView = CariKartlar.TBLCARIKARTLARBindingSource.Current
         ' "B" no longer matches the "RutIci='E'" filter used when choosing a customer, so this
         ' customer drops out of that list.
-        Drv.Item("RutIci") = "B"
+        If Drv IsNot Nothing Then Drv.Item("RutIci") = "B"
         CariKartlar.TBLCARIKARTLARBindingSource.EndEdit()
         ' Updates the whole card table, so the Borc, Alacak and Bakiye values edited in
         ' CariSonBakiyeYaz are written here too.
@@ -321,6 +322,10 @@ Partial Public Class CekSenet
             ' Code and name are read before the deletes and refills, because the current batch row
             ' no longer exists afterwards.
             Dim bordroDrv As DataRowView = TBLBORDROBindingSource.Current
+            If bordroDrv Is Nothing Then
+                MsgBox("Silinecek Kayıt Bulunamadı")
+                Exit Sub
+            End If
             Dim silinecekIslemNo As Integer = bordroDrv.Item("PocketIslemNo")
             Dim carikodu As String = bordroDrv.Item("CariKodu")
             Dim cariadi As String = bordroDrv.Item("CariAdi")
@@ -352,6 +357,7 @@ Partial Public Class CekSenet
             End If
             CariKartlar.TBLCARIKARTLARBindingSource.Filter = "CariKodu='" & Replace(carikodu, "'", "''") & "' and CariAdi='" & Replace(cariadi, "'", "''") & "'"
             Dim Drv As DataRowView = CariKartlar.TBLCARIKARTLARBindingSource.Current
+            If Drv Is Nothing Then Exit Sub
             Drv.Item("Borc") = SonBorc
             Drv.Item("Alacak") = SonAlacak
             Drv.Item("Bakiye") = Format(SonBakiye, "#0.00")
