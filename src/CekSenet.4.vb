@@ -3,13 +3,15 @@ Imports System.IO.Ports
 Partial Public Class CekSenet
     Inherits System.Windows.Forms.Form
 
+    Private altbilgitamam As Boolean
+
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
         Dim Tutar As Double = 0
 
-        ' Only an empty box or the exact text "0" is rejected here. Text that does not convert to
-        ' a number raises an exception at the assignment below.
-        If txttahsilattutar.Text = "" Or txttahsilattutar.Text = "0" Then
+        ' An empty box, the exact text "0" or text that does not convert to a number is rejected
+        ' here.
+        If txttahsilattutar.Text = "" Or txttahsilattutar.Text = "0" Or Not IsNumeric(txttahsilattutar.Text) Then
             MsgBox("Lütfen Geçerli Bir Tutar Giriniz.")
             Exit Sub
         Else
@@ -87,8 +89,9 @@ Partial Public Class CekSenet
             Try
 
                 ' This must run before printing because it fills oncekibakiye and bakiye, which
-                ' the receipt lines below print.
+                ' the receipt lines below print. Without them no receipt is printed.
                 AltBilgiAl(drv("CariKodu"), drv("CariAdi"), txttahsilattutar.Text)
+                If Not altbilgitamam Then Exit Try
                 yaziciportu1 = New IO.Ports.SerialPort
 
                 yaziciportu1.PortName = drv1("YaziciPortu")
@@ -164,6 +167,7 @@ Partial Public Class CekSenet
         pnltahsilat.Visible = False
     End Sub
     Private Sub AltBilgiAl(ByVal CariKodu As String, ByVal CariAdi As String, ByVal TahsilatTutari As Double)
+        altbilgitamam = False
         Try
             CariKartlar.TBLCARIKARTLARTableAdapter.KayitlariGetir(CariKartlar.PocketDataSet.TBLCARIKARTLAR, CariAdi, CariKodu, "%")
             ' Apostrophes are doubled so that names containing one still form a valid filter. The
@@ -172,8 +176,8 @@ Partial Public Class CekSenet
 
             Dim drv As DataRowView = CariKartlar.TBLCARIKARTLARBindingSource.Current
 
-            ' These are reset so that a failure while reading the card row prints zeros instead of
-            ' the previous receipt's figures.
+            ' These are reset so that a failure while reading the card row leaves no trace of the
+            ' previous receipt's figures.
             tahsilat = 0
             oncekibakiye = 0
             bakiye = 0
@@ -190,9 +194,11 @@ Partial Public Class CekSenet
             oncekibakiye = Format(oncekibakiye, "#,##0.00")
 
             CariKartlar.TBLCARIKARTLARBindingSource.RemoveFilter()
+            altbilgitamam = True
 
         Catch ex As Exception
             MessageBox.Show("AltBilgiAl : " & ex.ToString)
+            CariKartlar.TBLCARIKARTLARBindingSource.RemoveFilter()
         End Try
 
 
@@ -225,7 +231,7 @@ Partial Public Class CekSenet
         Dim drv As DataRowView = TBLCEKSENETBindingSource.Current
         ' Only notes in state SG or ST with PocketIslemNo 0 can be collected. The amount is
         ' prefilled with the whole remaining balance.
-        If (drv("Durum") = "SG" Or drv("Durum") = "ST") And drv("PocketIslemNo") = 0 Then
+        If drv IsNot Nothing AndAlso ((drv("Durum") = "SG" Or drv("Durum") = "ST") And drv("PocketIslemNo") = 0) Then
             lblparcalibakiye.Text = drv("ParcaliBakiye").ToString
             dttahsilattarihi.Value = Date.Now
             txttahsilattutar.Text = drv("ParcaliBakiye").ToString
@@ -289,6 +295,7 @@ Partial Public Class CekSenet
             drv = TBLBORDROBindingSource.Current
             MUSKOD = drv("CariKodu")
             IslemNoAl()
+            If Not IslemNoAlindi Then Exit Sub
             SabitlerAl()
             BordroNoAl()
             ' A slip without a customer code is sent with MUSNO 0.
@@ -328,11 +335,11 @@ Partial Public Class CekSenet
             sqlcmd.Parameters.Add("@ISLEMNO", SqlDbType.Int).Value = ISLEMNO
             sqlcmd.Parameters.Add("@MUSNO", SqlDbType.Int).Value = MUSNO
             ' The amount is divided by DovizKuru, so a Tutar of 1000 at a rate of 2.5 gives 400.
-            sqlcmd.Parameters.Add("@DovizTut", SqlDbType.Float).Value = drv("Tutar") / DovizKuru
+            sqlcmd.Parameters.Add("@DovizTut", SqlDbType.Float).Value = If(DovizKuru <> 0, drv("Tutar") / DovizKuru, 0)
             sqlcmd.Parameters.Add("@DovizCinsi", SqlDbType.Int).Value = 1
             sqlcmd.Parameters.Add("@DovizKodu", SqlDbType.NVarChar).Value = "$"
             sqlcmd.Parameters.Add("@KULNO", SqlDbType.Int).Value = Login.cmbkullanici.SelectedValue
-            sqlcmd.Parameters.Add("@KULADI", SqlDbType.NVarChar).Value = Login.cmbkullanici.SelectedText
+            sqlcmd.Parameters.Add("@KULADI", SqlDbType.NVarChar).Value = Login.cmbkullanici.Text
             sqlcmd.Parameters.Add("@SaticiKodu", SqlDbType.NVarChar).Value = drv1("VSaticiKodu")
             sqlcmd.Parameters.Add("@SaticiAdi", SqlDbType.NVarChar).Value = drv1("VSaticiAdi")
             sqlcmd.Parameters.Add("@AcikKapali", SqlDbType.NVarChar).Value = "A"
@@ -342,8 +349,11 @@ Partial Public Class CekSenet
             ' movements and payment plan are written. An error in those later steps leaves the
             ' header row in place.
             SQLbaglan.Open()
-            sqlcmd.ExecuteNonQuery()
-            SQLbaglan.Close()
+            Try
+                sqlcmd.ExecuteNonQuery()
+            Finally
+                SQLbaglan.Close()
+            End Try
 
             CekSenetDetayYaz()
 
