@@ -3,6 +3,8 @@ Imports System.Data.SqlClient
 Partial Public Class CekSenet
     Inherits System.Windows.Forms.Form
 
+    Private IslemNoAlindi As Boolean
+
     ''' <summary>
     ''' Writes one CEK row for each cheque or note of the batch under the TBLBORDROBindingSource
     ''' cursor, and moves the TBLCEKSENETBindingSource cursor as it goes.
@@ -68,15 +70,15 @@ Partial Public Class CekSenet
                 commandCekSenedi.Parameters.Add("@SECIM", SqlDbType.NVarChar).Value = "" 'SECIM, 
                 commandCekSenedi.Parameters.Add("@ISLEMNO2", SqlDbType.Int).Value = 0 'ISLEMNO2, 
                 ' The foreign amount is the local amount divided by DovizKuru, so Tutar 1500 at
-                ' rate 30 gives 50. DovizKuru must be non-zero or the quotient is not finite.
-                commandCekSenedi.Parameters.Add("@DovizTut", SqlDbType.Float).Value = drv2.Item("Tutar") / DovizKuru
+                ' rate 30 gives 50. With no rate read (DovizKuru 0) the foreign amount is 0.
+                commandCekSenedi.Parameters.Add("@DovizTut", SqlDbType.Float).Value = If(DovizKuru <> 0, drv2.Item("Tutar") / DovizKuru, 0)
                 ' Note rows always carry currency kind 1 and code "$", whereas the ACARI rows take
                 ' their code from VDovizKodu.
                 commandCekSenedi.Parameters.Add("@DovizCinsi", SqlDbType.Int).Value = 1
                 commandCekSenedi.Parameters.Add("@DovizKodu", SqlDbType.NVarChar).Value = "$"
 
                 commandCekSenedi.Parameters.Add("@KULNO", SqlDbType.Int).Value = Login.cmbkullanici.SelectedValue
-                commandCekSenedi.Parameters.Add("@KULADI", SqlDbType.NVarChar).Value = Login.cmbkullanici.SelectedText
+                commandCekSenedi.Parameters.Add("@KULADI", SqlDbType.NVarChar).Value = Login.cmbkullanici.Text
                 commandCekSenedi.Parameters.Add("@Parcali", SqlDbType.NVarChar).Value = ""
                 commandCekSenedi.Parameters.Add("@Status", SqlDbType.NVarChar).Value = "1"
                 commandCekSenedi.Parameters.Add("@AcikKapali", SqlDbType.NVarChar).Value = ""
@@ -90,8 +92,11 @@ Partial Public Class CekSenet
                 ' Each note is committed on its own. An exception part way through leaves the
                 ' earlier notes written and ends the loop in the catch.
                 objConnection.Open()
-                commandCekSenedi.ExecuteNonQuery()
-                objConnection.Close()
+                Try
+                    commandCekSenedi.ExecuteNonQuery()
+                Finally
+                    objConnection.Close()
+                End Try
                 ' Parameters are added anew on every pass, so they must be cleared or the next
                 ' pass would hold two sets with the same names.
                 commandCekSenedi.Parameters.Clear()
@@ -172,11 +177,11 @@ Partial Public Class CekSenet
             ' Alacak 600 at rate 30 gives DovizAlacak 20 and DovizBorc 0. When both are zero, all
             ' three foreign amounts are 0.
             If drvCari.Item("Borc") > 0 Then
-                DovizTut = drvCari.Item("Borc") / DovizKuru
+                If DovizKuru <> 0 Then DovizTut = drvCari.Item("Borc") / DovizKuru
                 DovzBorc = DovizTut
                 DovzAlacak = 0
             Else
-                DovizTut = drvCari.Item("Alacak") / DovizKuru
+                If DovizKuru <> 0 Then DovizTut = drvCari.Item("Alacak") / DovizKuru
                 DovzAlacak = DovizTut
                 DovzBorc = 0
             End If
@@ -188,7 +193,7 @@ Partial Public Class CekSenet
             commandARI.Parameters.Add("@BELGENO", SqlDbType.Int).Value = drvCari.Item("MakbuzNo")
             commandARI.Parameters.Add("@Departman", SqlDbType.NVarChar).Value = "01000000"
             commandARI.Parameters.Add("@KULNO", SqlDbType.Int).Value = Login.cmbkullanici.SelectedValue
-            commandARI.Parameters.Add("@KULADI", SqlDbType.NVarChar).Value = Login.cmbkullanici.SelectedText
+            commandARI.Parameters.Add("@KULADI", SqlDbType.NVarChar).Value = Login.cmbkullanici.Text
             commandARI.Parameters.Add("@SaticiKodu", SqlDbType.NVarChar).Value = drSab.Item("VSaticiKodu")
             commandARI.Parameters.Add("@SaticiAdi", SqlDbType.NVarChar).Value = drSab.Item("VSaticiAdi")
             commandARI.Parameters.Add("@CariOPlanGunu", SqlDbType.Int).Value = 0
@@ -200,8 +205,11 @@ Partial Public Class CekSenet
             commandARI.Parameters.Add("@VadeTarihi", SqlDbType.DateTime).Value = drvCari.Item("Tarih")
             commandARI.Parameters.Add("@VardiyaNo", SqlDbType.NVarChar).Value = VardiyaNo
             objConnection.Open()
-            commandARI.ExecuteNonQuery()
-            objConnection.Close()
+            Try
+                commandARI.ExecuteNonQuery()
+            Finally
+                objConnection.Close()
+            End Try
             If drvCari.Item("IslemTipi") = "Tahsilat" Or drvCari.Item("IslemTipi") = "Ödeme" Then
                 ' The filter must be set before KasaHareketYaz so that it sees only the cash rows
                 ' of this entry's PocketIslemNo.
@@ -240,14 +248,17 @@ Partial Public Class CekSenet
             commandODE.Parameters.Add("@Borc", SqlDbType.Float).Value = 0
             commandODE.Parameters.Add("@Alacak", SqlDbType.Float).Value = drv.Item("Tutar")
             commandODE.Parameters.Add("@KULNO", SqlDbType.Int).Value = Login.cmbkullanici.SelectedValue
-            commandODE.Parameters.Add("@KULADI", SqlDbType.NVarChar).Value = Login.cmbkullanici.SelectedText
+            commandODE.Parameters.Add("@KULADI", SqlDbType.NVarChar).Value = Login.cmbkullanici.Text
             commandODE.Parameters.Add("@BAAcikla", SqlDbType.NVarChar).Value = drv.Item("EvrakTuru")
             ' Unlike the CEK and ACARI rows, which always use "01000000", this row takes its
             ' department from DepartmanDuzeyi.
             commandODE.Parameters.Add("@Departman", SqlDbType.NVarChar).Value = DepartmanDuzeyi
             objConnection.Open()
-            commandODE.ExecuteNonQuery()
-            objConnection.Close()
+            Try
+                commandODE.ExecuteNonQuery()
+            Finally
+                objConnection.Close()
+            End Try
         Catch exm As Exception
             MsgBox("Yeni Bordroya ait ödeme planı Yazma İşlemi Başarısız. SQL Server ile bağlantı kesilmediğinden emin olunuz.")
         End Try
@@ -258,8 +269,9 @@ Partial Public Class CekSenet
     ''' 120 leaves ISLEMNO at 120 and the table at 121.
     ''' </summary>
     Private Sub IslemNoAl()
+        Dim conn As New SqlConnection
+        IslemNoAlindi = False
         Try
-            Dim conn As New SqlConnection
             conn = New SqlConnection("Data Source=" & Login.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=YOUR_DB_PASSWORD;initial catalog=Ent_" & Login.txtfirma.Text & ";")
             conn.Open()
             Dim cmd As New SqlCommand("select ISLEMNO from ADIGSABITLER", conn)
@@ -284,7 +296,9 @@ Partial Public Class CekSenet
             con.Open()
             comm.ExecuteNonQuery()
             con.Close()
+            IslemNoAlindi = True
         Catch exm As Exception
+            conn.Dispose()
             MsgBox("Yeni kayıt için gerekli İşlem Numarası alınamadı. SQL Server ile bağlantı kesilmediğinden emin olunuz.")
         End Try
     End Sub
