@@ -8,7 +8,7 @@ Partial Public Class CekSenet
     ''' </summary>
     Private Sub SabitlerAl()
         Try
-            Dim SQLCONN As New SqlConnection("Data Source=" & Login.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=<password>;initial catalog=" & "Ent_" & Login.txtfirma.Text & ";")
+            Using SQLCONN As New SqlConnection("Data Source=" & Login.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=<password>;initial catalog=" & "Ent_" & Login.txtfirma.Text & ";")
 
             SQLCONN.Open()
 
@@ -42,6 +42,7 @@ Partial Public Class CekSenet
             DepartmanKodu = "01"
             DepartmanAdi = "Merkez"
             DepartmanDuzeyi = "01000000"
+            End Using
 
         Catch ex As Exception
             MsgBox("Sabit Değerler Okunamadı. SQL Server ile bağlantı kesilmediğinden emin olunuz.")
@@ -55,7 +56,7 @@ Partial Public Class CekSenet
     ''' </summary>
     Private Sub BordroNoAl()
         Try
-            Dim SQLCONN As New SqlConnection("Data Source=" & Login.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=<password>;initial catalog=" & "Ent_" & Login.txtfirma.Text & ";")
+            Using SQLCONN As New SqlConnection("Data Source=" & Login.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=<password>;initial catalog=" & "Ent_" & Login.txtfirma.Text & ";")
 
             SQLCONN.Open()
 
@@ -79,6 +80,7 @@ Partial Public Class CekSenet
             Connect.Open()
             numaraGuncelle.ExecuteNonQuery()
             Connect.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox("Yeni bordro için gerekli Bordro Numarası alınamadı. SQL Server ile bağlantı kesilmediğinden emin olunuz.")
@@ -123,7 +125,7 @@ Partial Public Class CekSenet
     ''' </summary>
     Private Sub PortfoyNoAl()
         Try
-            Dim SQLCONN As New SqlConnection("Data Source=" & Login.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=<password>;initial catalog=" & "Ent_" & Login.txtfirma.Text & ";")
+            Using SQLCONN As New SqlConnection("Data Source=" & Login.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=<password>;initial catalog=" & "Ent_" & Login.txtfirma.Text & ";")
 
             SQLCONN.Open()
 
@@ -143,6 +145,7 @@ Partial Public Class CekSenet
             Connect.Open()
             numaraGuncelle.ExecuteNonQuery()
             Connect.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox("Yeni bordro hareket kaydı için gerekli Portföy Numarası alınamadı. SQL Server ile bağlantı kesilmediğinden emin olunuz.")
@@ -207,7 +210,7 @@ Partial Public Class CekSenet
             DormanizeHareket.Parameters.Add("@DOVIZKODU", SqlDbType.NVarChar).Value = SabitlerDR.Item("VDovizKodu")
             DormanizeHareket.Parameters.Add("@BELGENO", SqlDbType.Int).Value = CariKayitDR.Item("MakbuzNo")
             DormanizeHareket.Parameters.Add("@KULNO", SqlDbType.Int).Value = Login.cmbkullanici.SelectedValue
-            DormanizeHareket.Parameters.Add("@KULADI", SqlDbType.NVarChar).Value = Login.cmbkullanici.SelectedText
+            DormanizeHareket.Parameters.Add("@KULADI", SqlDbType.NVarChar).Value = Login.cmbkullanici.Text
             DormanizeHareket.Parameters.Add("@SaticiKodu", SqlDbType.NVarChar).Value = SabitlerDR.Item("VSaticiKodu")
             DormanizeHareket.Parameters.Add("@SaticiAdi", SqlDbType.NVarChar).Value = SabitlerDR.Item("VSaticiAdi")
             DormanizeHareket.Parameters.Add("@CariOPlanGunu", SqlDbType.Int).Value = 0
@@ -220,8 +223,11 @@ Partial Public Class CekSenet
 
             ' An exception here skips both follow-up writes below.
             Connect.Open()
-            DormanizeHareket.ExecuteNonQuery()
-            Connect.Close()
+            Try
+                DormanizeHareket.ExecuteNonQuery()
+            Finally
+                Connect.Close()
+            End Try
 
             If CariKayitDR.Item("IslemTipi") = "Tahsilat" Or CariKayitDR.Item("IslemTipi") = "Ödeme" Then
                 ' KasaHareketYaz reads Current from this binding source, so the filter makes the
@@ -289,11 +295,11 @@ Partial Public Class CekSenet
             ' The sides are the reverse of CariHareketYaz: a local debit fills the foreign credit
             ' column. Example: Borc 350 at rate 35 gives DovizAlacak 10 and DovizBorc 0.
             If KasaHareketDR.Item("Borc") > 0 Then
-                DovizTutar = KasaHareketDR.Item("Borc") / DovizKuru
+                If DovizKuru <> 0 Then DovizTutar = KasaHareketDR.Item("Borc") / DovizKuru
                 DovizBorc = 0
                 DovizAlacak = DovizTutar
             Else
-                DovizTutar = KasaHareketDR.Item("Alacak") / DovizKuru
+                If DovizKuru <> 0 Then DovizTutar = KasaHareketDR.Item("Alacak") / DovizKuru
                 DovizAlacak = 0
                 DovizBorc = DovizTutar
             End If
@@ -302,7 +308,7 @@ Partial Public Class CekSenet
             DormanizeHareket.Parameters.Add("@DovizKodu", SqlDbType.NVarChar).Value = SabitlerDR.Item("VDovizKodu")
             DormanizeHareket.Parameters.Add("@BelgeNo", SqlDbType.Int).Value = 0
             DormanizeHareket.Parameters.Add("@KULNO", SqlDbType.Int).Value = Login.cmbkullanici.SelectedValue
-            DormanizeHareket.Parameters.Add("@KULADI", SqlDbType.NVarChar).Value = Login.cmbkullanici.SelectedText
+            DormanizeHareket.Parameters.Add("@KULADI", SqlDbType.NVarChar).Value = Login.cmbkullanici.Text
             DormanizeHareket.Parameters.Add("@NakitVisa", SqlDbType.NVarChar).Value = KasaHareketDR.Item("TahsilatTipi")
             DormanizeHareket.Parameters.Add("@SaticiKodu", SqlDbType.NVarChar).Value = SabitlerDR.Item("VSaticiKodu")
             DormanizeHareket.Parameters.Add("@SaticiAdi", SqlDbType.NVarChar).Value = SabitlerDR.Item("VSaticiAdi")
@@ -311,8 +317,11 @@ Partial Public Class CekSenet
             DormanizeHareket.Parameters.Add("@VardiyaNo", SqlDbType.NVarChar).Value = VardiyaNo
 
             Connect.Open()
-            DormanizeHareket.ExecuteNonQuery()
-            Connect.Close()
+            Try
+                DormanizeHareket.ExecuteNonQuery()
+            Finally
+                Connect.Close()
+            End Try
 
         Catch ex As Exception
             MsgBox("Yeni Kasa İşlemi Yazma İşlemi Başarısız. SQL Server ile bağlantı kesilmediğinden emin olunuz.")
