@@ -12,8 +12,8 @@ Partial Public Class CekSenet
     ''' </summary>
     Private Sub CariOdemePlaniYaz()
 
+        Dim sqlcon As New SqlConnection
         Try
-            Dim sqlcon As New SqlConnection
             sqlcon.ConnectionString = String.Format("Data Source=" + Login.txtsunucu.Text + ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" + Login.txtfirma.Text + ";")
             Dim sqlda As New SqlDataAdapter("select * from Odeme", sqlcon)
             ' Bakiye, ValorB, ValorA and NoNo are always written as 0. Departman, KayitDuzeyi,
@@ -57,7 +57,7 @@ Partial Public Class CekSenet
             End If
 
             sqlcmd.Parameters.Add("@KULNO", SqlDbType.Int).Value = Login.cmbkullanici.SelectedValue
-            sqlcmd.Parameters.Add("@KULADI", SqlDbType.NVarChar).Value = Login.cmbkullanici.SelectedText
+            sqlcmd.Parameters.Add("@KULADI", SqlDbType.NVarChar).Value = Login.cmbkullanici.Text
 
             Dim sira As String
             ' A Tahsilat with KasaTipi "V" is stored as "KK.Tahsilat". Every other row stores
@@ -73,6 +73,8 @@ Partial Public Class CekSenet
             sqlcon.Close()
         Catch ex As Exception
             MsgBox("Yeni Cari İşleme ait ödeme planı yazma işlemi Başarısız. SQL Server ile bağlantı kesilmediğinden emin olunuz.")
+        Finally
+            sqlcon.Close()
         End Try
 
     End Sub
