@@ -92,7 +92,7 @@ Public Class EvrakAktar
     Private Sub btnaktar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnaktar.Click
         ' Reset on every tap so points from an earlier failed attempt do not carry over.
         uygun = 0
-        If txttutar.Text <= 0 Then
+        If Not IsNumeric(txttutar.Text) OrElse CDbl(txttutar.Text) <= 0 Then
             MsgBox("Tutar 0'dan küçük olamaz")
         Else
             uygun = uygun + 1
@@ -160,6 +160,10 @@ Public Class EvrakAktar
     End Sub
 
     Private Sub Aktar()
+        If Not IsNumeric(txtportfoyno.Text) Then
+            MsgBox("Portföy No Bilgisini Girmeliniz")
+            Exit Sub
+        End If
         Dim turu As String
         ' Any other type leaves turu as Nothing, and that is what gets written to Durum.
         If CekSenet.cmbturu.Text = "Çek Girişi" Then turu = "CG"
