@@ -827,14 +827,15 @@ Partial Public Class Fatura
             End If
 
 
-            ' The filter is lifted only after every value has been read from drv, the row that was
-            ' taken under that filter.
-            CariKartlar.TBLCARIKARTLARBindingSource.RemoveFilter()
         Catch ex As Exception
             ' Every exception in the Try ends here with this one message, whatever its cause.
             ' Fields filled before the failure keep their new values, and later ones keep what
             ' they held before.
             MessageBox.Show("Tasarim Dosyası Üst Sablonu Bulunamadı")
+        Finally
+            ' The filter is lifted after every value has been read from drv, the row that was
+            ' taken under that filter, or after a failure.
+            CariKartlar.TBLCARIKARTLARBindingSource.RemoveFilter()
         End Try
     End Sub
 
