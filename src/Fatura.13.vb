@@ -580,6 +580,7 @@ Private Sub AltBantSablonu()
         ' Every failure in the Try ends here with this one message, whatever the cause: a missing
         ' column, a DBNull, an empty binding source or a bad width. Slots handled before the
         ' failure keep their new values, and later slots keep their previous ones.
+        CariKartlar.TBLCARIKARTLARBindingSource.RemoveFilter()
         MessageBox.Show("Tasarim Dosyasi Alt Bant Sablonu Bulunamadi")
     End Try
 
