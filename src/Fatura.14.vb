@@ -13,7 +13,7 @@ Partial Public Class Fatura
 
             ' Both code and name must match. If no card matches, Current is Nothing and the Item
             ' reads throw into the Catch below.
-            CariKartlar.TBLCARIKARTLARBindingSource.Filter = "CariKodu='" & BulunanKayit.Item("CariKodu") & "' and CariAdi='" & BulunanKayit.Item("CariAdi") & "'"
+            CariKartlar.TBLCARIKARTLARBindingSource.Filter = "CariKodu='" & BulunanKayit.Item("CariKodu").ToString().Replace("'", "''") & "' and CariAdi='" & BulunanKayit.Item("CariAdi").ToString().Replace("'", "''") & "'"
 
             Dim Bulunan As DataRowView
 
@@ -36,7 +36,7 @@ Partial Public Class Fatura
             tarihsorgu = " and CONVERT(Tarih, 'System.String') like '" & Microsoft.VisualBasic.Left(BulunanKayit.Item("IslemTarihi"), 10) & "%'"
 
             RevizeBorc = 0
-            CariIslemler.TBLCARIISLEMLERBindingSource.Filter = "CariKodu='" & BulunanKayit.Item("CariKodu") & "' and IslemTipi='Satış' " & tarihsorgu
+            CariIslemler.TBLCARIISLEMLERBindingSource.Filter = "CariKodu='" & BulunanKayit.Item("CariKodu").ToString().Replace("'", "''") & "' and IslemTipi='Satış' " & tarihsorgu
             CariIslemler.TBLCARIISLEMLERBindingSource.MoveFirst()
             ' The loop variable is unused. The loop only sets the number of passes, and each value
             ' is read from Current, which MoveFirst and MoveNext keep in step.
@@ -50,7 +50,7 @@ Partial Public Class Fatura
             RevizeAlacak = 0
 
 
-            CariIslemler.TBLCARIISLEMLERBindingSource.Filter = "CariKodu='" & BulunanKayit.Item("CariKodu") & "' and IslemTipi='Tahsilat' " & tarihsorgu
+            CariIslemler.TBLCARIISLEMLERBindingSource.Filter = "CariKodu='" & BulunanKayit.Item("CariKodu").ToString().Replace("'", "''") & "' and IslemTipi='Tahsilat' " & tarihsorgu
             CariIslemler.TBLCARIISLEMLERBindingSource.MoveFirst()
             For Each d In CariIslemler.TBLCARIISLEMLERBindingSource
                 Bulunan = CariIslemler.TBLCARIISLEMLERBindingSource.Current
@@ -68,7 +68,7 @@ Partial Public Class Fatura
 
             ' This is the running balance over rows with PocketIslemNo=0. For example, Borc totals
             ' of 500 and Alacak totals of 200 give 300.
-            CariIslemler.TBLCARIISLEMLERBindingSource.Filter = "CariKodu='" & BulunanKayit.Item("CariKodu") & "' and PocketIslemNo=0"
+            CariIslemler.TBLCARIISLEMLERBindingSource.Filter = "CariKodu='" & BulunanKayit.Item("CariKodu").ToString().Replace("'", "''") & "' and PocketIslemNo=0"
             CariIslemler.TBLCARIISLEMLERBindingSource.MoveFirst()
             Dim kayitsayisi As Integer = 0
             kayitsayisi = CariIslemler.TBLCARIISLEMLERBindingSource.Count
@@ -121,7 +121,7 @@ Partial Public Class Fatura
         sozcuk = sozcuk.Replace("ş", "s")
         sozcuk = sozcuk.Replace("ö", "o")
         sozcuk = sozcuk.Replace("ç", "c")
-        sozcuk = sozcuk.Replace("İ", "i")
+        sozcuk = sozcuk.Replace("İ", "I")
         sozcuk = sozcuk.Replace("Ğ", "G")
         sozcuk = sozcuk.Replace("Ü", "U")
         sozcuk = sozcuk.Replace("Ş", "S")
