@@ -3,6 +3,9 @@ Imports System.Data.SqlClient
 Partial Public Class Fatura
     Inherits System.Windows.Forms.Form
 
+    Private PesinIskontoUygulandi As Boolean
+    Private IslemNoAlindi As Boolean
+
     Private Sub btnsonduzelt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsonduzelt.Click
 
         ' An empty last-quantity label means no barcode has been scanned yet, so there is nothing
@@ -39,7 +42,9 @@ Partial Public Class Fatura
         'Peşin tahsilat seçilmişse Peşin İskonto uygulanır
 
         If islem = "incele" Then 'Kayıt inceleme modunda ise kayıt düzeltilmeyeceğinden çıkılıyor.
-            ' In inspect mode the record must not change, so the discount is left as stored.
+            ' In inspect mode the record must not change, so the discount is left as stored. A
+            ' cash discount put in earlier belonged to another document.
+            PesinIskontoUygulandi = False
             Exit Sub
         End If
 
@@ -49,10 +54,12 @@ Partial Public Class Fatura
         If cmbak.Text = "K" Then
             ' The current discount is saved before the cash discount replaces it, so that choosing
             ' another payment type puts the earlier value back.
-            OncekiEkIsk3 = txtekisk3.Text
+            If Not PesinIskontoUygulandi Then OncekiEkIsk3 = txtekisk3.Text
             txtekisk3.Text = TBLSABITLERcurr.Item("PesinIskonto")
+            PesinIskontoUygulandi = True
         Else
             txtekisk3.Text = OncekiEkIsk3
+            PesinIskontoUygulandi = False
         End If
 
         ' Totals are recalculated after every discount change.
@@ -62,6 +69,7 @@ Partial Public Class Fatura
 
 
     Private Sub IslemNoAl()
+        IslemNoAlindi = False
         Try
             Dim sorgu As New SqlCommand("select ISLEMNO from ADIGSABITLER", sqlbaglanti)
             Dim rst As SqlDataReader = sorgu.ExecuteReader
@@ -77,9 +85,10 @@ Partial Public Class Fatura
             ' one this invoice uses and the next caller gets the following one.
             Dim sorgu2 As New SqlCommand("UPDATE ADIGSABITLER SET ISLEMNO=ISLEMNO+1", sqlbaglanti)
             sorgu2.ExecuteNonQuery()
+            IslemNoAlindi = True
         Catch ex As Exception
-            ' On failure only a message is shown and ISLEMNO is left unchanged, so the calling
-            ' sequence still goes on to write with the earlier number.
+            ' On failure a message is shown and IslemNoAlindi stays False, so SunucuyaYaz stops
+            ' before writing and the document stays on the handheld.
             MsgBox("Yeni kayıt için gerekli İşlem Numarası alınamadı. SQL Server ile bağlantı kesilmediğinden emin olunuz.")
         End Try
 
@@ -87,8 +96,8 @@ Partial Public Class Fatura
 
     ''' <summary>
     ''' Sends one document to the central server as CariIslemler does for its transactions: the
-    ''' connection to Ent_ and the firm typed at login, the lists narrowed to the document, the
-    ''' invoice or order writes, then the local copy removed.
+    ''' connection to Ent_ and the firm typed at login, a new transaction number, the lists narrowed
+    ''' to the document, the invoice or order writes, then the local copy removed.
     ''' </summary>
     Private Sub SunucuyaYaz(ByVal PocketIslemNo As Integer)
         sqlbaglanti = New SqlConnection("Data Source=" & Login.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=<password>;initial catalog=Ent_" & Login.txtfirma.Text & ";")
@@ -99,6 +108,9 @@ Partial Public Class Fatura
             MsgBox("Sunucu ile bağlantı bulunamadı.Lütfen tekrar bağlantı kurarak bilgiyi sunucuya aktarınız.")
             Exit Sub
         End Try
+        ' Without a new transaction number nothing is written, as without a server.
+        IslemNoAl()
+        If Not IslemNoAlindi Then sqlbaglanti.Close() : Exit Sub
         TBLSTOKHARDETBAGBindingSource.Filter = "PocketIslemNo=" & PocketIslemNo
         TBLSTOKHARBindingSource.Filter = "PocketIslemNo=" & PocketIslemNo
         If FormTuru = "Fatura" Then
@@ -161,7 +173,7 @@ Partial Public Class Fatura
             End If
 
             ' Both code and name are matched so that Current is this customer's card row.
-            CariKartlar.TBLCARIKARTLARBindingSource.Filter = "CariKodu='" & CariKodu & "' and CariAdi='" & CariAdi & "'"
+            CariKartlar.TBLCARIKARTLARBindingSource.Filter = "CariKodu='" & CariKodu.Replace("'", "''") & "' and CariAdi='" & CariAdi.Replace("'", "''") & "'"
             Dim cariKartcurr As DataRowView = DirectCast(CariKartlar.TBLCARIKARTLARBindingSource.Current, DataRowView)
             cariKartcurr.Item("Borc") = SonBorc
             cariKartcurr.Item("Alacak") = SonAlacak
@@ -194,9 +206,8 @@ Partial Public Class Fatura
 
         'Yeni Fatura Yazma
 
-        IslemNoAl()
-        ' Order matters: FaturaYaz reads ISLEMNO, VardiyaNo, DovizKuru and AdresNo, which these
-        ' calls fill first.
+        ' Order matters: FaturaYaz reads ISLEMNO (taken in SunucuyaYaz), VardiyaNo, DovizKuru and
+        ' AdresNo, which these calls fill first.
         SabitlerAl()
         AdresNoAl()
         FaturaYaz()
@@ -206,7 +217,6 @@ Partial Public Class Fatura
     Private Sub SiparisAktar()
 
         'Yeni Sipariş Yazma
-        IslemNoAl()
         SabitlerAl()
         AdresNoAl()
         YeniSiparisYaz()
@@ -313,16 +323,16 @@ Partial Public Class Fatura
             cmd2.Parameters.Add("@Satici", SqlDbType.NVarChar).Value = TBLSABITLERcurr.Item("VSaticiKodu")
             ' The currency amount is the total divided by the rate, e.g. 100 / 2.5 = 40. The same
             ' value goes to DovizTutB.
-            cmd2.Parameters.Add("@DovizTut", SqlDbType.Float).Value = FaturaDetaycurr.Item("GenelTutar") / DovizKuru
+            cmd2.Parameters.Add("@DovizTut", SqlDbType.Float).Value = If(DovizKuru <> 0, FaturaDetaycurr.Item("GenelTutar") / DovizKuru, 0)
             cmd2.Parameters.Add("@DovizCinsi", SqlDbType.Int).Value = 1
             cmd2.Parameters.Add("@DovizKodu", SqlDbType.NVarChar).Value = TBLSABITLERcurr.Item("VDovizKodu")
-            cmd2.Parameters.Add("@DovizTutB", SqlDbType.Float).Value = FaturaDetaycurr.Item("GenelTutar") / DovizKuru
+            cmd2.Parameters.Add("@DovizTutB", SqlDbType.Float).Value = If(DovizKuru <> 0, FaturaDetaycurr.Item("GenelTutar") / DovizKuru, 0)
             cmd2.Parameters.Add("@IrsNo", SqlDbType.Int).Value = FaturaDetaycurr.Item("IrsaliyeNo")
             cmd2.Parameters.Add("@Ack1", SqlDbType.NVarChar).Value = FaturaDetaycurr.Item("Aciklama1")
             cmd2.Parameters.Add("@Ack2", SqlDbType.NVarChar).Value = FaturaDetaycurr.Item("Aciklama2")
             cmd2.Parameters.Add("@Ack3", SqlDbType.NVarChar).Value = FaturaDetaycurr.Item("Aciklama3")
             cmd2.Parameters.Add("@KULNO", SqlDbType.Int).Value = Login.cmbkullanici.SelectedValue
-            cmd2.Parameters.Add("@KULADI", SqlDbType.NVarChar).Value = Login.cmbkullanici.SelectedText
+            cmd2.Parameters.Add("@KULADI", SqlDbType.NVarChar).Value = Login.cmbkullanici.Text
             cmd2.Parameters.Add("@FatSerNo", SqlDbType.NVarChar).Value = TBLSABITLERcurr.Item("FSeri")
             cmd2.Parameters.Add("@SaticiAdi", SqlDbType.NVarChar).Value = TBLSABITLERcurr.Item("VSaticiAdi")
             cmd2.Parameters.Add("@AltIskYuzde1", SqlDbType.Float).Value = FaturaDetaycurr.Item("EkIsk1")
