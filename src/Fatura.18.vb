@@ -56,13 +56,13 @@ Partial Public Class Fatura
 
             ' The foreign amount is on the Borc side only when Borc is above zero. Zero or
             ' negative Borc uses Alacak. With Borc 150 and rate 30, DovizTut and DovizBorc are 5
-            ' and DovizAlacak is 0.
+            ' and DovizAlacak is 0. With no rate read (DovizKuru 0) the foreign amounts stay 0.
             If dataview("Borc") > 0 Then
-                DovizCinsiTutar = dataview("Borc") / DovizKuru
+                If DovizKuru <> 0 Then DovizCinsiTutar = dataview("Borc") / DovizKuru
                 DovizBorc = DovizCinsiTutar
                 DovizAlacak = 0
             Else
-                DovizCinsiTutar = dataview("Alacak") / DovizKuru
+                If DovizKuru <> 0 Then DovizCinsiTutar = dataview("Alacak") / DovizKuru
                 DovizAlacak = DovizCinsiTutar
                 DovizBorc = 0
             End If
@@ -73,7 +73,7 @@ Partial Public Class Fatura
             sqlkomut2000.Parameters.Add("@DOVIZKODU", SqlDbType.NVarChar).Value = dataview2000("VDovizKodu")
             sqlkomut2000.Parameters.Add("@BELGENO", SqlDbType.Int).Value = dataview("MakbuzNo")
             sqlkomut2000.Parameters.Add("@KULNO", SqlDbType.Int).Value = Login.cmbkullanici.SelectedValue
-            sqlkomut2000.Parameters.Add("@KULADI", SqlDbType.NVarChar).Value = Login.cmbkullanici.SelectedText
+            sqlkomut2000.Parameters.Add("@KULADI", SqlDbType.NVarChar).Value = Login.cmbkullanici.Text
             sqlkomut2000.Parameters.Add("@SaticiKodu", SqlDbType.NVarChar).Value = dataview2000("VSaticiKodu")
             sqlkomut2000.Parameters.Add("@SaticiAdi", SqlDbType.NVarChar).Value = dataview2000("VSaticiAdi")
             sqlkomut2000.Parameters.Add("@CariOPlanGunu", SqlDbType.Int).Value = 0
@@ -155,7 +155,7 @@ Partial Public Class Fatura
                 sqlkomut3000.Parameters.Add("@Alacak", SqlDbType.Float).Value = dataview("Alacak")
             End If
             sqlkomut3000.Parameters.Add("@KULNO", SqlDbType.Int).Value = Login.cmbkullanici.SelectedValue
-            sqlkomut3000.Parameters.Add("@KULADI", SqlDbType.NVarChar).Value = Login.cmbkullanici.SelectedText
+            sqlkomut3000.Parameters.Add("@KULADI", SqlDbType.NVarChar).Value = Login.cmbkullanici.Text
 
             Dim CikacakBAAciklamasi As String
 
@@ -211,11 +211,11 @@ Partial Public Class Fatura
             ' Unlike the account entry, a positive Borc here fills DovizAlacak, and otherwise
             ' DovizBorc. With Borc 150 and rate 30, DovizTut is 5 and DovizAlacak is 5.
             If dataview1("Borc") > 0 Then
-                DovizCinsiTutar = dataview1("Borc") / DovizKuru
+                If DovizKuru <> 0 Then DovizCinsiTutar = dataview1("Borc") / DovizKuru
                 DovizBorc = 0
                 DovizAlacak = DovizCinsiTutar
             Else
-                DovizCinsiTutar = dataview1("Alacak") / DovizKuru
+                If DovizKuru <> 0 Then DovizCinsiTutar = dataview1("Alacak") / DovizKuru
                 DovizAlacak = 0
                 DovizBorc = DovizCinsiTutar
             End If
@@ -225,7 +225,7 @@ Partial Public Class Fatura
             ' The cash row always gets BelgeNo 0, while the account row carries MakbuzNo.
             sqlkomut2010.Parameters.Add("@BelgeNo", SqlDbType.Int).Value = 0
             sqlkomut2010.Parameters.Add("@KULNO", SqlDbType.Int).Value = Login.cmbkullanici.SelectedValue
-            sqlkomut2010.Parameters.Add("@KULADI", SqlDbType.NVarChar).Value = Login.cmbkullanici.SelectedText
+            sqlkomut2010.Parameters.Add("@KULADI", SqlDbType.NVarChar).Value = Login.cmbkullanici.Text
             sqlkomut2010.Parameters.Add("@NakitVisa", SqlDbType.NVarChar).Value = dataview1("TahsilatTipi")
             sqlkomut2010.Parameters.Add("@SaticiKodu", SqlDbType.NVarChar).Value = datasabitlerview("VSaticiKodu")
             sqlkomut2010.Parameters.Add("@SaticiAdi", SqlDbType.NVarChar).Value = datasabitlerview("VSaticiAdi")
