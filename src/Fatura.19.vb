@@ -112,6 +112,9 @@ Partial Public Class Fatura
         Dim Fiyat As Double
         Dim SatirIskTutar As Double
         Dim KDVOrani As Double
+        Dim toplam1 As Double = 0
+        Dim toplam2 As Double = 0
+        Dim toplam3 As Double = 0
 
         ' The filter limits the rows to this document's lines, and the count is taken after
         ' filtering. The loop reads Current, so it must start at the first row and advance with
@@ -137,17 +140,20 @@ Partial Public Class Fatura
 
             tutar2 = iskyuzdesi1 / 100 * tutar1
             tutar3 = tutar1 - tutar2
-            ' The amount boxes are overwritten for every line, so after the loop they hold the
-            ' last line's amounts.
-            txtekisktutar1.Text = tutar2
+            ' The amount boxes show the running totals, so after the loop they hold the sum over
+            ' all lines.
+            toplam1 = toplam1 + tutar2
+            txtekisktutar1.Text = toplam1
 
             tutar4 = iskyuzdesi2 / 100 * tutar3
             tutar5 = tutar3 - tutar4
-            txtekisktutar2.Text = tutar4
+            toplam2 = toplam2 + tutar4
+            txtekisktutar2.Text = toplam2
 
             tutar6 = iskyuzdesi3 / 100 * tutar5
             Dim tutar7 As Double = tutar5 - tutar6
-            txtekisktutar3.Text = tutar6
+            toplam3 = toplam3 + tutar6
+            txtekisktutar3.Text = toplam3
             TBLSTOKHARBindingSource.MoveNext()
         Next
     End Sub
@@ -357,9 +363,13 @@ Partial Public Class Fatura
     Private Sub OnlineStokGetir(ByVal Barkod As String)
         Dim kod As New SqlClient.SqlCommand("SELECT Kodu FROM STOKKARTI WHERE Barkodu=@Barkod OR IkinciBirimBarkodu=@Barkod OR UcuncuBirimBarkodu=@Barkod OR DorduncuBirimBarkodu=@Barkod", Login.sunucubaglantisi)
         kod.Parameters.AddWithValue("@Barkod", Barkod)
+        Dim BulunanKod As String = ""
         Login.sunucubaglantisi.Open()
-        Dim BulunanKod As String = Convert.ToString(kod.ExecuteScalar())
-        Login.sunucubaglantisi.Close()
+        Try
+            BulunanKod = Convert.ToString(kod.ExecuteScalar())
+        Finally
+            Login.sunucubaglantisi.Close()
+        End Try
         If BulunanKod = "" Then Exit Sub
         StokKartlari.TBLSTOKKARTLARITableAdapter.StokGetir(StokKartlari.PocketDataSet.TBLSTOKKARTLARI, BulunanKod)
         If StokKartlari.TBLSTOKKARTLARIBindingSource.Count > 0 Then Exit Sub
