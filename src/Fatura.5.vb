@@ -103,12 +103,15 @@ Partial Public Class Fatura
                     bakiye = 0
                 End If
                 '#######################Cari Kartı Güncelleme ################################################
-                CariKartlar.TBLCARIKARTLARBindingSource.Filter = "CariKodu='" & scarikodu & "' and CariAdi='" & scari & "'"
+                CariKartlar.TBLCARIKARTLARBindingSource.Filter = "CariKodu='" & Replace(scarikodu, "'", "''") & "' and CariAdi='" & Replace(scari, "'", "''") & "'"
                 Dim CariKartRow As System.Data.DataRowView = CariKartlar.TBLCARIKARTLARBindingSource.Current
-                CariKartRow.Item("Borc") = borc
-                CariKartRow.Item("Alacak") = alacak
-                CariKartRow.Item("Bakiye") = Format(bakiye, "#0.00")
-                CariKartRow.Item("RutIci") = "B"
+                ' With no card of both this code and name, no card is updated.
+                If CariKartRow IsNot Nothing Then
+                    CariKartRow.Item("Borc") = borc
+                    CariKartRow.Item("Alacak") = alacak
+                    CariKartRow.Item("Bakiye") = Format(bakiye, "#0.00")
+                    CariKartRow.Item("RutIci") = "B"
+                End If
                 CariKartlar.TBLCARIKARTLARBindingSource.EndEdit()
                 CariKartlar.TBLCARIKARTLARTableAdapter.Update(CariKartlar.PocketDataSet.TBLCARIKARTLAR)
                 ' AcceptChanges runs after Update, so the saved rows are not seen as pending
@@ -307,11 +310,11 @@ Partial Public Class Fatura
             iskindirimtutari = IskTutar1 + IskTutar3 + IskTutar5 + IskTutar7
 
 
-            ' CDbl throws on empty or non-numeric text, so the three extra discount boxes must
-            ' hold numbers before this runs.
-            ekindirimyuzdebirisk = CDbl(txtekisk1.Text)
-            ekindirimyuzdeikisk = CDbl(txtekisk2.Text)
-            ekindirimyuzdeucisk = CDbl(txtekisk3.Text)
+            ' An empty extra discount box counts as 0; any other text in the three boxes must
+            ' be numeric before this runs.
+            ekindirimyuzdebirisk = EkIskDegeri(txtekisk1.Text)
+            ekindirimyuzdeikisk = EkIskDegeri(txtekisk2.Text)
+            ekindirimyuzdeucisk = EkIskDegeri(txtekisk3.Text)
             ' Extra discounts apply only after the line discounts, and they compound the same way.
             ekindirimtutari = ituttar - iskindirimtutari
             ekIskTutar1 = ekindirimyuzdebirisk / 100 * ekindirimtutari
@@ -348,6 +351,11 @@ Partial Public Class Fatura
 
         End If
     End Sub
+
+    Friend Function EkIskDegeri(ByVal metin As String) As Double
+        If metin Is Nothing OrElse metin.Trim() = "" Then Return 0
+        Return CDbl(metin)
+    End Function
 
     Private Sub cmbkdv_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbkdv.SelectedIndexChanged
 
