@@ -145,16 +145,18 @@ Partial Public Class Fatura
                 Dim Bakiye As Double = GenelToplamBorc - GenelToplamAlacak
 
                 ' The card is matched on both code and name. If none matches, Current is Nothing
-                ' and the next lines throw. If several match, only the first is updated.
+                ' and no card is updated. If several match, only the first is updated.
                 CariKartlar.TBLCARIKARTLARBindingSource.Filter = "CariKodu='" & Replace(TBLSTOKHARDETBAGRowView.Item("CariKodu").ToString(), "'", "''") & "' and CariAdi='" & Replace(TBLSTOKHARDETBAGRowView.Item("CariAdi").ToString(), "'", "''") & "'"
 
                 Dim TBLCARIKARTLARRowView As DataRowView = CType(CariKartlar.TBLCARIKARTLARBindingSource.Current, DataRowView)
 
-                TBLCARIKARTLARRowView.Item("Borc") = GenelToplamBorc
-                TBLCARIKARTLARRowView.Item("Alacak") = GenelToplamAlacak
-                ' Only Bakiye is stored formatted, as text rounded to two decimals in the device
-                ' culture, so 299.5 becomes 299.50 or 299,50. Borc and Alacak keep the raw sums.
-                TBLCARIKARTLARRowView.Item("Bakiye") = Format(Bakiye, "#0.00")
+                If TBLCARIKARTLARRowView IsNot Nothing Then
+                    TBLCARIKARTLARRowView.Item("Borc") = GenelToplamBorc
+                    TBLCARIKARTLARRowView.Item("Alacak") = GenelToplamAlacak
+                    ' Only Bakiye is stored formatted, as text rounded to two decimals in the device
+                    ' culture, so 299.5 becomes 299.50 or 299,50. Borc and Alacak keep the raw sums.
+                    TBLCARIKARTLARRowView.Item("Bakiye") = Format(Bakiye, "#0.00")
+                End If
 
                 CariKartlar.TBLCARIKARTLARBindingSource.EndEdit()
 
@@ -281,9 +283,11 @@ Partial Public Class Fatura
 
                 Dim TBLCARIKARTLARRowView As DataRowView = CType(CariKartlar.TBLCARIKARTLARBindingSource.Current, DataRowView)
 
-                TBLCARIKARTLARRowView.Item("Borc") = GenelToplamBorc
-                TBLCARIKARTLARRowView.Item("Alacak") = GenelToplamAlacak
-                TBLCARIKARTLARRowView.Item("Bakiye") = Format(Bakiye, "#0.00")
+                If TBLCARIKARTLARRowView IsNot Nothing Then
+                    TBLCARIKARTLARRowView.Item("Borc") = GenelToplamBorc
+                    TBLCARIKARTLARRowView.Item("Alacak") = GenelToplamAlacak
+                    TBLCARIKARTLARRowView.Item("Bakiye") = Format(Bakiye, "#0.00")
+                End If
 
                 CariKartlar.TBLCARIKARTLARBindingSource.EndEdit()
 
