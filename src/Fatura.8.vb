@@ -137,8 +137,11 @@ Partial Public Class Fatura
     End Sub
 
     Private Sub btntahsilat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btntahsilat.Click
-        ' With no invoice selected, reading from DRFatura throws and lands in the Catch, which
-        ' reports the missing selection.
+        ' With no invoice selected the receipt form is not opened.
+        If TBLSTOKHARDETBAGBindingSource.Current Is Nothing Then
+            MsgBox("Fatura Bağlı Tahsilat İçin Bir Fatura Seçmelisiniz")
+            Exit Sub
+        End If
         Try
             CariIslemler.GelenForm = "Fatura"
             CariIslemler.Show()
@@ -172,13 +175,16 @@ Partial Public Class Fatura
             CariIslemler.tabcariislemler.SelectedIndex = 1
 
         Catch ex As Exception
-            MsgBox("Fatura Bağlı Tahsilat İçin Bir Fatura Seçmelisiniz")
+            ' Any other failure is shown as it is. The receipt form stays open, and its İptal
+            ' leaves entry mode and returns here.
+            MsgBox(ex.Message)
         End Try
     End Sub
 
     Private Sub btnyazdir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnyazdir.Click
         Dim DRFatura As DataRowView
         DRFatura = Me.TBLSTOKHARDETBAGBindingSource.Current
+        If DRFatura Is Nothing Then Exit Sub
         ' "E" marks an invoice already printed. A reprint needs a Yes, and No leaves the print
         ' panel hidden.
         If DRFatura("Yazdir") = "E" Then
