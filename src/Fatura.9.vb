@@ -24,6 +24,7 @@ Partial Public Class Fatura
         Dim hWnd, msgHwnd As System.IntPtr
 
         Dim a As Date
+        Dim dahiliAcik As Boolean
         Cursor.Current = Cursors.WaitCursor
         ' These totals are fields, not locals. Without this reset, a second print from the same
         ' form would add its lines on top of the previous invoice's VAT figures.
@@ -161,9 +162,9 @@ Partial Public Class Fatura
 
                     ' Page break: once KalemSayisi rows have gone out, this feeds the bottom gap,
                     ' prints the top band and the column titles again, and restarts the row count.
-                    ' The test runs after MoveNext, so it also fires after the last row when the
-                    ' line count divides evenly.
-                    If i = Detay("KalemSayisi") Then
+                    ' The break is skipped after the last row, so an evenly dividing line count
+                    ' adds no extra page.
+                    If i = Detay("KalemSayisi") AndAlso j < k Then
                         For r = 1 To AltSablon("AltBlokBosluk")
                             yaziciportu.WriteLine(" ")
                         Next
@@ -229,6 +230,7 @@ Partial Public Class Fatura
 
                 Dim vade As Date = CDate(Ws("IslemTarihi"))
                 vade = vade.AddDays(Ws("VadeGun"))
+                yaziciportu.WriteLine(Space(CType(AltSablon("A1Bosluk"), Integer)) & "Bu faturanin odeme vadesi " & CType(vade, String) & " dir.")
                 Threading.Thread.Sleep(750)
                 yaziciportu.WriteLine(Space(CType(AltSablon("A1Bosluk"), Integer)) & A1Baslik & A1Veri & Space(CType(AltSablon("A2Bosluk"), Integer)) & A2Baslik & A2Veri)
                 Threading.Thread.Sleep(750)
@@ -280,13 +282,14 @@ Partial Public Class Fatura
                 If Not Login.dllPrinter.Init(msgHwnd, Port, BaudRate) Then
                     MsgBox(Login.dllPrinter.Get_POSError_Printer)
                 Else
+                    dahiliAcik = True
                     CheckStatus()
                     ' The loop polls every 100 ms until the printer reports ready. It returns
                     ' straight out of the method when CheckStatus gives -1, so nothing is spooled
                     ' in that case.
                     Do While (Login.dllPrinter.IsReady() = False)
                         Threading.Thread.Sleep(100)
-                        If (CheckStatus() = -1) Then Return
+                        If (CheckStatus() = -1) Then Login.dllPrinter.Deinit() : Login.dllPrinter.Close_Printer() : Cursor.Current = Cursors.Default : Return
                     Loop
                     For h = 1 To sablon("SayfaUstBosluk")
                         ' Save_Spool only collects text, and nothing reaches the paper until
@@ -345,7 +348,7 @@ Partial Public Class Fatura
                         Login.dllPrinter.Save_Spool(Space(CType(Detay("S1Bosluk"), Integer)) & S1Veri & Space(CType(Detay("S2Bosluk"), Integer)) & S2Veri & Space(CType(Detay("S3Bosluk"), Integer)) & S3Veri & Space(CType(Detay("S4Bosluk"), Integer)) & S4Veri & Space(CType(Detay("S5Bosluk"), Integer)) & S5Veri & Space(CType(Detay("S6Bosluk"), Integer)) & S6Veri & Space(CType(Detay("S7Bosluk"), Integer)) & S7Veri & Space(CType(Detay("S8Bosluk"), Integer)) & S8Veri & Space(CType(Detay("S9Bosluk"), Integer)) & S9Veri & Space(CType(Detay("S10Bosluk"), Integer)) & S10Veri & Space(CType(Detay("S11Bosluk"), Integer)) & S11Veri & vbNewLine, 0, False)
                         TBLSTOKHARBindingSource.MoveNext()
 
-                        If i = Detay("KalemSayisi") Then
+                        If i = Detay("KalemSayisi") AndAlso j < k Then
                             ' On this path a page break feeds AltBlokSayisi blank lines and then
                             ' AltBlokBosluk blank lines before the next top margin. The serial
                             ' path feeds only AltBlokBosluk, so the two paths advance the paper by
@@ -441,7 +444,7 @@ Partial Public Class Fatura
                     CheckStatus()
                     Do While (Login.dllPrinter.IsReady() = False)
                         Threading.Thread.Sleep(100)
-                        If (CheckStatus() = -1) Then Return
+                        If (CheckStatus() = -1) Then Login.dllPrinter.Deinit() : Login.dllPrinter.Close_Printer() : Cursor.Current = Cursors.Default : Return
                     Loop
 
                     Login.dllPrinter.Deinit()
@@ -450,10 +453,15 @@ Partial Public Class Fatura
 
             End If
             ' The wait cursor set at the start is cleared both here and in the Catch. The early
-            ' Return paths in the ready loops skip both of these resets.
+            ' Return paths in the ready loops reset it themselves.
             Cursor.Current = Cursors.Default
         Catch Ex As Exception
             Cursor.Current = Cursors.Default
+            If yaziciportu IsNot Nothing AndAlso yaziciportu.IsOpen Then yaziciportu.Close()
+            If dahiliAcik Then
+                Login.dllPrinter.Deinit()
+                Login.dllPrinter.Close_Printer()
+            End If
             ' Every exception is reported under the same printer-connection message, including
             ' layout casting errors and filter errors. Ex.ToString puts the full detail into the
             ' message box.
