@@ -83,7 +83,7 @@ Partial Public Class Fatura
         Dim insecenek As MsgBoxResult = MsgBox("Satırı Silmek İstediğinize Emin Misiniz?", MsgBoxStyle.YesNo, "Uyarı")
         If insecenek = DialogResult.Yes Then
             ' Removes the line under the cursor, then recounts the lines.
-            TBLSTOKHARBindingSource.RemoveCurrent()
+            If TBLSTOKHARBindingSource.Count > 0 Then TBLSTOKHARBindingSource.RemoveCurrent()
             lblsatirsayisi.Text = TBLSTOKHARBindingSource.Count
             Sonsecilen = 0
         End If
@@ -437,9 +437,9 @@ Partial Public Class Fatura
         For i = 1 To SatirSayisi
             Dim row As DataRowView = _
                 TBLSTOKHARBindingSource.Current()
-            EkIsk1 = txtekisk1.Text
-            EkIsk2 = txtekisk2.Text
-            EkIsk3 = txtekisk3.Text
+            EkIsk1 = EkIskDegeri(txtekisk1.Text)
+            EkIsk2 = EkIskDegeri(txtekisk2.Text)
+            EkIsk3 = EkIskDegeri(txtekisk3.Text)
             Tutar = row("IsksizTutar")
             IskTutar = row("SatirIskTutar")
             Dim KdvOrani As Double = row("KdvOrani")
