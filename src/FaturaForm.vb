@@ -62,7 +62,7 @@ Partial Public Class Fatura
             cmd.Parameters.Add("@SaticiAdi", SqlDbType.NVarChar).Value = drviewsabit.Item("VSaticiAdi")
             ' Total turned into the currency, such as GenelTutar 1180 at a rate of 30 giving about
             ' 39.33. DovizKuru must be set and nonzero before this runs.
-            cmd.Parameters.Add("@DovizTut", SqlDbType.Money).Value = (drview.Item("GenelTutar") / DovizKuru)
+            cmd.Parameters.Add("@DovizTut", SqlDbType.Money).Value = If(DovizKuru <> 0, drview.Item("GenelTutar") / DovizKuru, 0)
             cmd.Parameters.Add("@DovizKodu", SqlDbType.NVarChar).Value = drviewsabit.Item("VDovizKodu")
             cmd.Parameters.Add("@BelgeNo", SqlDbType.NVarChar).Value = ""
             cmd.Parameters.Add("@OzelKod1", SqlDbType.NVarChar).Value = ""
@@ -103,7 +103,7 @@ Partial Public Class Fatura
             ' The user number and name come from the Login form's combo box. The same pair fills
             ' both the creator and the updater fields on each line.
             cmd.Parameters.Add("@KULNO", SqlDbType.Int).Value = Login.cmbkullanici.SelectedValue
-            cmd.Parameters.Add("@KULADI", SqlDbType.NVarChar).Value = Login.cmbkullanici.SelectedText
+            cmd.Parameters.Add("@KULADI", SqlDbType.NVarChar).Value = Login.cmbkullanici.Text
             ' A failure here skips the line inserts. Header and lines are not in one transaction,
             ' so a failure in the line loop leaves the header and any lines already inserted.
             cmd.ExecuteNonQuery()                                                  ' Yapılan Komutun Çalıştırılması
@@ -207,11 +207,11 @@ Partial Public Class Fatura
                 cmd.Parameters.Add("@TopTutar", SqlDbType.Money).Value = drview2.Item("GenelTutar")
                 cmd.Parameters.Add("@KDVHD", SqlDbType.NVarChar).Value = drview.Item("KdvHD")
                 ' Same conversion as the header total, applied to this line's GenelTutar.
-                cmd.Parameters.Add("@DovizTut", SqlDbType.Money).Value = (drview2.Item("GenelTutar") / DovizKuru)
+                cmd.Parameters.Add("@DovizTut", SqlDbType.Money).Value = If(DovizKuru <> 0, drview2.Item("GenelTutar") / DovizKuru, 0)
                 cmd.Parameters.Add("@DovizCinsi", SqlDbType.Int).Value = 1
                 cmd.Parameters.Add("@DovizKodu", SqlDbType.NVarChar).Value = drviewsabit.Item("VDovizKodu")
                 ' Unit price in the currency, such as 25 at a rate of 30 giving about 0.8333.
-                cmd.Parameters.Add("@DovizTutB", SqlDbType.Money).Value = ((drview2.Item("IsksizTutar") / drview2.Item("Miktar")) / DovizKuru)
+                cmd.Parameters.Add("@DovizTutB", SqlDbType.Money).Value = If(DovizKuru <> 0, (drview2.Item("IsksizTutar") / drview2.Item("Miktar")) / DovizKuru, 0)
                 cmd.Parameters.Add("@Depo", SqlDbType.NVarChar).Value = drviewsabit.Item("VDepoAdi")
                 cmd.Parameters.Add("@OTVOrani", SqlDbType.Money).Value = 0
                 cmd.Parameters.Add("@OTVTutari", SqlDbType.Money).Value = 0
@@ -224,13 +224,13 @@ Partial Public Class Fatura
                 cmd.Parameters.Add("@VardiyaDurumu", SqlDbType.NVarChar).Value = "Beklemede"
                 cmd.Parameters.Add("@Departman", SqlDbType.NVarChar).Value = "01000000"
                 cmd.Parameters.Add("@SonTutar", SqlDbType.Money).Value = drview2.Item("GenelTutar")
-                cmd.Parameters.Add("@SonTutarDov", SqlDbType.Money).Value = (drview2.Item("GenelTutar") / DovizKuru)
+                cmd.Parameters.Add("@SonTutarDov", SqlDbType.Money).Value = If(DovizKuru <> 0, drview2.Item("GenelTutar") / DovizKuru, 0)
                 cmd.Parameters.Add("@SatMasrafTutari", SqlDbType.Money).Value = 0
                 cmd.Parameters.Add("@OtvBirimTutari", SqlDbType.Money).Value = 0
                 cmd.Parameters.Add("@LifoFiyat", SqlDbType.Money).Value = 0
                 cmd.Parameters.Add("@FifoFiyat", SqlDbType.Money).Value = 0
                 cmd.Parameters.Add("@NFiyat", SqlDbType.Money).Value = drview2.Item("KdvsizBirimFiyat")
-                cmd.Parameters.Add("@NFiyatDovBr", SqlDbType.Money).Value = drview2.Item("KdvsizBirimFiyat") / DovizKuru
+                cmd.Parameters.Add("@NFiyatDovBr", SqlDbType.Money).Value = If(DovizKuru <> 0, drview2.Item("KdvsizBirimFiyat") / DovizKuru, 0)
                 cmd.Parameters.Add("@StokTipi", SqlDbType.NVarChar).Value = "+ Ürün"
                 cmd.Parameters.Add("@Markasi", SqlDbType.NVarChar).Value = "Genel"
                 ' SiraNo runs 1, 2, 3 in binding order, so the lines keep the order they have on
@@ -239,10 +239,10 @@ Partial Public Class Fatura
                 ' The open quantity starts equal to the full invoiced quantity.
                 cmd.Parameters.Add("@KalanMiktar", SqlDbType.Money).Value = drview2.Item("FaturaMiktari")
                 cmd.Parameters.Add("@KULNO", SqlDbType.Int).Value = Login.cmbkullanici.SelectedValue
-                cmd.Parameters.Add("@KULADI", SqlDbType.NVarChar).Value = Login.cmbkullanici.SelectedText
+                cmd.Parameters.Add("@KULADI", SqlDbType.NVarChar).Value = Login.cmbkullanici.Text
                 cmd.Parameters.Add("@Durumu", SqlDbType.NVarChar).Value = "Bekliyor"
                 cmd.Parameters.Add("@UpdateKulNo", SqlDbType.Int).Value = Login.cmbkullanici.SelectedValue
-                cmd.Parameters.Add("@UpdateKulAdi", SqlDbType.NVarChar).Value = Login.cmbkullanici.SelectedText
+                cmd.Parameters.Add("@UpdateKulAdi", SqlDbType.NVarChar).Value = Login.cmbkullanici.Text
                 cmd.ExecuteNonQuery()                                  ' Yapılan Komutun Çalıştırılması
                 cmd.Parameters.Clear()                                 ' Komut Parametrelerinin Temizlenmesi
                 ' Clears any filter left on the stock card binding before the next line's lookup.
