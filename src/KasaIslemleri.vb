@@ -44,7 +44,7 @@ Public Class KasaIslemleri
 
 
             Dim r As DataRowView = TBLKASAHAREKETLERIBindingSource.Current
-            If r("IslemTipi") = "Senet Tahsil" Then
+            If r IsNot Nothing AndAlso r("IslemTipi") = "Senet Tahsil" Then
                 Dim result As MsgBoxResult = MsgBox("Senet Tahsilatı Silinecek Emin Misiniz?", MsgBoxStyle.YesNo)
                 If result = MsgBoxResult.Yes Then
                     Cursor.Current = Cursors.WaitCursor
