@@ -47,6 +47,7 @@ Public Class PetrolSatis
     Public Sub Hesapla()
 
         Try
+            kayituygun = 0
 
             'Hesaplamadan kullanılacak bilgilere veri ve parametre file'larından erişiliyor.
 
@@ -100,9 +101,9 @@ Public Class PetrolSatis
             ''toplam iskontolar
             satirisktutari = isk1t + isk2t + isk3t + isk4t
             'EkIskontolar Alınıyor'
-            ekisk1 = Fatura.txtekisk1.Text 'Fatura sekmesinden ekisk1 alınıyor
-            ekisk2 = Fatura.txtekisk2.Text 'Fatura sekmesinden ekisk2 alınıyor
-            ekisk3 = Fatura.txtekisk3.Text 'Fatura sekmesinden ekisk3 alınıyor
+            ekisk1 = Fatura.EkIskDegeri(Fatura.txtekisk1.Text) 'Fatura sekmesinden ekisk1 alınıyor
+            ekisk2 = Fatura.EkIskDegeri(Fatura.txtekisk2.Text) 'Fatura sekmesinden ekisk2 alınıyor
+            ekisk3 = Fatura.EkIskDegeri(Fatura.txtekisk3.Text) 'Fatura sekmesinden ekisk3 alınıyor
 
             'iskontosuz tutarla yapılan işlem tekrarlanıyor yukarıda stoktan alındı şimdi ise fatura sekmesinde
             hesaplanacaktutar = isksiztutar - satirisktutari
@@ -132,20 +133,24 @@ Public Class PetrolSatis
             ' Aktar stores this text as GenelTutar, so the row keeps the total rounded to two
             ' decimals while KdvTutar keeps four.
             lbltutar.Text = Format(geneltutar, "#0.00")
+            kayituygun = 1
         Catch ex As Exception
             MsgBox("Hesaplama Yapılamadı. Lütfen Kontrol Edininiz!")
         End Try
     End Sub
 
     ''' <summary>
-    ''' Divides by the shown litre price only, ignoring the VAT group and discounts, so Hesapla can
-    ''' give a different total. With price 10, group "H" and 18% VAT, 100 becomes 10 litres and then
-    ''' a total of 118. A zero price gives an infinite or NaN quantity, since Double division does
-    ''' not throw.
+    ''' Divides by the litre price with the VAT group and the extra discounts applied, so Hesapla
+    ''' gives back the entered total. A zero price gives an infinite or NaN quantity, since Double
+    ''' division does not throw.
     ''' </summary>
     Public Sub TutardanHesapla()
         'Girilen Tutardan litre hesaplamak için
-        Dim yenimiktar As Double = yenitutar / lblbirimfiyati.Text
+        Dim litrefiyati As Double = lblbirimfiyati.Text
+        Dim oran As Double = txtsatirkdvorani.Text
+        If fiyatkdvgrup = "H" Then litrefiyati = litrefiyati * (1 + oran / 100)
+        litrefiyati = litrefiyati * (1 - Fatura.EkIskDegeri(Fatura.txtekisk1.Text) / 100) * (1 - Fatura.EkIskDegeri(Fatura.txtekisk2.Text) / 100) * (1 - Fatura.EkIskDegeri(Fatura.txtekisk3.Text) / 100)
+        Dim yenimiktar As Double = yenitutar / litrefiyati
         lblmiktar.Text = Format(yenimiktar, "#0.0000")
     End Sub
 
@@ -208,14 +213,14 @@ Public Class PetrolSatis
         dr_sbt("Isk2") = 0
         dr_sbt("Isk3") = 0
         dr_sbt("Isk4") = 0
-        dr_sbt("EkIsk1") = 0
-        dr_sbt("EkIsk2") = 0
-        dr_sbt("EkIsk3") = 0
+        dr_sbt("EkIsk1") = ekisk1
+        dr_sbt("EkIsk2") = ekisk2
+        dr_sbt("EkIsk3") = ekisk3
         dr_sbt("KdvOrani") = txtsatirkdvorani.Text
         dr_sbt("IsksizTutar") = isksiztutar
-        dr_sbt("SatirIskTutar") = 0
-        dr_sbt("EkIskTutar") = 0
-        dr_sbt("IskTutar") = 0
+        dr_sbt("SatirIskTutar") = satirisktutari
+        dr_sbt("EkIskTutar") = ekisktutari
+        dr_sbt("IskTutar") = satirisktutari + ekisktutari
         dr_sbt("KdvTutar") = txtsatirkdvtutari.Text
         dr_sbt("GenelTutar") = lbltutar.Text
         dr_sbt("Depo") = strSabit("VDepoAdi")
@@ -274,16 +279,17 @@ Public Class PetrolSatis
 
     Private Sub btnaktar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnaktar.Click
 
-        ' Quantities below 0.00001, including zero and negatives, are refused.
-        If lblmiktar.Text < 0.00001 Then
+        ' An empty quantity and quantities below 0.00001, including zero and negatives, are refused.
+        If lblmiktar.Text = "" OrElse lblmiktar.Text < 0.00001 Then
             MsgBox("Lütfen Miktar Bilgisini Giriniz!")
             Exit Sub
         End If
         'Aktar butonuna bastığı zaman değerleri hesaplayarak faturaya aktarıyor.
         StokKartlari.TBLSTOKKARTLARIBindingSource.RemoveFilter()
         ' Recalculates so the row uses the current fields even if no LostFocus ran. Hesapla shows
-        ' its own error and does not stop Aktar from running.
+        ' its own error, and then Aktar is not run.
         Hesapla()
+        If kayituygun = 0 Then Exit Sub
         Aktar()
         ' The focus leaves the litre box before the form hides (its LostFocus lets the next line's tap
         ' open the keypad) for TextBox1, where PetrolSatisaGonder also puts it: Mono gives none to the
