@@ -80,7 +80,7 @@ Partial Public Class StokKartlari
             End If
 
             'Önce Kampanya Burada Varmı Bir Ona Bakıyoruz..
-            TBLKAMPANYABindingSource.Filter = String.Format("CariKodu='{0}' And StokKodu='{1}'", Fatura.txtcarikodu.Text, row("StokKodu"))
+            TBLKAMPANYABindingSource.Filter = String.Format("CariKodu='{0}' And StokKodu='{1}'", Fatura.txtcarikodu.Text.Replace("'", "''"), row("StokKodu").ToString().Replace("'", "''"))
             kampanyayok = 0
             ' A campaign exists only if the filter matches at least one row for this customer
             ' and item; when several match, the current one (the first) is used.
@@ -275,7 +275,7 @@ Partial Public Class StokKartlari
             ' The fourth tab shows the descriptions for the item currently shown; any error
             ' while filtering is ignored.
             If tabdetaylibilgi.SelectedIndex = 3 Then
-                TBLACIKLAMABindingSource.Filter = String.Format("Kodu='{0}'", StokKoduTextBox.Text)
+                TBLACIKLAMABindingSource.Filter = String.Format("Kodu='{0}'", StokKoduTextBox.Text.Replace("'", "''"))
             End If
 
         Catch ex As Exception
