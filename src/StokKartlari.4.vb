@@ -135,6 +135,8 @@ Partial Public Class StokKartlari
             TBLSTOKKARTLARIDataGrid.DataSource = Me.TBLSTOKKARTLARIBindingSource
         Catch ex As SqlException
             MsgBox("Sunucu ile bağlantı hatası oluştu!:" & ex.ToString)
+        Finally
+            Login.sunucubaglantisi.Close()
         End Try
     End Sub
 
@@ -146,10 +148,11 @@ Partial Public Class StokKartlari
         Dim kayitsatiri As System.Data.DataRowView
         kayitsatiri = Me.TBLSTOKKARTLARIBindingSource.Current
         Dim knmtbl As SqlCommand
-        ' Kodu is matched as a prefix, so every code starting with the selected code is read. Each
+        ' Kodu is matched exactly, so only the selected code is read. Each
         ' row overwrites the same card, and the last one read is what stays.
-        knmtbl = New SqlCommand("select Kodu,F1Fiyat,F2Fiyat,F3Fiyat,F4Fiyat,F5Fiyat,F6Fiyat,F7Fiyat,F8Fiyat,F9Fiyat,F10Fiyat,F11Fiyat,F12Fiyat,F13Fiyat,F14Fiyat,F15Fiyat,F16Fiyat,F17Fiyat,F18Fiyat,F19Fiyat,F20Fiyat,F1Kdv,F2Kdv,F3Kdv,F4Kdv,F5Kdv,F6Kdv,F7Kdv,F8Kdv,F9Kdv,F10Kdv,F11Kdv,F12Kdv,F13Kdv,F14Kdv,F15Kdv,F16Kdv,F17Kdv,F18Kdv,F19Kdv,F20Kdv,Update_Date from VStk_StokveFiyat where Kodu like @kod + '%'", Login.sunucubaglantisi)
+        knmtbl = New SqlCommand("select Kodu,F1Fiyat,F2Fiyat,F3Fiyat,F4Fiyat,F5Fiyat,F6Fiyat,F7Fiyat,F8Fiyat,F9Fiyat,F10Fiyat,F11Fiyat,F12Fiyat,F13Fiyat,F14Fiyat,F15Fiyat,F16Fiyat,F17Fiyat,F18Fiyat,F19Fiyat,F20Fiyat,F1Kdv,F2Kdv,F3Kdv,F4Kdv,F5Kdv,F6Kdv,F7Kdv,F8Kdv,F9Kdv,F10Kdv,F11Kdv,F12Kdv,F13Kdv,F14Kdv,F15Kdv,F16Kdv,F17Kdv,F18Kdv,F19Kdv,F20Kdv,Update_Date from VStk_StokveFiyat where Kodu = @kod", Login.sunucubaglantisi)
         knmtbl.Parameters.Add(New SqlParameter("@kod", kayitsatiri("StokKodu").ToString))
+        Try
         Login.sunucubaglantisi.Open()
         Dim cariokuma As SqlDataReader = knmtbl.ExecuteReader
         While cariokuma.Read
@@ -196,7 +199,9 @@ Partial Public Class StokKartlari
             Me.TBLSTOKKARTLARIBindingSource.EndEdit()
         End While
         cariokuma.Close()
+        Finally
         Login.sunucubaglantisi.Close()
+        End Try
     End Sub
 
     ''' <summary>
@@ -279,6 +284,8 @@ Partial Public Class StokKartlari
             TBLSTOKHARDataGrid.DataSource = Me.TBLSTOKHARBindingSource
         Catch ex As SqlException
             MsgBox("Sunucu ile bağlantı hatası oluştu!:" & ex.ToString)
+        Finally
+            Login.sunucubaglantisi.Close()
         End Try
 
     End Sub
