@@ -65,17 +65,17 @@ Partial Public Class Fatura
                 sqlkmt6.Parameters.Add("@KDVHD", SqlDbType.NVarChar).Value = drvhrkttbagcurrent("KdvHD")
                 ' Currency columns divide the local amount by DovizKuru, so the rate must be
                 ' non-zero. For example, GenelTutar 300 at rate 30 gives 10.
-                sqlkmt6.Parameters.Add("@DovizTut", SqlDbType.Float).Value = drvsthrcurrent("GenelTutar") / DovizKuru
+                sqlkmt6.Parameters.Add("@DovizTut", SqlDbType.Float).Value = If(DovizKuru <> 0, drvsthrcurrent("GenelTutar") / DovizKuru, 0)
                 sqlkmt6.Parameters.Add("@DovizCinsi", SqlDbType.Int).Value = 1
                 sqlkmt6.Parameters.Add("@DovizKodu", SqlDbType.NVarChar).Value = drvsbtlrcurrent("VDovizKodu")
-                sqlkmt6.Parameters.Add("@DovizTutB", SqlDbType.Float).Value = (drvsthrcurrent("IsksizTutar") / drvsthrcurrent("Miktar")) / DovizKuru
+                sqlkmt6.Parameters.Add("@DovizTutB", SqlDbType.Float).Value = If(DovizKuru <> 0, (drvsthrcurrent("IsksizTutar") / drvsthrcurrent("Miktar")) / DovizKuru, 0)
                 sqlkmt6.Parameters.Add("@Depo", SqlDbType.NVarChar).Value = drvsbtlrcurrent("VDepoAdi")
                 sqlkmt6.Parameters.Add("@AnaBirimFiyat", SqlDbType.Float).Value = drvsthrcurrent("IsksizTutar") / drvsthrcurrent("Miktar")
                 sqlkmt6.Parameters.Add("@FaturaMiktari", SqlDbType.Float).Value = drvsthrcurrent("FaturaMiktari")
                 ' The user number and name are taken from the login form's selection at write
                 ' time.
                 sqlkmt6.Parameters.Add("@KULNO", SqlDbType.Int).Value = Login.cmbkullanici.SelectedValue
-                sqlkmt6.Parameters.Add("@KULADI", SqlDbType.NVarChar).Value = Login.cmbkullanici.SelectedText
+                sqlkmt6.Parameters.Add("@KULADI", SqlDbType.NVarChar).Value = Login.cmbkullanici.Text
                 sqlkmt6.Parameters.Add("@SaticiAdi", SqlDbType.NVarChar).Value = drvsbtlrcurrent("VSaticiAdi")
                 sqlkmt6.Parameters.Add("@AltIskYuzde1", SqlDbType.Float).Value = drvsthrcurrent("EkIsk1")
                 sqlkmt6.Parameters.Add("@AltIskYuzde2", SqlDbType.Float).Value = drvsthrcurrent("EkIsk2")
@@ -85,15 +85,15 @@ Partial Public Class Fatura
                 ' Only one of DovizBorc and DovizAlacak carries the amount and the other is 0. The
                 ' side depends on the header's IslemTipi.
                 If drvhrkttbagcurrent("IslemTipi") = "Satış" Or drvhrkttbagcurrent("IslemTipi") = "Alış İade" Then
-                    sqlkmt6.Parameters.Add("@DovizBorc", SqlDbType.Float).Value = drvsthrcurrent("GenelTutar") / DovizKuru
+                    sqlkmt6.Parameters.Add("@DovizBorc", SqlDbType.Float).Value = If(DovizKuru <> 0, drvsthrcurrent("GenelTutar") / DovizKuru, 0)
                     sqlkmt6.Parameters.Add("@DovizAlacak", SqlDbType.Float).Value = 0
                 Else
                     sqlkmt6.Parameters.Add("@DovizBorc", SqlDbType.Float).Value = 0
-                    sqlkmt6.Parameters.Add("@DovizAlacak", SqlDbType.Float).Value = drvsthrcurrent("GenelTutar") / DovizKuru
+                    sqlkmt6.Parameters.Add("@DovizAlacak", SqlDbType.Float).Value = If(DovizKuru <> 0, drvsthrcurrent("GenelTutar") / DovizKuru, 0)
                 End If
 
                 sqlkmt6.Parameters.Add("@SonTutar", SqlDbType.Float).Value = drvsthrcurrent("GenelTutar")
-                sqlkmt6.Parameters.Add("@SonTutarDov", SqlDbType.Float).Value = drvsthrcurrent("GenelTutar") / DovizKuru
+                sqlkmt6.Parameters.Add("@SonTutarDov", SqlDbType.Float).Value = If(DovizKuru <> 0, drvsthrcurrent("GenelTutar") / DovizKuru, 0)
                 sqlkmt6.Parameters.Add("@SatIskTut1", SqlDbType.Float).Value = 0
                 sqlkmt6.Parameters.Add("@SatIskTut2", SqlDbType.Float).Value = 0
                 sqlkmt6.Parameters.Add("@SatIskTut3", SqlDbType.Float).Value = 0
@@ -104,7 +104,7 @@ Partial Public Class Fatura
                 ' This is the price per invoice unit, not per base quantity: IsksizTutar 240 over
                 ' FaturaMiktari 2 gives 120.
                 sqlkmt6.Parameters.Add("@NFiyat", SqlDbType.Float).Value = drvsthrcurrent("IsksizTutar") / drvsthrcurrent("FaturaMiktari")
-                sqlkmt6.Parameters.Add("@NFiyatDovBr", SqlDbType.Float).Value = (drvsthrcurrent("IsksizTutar") / drvsthrcurrent("FaturaMiktari")) / DovizKuru
+                sqlkmt6.Parameters.Add("@NFiyatDovBr", SqlDbType.Float).Value = If(DovizKuru <> 0, (drvsthrcurrent("IsksizTutar") / drvsthrcurrent("FaturaMiktari")) / DovizKuru, 0)
                 sqlkmt6.Parameters.Add("@VardiyaNo", SqlDbType.NVarChar).Value = VardiyaNo
                 sqlkmt6.ExecuteNonQuery()
                 ' The same command is reused for every line, so its parameters must be cleared
@@ -174,7 +174,7 @@ Partial Public Class Fatura
                 sqlkmt8.Parameters.Add("@Alacak", SqlDbType.Float).Value = drvsthrttrcurrent("GenelTutar")
             End If
             sqlkmt8.Parameters.Add("@KULNO", SqlDbType.Int).Value = Login.cmbkullanici.SelectedValue
-            sqlkmt8.Parameters.Add("@KULADI", SqlDbType.NVarChar).Value = Login.cmbkullanici.SelectedText
+            sqlkmt8.Parameters.Add("@KULADI", SqlDbType.NVarChar).Value = Login.cmbkullanici.Text
             sqlkmt8.Parameters.Add("@BAAcikla", SqlDbType.NVarChar).Value = drvsthrttrcurrent("IslemTipi")
             sqlkmt8.ExecuteNonQuery()
         Catch ex As Exception
