@@ -405,6 +405,34 @@ Public Class InvoiceTests
         Assert.Matches("PEYNIR +0 +0 +0 +0 +0 +0", Yazici.Text.Substring(once))
     End Sub
 
+    ' F5 then P2 after a purchase of 10 and a sale of 4: the card's average price and amount are those
+    ' of the sale, and its name's İ prints as I.
+    <Fact>
+    Public Sub F5_A_product_bought_and_sold_then_the_detailed_report_printed()
+        Db.Sql(Db.Local, "UPDATE TBLSABITLER SET YaziciPortu = @p0", Yazici.Port)
+        Db.Sql(Db.Local, "UPDATE TBLSTOKKARTLARI SET StokAdi = 'SİMİT', F1Fiyat = 10, F1Kdv = 'D' WHERE StokKodu = 'S1'")
+        Dim once As Integer = Yazici.Text.Length
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   Ui.Raise(f.btnyeni, "Click")
+                   f.cmbturu.SelectedIndex = 0
+                   f.txtcarikodu.Text = "C1"
+                   Ui.Raise(f.txtcarikodu, "LostFocus")
+                   Ui.Raise(f.btnbarkod, "Click")
+                   Okut(f, "10", "111")
+                   Ui.Raise(f.btnkaydet, "Click")
+                   Yeni(f, "C1")
+                   Okut(f, "4", "111")
+                   Ui.Raise(f.btnkaydet, "Click")
+                   Steps.Menu("Raporlar", DalviNia.My.MyProject.Forms.AnaMenu.lstRapor, "Detaylı Alış-Satış")
+                   DalviNia.My.MyProject.Forms.AlisSatisDetayRaporu.rdtum.Checked = True
+                   Ui.Raise(DalviNia.My.MyProject.Forms.AlisSatisDetayRaporu.btnrapor, "Click")
+               End Sub)
+        Assert.Empty(Ui.Boxes)
+        Db.WaitFor(Function() Yazici.Text.Substring(once).Contains("Satislar   Toplami"), "The report's totals")
+        Assert.Matches("SIMIT +0 +10 +4 +6 +18 +72", Yazici.Text.Substring(once))
+    End Sub
+
     ' F6: a customer with fixtures gets their barcode check, and one in a campaign its campaign list,
     ' from which a line is taken with its quantity before the list lets go.
     <Fact>
@@ -505,6 +533,30 @@ Public Class InvoiceTests
                    Assert.Empty(Ui.Boxes)
                End Sub)
         Assert.Matches("S1 +SU +1 KOLI +18 +183\.05 +216\.00", Yazici.Text.Substring(once))
+    End Sub
+
+    ' F7 on a page of one line: a one-line invoice prints on one page, its header once, with the
+    ' customer's İ as I, and the serial printer prints its due date as the built-in one does.
+    <Fact>
+    Public Sub F7_An_invoice_that_fills_its_page_printed_on_the_serial_printer()
+        Db.Sql(Db.Local, "UPDATE TBLSABITLER SET YaziciPortu = @p0", Yazici.Port)
+        Db.Sql(Db.Local, "UPDATE TBLCARIKARTLAR SET CariAdi = 'ALİ VELİ'")
+        Db.Sql(Db.Local, "UPDATE TBLYAZICIDETAYTASARIM SET KalemSayisi = 1 WHERE TasarimNo = 1")
+        Dim once As Integer = Yazici.Text.Length
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   Yeni(f, "C1")
+                   Okut(f, "1", "111")
+                   Ui.Raise(f.btnkaydet, "Click")
+                   Ui.Raise(f.btnyazdir, "Click")
+                   f.rdfatura.Checked = True
+                   Ui.Raise(f.btnyaz1, "Click")
+                   Assert.Empty(Ui.Boxes)
+               End Sub)
+        Dim metin As String = Yazici.Text.Substring(once)
+        Assert.Contains("Bu faturanin odeme vadesi ", metin)
+        Assert.Contains("Sayin ALI VELI", metin)
+        Assert.Equal(metin.IndexOf("Sayin "), metin.LastIndexOf("Sayin "))
     End Sub
 
     ' "Server Aktarma(Online)" with no server reachable keeps the invoice on the handheld.
