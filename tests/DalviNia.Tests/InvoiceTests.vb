@@ -228,6 +228,32 @@ Public Class InvoiceTests
         Assert.Equal("S1 2.0;S1 3.0;S1 4.0", Deger("SELECT group_concat(StokKodu || ' ' || FaturaMiktari, ';') FROM TBLSTOKHAR"))
     End Sub
 
+    ' F2, fuel sold by its amount (PetrolSatis): 194.40 keyed into Tutar for S2 (100.00 a litre without
+    ' VAT at 8%) on an invoice with a 10% extra discount is 2 litres, and the line keeps that discount.
+    <Fact>
+    Public Sub F2_Fuel_line_keyed_by_its_amount()
+        Db.Sql(Db.Local, "UPDATE TBLSABITLER SET PetrolSistemi = 'E'")
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   Yeni(f, "C1")
+                   Ui.Raise(f.txtekisk1, "GotFocus")
+                   Tus("10")
+                   Ui.Raise(f.txtekisk1, "LostFocus")
+                   Ui.Raise(f.btnsatirekle, "Click")
+                   Dim s As StokKartlari = Forms.StokKartlari
+                   s.TBLSTOKKARTLARIBindingSource.Position = s.TBLSTOKKARTLARIBindingSource.Find("StokKodu", "S2")
+                   Ui.Raise(s.TBLSTOKKARTLARIDataGrid, "DoubleClick")
+                   Dim p As PetrolSatis = Forms.PetrolSatis
+                   Ui.Raise(p.lbltutar, "GotFocus")
+                   Tus("194.4")
+                   Ui.Raise(p.lbltutar, "LostFocus")
+                   Ui.Raise(p.btnaktar, "Click")
+                   Ui.Raise(f.btnkaydet, "Click")
+                   Assert.Empty(Ui.Boxes)
+               End Sub)
+        Assert.Equal("2.0 194.4 10.0 20.0", Deger("SELECT FaturaMiktari || ' ' || round(GenelTutar, 2) || ' ' || EkIsk1 || ' ' || round(EkIskTutar, 2) FROM TBLSTOKHAR"))
+    End Sub
+
     ' F2: the customer's code typed into its box (tapped), then a line from the stock list (Satır Ekle and
     ' the line form's Aktar tapped): no message that the customer cannot be changed.
     <Fact>
@@ -263,6 +289,35 @@ Public Class InvoiceTests
                    Ui.Raise(f.txtekisktutar1, "LostFocus")
                    Assert.Equal({"10", "20"}, {f.txtekisk1.Text, f.txtekisktutar1.Text})
                    Assert.Equal("194.40", f.txtgeneltutar.Text)
+               End Sub)
+    End Sub
+
+    ' F2, an extra discount box emptied (no discount) and left, then the line's quantity edited: the line
+    ' is worked out without it.
+    <Fact>
+    Public Sub F2_Extra_discount_box_emptied()
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   Yeni(f, "C1")
+                   Okut(f, "1", "111")
+                   f.txtekisk1.Text = ""
+                   Ui.Raise(f.txtekisk1, "LostFocus")
+                   f.TBLSTOKHARDataGrid.CurrentCell = New DataGridCell(0, 2)
+                   Ui.Raise(f.TBLSTOKHARDataGrid, "DoubleClick")
+                   Tus("3")
+                   Assert.Equal(54.0, Math.Round(CType(f.TBLSTOKHARBindingSource.Current, DataRowView)("GenelTutar"), 2))
+               End Sub)
+    End Sub
+
+    ' F4: "Satır Sil" confirmed on a new slip that has no line yet.
+    <Fact>
+    Public Sub F4_Line_deleted_on_an_empty_slip()
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   Yeni(f, "C1")
+                   Ui.Raise(f.btnsatirsil, "Click")
+                   Assert.Equal({"Satırı Silmek İstediğinize Emin Misiniz?"}, Ui.Boxes)
+                   Assert.Equal("0", f.lblsatirsayisi.Text)
                End Sub)
     End Sub
 
@@ -670,6 +725,19 @@ Public Class InvoiceOnlineTests
                    Assert.Equal("K5 10 1 KOLI 120 129.6", String.Format(Globalization.CultureInfo.InvariantCulture, "{0} {1} {2} {3} {4} {5:0.##}", satir("StokKodu"), satir("Miktar"), satir("FaturaMiktari"), satir("Birim"), satir("KdvsizBirimFiyat"), satir("GenelTutar")))
                    Assert.Empty(Ui.Boxes)
                End Sub)
+    End Sub
+
+    ' F3 online: an open invoice of an earlier session, whose customer's card is not on the handheld (the
+    ' cards are emptied at an online login), closed in cash from the list's menu is stored closed.
+    <Fact>
+    Public Sub F3_Closed_in_cash_without_its_card_on_the_handheld()
+        Db.Sql(Db.Local, "INSERT INTO TBLSTOKHARDETBAG (FisNo, HareketTuru, CariNo, CariKodu, CariAdi, IslemTarihi, IslemTipi, KdvHD, AcikKapali, IrsaliyeTarihi, GenelTutar, PocketIslemNo, AdresNo) VALUES (11, 'F', 11, 'M011', 'DELTA', '2026-01-05 10:00:00', 'Satış', 'H', 'A', '2026-01-05', 118, 50, 1)")
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   f.MenuItem2.PerformClick()
+                   Assert.Equal({"Fatura Kapatılacaktır. Emin Misiniz?"}, Ui.Boxes)
+               End Sub)
+        Assert.Equal("K Tahsilat 118.0", Convert.ToString(Db.Sql(Db.Local, "SELECT AcikKapali || ' ' || (SELECT IslemTipi || ' ' || Alacak FROM TBLCARIISLEMLER) FROM TBLSTOKHARDETBAG"), Globalization.CultureInfo.InvariantCulture))
     End Sub
 
     ' A purchase return (Alış İade) is sent with its lines on the debit side, as a sale's are.
