@@ -614,6 +614,19 @@ Public Class InvoiceTests
         Assert.Equal(metin.IndexOf("Sayin "), metin.LastIndexOf("Sayin "))
     End Sub
 
+    ' F3/F7: with no invoice in the list, the collection button only asks for one and print does nothing.
+    <Fact>
+    Public Sub Collection_and_print_with_no_invoice_in_the_list()
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   Ui.Raise(f.btntahsilat, "Click")
+                   Assert.False(Forms.CariIslemler.Visible)
+                   Ui.Raise(f.btnyazdir, "Click")
+                   Assert.False(f.pnlyazdir.Visible)
+                   Assert.Equal({"Fatura Bağlı Tahsilat İçin Bir Fatura Seçmelisiniz"}, Ui.Boxes)
+               End Sub)
+    End Sub
+
     ' "Server Aktarma(Online)" with no server reachable keeps the invoice on the handheld.
     <Fact>
     Public Sub Sending_without_a_server_keeps_the_invoice()
@@ -738,6 +751,41 @@ Public Class InvoiceOnlineTests
                    Assert.Equal({"Fatura Kapatılacaktır. Emin Misiniz?"}, Ui.Boxes)
                End Sub)
         Assert.Equal("K Tahsilat 118.0", Convert.ToString(Db.Sql(Db.Local, "SELECT AcikKapali || ' ' || (SELECT IslemTipi || ' ' || Alacak FROM TBLCARIISLEMLER) FROM TBLSTOKHARDETBAG"), Globalization.CultureInfo.InvariantCulture))
+    End Sub
+
+    ' The price read from the server for a card whose code begins another card's code (K5, K50) is its own.
+    <Fact>
+    Public Sub Price_of_a_code_that_begins_another_code()
+        Db.Sql(Catalog, "INSERT INTO STOKKARTI (StokNo, Kodu, StokAdi, Barkodu, AnaBirim, F5Fiyat, AlisKdv, SatisKdv, StokAdedi) VALUES (50, 'K50', 'KAHVE', '5000', 'ADET', 30, 8, 8, 10)")
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   InvoiceTests.Yeni(f, "M012")
+                   InvoiceTests.Okut(f, "1", "555")
+                   Dim satir As DataRowView = f.TBLSTOKHARBindingSource.Current
+                   Assert.Equal("K5 12", String.Format(Globalization.CultureInfo.InvariantCulture, "{0} {1}", satir("StokKodu"), satir("KdvsizBirimFiyat")))
+                   Assert.Empty(Ui.Boxes)
+               End Sub)
+    End Sub
+
+    ' When the server gives no transaction number (its counter cannot be advanced), nothing is written
+    ' and the invoice stays on the handheld to be sent again.
+    <Fact>
+    Public Sub Invoice_kept_when_the_server_gives_no_transaction_number()
+        Db.Sql(Catalog, "CREATE TRIGGER IslemNoKilitli BEFORE UPDATE ON ADIGSABITLER BEGIN SELECT RAISE(ABORT, 'kilitli'); END")
+        Try
+            Ui.Run(Sub()
+                       Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                       InvoiceTests.Yeni(f, "M011")
+                       InvoiceTests.Okut(f, "1", "555")
+                       Ui.Raise(f.btnkaydet, "Click")
+                       f.MenuItem4.PerformClick()
+                       Assert.Equal({"Yeni kayıt için gerekli İşlem Numarası alınamadı. SQL Server ile bağlantı kesilmediğinden emin olunuz."}, Ui.Boxes)
+                       Assert.Equal(1, f.TBLSTOKHARDETBAGBindingSource.Count)
+                   End Sub)
+        Finally
+            Db.Sql(Catalog, "DROP TRIGGER IslemNoKilitli")
+        End Try
+        Assert.Equal("0 500", Sunucu("SELECT (SELECT count(*) FROM STOKHARDETBAG) || ' ' || ISLEMNO FROM ADIGSABITLER"))
     End Sub
 
     ' A purchase return (Alış İade) is sent with its lines on the debit side, as a sale's are.
