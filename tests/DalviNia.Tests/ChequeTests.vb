@@ -234,4 +234,40 @@ Public Class ChequeTests
                End Sub)
         Assert.Equal({"Eski tarihli giriş yapamazsınız !"}, Ui.Boxes)
     End Sub
+
+    <Fact>
+    Public Sub A_note_line_with_its_amount_cleared_is_refused()
+        Ui.Run(Sub()
+                   Dim cek As CekSenet = Open("Bordrolar")
+                   Dim evrak As EvrakAktar = NewSlip(cek)
+                   evrak.txttutar.Text = ""
+                   Ui.Raise(evrak.btnaktar, "Click")
+                   Assert.Equal(0, cek.TBLCEKSENETBindingSource.Count)
+               End Sub)
+        Assert.Equal({"Tutar 0'dan küçük olamaz"}, Ui.Boxes)
+    End Sub
+
+    ' Sil with no slip and Tahsilat with no note in the lists only say so.
+    <Fact>
+    Public Sub Delete_and_collection_with_no_slip_or_note_say_so()
+        Ui.Run(Sub()
+                   Dim cek As CekSenet = Open("Bordrolar")
+                   Ui.Raise(cek.btnsil, "Click")
+                   Ui.Raise(cek.btntahsilat, "Click")
+               End Sub)
+        Assert.Equal({"Bordroyu Silmek İstediğinize Emin Misiniz?", "Silinecek Kayıt Bulunamadı", "Sadece Ana Sistemde Mevcut Olan Senetlerin Tahsilatı Yapılabilir."}, Ui.Boxes)
+    End Sub
+
+    ' The note's customer has no card on the device, so there is no balance to print.
+    <Fact>
+    Public Sub A_receipt_without_the_customers_card_is_not_printed_with_zero_balances()
+        Db.Sql(Db.Local, "UPDATE TBLSABITLER SET YaziciPortu = @p0", Printer.Port)
+        Db.Sql(Db.Local, "DELETE FROM TBLCARIKARTLAR")
+        PortfolioNote()
+        Dim basilan As String = Printer.Text
+        Ui.Run(Sub() Collect("200"))
+        Assert.Equal(basilan, Printer.Text)
+        Assert.DoesNotContain("Yazıcı Bağlantısı Yok", Ui.Boxes)
+        Assert.Equal(300.0, Db.Sql(Db.Local, "SELECT ParcaliBakiye FROM TBLCEKSENET WHERE PortfoyNo = 40"))
+    End Sub
 End Class
