@@ -444,6 +444,19 @@ Public Class CustomerTests
         Assert.Equal("1|80.0", Db.Sql(Db.Local, "SELECT group_concat(PocketIslemNo) || '|' || (SELECT Bakiye FROM TBLCARIKARTLAR) FROM TBLCARIISLEMLER"))
     End Sub
 
+    ' With no transaction of the device's in the list, edit and delete say so.
+    <Fact>
+    Public Sub Edit_and_delete_on_an_empty_transaction_list()
+        Ui.Run(Sub()
+                   Giris()
+                   Steps.Tap(Forms.AnaMenu.lstCari, "Cari İşlemler")
+                   Dim f As DalviNia.CariIslemler = Forms.CariIslemler
+                   Ui.Raise(f.btnduzelt, "Click")
+                   Ui.Raise(f.btnsil, "Click")
+               End Sub)
+        Assert.Equal({"Seçili İşlem Buradan Düzeltilemez!", "Seçili İşlem Buradan Silinemez!"}, Ui.Boxes)
+    End Sub
+
     ' With RiskKontrol E a debit edited down is checked on the balance without its old amount: 190 - 150 + 100
     ' is 140, under the limit of 200, and is saved.
     <Fact>
@@ -496,6 +509,22 @@ Public Class CustomerTests
             Environment.SetEnvironmentVariable("DALVINIA_M3POS_FILE", Nothing)
             IO.File.Delete(dahili)
         End Try
+    End Sub
+
+    ' A collection from a card whose name has an apostrophe is saved with the card's balance and its receipt printed.
+    <Fact>
+    Public Sub A_collection_and_receipt_for_a_name_with_an_apostrophe()
+        Card("C001", "ALİ'NİN BAKKALI")
+        Ui.Run(Sub()
+                   Giris()
+                   Dim f As DalviNia.CariIslemler = YeniIslem(0, "Tahsilat", "50")
+                   Ui.Raise(f.btnkaydet, "Click")
+                   Assert.Equal({"Makbuz Yazdırılsın Mı?"}, Ui.Boxes)
+               End Sub)
+        Assert.Equal("-50", Db.Sql(Db.Local, "SELECT printf('%g', Bakiye) FROM TBLCARIKARTLAR"))
+        For Each satir As String In {"Cari Adi   : ALI'NIN BAKKALI", "Eski Bakiye: 0", "Son Bakiye : -50"}
+            Assert.Contains(satir, Printer.Text)
+        Next
     End Sub
 
     ' A new visit on Ziyaret for the card picked from the list (btnara) with a reason from the list, saved.
@@ -661,5 +690,26 @@ Public Class CustomerOnlineTests
         Assert.Equal("11|120.0|T|500|2", Db.Sql(Catalog, "SELECT CariNo || '|' || Tutar || '|' || Durum || '|' || IslemNo || '|' || KULNO FROM Odeme"))
         Assert.Equal(501L, Db.Sql(Catalog, "SELECT ISLEMNO FROM ADIGSABITLER"))
         Assert.Equal(0L, Db.Sql(Db.Local, "SELECT (SELECT COUNT(*) FROM TBLCARIISLEMLER) + (SELECT COUNT(*) FROM TBLKASAHAREKETLERI)"))
+    End Sub
+
+    ' With no currency rate on the server a debit is sent all the same, its foreign amount 0.
+    <Fact>
+    Public Sub A_debit_sent_with_no_currency_rate()
+        Db.Sql(Catalog, "DELETE FROM DOVIZT")
+        Ui.Run(Sub()
+                   Giris()
+                   Steps.Tap(Forms.AnaMenu.lstCari, "Cari İşlemler")
+                   Dim f As DalviNia.CariIslemler = Forms.CariIslemler
+                   Ui.Raise(f.btnyeni, "Click")
+                   Ui.Raise(f.btnara, "Click")
+                   Forms.CariKartlar.txtkodbul.Text = "M011"
+                   Ui.Raise(Forms.CariKartlar.btnKayitGetir, "Click")
+                   Ui.Raise(Forms.CariKartlar.btngeri, "Click")
+                   f.IslemTuruComboBox.Text = "Borç"
+                   f.TutarTextBox.Text = "70"
+                   Ui.Raise(f.btnkaydet, "Click")
+                   Assert.Equal({"Sunucuya Kayıtlar Aktarılsın Mı?"}, Ui.Boxes)
+               End Sub)
+        Assert.Equal("70.0|0.0", Db.Sql(Catalog, "SELECT BORC || '|' || DOVIZTUT FROM ACARI WHERE ISLEMNO = 500"))
     End Sub
 End Class
