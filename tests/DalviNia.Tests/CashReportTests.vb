@@ -58,6 +58,31 @@ Public Class CashReportTests
         Assert.Equal(300.0, Db.Sql(Db.Local, "SELECT ParcaliBakiye FROM TBLCEKSENET"))
     End Sub
 
+    ' Delete in a register without movements says the row cannot be deleted here.
+    <Fact>
+    Public Sub R1_delete_in_a_register_without_movements()
+        Ui.Run(Sub()
+                   StockTests.Ac("Kasa", Function(m) m.lstKasa, "Kasa İşlemleri")
+                   Ui.Raise(DalviNia.My.MyProject.Forms.KasaIslemleri.btnsil, "Click")
+               End Sub)
+        Assert.Equal({"Seçili İşlem Buradan Silinemez!"}, Ui.Boxes)
+    End Sub
+
+    ' With none of the user's registers on the device the screen opens on the movements unfiltered.
+    <Fact>
+    Public Sub R1_opened_with_none_of_the_users_registers()
+        Db.Sql(Db.Local, "UPDATE TBLSABITLER SET VKasaKodu = '08', VVisaKodu = '09'")
+        KasaHareketi("03", "BAKKAL", "Tahsilat", 100, 0)
+        Ui.Run(Sub()
+                   StockTests.Ac("Kasa", Function(m) m.lstKasa, "Kasa İşlemleri")
+                   Dim kasa As DalviNia.KasaIslemleri = DalviNia.My.MyProject.Forms.KasaIslemleri
+                   Assert.True(kasa.Visible)
+                   Assert.Equal(0, kasa.TBLKASABindingSource.Count)
+                   Assert.Equal(1, kasa.TBLKASAHAREKETLERIBindingSource.Count)
+               End Sub)
+        Assert.Empty(Ui.Boxes)
+    End Sub
+
     ' Gelir-Gider İşlemleri opened from AnaMenu.
     Private Shared Function GelirGiderAc() As DalviNia.GelirGider
         StockTests.Ac("Gelir-Gider", Function(m) m.lstGelirGider, "Gelir-Gider İşlemleri")
