@@ -104,7 +104,7 @@ Partial Public Class Fatura
             Dim Borc As Double = 0
             Dim Alacak As Double = 0
             Dim SBakiye As Double
-            CariIslemler.TBLCARIISLEMLERBindingSource.Filter = "CariKodu='" & txtcarikodu.Text & "'"
+            CariIslemler.TBLCARIISLEMLERBindingSource.Filter = "CariKodu='" & txtcarikodu.Text.Replace("'", "''") & "'"
             ' The For Each only counts rows. Each pass reads Current and advances it by hand, so
             ' it must start at the first row.
             CariIslemler.TBLCARIISLEMLERBindingSource.MoveFirst()
@@ -118,14 +118,16 @@ Partial Public Class Fatura
             CariIslemler.TBLCARIISLEMLERBindingSource.Filter = "PocketIslemNo>0"
 
             SBakiye = Borc - Alacak
-            ' The card is located by both code and name.
-            CariKartlar.TBLCARIKARTLARBindingSource.Filter = "CariKodu='" & txtcarikodu.Text & "' and CariAdi='" & txtcariadi.Text & "'"
+            ' The card is located by both code and name. With none matching, no card is updated.
+            CariKartlar.TBLCARIKARTLARBindingSource.Filter = "CariKodu='" & txtcarikodu.Text.Replace("'", "''") & "' and CariAdi='" & txtcariadi.Text.Replace("'", "''") & "'"
             Dim dr As DataRowView = CariKartlar.TBLCARIKARTLARBindingSource.Current
-            dr("Borc") = Borc
-            dr("Alacak") = Alacak
-            ' Bakiye is stored formatted to two decimals, while Borc and Alacak are stored
-            ' unformatted.
-            dr("Bakiye") = Format(SBakiye, "#0.00")
+            If dr IsNot Nothing Then
+                dr("Borc") = Borc
+                dr("Alacak") = Alacak
+                ' Bakiye is stored formatted to two decimals, while Borc and Alacak are stored
+                ' unformatted.
+                dr("Bakiye") = Format(SBakiye, "#0.00")
+            End If
             CariKartlar.TBLCARIKARTLARBindingSource.EndEdit()
             CariKartlar.TBLCARIKARTLARTableAdapter.Update(CariKartlar.PocketDataSet.TBLCARIKARTLAR)
             CariKartlar.PocketDataSet.AcceptChanges()
@@ -139,7 +141,7 @@ Partial Public Class Fatura
     Private Sub CariRutDisiAl()
         If Login.chkonlineaktif.Checked = False Then
 
-            CariKartlar.TBLCARIKARTLARBindingSource.Filter = "CariKodu='" & txtcarikodu.Text & "' and CariAdi='" & txtcariadi.Text & "' and AdresNo=" & PckCariAdresNo & " And RutIci='E'"
+            CariKartlar.TBLCARIKARTLARBindingSource.Filter = "CariKodu='" & txtcarikodu.Text.Replace("'", "''") & "' and CariAdi='" & txtcariadi.Text.Replace("'", "''") & "' and AdresNo=" & PckCariAdresNo & " And RutIci='E'"
             Dim dr As DataRowView = CariKartlar.TBLCARIKARTLARBindingSource.Current
             ' Current is used only after this check confirms a matching row.
             If CariKartlar.TBLCARIKARTLARBindingSource.Count > 0 Then
@@ -291,9 +293,9 @@ Partial Public Class Fatura
             Else
                 drw("YazarKasaNo") = yetkiler("YazarKasaNo")
             End If
-            drw("EkIsk1") = txtekisk1.Text
-            drw("EkIsk2") = txtekisk2.Text
-            drw("EkIsk3") = txtekisk3.Text
+            drw("EkIsk1") = EkIskDegeri(txtekisk1.Text)
+            drw("EkIsk2") = EkIskDegeri(txtekisk2.Text)
+            drw("EkIsk3") = EkIskDegeri(txtekisk3.Text)
             drw("EkIsk1Tutar") = EkIsk1Tutar
             drw("EkIsk2Tutar") = EkIsk2Tutar
             drw("EkIsk3Tutar") = EkIsk3Tutar
@@ -342,9 +344,9 @@ Partial Public Class Fatura
             Else
                 drw("YazarKasaNo") = yetkiler("YazarKasaNo")
             End If
-            drw("EkIsk1") = txtekisk1.Text
-            drw("EkIsk2") = txtekisk2.Text
-            drw("EkIsk3") = txtekisk3.Text
+            drw("EkIsk1") = EkIskDegeri(txtekisk1.Text)
+            drw("EkIsk2") = EkIskDegeri(txtekisk2.Text)
+            drw("EkIsk3") = EkIskDegeri(txtekisk3.Text)
             drw("EkIsk1Tutar") = EkIsk1Tutar
             drw("EkIsk2Tutar") = EkIsk2Tutar
             drw("EkIsk3Tutar") = EkIsk3Tutar
