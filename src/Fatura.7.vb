@@ -35,9 +35,9 @@ Partial Public Class Fatura
             ' A permission row with RutDisi = "E" drops the route condition. Any other value
             ' limits the search to cards with RutIci 'E' or 'B'.
             If drv1("RutDisi") = "E" Then
-                CariKartlar.TBLCARIKARTLARBindingSource.Filter = "CariKodu='" & txtcarikodu.Text & "' " & AdresSart
+                CariKartlar.TBLCARIKARTLARBindingSource.Filter = "CariKodu='" & txtcarikodu.Text.Replace("'", "''") & "' " & AdresSart
             Else
-                CariKartlar.TBLCARIKARTLARBindingSource.Filter = "CariKodu='" & txtcarikodu.Text & "' and (RutIci='E' or RutIci='B') " & AdresSart
+                CariKartlar.TBLCARIKARTLARBindingSource.Filter = "CariKodu='" & txtcarikodu.Text.Replace("'", "''") & "' and (RutIci='E' or RutIci='B') " & AdresSart
             End If
 
             ' AdresSart is cleared as soon as it is used, so it applies to this one lookup only.
@@ -78,7 +78,7 @@ Partial Public Class Fatura
                 ' İade, Verilen) use F1Fiyat and sale-side types (Satış, Satış İade, Alınan) use
                 ' F2Fiyat. A named group takes AlisFiyat or SatisFiyat from its TBLFIYATGRUP row.
                 ' If no row matches, the same defaults apply.
-                If drv("FiyatGrup") = "" Then
+                If drv("FiyatGrup").ToString() = "" Then
 
                     If cmbturu.Text = "Alış" Or cmbturu.Text = "Alış İade" Or cmbturu.Text = "Verilen" Then
                         FiyatGrup1 = "F1Fiyat"
@@ -87,7 +87,7 @@ Partial Public Class Fatura
                         FiyatGrup1 = "F2Fiyat"
                     End If
                 Else
-                    Sabitler.TBLFIYATGRUPBindingSource.Filter = "FiyatGrupAdi='" & drv("FiyatGrup") & "'"
+                    Sabitler.TBLFIYATGRUPBindingSource.Filter = "FiyatGrupAdi='" & drv("FiyatGrup").ToString().Replace("'", "''") & "'"
                     Dim bulunan1 As Integer
                     bulunan1 = Sabitler.TBLFIYATGRUPBindingSource.Count
                     If bulunan1 > 0 Then
@@ -164,10 +164,10 @@ Partial Public Class Fatura
         If Login.chkonlineaktif.Checked = True Then
             OnlineCariKodGetir(txtcarikodu.Text)
         End If
-        CariKartlar.TBLCARIKARTLARBindingSource.Filter = "CariKodu ='" + txtcarikodu.Text + "'"
+        CariKartlar.TBLCARIKARTLARBindingSource.Filter = "CariKodu ='" + txtcarikodu.Text.Replace("'", "''") + "'"
         Dim drv As DataRowView = CariKartlar.TBLCARIKARTLARBindingSource.Current
         ' This reads the Current row of the filtered list, so it expects the code to match a card.
-        If drv("FiyatGrup") = "" Then
+        If drv("FiyatGrup").ToString() = "" Then
 
             If cmbturu.Text = "Alış" Or cmbturu.Text = "Alış İade" Or cmbturu.Text = "Verilen" Then
                 FiyatGrup = "F1Fiyat"
@@ -177,7 +177,7 @@ Partial Public Class Fatura
             End If
 
         Else
-            Sabitler.TBLFIYATGRUPBindingSource.Filter = "FiyatGrupAdi='" & drv("FiyatGrup") & "'"
+            Sabitler.TBLFIYATGRUPBindingSource.Filter = "FiyatGrupAdi='" & drv("FiyatGrup").ToString().Replace("'", "''") & "'"
 
             Dim bulunan3 As Integer
             bulunan3 = Sabitler.TBLFIYATGRUPBindingSource.Count
