@@ -493,14 +493,14 @@ Partial Public Class Fatura
             satirisktutari = isk1t + isk2t + isk3t + isk4t
 
             'EkIsk. İşlemleri 
-            ekisk1 = txtekisk1.Text
+            ekisk1 = EkIskDegeri(txtekisk1.Text)
             ' The extra discounts chain the same way, starting from the amount left after all four
             ' line discounts.
-            ekisk2 = txtekisk2.Text
-            ekisk3 = txtekisk3.Text
+            ekisk2 = EkIskDegeri(txtekisk2.Text)
+            ekisk3 = EkIskDegeri(txtekisk3.Text)
             hesaplanacaktutar = isksiztutar - satirisktutari
-            ' An empty or non-numeric extra discount box fails conversion and goes to the catch
-            ' below.
+            ' An empty extra discount box counts as 0; a non-numeric one fails conversion and goes
+            ' to the catch below.
             ekisk1t = (ekisk1 / 100) * hesaplanacaktutar
             ekisk1litutar = hesaplanacaktutar - ekisk1t
             ekisk2t = (ekisk2 / 100) * ekisk1litutar
