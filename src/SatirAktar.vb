@@ -66,9 +66,9 @@ Public Class SatirAktar
             satirisktutari = isk1t + isk2t + isk3t + isk4t
 
             ' The invoice's three extra discounts follow, compounding the same way.
-            ekisk1 = Fatura.txtekisk1.Text
-            ekisk2 = Fatura.txtekisk2.Text
-            ekisk3 = Fatura.txtekisk3.Text
+            ekisk1 = Fatura.EkIskDegeri(Fatura.txtekisk1.Text)
+            ekisk2 = Fatura.EkIskDegeri(Fatura.txtekisk2.Text)
+            ekisk3 = Fatura.EkIskDegeri(Fatura.txtekisk3.Text)
             hesaplanacaktutar = isksiztutar - satirisktutari
             ekisk1t = ekisk1 / 100 * hesaplanacaktutar
             ekisk1litutar = hesaplanacaktutar - ekisk1t
