@@ -619,9 +619,9 @@ Public Class ListeSatis
             isk4t = isk4 / 100 * isk3lututar
             isk4lututar = isk3lututar - isk4t
             satirisktutari = isk1t + isk2t + isk3t + isk4t
-            ekisk1 = My.Forms.Fatura.txtekisk1.Text
-            ekisk2 = My.Forms.Fatura.txtekisk2.Text
-            ekisk3 = My.Forms.Fatura.txtekisk3.Text
+            ekisk1 = My.Forms.Fatura.EkIskDegeri(My.Forms.Fatura.txtekisk1.Text)
+            ekisk2 = My.Forms.Fatura.EkIskDegeri(My.Forms.Fatura.txtekisk2.Text)
+            ekisk3 = My.Forms.Fatura.EkIskDegeri(My.Forms.Fatura.txtekisk3.Text)
 
             ' The document-level extra discounts from the invoice screen apply after the line
             ' discounts, chained the same way. A non-numeric text there throws, and only calls
