@@ -309,6 +309,20 @@ Public Class InvoiceTests
                End Sub)
     End Sub
 
+    ' F2, a sale saved with an extra discount box emptied (no discount): its header has no extra discount.
+    <Fact>
+    Public Sub F2_Saved_with_an_extra_discount_box_emptied()
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   Yeni(f, "C1")
+                   Okut(f, "1", "111")
+                   f.txtekisk1.Text = ""
+                   Ui.Raise(f.btnkaydet, "Click")
+                   Assert.Empty(Ui.Boxes)
+               End Sub)
+        Assert.Equal("0.0 18.0", Deger("SELECT EkIsk1 || ' ' || round(GenelTutar, 2) FROM TBLSTOKHARDETBAG"))
+    End Sub
+
     ' F4: "Satır Sil" confirmed on a new slip that has no line yet.
     <Fact>
     Public Sub F4_Line_deleted_on_an_empty_slip()
@@ -346,6 +360,37 @@ Public Class InvoiceTests
         Assert.Equal("01 N 90.0;02 V 36.0", Deger("SELECT group_concat(KasaKodu || ' ' || TahsilatTipi || ' ' || Borc, ';') FROM TBLKASAHAREKETLERI"))
         Assert.Equal("Çek Girişi 90.0 Portföyde", Deger("SELECT EvrakTuru || ' ' || Tutar || ' ' || EvrakDurum FROM TBLCEKSENET"))
         Assert.Equal("0", Deger("SELECT Bakiye FROM TBLCARIKARTLAR"))
+    End Sub
+
+    ' F3: a sale for a customer whose name has an apostrophe saved and settled in cash; the card's balance
+    ' and its visit mark are written.
+    <Fact>
+    Public Sub F3_Sale_for_a_name_with_an_apostrophe_settled_in_cash()
+        Db.Sql(Db.Local, "UPDATE TBLCARIKARTLAR SET CariAdi = 'ALİ''NİN YERİ'")
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   Yeni(f, "C1")
+                   Okut(f, "5", "111")
+                   f.cmbak.SelectedIndex = 1
+                   Ui.Raise(f.btnkaydet, "Click")
+                   f.rdnakit.Checked = True
+                   Ui.Raise(f.btnfatkapattamam, "Click")
+                   Assert.Empty(Ui.Boxes)
+               End Sub)
+        Assert.Equal("1 K", Deger("SELECT FisNo || ' ' || AcikKapali FROM TBLSTOKHARDETBAG"))
+        Assert.Equal("0.0 B", Deger("SELECT Bakiye || ' ' || RutIci FROM TBLCARIKARTLAR"))
+    End Sub
+
+    ' F3: an open invoice chosen in the list right after the start and closed in cash from the menu.
+    <Fact>
+    Public Sub F3_Invoice_from_the_list_closed_in_cash()
+        Db.Sql(Db.Local, "INSERT INTO TBLSTOKHARDETBAG (FisNo, HareketTuru, CariNo, CariKodu, CariAdi, IslemTarihi, IslemTipi, KdvHD, AcikKapali, GenelTutar, PocketIslemNo, AdresNo) VALUES (11, 'F', 7, 'C1', 'ALI VELI', '2026-01-05 10:00:00', 'Satış', 'H', 'A', 118, 50, 1)")
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   f.MenuItem2.PerformClick()
+                   Assert.Equal({"Fatura Kapatılacaktır. Emin Misiniz?"}, Ui.Boxes)
+               End Sub)
+        Assert.Equal("K -118.0", Deger("SELECT (SELECT AcikKapali FROM TBLSTOKHARDETBAG) || ' ' || Bakiye FROM TBLCARIKARTLAR"))
     End Sub
 
     ' F3/C6: the toolbar's collection button on the chosen invoice opens a collection from its customer
