@@ -413,6 +413,7 @@ Partial Public Class CariIslemler
                         sqlbaglanti.Open()
                         SabitlerAl()
                         IslemNoAl()
+                        If Not IslemNoAlindi Then sqlbaglanti.Close() : Exit For
                         CariHareketYaz()
                         sqlbaglanti.Close()
                         AktarilanKayitSil()
