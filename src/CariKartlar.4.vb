@@ -43,7 +43,7 @@ Partial Public Class CariKartlar
                     BakiyeTextBox.Text = Format(drv.Item("Bakiye"), "#0.00")
                 End If
                 RiskLimitiTextBox.Text = drv.Item("RiskLimiti")
-                FiyatGrupComboBox.Text = drv.Item("FiyatGrup")
+                FiyatGrupComboBox.Text = drv.Item("FiyatGrup").ToString()
                 CariTipiComboBox.Text = drv.Item("CariTipi")
                 VergiDairesiTextBox.Text = drv.Item("VergiDairesi")
                 VergiNoTextBox.Text = drv.Item("VergiNo")
@@ -160,7 +160,7 @@ Partial Public Class CariKartlar
             Dim SAY As Integer = 0
             If CariKoduTextBox.Text <> "" Then
                 ' The duplicate check only sees cards currently loaded in the local table.
-                TBLCARIKARTLARBindingSource.Filter = "CariKodu='" & CariKoduTextBox.Text & "'"
+                TBLCARIKARTLARBindingSource.Filter = "CariKodu='" & CariKoduTextBox.Text.Replace("'", "''") & "'"
                 SAY = TBLCARIKARTLARBindingSource.Count
                 If SAY > 0 Then
                     MsgBox("Girdiğiniz Koda Ait Cari Kart Bulunmaktadır.Lütfen Farklı Kod Giriniz!")
@@ -321,7 +321,7 @@ Partial Public Class CariKartlar
             ' Coordinates are stored only for on-route cards whose PckCari is "H".
             If drv.Item("RutIci") = "E" And drv.Item("PckCari") = "H" Then
                 ' AdresNo is placed in the filter without quotes, so it is compared as a number.
-                TBLCARICLUBKARTBindingSource.Filter = "CariKodu='" & drv.Item("CariKodu") & "' and AdresNo=" & drv.Item("AdresNo")
+                TBLCARICLUBKARTBindingSource.Filter = "CariKodu='" & drv.Item("CariKodu").ToString().Replace("'", "''") & "' and AdresNo=" & drv.Item("AdresNo")
                 Dim GPSSAY As Integer = 0
                 GPSSAY = TBLCARICLUBKARTBindingSource.Count()
                 If GPSSAY > 0 Then
@@ -403,10 +403,10 @@ Partial Public Class CariKartlar
             ' In online mode typing does not filter the list, and results come only from the
             ' button.
             If Login.chkonlineaktif.Checked = False Then
-                ' RutIci is used with like and no wildcard, so it acts as an exact match. A quote
-                ' or other special character makes the expression invalid, which ends in the
-                ' catch.
-                TBLCARIKARTLARBindingSource.Filter = String.Format("CariKodu like '{0}%' and CariAdi like '{1}%' and RutIci like '{2}'", txtkodbul.Text, txtadibul.Text, RutIci)
+                ' RutIci is used with like and no wildcard, so it acts as an exact match. Quotes
+                ' are doubled; another special character makes the expression invalid, which ends
+                ' in the catch.
+                TBLCARIKARTLARBindingSource.Filter = String.Format("CariKodu like '{0}%' and CariAdi like '{1}%' and RutIci like '{2}'", txtkodbul.Text.Replace("'", "''"), txtadibul.Text.Replace("'", "''"), RutIci)
             End If
 
         Catch ex As Exception
@@ -420,7 +420,7 @@ Partial Public Class CariKartlar
             If Login.chkonlineaktif.Checked = False Then
                 ' This uses the same expression as the name box, so both boxes filter together in
                 ' either order.
-                TBLCARIKARTLARBindingSource.Filter = String.Format("CariKodu like '{0}%' and CariAdi like '{1}%' and RutIci like '{2}'", txtkodbul.Text, txtadibul.Text, RutIci)
+                TBLCARIKARTLARBindingSource.Filter = String.Format("CariKodu like '{0}%' and CariAdi like '{1}%' and RutIci like '{2}'", txtkodbul.Text.Replace("'", "''"), txtadibul.Text.Replace("'", "''"), RutIci)
 
             End If
         Catch ex As Exception
@@ -517,6 +517,8 @@ Partial Public Class CariKartlar
             MsgBox("Sunucu ile bağlantı hatası oluştu!:" + ex.ToString())
 
 
+        Finally
+            Login.sunucubaglantisi.Close()
         End Try
     End Sub
 End Class
