@@ -258,6 +258,16 @@ Public Class ChequeTests
         Assert.Equal({"Bordroyu Silmek İstediğinize Emin Misiniz?", "Silinecek Kayıt Bulunamadı", "Sadece Ana Sistemde Mevcut Olan Senetlerin Tahsilatı Yapılabilir."}, Ui.Boxes)
     End Sub
 
+    ' A slip of C002, whose card is not on the device, is deleted with its rows.
+    <Fact>
+    Public Sub Deleting_a_slip_whose_customer_has_no_card_on_the_device()
+        Db.Sql(Db.Local, "INSERT INTO TBLBORDRO (BordroNo, Tarih, CariKodu, CariAdi, EvrakTuru, Tutar, IslemNo, PocketIslemNo) VALUES (5, '2024-05-02', 'C002', 'AYŞE KAYA', 'Senet Girişi', 150, 0, 102)")
+        Db.Sql(Db.Local, "INSERT INTO TBLCARIISLEMLER (CariNo, CariKodu, CariAdi, Tarih, IslemTipi, Aciklama, BA, Borc, Alacak, IslemNo, PocketIslemNo) VALUES (0, 'C002', 'AYŞE KAYA', '2024-05-02', 'Senet Girişi', '5 No''lu Bordro', 'A', 0, 150, 0, 102)")
+        Ui.Run(Sub() Ui.Raise(Open("Bordrolar").btnsil, "Click"))
+        Assert.Equal({"Bordroyu Silmek İstediğinize Emin Misiniz?"}, Ui.Boxes)
+        Assert.Equal(0L, Db.Sql(Db.Local, "SELECT (SELECT COUNT(*) FROM TBLBORDRO) + (SELECT COUNT(*) FROM TBLCARIISLEMLER)"))
+    End Sub
+
     ' The note's customer has no card on the device, so there is no balance to print.
     <Fact>
     Public Sub A_receipt_without_the_customers_card_is_not_printed_with_zero_balances()

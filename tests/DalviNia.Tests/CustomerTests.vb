@@ -712,4 +712,31 @@ Public Class CustomerOnlineTests
                End Sub)
         Assert.Equal("70.0|0.0", Db.Sql(Catalog, "SELECT BORC || '|' || DOVIZTUT FROM ACARI WHERE ISLEMNO = 500"))
     End Sub
+
+    ' When the server gives no transaction number (its counter cannot be advanced), nothing is written
+    ' and the debit stays on the device to be sent again.
+    <Fact>
+    Public Sub A_debit_kept_when_the_server_gives_no_transaction_number()
+        Db.Sql(Catalog, "CREATE TRIGGER IslemNoKilitli BEFORE UPDATE ON ADIGSABITLER BEGIN SELECT RAISE(ABORT, 'kilitli'); END")
+        Try
+            Ui.Run(Sub()
+                       Giris()
+                       Steps.Tap(Forms.AnaMenu.lstCari, "Cari İşlemler")
+                       Dim f As DalviNia.CariIslemler = Forms.CariIslemler
+                       Ui.Raise(f.btnyeni, "Click")
+                       Ui.Raise(f.btnara, "Click")
+                       Forms.CariKartlar.txtkodbul.Text = "M011"
+                       Ui.Raise(Forms.CariKartlar.btnKayitGetir, "Click")
+                       Ui.Raise(Forms.CariKartlar.btngeri, "Click")
+                       f.IslemTuruComboBox.Text = "Borç"
+                       f.TutarTextBox.Text = "70"
+                       Ui.Raise(f.btnkaydet, "Click")
+                       Assert.Equal({"Sunucuya Kayıtlar Aktarılsın Mı?", "Yeni kayıt için gerekli İşlem Numarası alınamadı. SQL Server ile bağlantı kesilmediğinden emin olunuz."}, Ui.Boxes)
+                   End Sub)
+        Finally
+            Db.Sql(Catalog, "DROP TRIGGER IslemNoKilitli")
+        End Try
+        Assert.Equal("1 500", Convert.ToString(Db.Sql(Catalog, "SELECT (SELECT count(*) FROM ACARI) || ' ' || ISLEMNO FROM ADIGSABITLER")))
+        Assert.Equal(1L, Db.Sql(Db.Local, "SELECT COUNT(*) FROM TBLCARIISLEMLER"))
+    End Sub
 End Class
