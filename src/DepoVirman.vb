@@ -541,7 +541,7 @@ Public Class DepoVirman
         If yaniti = 6 Then
             ' This only removes the row from the DataSet. The database is changed when the slip is
             ' saved through StokHareketleriniYaz.
-            Me.TBLSTOKHARBindingSource.RemoveCurrent()
+            If Me.TBLSTOKHARBindingSource.Count > 0 Then Me.TBLSTOKHARBindingSource.RemoveCurrent()
             Me.lblsatirsayisi.Text = TBLSTOKHARBindingSource.Count
             Sonsecilen = 0
         End If
@@ -806,7 +806,7 @@ Public Class DepoVirman
                 ' Lines are matched on slip, stock code and unit, so the same product scanned in
                 ' another unit gets its own line. The filter is removed before and after so the
                 ' grid and later counts see all lines.
-                TBLSTOKHARBindingSource.Filter = "PocketIslemNo=" & AktifIslemNo & " And StokKodu like '" & StokKodu & "' And Birim like'" & BulunanBirimAdi & "'"
+                TBLSTOKHARBindingSource.Filter = "PocketIslemNo=" & AktifIslemNo & " And StokKodu like '" & StokKodu.Replace("'", "''") & "' And Birim like'" & BulunanBirimAdi & "'"
                 Drv = TBLSTOKHARBindingSource.Current
                 If TBLSTOKHARBindingSource.Count > 0 Then
                     sonuc = 0
@@ -1087,7 +1087,7 @@ Public Class DepoVirman
         ' The line is found again by what UrunBul matched it on (slip, stock code and unit): a weighed
         ' item's barcode carries its weight, so a second scan of it has another barcode.
         If txtbarkodu.Text <> "" Then
-            TBLSTOKHARBindingSource.Filter = "PocketIslemNo=" & AktifIslemNo & " And StokKodu like '" & StokKodu & "' And Birim like'" & BulunanBirimAdi & "'"
+            TBLSTOKHARBindingSource.Filter = "PocketIslemNo=" & AktifIslemNo & " And StokKodu like '" & StokKodu.Replace("'", "''") & "' And Birim like'" & BulunanBirimAdi & "'"
         End If
         Dim Drvprm As DataRowView = Me.TBLSTOKHARBindingSource.Current
         Dim eskimiktar As Double = Drvprm.Item("FaturaMiktari")
@@ -1766,7 +1766,7 @@ Public Class DepoVirman
 
     ''' <summary>
     ''' Works in place on the field sozcuk, so callers copy into sozcuk and read it back. It maps
-    ''' Turkish letters to ASCII for the printer, and dotted capital İ becomes lowercase i.
+    ''' Turkish letters to ASCII for the printer, and dotted capital İ becomes I.
     ''' </summary>
     Private Sub turkcesuzgeci()
         sozcuk = sozcuk.Replace("ı", "i")
@@ -1775,7 +1775,7 @@ Public Class DepoVirman
         sozcuk = sozcuk.Replace("ş", "s")
         sozcuk = sozcuk.Replace("ö", "o")
         sozcuk = sozcuk.Replace("ç", "c")
-        sozcuk = sozcuk.Replace("İ", "i")
+        sozcuk = sozcuk.Replace("İ", "I")
         sozcuk = sozcuk.Replace("Ğ", "G")
         sozcuk = sozcuk.Replace("Ü", "U")
         sozcuk = sozcuk.Replace("Ş", "S")
