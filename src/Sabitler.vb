@@ -248,8 +248,9 @@ Public Class Sabitler
                 ' writes the bottom margin, the next page's top margin and the date lines, then
                 ' only the first five header lines and the BlokArasi gap. The second header group
                 ' and UstBlokArasi are not repeated. A KalemSayisi of 0 never matches, because the
-                ' counter is at least 1 here, so no breaks occur.
-                If SayfaKalemSayisi = DetayBaslikSablon.Item("KalemSayisi") Then
+                ' counter is at least 1 here, so no breaks occur. The break is skipped after the
+                ' last item, so an evenly dividing item count adds no extra page.
+                If SayfaKalemSayisi = DetayBaslikSablon.Item("KalemSayisi") AndAlso i < KalemSayisi Then
                     For SayfaDongu = 1 To AltBaslikSablon.Item("SayfaAltBosluk")
                         yaziciportu.WriteLine(" ")
                     Next
@@ -1298,7 +1299,7 @@ Public Class Sabitler
         sozcuk = sozcuk.Replace("ş", "s")
         sozcuk = sozcuk.Replace("ö", "o")
         sozcuk = sozcuk.Replace("ç", "c")
-        sozcuk = sozcuk.Replace("İ", "i")
+        sozcuk = sozcuk.Replace("İ", "I")
         sozcuk = sozcuk.Replace("Ğ", "G")
         sozcuk = sozcuk.Replace("Ü", "U")
         sozcuk = sozcuk.Replace("Ş", "S")
