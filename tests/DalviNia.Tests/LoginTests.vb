@@ -226,6 +226,23 @@ Public Class LoginTests
         Assert.Matches("K2 +PIRINC +45.75 KG", Printer.Text.Substring(once))
     End Sub
 
+    ' L9 on a page of two items: two cards print on one page, its header once, with İ as I.
+    <Fact>
+    Public Sub L9_a_load_list_that_fills_its_page()
+        Db.Sql(Db.Local, "UPDATE TBLSABITLER SET YaziciPortu = @p0", Printer.Port)
+        Db.Sql(Db.Local, "UPDATE TBLYAZICIDETAYTASARIM SET KalemSayisi = 2 WHERE TasarimNo = 3")
+        Db.Sql(Db.Local, "INSERT INTO TBLSTOKKARTLARI (StokKodu, StokAdi, StokAdedi, AnaBirim) VALUES ('S1', 'İNCİR', 4, 'KG'), ('S2', 'ÇAY', 12, 'KG')")
+        Dim once As Integer = Printer.Text.Length
+        Ui.Run(Sub()
+                   Steps.Login("1")
+                   Steps.Menu("Genel", DalviNia.My.MyProject.Forms.AnaMenu.lstSistem, "İrsaliye Yazdır")
+               End Sub)
+        Db.WaitFor(Function() Printer.Text.Substring(once).Contains("TESLIM ALAN"), "The load list's footer")
+        Dim metin As String = Printer.Text.Substring(once)
+        Assert.Matches("S1 +INCIR +4 KG", metin)
+        Assert.Equal(metin.IndexOf("YUKLEME LISTESI"), metin.LastIndexOf("YUKLEME LISTESI"))
+    End Sub
+
     <Fact>
     Public Sub L9_no_printer_on_the_port_is_told()
         Db.Sql(Db.Local, "UPDATE TBLSABITLER SET YaziciPortu = 'COM00'")

@@ -280,6 +280,19 @@ Public Class StockTests
         Assert.Equal(0L, Db.Sql(Db.Local, "SELECT (SELECT COUNT(*) FROM TBLDEPOHARDETBAG) + (SELECT COUNT(*) FROM TBLSTOKHAR)"))
     End Sub
 
+    ' S3: "Satır Sil" confirmed on a new slip that has no line yet.
+    <Fact>
+    Public Sub S3_a_line_deleted_on_an_empty_slip()
+        Ui.Run(Sub()
+                   Ac("Stok", Function(m) m.lstStok, "Depo Virman")
+                   Dim depo As DalviNia.DepoVirman = DalviNia.My.MyProject.Forms.DepoVirman
+                   Ui.Raise(depo.btnyeni, "Click")
+                   Ui.Raise(depo.btnsatirsil, "Click")
+                   Assert.Equal({"Satırı Silmek İstediğinize Emin Misiniz?"}, Ui.Boxes)
+                   Assert.Equal("0", depo.lblsatirsayisi.Text)
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub A_slip_dated_before_the_server_date_goes_back_to_it_when_past_dates_are_barred()
         Db.Sql(Db.Local, "UPDATE TBLYETKILER SET GecmisTarih = 'H', ServerTarih = @p0", Date.Today.AddHours(9))
