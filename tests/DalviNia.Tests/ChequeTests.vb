@@ -234,4 +234,50 @@ Public Class ChequeTests
                End Sub)
         Assert.Equal({"Eski tarihli giriş yapamazsınız !"}, Ui.Boxes)
     End Sub
+
+    <Fact>
+    Public Sub A_note_line_with_its_amount_cleared_is_refused()
+        Ui.Run(Sub()
+                   Dim cek As CekSenet = Open("Bordrolar")
+                   Dim evrak As EvrakAktar = NewSlip(cek)
+                   evrak.txttutar.Text = ""
+                   Ui.Raise(evrak.btnaktar, "Click")
+                   Assert.Equal(0, cek.TBLCEKSENETBindingSource.Count)
+               End Sub)
+        Assert.Equal({"Tutar 0'dan küçük olamaz"}, Ui.Boxes)
+    End Sub
+
+    ' Sil with no slip and Tahsilat with no note in the lists only say so.
+    <Fact>
+    Public Sub Delete_and_collection_with_no_slip_or_note_say_so()
+        Ui.Run(Sub()
+                   Dim cek As CekSenet = Open("Bordrolar")
+                   Ui.Raise(cek.btnsil, "Click")
+                   Ui.Raise(cek.btntahsilat, "Click")
+               End Sub)
+        Assert.Equal({"Bordroyu Silmek İstediğinize Emin Misiniz?", "Silinecek Kayıt Bulunamadı", "Sadece Ana Sistemde Mevcut Olan Senetlerin Tahsilatı Yapılabilir."}, Ui.Boxes)
+    End Sub
+
+    ' A slip of C002, whose card is not on the device, is deleted with its rows.
+    <Fact>
+    Public Sub Deleting_a_slip_whose_customer_has_no_card_on_the_device()
+        Db.Sql(Db.Local, "INSERT INTO TBLBORDRO (BordroNo, Tarih, CariKodu, CariAdi, EvrakTuru, Tutar, IslemNo, PocketIslemNo) VALUES (5, '2024-05-02', 'C002', 'AYŞE KAYA', 'Senet Girişi', 150, 0, 102)")
+        Db.Sql(Db.Local, "INSERT INTO TBLCARIISLEMLER (CariNo, CariKodu, CariAdi, Tarih, IslemTipi, Aciklama, BA, Borc, Alacak, IslemNo, PocketIslemNo) VALUES (0, 'C002', 'AYŞE KAYA', '2024-05-02', 'Senet Girişi', '5 No''lu Bordro', 'A', 0, 150, 0, 102)")
+        Ui.Run(Sub() Ui.Raise(Open("Bordrolar").btnsil, "Click"))
+        Assert.Equal({"Bordroyu Silmek İstediğinize Emin Misiniz?"}, Ui.Boxes)
+        Assert.Equal(0L, Db.Sql(Db.Local, "SELECT (SELECT COUNT(*) FROM TBLBORDRO) + (SELECT COUNT(*) FROM TBLCARIISLEMLER)"))
+    End Sub
+
+    ' The note's customer has no card on the device, so there is no balance to print.
+    <Fact>
+    Public Sub A_receipt_without_the_customers_card_is_not_printed_with_zero_balances()
+        Db.Sql(Db.Local, "UPDATE TBLSABITLER SET YaziciPortu = @p0", Printer.Port)
+        Db.Sql(Db.Local, "DELETE FROM TBLCARIKARTLAR")
+        PortfolioNote()
+        Dim basilan As String = Printer.Text
+        Ui.Run(Sub() Collect("200"))
+        Assert.Equal(basilan, Printer.Text)
+        Assert.DoesNotContain("Yazıcı Bağlantısı Yok", Ui.Boxes)
+        Assert.Equal(300.0, Db.Sql(Db.Local, "SELECT ParcaliBakiye FROM TBLCEKSENET WHERE PortfoyNo = 40"))
+    End Sub
 End Class

@@ -228,6 +228,32 @@ Public Class InvoiceTests
         Assert.Equal("S1 2.0;S1 3.0;S1 4.0", Deger("SELECT group_concat(StokKodu || ' ' || FaturaMiktari, ';') FROM TBLSTOKHAR"))
     End Sub
 
+    ' F2, fuel sold by its amount (PetrolSatis): 194.40 keyed into Tutar for S2 (100.00 a litre without
+    ' VAT at 8%) on an invoice with a 10% extra discount is 2 litres, and the line keeps that discount.
+    <Fact>
+    Public Sub F2_Fuel_line_keyed_by_its_amount()
+        Db.Sql(Db.Local, "UPDATE TBLSABITLER SET PetrolSistemi = 'E'")
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   Yeni(f, "C1")
+                   Ui.Raise(f.txtekisk1, "GotFocus")
+                   Tus("10")
+                   Ui.Raise(f.txtekisk1, "LostFocus")
+                   Ui.Raise(f.btnsatirekle, "Click")
+                   Dim s As StokKartlari = Forms.StokKartlari
+                   s.TBLSTOKKARTLARIBindingSource.Position = s.TBLSTOKKARTLARIBindingSource.Find("StokKodu", "S2")
+                   Ui.Raise(s.TBLSTOKKARTLARIDataGrid, "DoubleClick")
+                   Dim p As PetrolSatis = Forms.PetrolSatis
+                   Ui.Raise(p.lbltutar, "GotFocus")
+                   Tus("194.4")
+                   Ui.Raise(p.lbltutar, "LostFocus")
+                   Ui.Raise(p.btnaktar, "Click")
+                   Ui.Raise(f.btnkaydet, "Click")
+                   Assert.Empty(Ui.Boxes)
+               End Sub)
+        Assert.Equal("2.0 194.4 10.0 20.0", Deger("SELECT FaturaMiktari || ' ' || round(GenelTutar, 2) || ' ' || EkIsk1 || ' ' || round(EkIskTutar, 2) FROM TBLSTOKHAR"))
+    End Sub
+
     ' F2: the customer's code typed into its box (tapped), then a line from the stock list (Satır Ekle and
     ' the line form's Aktar tapped): no message that the customer cannot be changed.
     <Fact>
@@ -266,6 +292,49 @@ Public Class InvoiceTests
                End Sub)
     End Sub
 
+    ' F2, an extra discount box emptied (no discount) and left, then the line's quantity edited: the line
+    ' is worked out without it.
+    <Fact>
+    Public Sub F2_Extra_discount_box_emptied()
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   Yeni(f, "C1")
+                   Okut(f, "1", "111")
+                   f.txtekisk1.Text = ""
+                   Ui.Raise(f.txtekisk1, "LostFocus")
+                   f.TBLSTOKHARDataGrid.CurrentCell = New DataGridCell(0, 2)
+                   Ui.Raise(f.TBLSTOKHARDataGrid, "DoubleClick")
+                   Tus("3")
+                   Assert.Equal(54.0, Math.Round(CType(f.TBLSTOKHARBindingSource.Current, DataRowView)("GenelTutar"), 2))
+               End Sub)
+    End Sub
+
+    ' F2, a sale saved with an extra discount box emptied (no discount): its header has no extra discount.
+    <Fact>
+    Public Sub F2_Saved_with_an_extra_discount_box_emptied()
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   Yeni(f, "C1")
+                   Okut(f, "1", "111")
+                   f.txtekisk1.Text = ""
+                   Ui.Raise(f.btnkaydet, "Click")
+                   Assert.Empty(Ui.Boxes)
+               End Sub)
+        Assert.Equal("0.0 18.0", Deger("SELECT EkIsk1 || ' ' || round(GenelTutar, 2) FROM TBLSTOKHARDETBAG"))
+    End Sub
+
+    ' F4: "Satır Sil" confirmed on a new slip that has no line yet.
+    <Fact>
+    Public Sub F4_Line_deleted_on_an_empty_slip()
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   Yeni(f, "C1")
+                   Ui.Raise(f.btnsatirsil, "Click")
+                   Assert.Equal({"Satırı Silmek İstediğinize Emin Misiniz?"}, Ui.Boxes)
+                   Assert.Equal("0", f.lblsatirsayisi.Text)
+               End Sub)
+    End Sub
+
     ' F3: one sale saved and settled in cash, one saved with a cheque, and an open one closed by card.
     <Fact>
     Public Sub F3_Settled_in_cash_by_cheque_and_closed_by_card()
@@ -291,6 +360,37 @@ Public Class InvoiceTests
         Assert.Equal("01 N 90.0;02 V 36.0", Deger("SELECT group_concat(KasaKodu || ' ' || TahsilatTipi || ' ' || Borc, ';') FROM TBLKASAHAREKETLERI"))
         Assert.Equal("Çek Girişi 90.0 Portföyde", Deger("SELECT EvrakTuru || ' ' || Tutar || ' ' || EvrakDurum FROM TBLCEKSENET"))
         Assert.Equal("0", Deger("SELECT Bakiye FROM TBLCARIKARTLAR"))
+    End Sub
+
+    ' F3: a sale for a customer whose name has an apostrophe saved and settled in cash; the card's balance
+    ' and its visit mark are written.
+    <Fact>
+    Public Sub F3_Sale_for_a_name_with_an_apostrophe_settled_in_cash()
+        Db.Sql(Db.Local, "UPDATE TBLCARIKARTLAR SET CariAdi = 'ALİ''NİN YERİ'")
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   Yeni(f, "C1")
+                   Okut(f, "5", "111")
+                   f.cmbak.SelectedIndex = 1
+                   Ui.Raise(f.btnkaydet, "Click")
+                   f.rdnakit.Checked = True
+                   Ui.Raise(f.btnfatkapattamam, "Click")
+                   Assert.Empty(Ui.Boxes)
+               End Sub)
+        Assert.Equal("1 K", Deger("SELECT FisNo || ' ' || AcikKapali FROM TBLSTOKHARDETBAG"))
+        Assert.Equal("0.0 B", Deger("SELECT Bakiye || ' ' || RutIci FROM TBLCARIKARTLAR"))
+    End Sub
+
+    ' F3: an open invoice chosen in the list right after the start and closed in cash from the menu.
+    <Fact>
+    Public Sub F3_Invoice_from_the_list_closed_in_cash()
+        Db.Sql(Db.Local, "INSERT INTO TBLSTOKHARDETBAG (FisNo, HareketTuru, CariNo, CariKodu, CariAdi, IslemTarihi, IslemTipi, KdvHD, AcikKapali, GenelTutar, PocketIslemNo, AdresNo) VALUES (11, 'F', 7, 'C1', 'ALI VELI', '2026-01-05 10:00:00', 'Satış', 'H', 'A', 118, 50, 1)")
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   f.MenuItem2.PerformClick()
+                   Assert.Equal({"Fatura Kapatılacaktır. Emin Misiniz?"}, Ui.Boxes)
+               End Sub)
+        Assert.Equal("K -118.0", Deger("SELECT (SELECT AcikKapali FROM TBLSTOKHARDETBAG) || ' ' || Bakiye FROM TBLCARIKARTLAR"))
     End Sub
 
     ' F3/C6: the toolbar's collection button on the chosen invoice opens a collection from its customer
@@ -384,7 +484,8 @@ Public Class InvoiceTests
     End Sub
 
     ' F5 then P2: a saved order's lines, which move no stock, leave the detailed report whole, with
-    ' every stock card under "Tüm Stok Kartları" (the order's 72.00 in its card's amount).
+    ' every stock card under "Tüm Stok Kartları" (the order's 72.00 not in its card's amount, which
+    ' is that of its outgoing invoice lines).
     <Fact>
     Public Sub F5_An_order_saved_then_the_detailed_report_printed()
         Db.Sql(Db.Local, "UPDATE TBLSABITLER SET YaziciPortu = @p0", Yazici.Port)
@@ -400,8 +501,36 @@ Public Class InvoiceTests
                End Sub)
         Assert.Empty(Ui.Boxes)
         Db.WaitFor(Function() Yazici.Text.Substring(once).Contains("Satislar   Toplami"), "The report's totals")
-        Assert.Matches("SU +0 +0 +0 +0 +0 +72", Yazici.Text.Substring(once))
+        Assert.Matches("SU +0 +0 +0 +0 +0 +0", Yazici.Text.Substring(once))
         Assert.Matches("PEYNIR +0 +0 +0 +0 +0 +0", Yazici.Text.Substring(once))
+    End Sub
+
+    ' F5 then P2 after a purchase of 10 and a sale of 4: the card's average price and amount are those
+    ' of the sale, and its name's İ prints as I.
+    <Fact>
+    Public Sub F5_A_product_bought_and_sold_then_the_detailed_report_printed()
+        Db.Sql(Db.Local, "UPDATE TBLSABITLER SET YaziciPortu = @p0", Yazici.Port)
+        Db.Sql(Db.Local, "UPDATE TBLSTOKKARTLARI SET StokAdi = 'SİMİT', F1Fiyat = 10, F1Kdv = 'D' WHERE StokKodu = 'S1'")
+        Dim once As Integer = Yazici.Text.Length
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   Ui.Raise(f.btnyeni, "Click")
+                   f.cmbturu.SelectedIndex = 0
+                   f.txtcarikodu.Text = "C1"
+                   Ui.Raise(f.txtcarikodu, "LostFocus")
+                   Ui.Raise(f.btnbarkod, "Click")
+                   Okut(f, "10", "111")
+                   Ui.Raise(f.btnkaydet, "Click")
+                   Yeni(f, "C1")
+                   Okut(f, "4", "111")
+                   Ui.Raise(f.btnkaydet, "Click")
+                   Steps.Menu("Raporlar", DalviNia.My.MyProject.Forms.AnaMenu.lstRapor, "Detaylı Alış-Satış")
+                   DalviNia.My.MyProject.Forms.AlisSatisDetayRaporu.rdtum.Checked = True
+                   Ui.Raise(DalviNia.My.MyProject.Forms.AlisSatisDetayRaporu.btnrapor, "Click")
+               End Sub)
+        Assert.Empty(Ui.Boxes)
+        Db.WaitFor(Function() Yazici.Text.Substring(once).Contains("Satislar   Toplami"), "The report's totals")
+        Assert.Matches("SIMIT +0 +10 +4 +6 +18 +72", Yazici.Text.Substring(once))
     End Sub
 
     ' F6: a customer with fixtures gets their barcode check, and one in a campaign its campaign list,
@@ -504,6 +633,43 @@ Public Class InvoiceTests
                    Assert.Empty(Ui.Boxes)
                End Sub)
         Assert.Matches("S1 +SU +1 KOLI +18 +183\.05 +216\.00", Yazici.Text.Substring(once))
+    End Sub
+
+    ' F7 on a page of one line: a one-line invoice prints on one page, its header once, with the
+    ' customer's İ as I, and the serial printer prints its due date as the built-in one does.
+    <Fact>
+    Public Sub F7_An_invoice_that_fills_its_page_printed_on_the_serial_printer()
+        Db.Sql(Db.Local, "UPDATE TBLSABITLER SET YaziciPortu = @p0", Yazici.Port)
+        Db.Sql(Db.Local, "UPDATE TBLCARIKARTLAR SET CariAdi = 'ALİ VELİ'")
+        Db.Sql(Db.Local, "UPDATE TBLYAZICIDETAYTASARIM SET KalemSayisi = 1 WHERE TasarimNo = 1")
+        Dim once As Integer = Yazici.Text.Length
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   Yeni(f, "C1")
+                   Okut(f, "1", "111")
+                   Ui.Raise(f.btnkaydet, "Click")
+                   Ui.Raise(f.btnyazdir, "Click")
+                   f.rdfatura.Checked = True
+                   Ui.Raise(f.btnyaz1, "Click")
+                   Assert.Empty(Ui.Boxes)
+               End Sub)
+        Dim metin As String = Yazici.Text.Substring(once)
+        Assert.Contains("Bu faturanin odeme vadesi ", metin)
+        Assert.Contains("Sayin ALI VELI", metin)
+        Assert.Equal(metin.IndexOf("Sayin "), metin.LastIndexOf("Sayin "))
+    End Sub
+
+    ' F3/F7: with no invoice in the list, the collection button only asks for one and print does nothing.
+    <Fact>
+    Public Sub Collection_and_print_with_no_invoice_in_the_list()
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   Ui.Raise(f.btntahsilat, "Click")
+                   Assert.False(Forms.CariIslemler.Visible)
+                   Ui.Raise(f.btnyazdir, "Click")
+                   Assert.False(f.pnlyazdir.Visible)
+                   Assert.Equal({"Fatura Bağlı Tahsilat İçin Bir Fatura Seçmelisiniz"}, Ui.Boxes)
+               End Sub)
     End Sub
 
     ' "Server Aktarma(Online)" with no server reachable keeps the invoice on the handheld.
@@ -617,6 +783,54 @@ Public Class InvoiceOnlineTests
                    Assert.Equal("K5 10 1 KOLI 120 129.6", String.Format(Globalization.CultureInfo.InvariantCulture, "{0} {1} {2} {3} {4} {5:0.##}", satir("StokKodu"), satir("Miktar"), satir("FaturaMiktari"), satir("Birim"), satir("KdvsizBirimFiyat"), satir("GenelTutar")))
                    Assert.Empty(Ui.Boxes)
                End Sub)
+    End Sub
+
+    ' F3 online: an open invoice of an earlier session, whose customer's card is not on the handheld (the
+    ' cards are emptied at an online login), closed in cash from the list's menu is stored closed.
+    <Fact>
+    Public Sub F3_Closed_in_cash_without_its_card_on_the_handheld()
+        Db.Sql(Db.Local, "INSERT INTO TBLSTOKHARDETBAG (FisNo, HareketTuru, CariNo, CariKodu, CariAdi, IslemTarihi, IslemTipi, KdvHD, AcikKapali, IrsaliyeTarihi, GenelTutar, PocketIslemNo, AdresNo) VALUES (11, 'F', 11, 'M011', 'DELTA', '2026-01-05 10:00:00', 'Satış', 'H', 'A', '2026-01-05', 118, 50, 1)")
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   f.MenuItem2.PerformClick()
+                   Assert.Equal({"Fatura Kapatılacaktır. Emin Misiniz?"}, Ui.Boxes)
+               End Sub)
+        Assert.Equal("K Tahsilat 118.0", Convert.ToString(Db.Sql(Db.Local, "SELECT AcikKapali || ' ' || (SELECT IslemTipi || ' ' || Alacak FROM TBLCARIISLEMLER) FROM TBLSTOKHARDETBAG"), Globalization.CultureInfo.InvariantCulture))
+    End Sub
+
+    ' The price read from the server for a card whose code begins another card's code (K5, K50) is its own.
+    <Fact>
+    Public Sub Price_of_a_code_that_begins_another_code()
+        Db.Sql(Catalog, "INSERT INTO STOKKARTI (StokNo, Kodu, StokAdi, Barkodu, AnaBirim, F5Fiyat, AlisKdv, SatisKdv, StokAdedi) VALUES (50, 'K50', 'KAHVE', '5000', 'ADET', 30, 8, 8, 10)")
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   InvoiceTests.Yeni(f, "M012")
+                   InvoiceTests.Okut(f, "1", "555")
+                   Dim satir As DataRowView = f.TBLSTOKHARBindingSource.Current
+                   Assert.Equal("K5 12", String.Format(Globalization.CultureInfo.InvariantCulture, "{0} {1}", satir("StokKodu"), satir("KdvsizBirimFiyat")))
+                   Assert.Empty(Ui.Boxes)
+               End Sub)
+    End Sub
+
+    ' When the server gives no transaction number (its counter cannot be advanced), nothing is written
+    ' and the invoice stays on the handheld to be sent again.
+    <Fact>
+    Public Sub Invoice_kept_when_the_server_gives_no_transaction_number()
+        Db.Sql(Catalog, "CREATE TRIGGER IslemNoKilitli BEFORE UPDATE ON ADIGSABITLER BEGIN SELECT RAISE(ABORT, 'kilitli'); END")
+        Try
+            Ui.Run(Sub()
+                       Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                       InvoiceTests.Yeni(f, "M011")
+                       InvoiceTests.Okut(f, "1", "555")
+                       Ui.Raise(f.btnkaydet, "Click")
+                       f.MenuItem4.PerformClick()
+                       Assert.Equal({"Yeni kayıt için gerekli İşlem Numarası alınamadı. SQL Server ile bağlantı kesilmediğinden emin olunuz."}, Ui.Boxes)
+                       Assert.Equal(1, f.TBLSTOKHARDETBAGBindingSource.Count)
+                   End Sub)
+        Finally
+            Db.Sql(Catalog, "DROP TRIGGER IslemNoKilitli")
+        End Try
+        Assert.Equal("0 500", Sunucu("SELECT (SELECT count(*) FROM STOKHARDETBAG) || ' ' || ISLEMNO FROM ADIGSABITLER"))
     End Sub
 
     ' A purchase return (Alış İade) is sent with its lines on the debit side, as a sale's are.
