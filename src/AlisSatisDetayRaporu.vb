@@ -233,407 +233,407 @@ Public Class AlisSatisDetayRaporu
         ' Everything that is printed must stay between this Open and the Close below.
         yaziciportu.Open()
         Try
-        ' Day and month are printed without zero padding.
-        yaziciportu.WriteLine(Space(40) & "Tarih : " & DateTime.Now.Day & "." & DateTime.Now.Month & "." & DateTime.Now.Year)
-        If chkcari.Checked = True Then
-            yaziciportu.WriteLine("CARI ADI             SATIS   NAKIT     VISA   EVRAK   BAKIYE")
-            yaziciportu.WriteLine("------------------------------------------------------------")
-            ' Sorting by CariKodu keeps one customer's rows adjacent. CariBilgiAl prints a
-            ' customer only when the code differs from the previous row's, so without the sort a
-            ' customer could appear more than once.
-            CariIslemler.TBLCARIISLEMLERBindingSource.Filter = "PocketIslemNo>0"
-            CariIslemler.TBLCARIISLEMLERBindingSource.Sort = "CariKodu ASC"
-            SayiSayisi = CariIslemler.TBLCARIISLEMLERBindingSource.Count()
-            CariIslemler.TBLCARIISLEMLERBindingSource.MoveFirst()
-            ' Cleared so a code left over from an earlier print cannot suppress the first
-            ' customer.
-            eskicarikodu = ""
-            For Gb = 1 To SayiSayisi
-                ' "E" means print this row and "H" means skip it. CariBilgiAl sets "H" for repeat
-                ' rows of the same customer.
-                yazilacakmi = "E"
-                CariBilgiAl()
-                ' Runs for every row, including rows that are skipped for printing.
-                BakiyeAl()
-                If yazilacakmi = "E" Then
-                    yaziciportu.WriteLine(CariAdi & SatisToplamlari & " " & TahsilatToplami & " " & VisaTahsilatToplamlari & " " & EvrakToplamlari & " " & CariBakiye)
-                End If
-                CariIslemler.TBLCARIISLEMLERBindingSource.MoveNext()
-            Next
-            ' Leaves the transaction list filtered to PocketIslemNo>0 and unsorted.
-            CariIslemler.TBLCARIISLEMLERBindingSource.RemoveFilter()
-            CariIslemler.TBLCARIISLEMLERBindingSource.Filter = "PocketIslemNo>0"
-            CariIslemler.TBLCARIISLEMLERBindingSource.RemoveSort()
-        End If
-
-        If chkstok.Checked = True Then
-            yaziciportu.WriteLine("STOK ADI         YKLN.  GIRIS  CIKIS  KALAN   ORT.FT   TUTAR")
-            yaziciportu.WriteLine("------------------------------------------------------------")
-            StokKartlari.TBLSTOKKARTLARIBindingSource.MoveFirst()
-            For sn = 1 To StokToplami
-                Dim Drow1 As DataRowView = StokKartlari.TBLSTOKKARTLARIBindingSource.Current
-                ' Restricts movements to the current stock card. The inner loop walks that
-                ' filtered list with Current and MoveNext.
-                Fatura.TBLSTOKHARBindingSource.Filter = "StokKodu='" & Drow1.Item("StokKodu").ToString().Replace("'", "''") & "'"
-                SayiSayisi = Fatura.TBLSTOKHARBindingSource.Count()
-                Fatura.TBLSTOKHARBindingSource.MoveFirst()
-                StokGirisi = 0
-                StokCikisi = 0
-                ' The remaining stock starts from the loaded quantity. Only rows with HareketTuru
-                ' "F" move it: "G" adds and "C" subtracts. For example, loaded 50 with 10 in and
-                ' 35 out leaves 25.
-                StokKalani = Drow1.Item("YuklemeMiktari")
-                ortfiytarakam = 0
-                stoktutarrakam = 0
-                For ff = 1 To SayiSayisi
-                    Dim Drow2 As DataRowView = Fatura.TBLSTOKHARBindingSource.Current
-                    If Drow2.Item("GC") = "G" And Drow2.Item("HareketTuru") = "F" Then
-                        StokGirisi = StokGirisi + Drow2.Item("Miktar")
-                        StokKalani = StokKalani + Drow2.Item("Miktar")
+            ' Day and month are printed without zero padding.
+            yaziciportu.WriteLine(Space(40) & "Tarih : " & DateTime.Now.Day & "." & DateTime.Now.Month & "." & DateTime.Now.Year)
+            If chkcari.Checked = True Then
+                yaziciportu.WriteLine("CARI ADI             SATIS   NAKIT     VISA   EVRAK   BAKIYE")
+                yaziciportu.WriteLine("------------------------------------------------------------")
+                ' Sorting by CariKodu keeps one customer's rows adjacent. CariBilgiAl prints a
+                ' customer only when the code differs from the previous row's, so without the sort a
+                ' customer could appear more than once.
+                CariIslemler.TBLCARIISLEMLERBindingSource.Filter = "PocketIslemNo>0"
+                CariIslemler.TBLCARIISLEMLERBindingSource.Sort = "CariKodu ASC"
+                SayiSayisi = CariIslemler.TBLCARIISLEMLERBindingSource.Count()
+                CariIslemler.TBLCARIISLEMLERBindingSource.MoveFirst()
+                ' Cleared so a code left over from an earlier print cannot suppress the first
+                ' customer.
+                eskicarikodu = ""
+                For Gb = 1 To SayiSayisi
+                    ' "E" means print this row and "H" means skip it. CariBilgiAl sets "H" for repeat
+                    ' rows of the same customer.
+                    yazilacakmi = "E"
+                    CariBilgiAl()
+                    ' Runs for every row, including rows that are skipped for printing.
+                    BakiyeAl()
+                    If yazilacakmi = "E" Then
+                        yaziciportu.WriteLine(CariAdi & SatisToplamlari & " " & TahsilatToplami & " " & VisaTahsilatToplamlari & " " & EvrakToplamlari & " " & CariBakiye)
                     End If
-                    If Drow2.Item("GC") = "C" And Drow2.Item("HareketTuru") = "F" Then
-                        StokCikisi = StokCikisi + Drow2.Item("Miktar")
-                        StokKalani = StokKalani - Drow2.Item("Miktar")
-                        ' GenelTutar is summed over the outgoing "F" movement rows of the item.
-                        stoktutarrakam = stoktutarrakam + Drow2.Item("GenelTutar")
-                    End If
-                    Fatura.TBLSTOKHARBindingSource.MoveNext()
+                    CariIslemler.TBLCARIISLEMLERBindingSource.MoveNext()
                 Next
-                ' The average price is the total amount divided by the outgoing quantity, for
-                ' example 700 / 35 = 20.00. With no outgoing quantity it stays 0, which avoids
-                ' dividing by zero.
-                If StokCikisi <> 0 Then
-                    ortfiytarakam = stoktutarrakam / StokCikisi
-                End If
-                ortfiytarakam = Format(ortfiytarakam, "#0.00")
-                ortmiktari = StokGirisi.ToString
-                stokmiktari = StokCikisi.ToString
-                ' The remaining stock is copied out here because StokKalani is reused below as a
-                ' string length counter. This line must stay before that reuse.
-                kalanmiktari = StokKalani.ToString
-                ortfiyati = ortfiytarakam.ToString
-                tutarmiktari = stoktutarrakam.ToString
-                Dim sayi2Str As String = Drow1.Item("StokAdi").ToString
-                sozcuk = sayi2Str
-                turkcesuzgeci()
-                sayi2Str = sozcuk
-                StokKalani = Len(sayi2Str)
-                ' Stock names are padded or cut to 17 characters so the number columns line up
-                ' under the header.
-                sayi = 17
-                SayiSayisi = sayi - StokKalani
-                If StokKalani > sayi Then
-                    sayi2Str = Strings.Left(sayi2Str, sayi)
-                Else
-                    sayi2Str = sayi2Str & Space(SayiSayisi)
-                End If
-                yuklememiktari = Drow1.Item("YuklemeMiktari").ToString
-                If yuklememiktari = "" Then
-                    yuklememiktari = "0"
-                End If
-                ' Assigning the formatted text back to a Double and then calling CStr drops
-                ' trailing zeros, so 12.50 prints as 12.5 and the column widths vary.
-                stokkalani123 = CDbl(yuklememiktari)
-                stokkalani123 = Format(stokkalani123, "#0.00")
-                yuklememiktari = CStr(stokkalani123)
-                StokKalani = Len(yuklememiktari)
-                ' Right-aligned in 6 characters. Longer text is cut from the right, so 1234.56
-                ' prints as 1234.5.
-                sayi = 6
-                SayiSayisi = sayi - StokKalani
-                If StokKalani > sayi Then
-                    yuklememiktari = Strings.Left(yuklememiktari, sayi)
-                Else
-                    yuklememiktari = Space(SayiSayisi) & yuklememiktari
-                End If
-                If ortmiktari = "" Then
-                    ortmiktari = "0"
-                End If
-                stokkalani123 = CDbl(ortmiktari)
-                stokkalani123 = Format(stokkalani123, "#0.00")
-                ortmiktari = CStr(stokkalani123)
-                StokKalani = Len(ortmiktari)
-                sayi = 6
-                SayiSayisi = sayi - StokKalani
-                If StokKalani > sayi Then
-                    ortmiktari = Strings.Left(ortmiktari, sayi)
-                Else
-                    ortmiktari = Space(SayiSayisi) & ortmiktari
-                End If
+                ' Leaves the transaction list filtered to PocketIslemNo>0 and unsorted.
+                CariIslemler.TBLCARIISLEMLERBindingSource.RemoveFilter()
+                CariIslemler.TBLCARIISLEMLERBindingSource.Filter = "PocketIslemNo>0"
+                CariIslemler.TBLCARIISLEMLERBindingSource.RemoveSort()
+            End If
 
-                If stokmiktari = "" Then
-                    stokmiktari = "0"
-                End If
-                stokkalani123 = CDbl(stokmiktari)
-                stokkalani123 = Format(stokkalani123, "#0.00")
-                stokmiktari = CStr(stokkalani123)
-                StokKalani = Len(stokmiktari)
-                sayi = 6
-                SayiSayisi = sayi - StokKalani
-                If StokKalani > sayi Then
-                    stokmiktari = Strings.Left(stokmiktari, sayi)
-                Else
-                    stokmiktari = Space(SayiSayisi) & stokmiktari
-                End If
-                If kalanmiktari = "" Then
-                    kalanmiktari = "0"
-                End If
-                stokkalani123 = CDbl(kalanmiktari)
-                stokkalani123 = Format(stokkalani123, "#0.00")
-                kalanmiktari = CStr(stokkalani123)
-                StokKalani = Len(kalanmiktari)
-                sayi = 6
-                SayiSayisi = sayi - StokKalani
-                If StokKalani > sayi Then
-                    kalanmiktari = Strings.Left(kalanmiktari, sayi)
-                Else
-                    kalanmiktari = Space(SayiSayisi) & kalanmiktari
-                End If
-                If ortfiyati = "" Then
-                    ortfiyati = "0"
-                End If
-                stokkalani123 = CDbl(ortfiyati)
-                stokkalani123 = Format(stokkalani123, "#0.00")
-                ortfiyati = CStr(stokkalani123)
-                StokKalani = Len(ortfiyati)
-                sayi = 7
-                SayiSayisi = sayi - StokKalani
-                If StokKalani > sayi Then
-                    ortfiyati = Strings.Left(ortfiyati, sayi)
-                Else
-                    ortfiyati = Space(SayiSayisi) & ortfiyati
-                End If
+            If chkstok.Checked = True Then
+                yaziciportu.WriteLine("STOK ADI         YKLN.  GIRIS  CIKIS  KALAN   ORT.FT   TUTAR")
+                yaziciportu.WriteLine("------------------------------------------------------------")
+                StokKartlari.TBLSTOKKARTLARIBindingSource.MoveFirst()
+                For sn = 1 To StokToplami
+                    Dim Drow1 As DataRowView = StokKartlari.TBLSTOKKARTLARIBindingSource.Current
+                    ' Restricts movements to the current stock card. The inner loop walks that
+                    ' filtered list with Current and MoveNext.
+                    Fatura.TBLSTOKHARBindingSource.Filter = "StokKodu='" & Drow1.Item("StokKodu").ToString().Replace("'", "''") & "'"
+                    SayiSayisi = Fatura.TBLSTOKHARBindingSource.Count()
+                    Fatura.TBLSTOKHARBindingSource.MoveFirst()
+                    StokGirisi = 0
+                    StokCikisi = 0
+                    ' The remaining stock starts from the loaded quantity. Only rows with HareketTuru
+                    ' "F" move it: "G" adds and "C" subtracts. For example, loaded 50 with 10 in and
+                    ' 35 out leaves 25.
+                    StokKalani = Drow1.Item("YuklemeMiktari")
+                    ortfiytarakam = 0
+                    stoktutarrakam = 0
+                    For ff = 1 To SayiSayisi
+                        Dim Drow2 As DataRowView = Fatura.TBLSTOKHARBindingSource.Current
+                        If Drow2.Item("GC") = "G" And Drow2.Item("HareketTuru") = "F" Then
+                            StokGirisi = StokGirisi + Drow2.Item("Miktar")
+                            StokKalani = StokKalani + Drow2.Item("Miktar")
+                        End If
+                        If Drow2.Item("GC") = "C" And Drow2.Item("HareketTuru") = "F" Then
+                            StokCikisi = StokCikisi + Drow2.Item("Miktar")
+                            StokKalani = StokKalani - Drow2.Item("Miktar")
+                            ' GenelTutar is summed over the outgoing "F" movement rows of the item.
+                            stoktutarrakam = stoktutarrakam + Drow2.Item("GenelTutar")
+                        End If
+                        Fatura.TBLSTOKHARBindingSource.MoveNext()
+                    Next
+                    ' The average price is the total amount divided by the outgoing quantity, for
+                    ' example 700 / 35 = 20.00. With no outgoing quantity it stays 0, which avoids
+                    ' dividing by zero.
+                    If StokCikisi <> 0 Then
+                        ortfiytarakam = stoktutarrakam / StokCikisi
+                    End If
+                    ortfiytarakam = Format(ortfiytarakam, "#0.00")
+                    ortmiktari = StokGirisi.ToString
+                    stokmiktari = StokCikisi.ToString
+                    ' The remaining stock is copied out here because StokKalani is reused below as a
+                    ' string length counter. This line must stay before that reuse.
+                    kalanmiktari = StokKalani.ToString
+                    ortfiyati = ortfiytarakam.ToString
+                    tutarmiktari = stoktutarrakam.ToString
+                    Dim sayi2Str As String = Drow1.Item("StokAdi").ToString
+                    sozcuk = sayi2Str
+                    turkcesuzgeci()
+                    sayi2Str = sozcuk
+                    StokKalani = Len(sayi2Str)
+                    ' Stock names are padded or cut to 17 characters so the number columns line up
+                    ' under the header.
+                    sayi = 17
+                    SayiSayisi = sayi - StokKalani
+                    If StokKalani > sayi Then
+                        sayi2Str = Strings.Left(sayi2Str, sayi)
+                    Else
+                        sayi2Str = sayi2Str & Space(SayiSayisi)
+                    End If
+                    yuklememiktari = Drow1.Item("YuklemeMiktari").ToString
+                    If yuklememiktari = "" Then
+                        yuklememiktari = "0"
+                    End If
+                    ' Assigning the formatted text back to a Double and then calling CStr drops
+                    ' trailing zeros, so 12.50 prints as 12.5 and the column widths vary.
+                    stokkalani123 = CDbl(yuklememiktari)
+                    stokkalani123 = Format(stokkalani123, "#0.00")
+                    yuklememiktari = CStr(stokkalani123)
+                    StokKalani = Len(yuklememiktari)
+                    ' Right-aligned in 6 characters. Longer text is cut from the right, so 1234.56
+                    ' prints as 1234.5.
+                    sayi = 6
+                    SayiSayisi = sayi - StokKalani
+                    If StokKalani > sayi Then
+                        yuklememiktari = Strings.Left(yuklememiktari, sayi)
+                    Else
+                        yuklememiktari = Space(SayiSayisi) & yuklememiktari
+                    End If
+                    If ortmiktari = "" Then
+                        ortmiktari = "0"
+                    End If
+                    stokkalani123 = CDbl(ortmiktari)
+                    stokkalani123 = Format(stokkalani123, "#0.00")
+                    ortmiktari = CStr(stokkalani123)
+                    StokKalani = Len(ortmiktari)
+                    sayi = 6
+                    SayiSayisi = sayi - StokKalani
+                    If StokKalani > sayi Then
+                        ortmiktari = Strings.Left(ortmiktari, sayi)
+                    Else
+                        ortmiktari = Space(SayiSayisi) & ortmiktari
+                    End If
 
-                If tutarmiktari = "" Then
-                    tutarmiktari = "0"
-                End If
-                stokkalani123 = CDbl(tutarmiktari)
-                stokkalani123 = Format(stokkalani123, "#0.00")
-                tutarmiktari = CStr(stokkalani123)
-                StokKalani = Len(tutarmiktari)
-                sayi = 7
-                SayiSayisi = sayi - StokKalani
-                If StokKalani > sayi Then
-                    tutarmiktari = Strings.Left(tutarmiktari, sayi)
-                Else
-                    tutarmiktari = Space(SayiSayisi) & tutarmiktari
-                End If
-                ' "Tüm" prints every stock card. "Sadece Hareket Görenler" prints only cards whose
-                ' outgoing quantity is above zero. CDbl ignores the leading padding spaces.
-                If rdtum.Checked = True Then
-                    yaziciportu.WriteLine(sayi2Str & yuklememiktari & " " & ortmiktari & " " & stokmiktari & " " & kalanmiktari & " " & ortfiyati & " " & tutarmiktari)
-                ElseIf rdislem.Checked = True And CDbl(stokmiktari) > 0 Then
-                    yaziciportu.WriteLine(sayi2Str & yuklememiktari & " " & ortmiktari & " " & stokmiktari & " " & kalanmiktari & " " & ortfiyati & " " & tutarmiktari)
+                    If stokmiktari = "" Then
+                        stokmiktari = "0"
+                    End If
+                    stokkalani123 = CDbl(stokmiktari)
+                    stokkalani123 = Format(stokkalani123, "#0.00")
+                    stokmiktari = CStr(stokkalani123)
+                    StokKalani = Len(stokmiktari)
+                    sayi = 6
+                    SayiSayisi = sayi - StokKalani
+                    If StokKalani > sayi Then
+                        stokmiktari = Strings.Left(stokmiktari, sayi)
+                    Else
+                        stokmiktari = Space(SayiSayisi) & stokmiktari
+                    End If
+                    If kalanmiktari = "" Then
+                        kalanmiktari = "0"
+                    End If
+                    stokkalani123 = CDbl(kalanmiktari)
+                    stokkalani123 = Format(stokkalani123, "#0.00")
+                    kalanmiktari = CStr(stokkalani123)
+                    StokKalani = Len(kalanmiktari)
+                    sayi = 6
+                    SayiSayisi = sayi - StokKalani
+                    If StokKalani > sayi Then
+                        kalanmiktari = Strings.Left(kalanmiktari, sayi)
+                    Else
+                        kalanmiktari = Space(SayiSayisi) & kalanmiktari
+                    End If
+                    If ortfiyati = "" Then
+                        ortfiyati = "0"
+                    End If
+                    stokkalani123 = CDbl(ortfiyati)
+                    stokkalani123 = Format(stokkalani123, "#0.00")
+                    ortfiyati = CStr(stokkalani123)
+                    StokKalani = Len(ortfiyati)
+                    sayi = 7
+                    SayiSayisi = sayi - StokKalani
+                    If StokKalani > sayi Then
+                        ortfiyati = Strings.Left(ortfiyati, sayi)
+                    Else
+                        ortfiyati = Space(SayiSayisi) & ortfiyati
+                    End If
 
-                End If
+                    If tutarmiktari = "" Then
+                        tutarmiktari = "0"
+                    End If
+                    stokkalani123 = CDbl(tutarmiktari)
+                    stokkalani123 = Format(stokkalani123, "#0.00")
+                    tutarmiktari = CStr(stokkalani123)
+                    StokKalani = Len(tutarmiktari)
+                    sayi = 7
+                    SayiSayisi = sayi - StokKalani
+                    If StokKalani > sayi Then
+                        tutarmiktari = Strings.Left(tutarmiktari, sayi)
+                    Else
+                        tutarmiktari = Space(SayiSayisi) & tutarmiktari
+                    End If
+                    ' "Tüm" prints every stock card. "Sadece Hareket Görenler" prints only cards whose
+                    ' outgoing quantity is above zero. CDbl ignores the leading padding spaces.
+                    If rdtum.Checked = True Then
+                        yaziciportu.WriteLine(sayi2Str & yuklememiktari & " " & ortmiktari & " " & stokmiktari & " " & kalanmiktari & " " & ortfiyati & " " & tutarmiktari)
+                    ElseIf rdislem.Checked = True And CDbl(stokmiktari) > 0 Then
+                        yaziciportu.WriteLine(sayi2Str & yuklememiktari & " " & ortmiktari & " " & stokmiktari & " " & kalanmiktari & " " & ortfiyati & " " & tutarmiktari)
 
-                StokKartlari.TBLSTOKKARTLARIBindingSource.MoveNext()
-            Next
-        End If
+                    End If
 
-        'TOPLAM DÜZENLEMESÝ
-        StokKalani = Len(lblalistoplam.Text)
-        sayi = 15
-        SayiSayisi = sayi - StokKalani
-        If StokKalani > sayi Then
-            lblalistoplam.Text = Strings.Left(lblalistoplam.Text, sayi)
-        Else
-            lblalistoplam.Text = Space(SayiSayisi) & lblalistoplam.Text
-        End If
+                    StokKartlari.TBLSTOKKARTLARIBindingSource.MoveNext()
+                Next
+            End If
 
-        StokKalani = Len(lblsatistoplam.Text)
-        sayi = 15
-        SayiSayisi = sayi - StokKalani
-        If StokKalani > sayi Then
-            lblsatistoplam.Text = Strings.Left(lblsatistoplam.Text, sayi)
-        Else
-            lblsatistoplam.Text = Space(SayiSayisi) & lblsatistoplam.Text
-        End If
+            'TOPLAM DÜZENLEMESÝ
+            StokKalani = Len(lblalistoplam.Text)
+            sayi = 15
+            SayiSayisi = sayi - StokKalani
+            If StokKalani > sayi Then
+                lblalistoplam.Text = Strings.Left(lblalistoplam.Text, sayi)
+            Else
+                lblalistoplam.Text = Space(SayiSayisi) & lblalistoplam.Text
+            End If
 
-        StokKalani = Len(lblalisiade.Text)
-        sayi = 15
-        SayiSayisi = sayi - StokKalani
-        If StokKalani > sayi Then
-            lblalisiade.Text = Strings.Left(lblalisiade.Text, sayi)
-        Else
-            lblalisiade.Text = Space(SayiSayisi) & lblalisiade.Text
-        End If
+            StokKalani = Len(lblsatistoplam.Text)
+            sayi = 15
+            SayiSayisi = sayi - StokKalani
+            If StokKalani > sayi Then
+                lblsatistoplam.Text = Strings.Left(lblsatistoplam.Text, sayi)
+            Else
+                lblsatistoplam.Text = Space(SayiSayisi) & lblsatistoplam.Text
+            End If
 
-        StokKalani = Len(lblsatisiade.Text)
-        sayi = 15
-        SayiSayisi = sayi - StokKalani
-        If StokKalani > sayi Then
-            lblsatisiade.Text = Strings.Left(lblsatisiade.Text, sayi)
-        Else
-            lblsatisiade.Text = Space(SayiSayisi) & lblsatisiade.Text
-        End If
+            StokKalani = Len(lblalisiade.Text)
+            sayi = 15
+            SayiSayisi = sayi - StokKalani
+            If StokKalani > sayi Then
+                lblalisiade.Text = Strings.Left(lblalisiade.Text, sayi)
+            Else
+                lblalisiade.Text = Space(SayiSayisi) & lblalisiade.Text
+            End If
 
-        StokKalani = Len(lblgiris.Text)
-        sayi = 15
-        SayiSayisi = sayi - StokKalani
-        If StokKalani > sayi Then
-            lblgiris.Text = Strings.Left(lblgiris.Text, sayi)
-        Else
-            lblgiris.Text = Space(SayiSayisi) & lblgiris.Text
-        End If
+            StokKalani = Len(lblsatisiade.Text)
+            sayi = 15
+            SayiSayisi = sayi - StokKalani
+            If StokKalani > sayi Then
+                lblsatisiade.Text = Strings.Left(lblsatisiade.Text, sayi)
+            Else
+                lblsatisiade.Text = Space(SayiSayisi) & lblsatisiade.Text
+            End If
 
-        StokKalani = Len(lblcikis.Text)
-        sayi = 15
-        SayiSayisi = sayi - StokKalani
-        If StokKalani > sayi Then
-            lblcikis.Text = Strings.Left(lblcikis.Text, sayi)
-        Else
-            lblcikis.Text = Space(SayiSayisi) & lblcikis.Text
-        End If
+            StokKalani = Len(lblgiris.Text)
+            sayi = 15
+            SayiSayisi = sayi - StokKalani
+            If StokKalani > sayi Then
+                lblgiris.Text = Strings.Left(lblgiris.Text, sayi)
+            Else
+                lblgiris.Text = Space(SayiSayisi) & lblgiris.Text
+            End If
 
-
-        If chktoplam.Checked = True Then
-            yaziciportu.WriteLine(" ")
-            yaziciportu.WriteLine("-----------------------TOPLAMLAR----------------------------")
-            yaziciportu.WriteLine(" ")
-            yaziciportu.WriteLine("Alislar    Toplami : " & lblalistoplam.Text)
-            yaziciportu.WriteLine("Satislar   Toplami : " & lblsatistoplam.Text)
-            yaziciportu.WriteLine("Alis  Iade Toplami : " & lblalisiade.Text)
-            yaziciportu.WriteLine("Satis Iade Toplami : " & lblsatisiade.Text)
-            yaziciportu.WriteLine("Girisler   Toplami : " & lblgiris.Text)
-            yaziciportu.WriteLine("Cikislar   Toplami : " & lblcikis.Text)
-        End If
-        ' Pads each collection and payment text to 10 characters. The lines printed below parse
-        ' these texts back to Double, so that padding does not reach the paper.
-        If lblntahsilat.Text = "" Then
-            lblntahsilat.Text = "0"
-        End If
-        sayi = CDbl(lblntahsilat.Text)
-        sayi = Format(sayi, "#0.00")
-        lblntahsilat.Text = CStr(sayi)
-        StokKalani = Len(lblntahsilat.Text)
-        sayi = 10
-        SayiSayisi = sayi - StokKalani
-        If StokKalani > sayi Then
-            lblntahsilat.Text = Strings.Left(lblntahsilat.Text, sayi)
-        Else
-            lblntahsilat.Text = Space(SayiSayisi) & lblntahsilat.Text
-        End If
-        If lblnodeme.Text = "" Then
-            lblnodeme.Text = "0"
-        End If
-        sayi = CDbl(lblnodeme.Text)
-        sayi = Format(sayi, "#0.00")
-        lblnodeme.Text = CStr(sayi)
-        StokKalani = Len(lblnodeme.Text)
-        sayi = 10
-        SayiSayisi = sayi - StokKalani
-        If StokKalani > sayi Then
-            lblnodeme.Text = Strings.Left(lblnodeme.Text, sayi)
-        Else
-            lblnodeme.Text = Space(SayiSayisi) & lblnodeme.Text
-        End If
-
-        If lblnkalan.Text = "" Then
-            lblnkalan.Text = "0"
-        End If
-        sayi = CDbl(lblnkalan.Text)
-        sayi = Format(sayi, "#0.00")
-        lblnkalan.Text = CStr(sayi)
-        StokKalani = Len(lblnkalan.Text)
-        sayi = 10
-        SayiSayisi = sayi - StokKalani
-        If StokKalani > sayi Then
-            lblnkalan.Text = Strings.Left(lblnkalan.Text, sayi)
-        Else
-            lblnkalan.Text = Space(SayiSayisi) & lblnkalan.Text
-        End If
-
-        If lblvtahsilat.Text = "" Then
-            lblvtahsilat.Text = "0"
-        End If
-        sayi = CDbl(lblvtahsilat.Text)
-        sayi = Format(sayi, "#0.00")
-        lblvtahsilat.Text = CStr(sayi)
-        StokKalani = Len(lblvtahsilat.Text)
-        sayi = 10
-        SayiSayisi = sayi - StokKalani
-        If StokKalani > sayi Then
-            lblvtahsilat.Text = Strings.Left(lblvtahsilat.Text, sayi)
-        Else
-            lblvtahsilat.Text = Space(SayiSayisi) & lblvtahsilat.Text
-        End If
+            StokKalani = Len(lblcikis.Text)
+            sayi = 15
+            SayiSayisi = sayi - StokKalani
+            If StokKalani > sayi Then
+                lblcikis.Text = Strings.Left(lblcikis.Text, sayi)
+            Else
+                lblcikis.Text = Space(SayiSayisi) & lblcikis.Text
+            End If
 
 
-        If lblvodeme.Text = "" Then
-            lblvodeme.Text = "0"
-        End If
-        sayi = CDbl(lblvodeme.Text)
-        sayi = Format(sayi, "#0.00")
-        lblvodeme.Text = CStr(sayi)
-        StokKalani = Len(lblvodeme.Text)
-        sayi = 10
-        SayiSayisi = sayi - StokKalani
-        If StokKalani > sayi Then
-            lblvodeme.Text = Strings.Left(lblvodeme.Text, sayi)
-        Else
-            lblvodeme.Text = Space(SayiSayisi) & lblvodeme.Text
-        End If
+            If chktoplam.Checked = True Then
+                yaziciportu.WriteLine(" ")
+                yaziciportu.WriteLine("-----------------------TOPLAMLAR----------------------------")
+                yaziciportu.WriteLine(" ")
+                yaziciportu.WriteLine("Alislar    Toplami : " & lblalistoplam.Text)
+                yaziciportu.WriteLine("Satislar   Toplami : " & lblsatistoplam.Text)
+                yaziciportu.WriteLine("Alis  Iade Toplami : " & lblalisiade.Text)
+                yaziciportu.WriteLine("Satis Iade Toplami : " & lblsatisiade.Text)
+                yaziciportu.WriteLine("Girisler   Toplami : " & lblgiris.Text)
+                yaziciportu.WriteLine("Cikislar   Toplami : " & lblcikis.Text)
+            End If
+            ' Pads each collection and payment text to 10 characters. The lines printed below parse
+            ' these texts back to Double, so that padding does not reach the paper.
+            If lblntahsilat.Text = "" Then
+                lblntahsilat.Text = "0"
+            End If
+            sayi = CDbl(lblntahsilat.Text)
+            sayi = Format(sayi, "#0.00")
+            lblntahsilat.Text = CStr(sayi)
+            StokKalani = Len(lblntahsilat.Text)
+            sayi = 10
+            SayiSayisi = sayi - StokKalani
+            If StokKalani > sayi Then
+                lblntahsilat.Text = Strings.Left(lblntahsilat.Text, sayi)
+            Else
+                lblntahsilat.Text = Space(SayiSayisi) & lblntahsilat.Text
+            End If
+            If lblnodeme.Text = "" Then
+                lblnodeme.Text = "0"
+            End If
+            sayi = CDbl(lblnodeme.Text)
+            sayi = Format(sayi, "#0.00")
+            lblnodeme.Text = CStr(sayi)
+            StokKalani = Len(lblnodeme.Text)
+            sayi = 10
+            SayiSayisi = sayi - StokKalani
+            If StokKalani > sayi Then
+                lblnodeme.Text = Strings.Left(lblnodeme.Text, sayi)
+            Else
+                lblnodeme.Text = Space(SayiSayisi) & lblnodeme.Text
+            End If
 
-        If lblvkalan.Text = "" Then
-            lblvkalan.Text = "0"
-        End If
-        sayi = CDbl(lblvkalan.Text)
-        sayi = Format(sayi, "#0.00")
-        lblvkalan.Text = CStr(sayi)
-        StokKalani = Len(lblvkalan.Text)
-        sayi = 10
-        SayiSayisi = sayi - StokKalani
-        If StokKalani > sayi Then
-            lblvkalan.Text = Strings.Left(lblvkalan.Text, sayi)
-        Else
-            lblvkalan.Text = Space(SayiSayisi) & lblvkalan.Text
-        End If
-        If chktahsilat.Checked = True Then
-            Dim nakittahsilat, visatahsilat, nakitodeme, visaodeme, nakitfark, visafark As Double
-            nakittahsilat = CDbl(lblntahsilat.Text)
-            nakittahsilat = Format(nakittahsilat, "#0.00")
-            visatahsilat = CDbl(lblvtahsilat.Text)
-            visatahsilat = Format(visatahsilat, "#0.00")
-            nakitodeme = CDbl(lblnodeme.Text)
-            nakitodeme = Format(nakitodeme, "#0.00")
-            visaodeme = CDbl(lblvodeme.Text)
-            visaodeme = Format(visaodeme, "#0.00")
-            nakitfark = CDbl(lblnkalan.Text)
-            nakitfark = Format(nakitfark, "#0.00")
-            visafark = CDbl(lblvkalan.Text)
-            visafark = Format(visafark, "#0.00")
-            yaziciportu.WriteLine(" ")
-            yaziciportu.WriteLine("-----------------------TAHSILAT VE ODEMELER-----------------")
-            yaziciportu.WriteLine(" ")
-            yaziciportu.WriteLine("             Tahsilat           Odeme           Fark")
-            yaziciportu.WriteLine("Nakit     :   " & nakittahsilat.ToString & "         " & nakitodeme.ToString & "          " & nakitfark.ToString)
-            yaziciportu.WriteLine("Visa      :   " & visatahsilat.ToString & "         " & visaodeme.ToString & "          " & visafark.ToString)
-            yaziciportu.WriteLine("-------------------KASA TÜM HAREKETLER TOPLAMI--------------")
-            yaziciportu.WriteLine(" ")
-            yaziciportu.WriteLine("             Giren           Çıkan           Bakiye")
-            ' These are the all-time cash totals computed in SatisRaporuAl, not totals for the
-            ' date range.
-            yaziciportu.WriteLine("Nakit     :   " & KasaGirenToplami & "         " & KasaCikanToplami & "          " & KasaFarki)
-        End If
+            If lblnkalan.Text = "" Then
+                lblnkalan.Text = "0"
+            End If
+            sayi = CDbl(lblnkalan.Text)
+            sayi = Format(sayi, "#0.00")
+            lblnkalan.Text = CStr(sayi)
+            StokKalani = Len(lblnkalan.Text)
+            sayi = 10
+            SayiSayisi = sayi - StokKalani
+            If StokKalani > sayi Then
+                lblnkalan.Text = Strings.Left(lblnkalan.Text, sayi)
+            Else
+                lblnkalan.Text = Space(SayiSayisi) & lblnkalan.Text
+            End If
 
-        If chksenettahsilat.Checked = True Then
-            yaziciportu.WriteLine(" ")
-            yaziciportu.WriteLine("----------------------PARCALI SENET TAHSILATI--------------")
-            yaziciportu.WriteLine(" ")
-            yaziciportu.WriteLine("CARI ADI                           PRTNO         TAHSILAT  ")
-            yaziciportu.WriteLine("-----------------------------------------------------------")
-            ' One line is printed for each cash movement with PortfoyNo above zero.
-            KasaIslemleri.TBLKASAHAREKETLERIBindingSource.Filter = "PortfoyNo>0"
-            Dim schsayisi As Integer = 0
-            schsayisi = KasaIslemleri.TBLKASAHAREKETLERIBindingSource.Count
-            KasaIslemleri.TBLKASAHAREKETLERIBindingSource.MoveFirst()
-            For ff = 1 To schsayisi
-                EvrakTahsilatYaz()
-                yaziciportu.WriteLine(CariAdi & "  " & Portfoyno & "   " & Tahsilat)
-                KasaIslemleri.TBLKASAHAREKETLERIBindingSource.MoveNext()
-            Next
-        End If
+            If lblvtahsilat.Text = "" Then
+                lblvtahsilat.Text = "0"
+            End If
+            sayi = CDbl(lblvtahsilat.Text)
+            sayi = Format(sayi, "#0.00")
+            lblvtahsilat.Text = CStr(sayi)
+            StokKalani = Len(lblvtahsilat.Text)
+            sayi = 10
+            SayiSayisi = sayi - StokKalani
+            If StokKalani > sayi Then
+                lblvtahsilat.Text = Strings.Left(lblvtahsilat.Text, sayi)
+            Else
+                lblvtahsilat.Text = Space(SayiSayisi) & lblvtahsilat.Text
+            End If
+
+
+            If lblvodeme.Text = "" Then
+                lblvodeme.Text = "0"
+            End If
+            sayi = CDbl(lblvodeme.Text)
+            sayi = Format(sayi, "#0.00")
+            lblvodeme.Text = CStr(sayi)
+            StokKalani = Len(lblvodeme.Text)
+            sayi = 10
+            SayiSayisi = sayi - StokKalani
+            If StokKalani > sayi Then
+                lblvodeme.Text = Strings.Left(lblvodeme.Text, sayi)
+            Else
+                lblvodeme.Text = Space(SayiSayisi) & lblvodeme.Text
+            End If
+
+            If lblvkalan.Text = "" Then
+                lblvkalan.Text = "0"
+            End If
+            sayi = CDbl(lblvkalan.Text)
+            sayi = Format(sayi, "#0.00")
+            lblvkalan.Text = CStr(sayi)
+            StokKalani = Len(lblvkalan.Text)
+            sayi = 10
+            SayiSayisi = sayi - StokKalani
+            If StokKalani > sayi Then
+                lblvkalan.Text = Strings.Left(lblvkalan.Text, sayi)
+            Else
+                lblvkalan.Text = Space(SayiSayisi) & lblvkalan.Text
+            End If
+            If chktahsilat.Checked = True Then
+                Dim nakittahsilat, visatahsilat, nakitodeme, visaodeme, nakitfark, visafark As Double
+                nakittahsilat = CDbl(lblntahsilat.Text)
+                nakittahsilat = Format(nakittahsilat, "#0.00")
+                visatahsilat = CDbl(lblvtahsilat.Text)
+                visatahsilat = Format(visatahsilat, "#0.00")
+                nakitodeme = CDbl(lblnodeme.Text)
+                nakitodeme = Format(nakitodeme, "#0.00")
+                visaodeme = CDbl(lblvodeme.Text)
+                visaodeme = Format(visaodeme, "#0.00")
+                nakitfark = CDbl(lblnkalan.Text)
+                nakitfark = Format(nakitfark, "#0.00")
+                visafark = CDbl(lblvkalan.Text)
+                visafark = Format(visafark, "#0.00")
+                yaziciportu.WriteLine(" ")
+                yaziciportu.WriteLine("-----------------------TAHSILAT VE ODEMELER-----------------")
+                yaziciportu.WriteLine(" ")
+                yaziciportu.WriteLine("             Tahsilat           Odeme           Fark")
+                yaziciportu.WriteLine("Nakit     :   " & nakittahsilat.ToString & "         " & nakitodeme.ToString & "          " & nakitfark.ToString)
+                yaziciportu.WriteLine("Visa      :   " & visatahsilat.ToString & "         " & visaodeme.ToString & "          " & visafark.ToString)
+                yaziciportu.WriteLine("-------------------KASA TÜM HAREKETLER TOPLAMI--------------")
+                yaziciportu.WriteLine(" ")
+                yaziciportu.WriteLine("             Giren           Çıkan           Bakiye")
+                ' These are the all-time cash totals computed in SatisRaporuAl, not totals for the
+                ' date range.
+                yaziciportu.WriteLine("Nakit     :   " & KasaGirenToplami & "         " & KasaCikanToplami & "          " & KasaFarki)
+            End If
+
+            If chksenettahsilat.Checked = True Then
+                yaziciportu.WriteLine(" ")
+                yaziciportu.WriteLine("----------------------PARCALI SENET TAHSILATI--------------")
+                yaziciportu.WriteLine(" ")
+                yaziciportu.WriteLine("CARI ADI                           PRTNO         TAHSILAT  ")
+                yaziciportu.WriteLine("-----------------------------------------------------------")
+                ' One line is printed for each cash movement with PortfoyNo above zero.
+                KasaIslemleri.TBLKASAHAREKETLERIBindingSource.Filter = "PortfoyNo>0"
+                Dim schsayisi As Integer = 0
+                schsayisi = KasaIslemleri.TBLKASAHAREKETLERIBindingSource.Count
+                KasaIslemleri.TBLKASAHAREKETLERIBindingSource.MoveFirst()
+                For ff = 1 To schsayisi
+                    EvrakTahsilatYaz()
+                    yaziciportu.WriteLine(CariAdi & "  " & Portfoyno & "   " & Tahsilat)
+                    KasaIslemleri.TBLKASAHAREKETLERIBindingSource.MoveNext()
+                Next
+            End If
         Finally
             yaziciportu.Close()
         End Try

@@ -131,63 +131,63 @@ Public Class CariHareketler
         Dim fatsor As New SqlCommand("select * from STOKHAR Where IslemNo=@IslemNo", baglanti)
         fatsor.Parameters.Add("@IslemNo", SqlDbType.Int).Value = IslemNo
         Try
-        baglanti.Open()
-        fatbas = fatsor.ExecuteReader
+            baglanti.Open()
+            fatbas = fatsor.ExecuteReader
 
-        Dim drv As DataRowView
+            Dim drv As DataRowView
 
-        While fatbas.Read()
+            While fatbas.Read()
 
-            drv = CType(TBLSTOKHARBindingSource.AddNew, DataRowView)
+                drv = CType(TBLSTOKHARBindingSource.AddNew, DataRowView)
 
-            drv("FisNo") = fatbas("FaturaNo")
-            drv("HareketTuru") = "Q"
-            drv("CariNo") = 0
-            drv("CariKodu") = fatbas("CariKodu")
-            drv("CariAdi") = fatbas("CariAdi")
-            drv("IslemTipi") = fatbas("IslemTuru")
-            drv("StokNo") = 0
-            drv("StokKodu") = fatbas("StokKodu")
-            drv("StokAdi") = fatbas("StokAdi")
-            drv("Miktar") = fatbas("Miktar")
-            drv("FaturaMiktari") = fatbas("FaturaMiktari")
-            drv("Birim") = fatbas("Birim")
-            drv("KdvsizBirimFiyat") = fatbas("BirimFiyat")
-            drv("KdvliBirimFiyat") = fatbas("BirimFiyat")
-            drv("Isk1") = fatbas("Iskonto1")
-            drv("Isk2") = fatbas("Iskonto2")
-            drv("Isk3") = fatbas("Iskonto3")
-            drv("Isk4") = fatbas("Iskonto4")
-            drv("EkIsk1") = fatbas("AltIskYuzde1")
-            drv("EkIsk2") = fatbas("AltIskYuzde2")
-            drv("EkIsk3") = fatbas("AltIskYuzde3")
-            drv("KdvOrani") = fatbas("Kdv")
-            drv("IsksizTutar") = fatbas("Tutar")
-            drv("SatirIskTutar") = fatbas("SatirIskTut")
-            drv("EkIskTutar") = fatbas("EkIskTutTop")
-            ' Line discount plus extra discount. For example, SatirIskTut 12.50 and EkIskTutTop
-            ' 2.50 give IskTutar 15.00.
-            drv("IskTutar") = fatbas("SatirIskTut") + fatbas("EkIskTutTop")
-            drv("KdvTutar") = fatbas("KdvTutari")
-            drv("GenelTutar") = fatbas("TopTutar")
-            drv("Depo") = fatbas("Depo")
-            drv("GC") = "Q"
-            drv("KdvHD") = fatbas("KDVHD")
-            drv("IslemNo") = fatbas("IslemNo")
-            ' PocketIslemNo stays 0 so these rows match the "IslemNo=" filter used for invoices
-            ' made outside the device.
-            drv("PocketIslemNo") = 0
-            drv("ToplamOkutma") = 0
-            drv("StokAgirlik") = 0
-            ' Commits each new row into the TBLSTOKHAR table before the next AddNew.
-            TBLSTOKHARBindingSource.EndEdit()
-            drv.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
+                drv("FisNo") = fatbas("FaturaNo")
+                drv("HareketTuru") = "Q"
+                drv("CariNo") = 0
+                drv("CariKodu") = fatbas("CariKodu")
+                drv("CariAdi") = fatbas("CariAdi")
+                drv("IslemTipi") = fatbas("IslemTuru")
+                drv("StokNo") = 0
+                drv("StokKodu") = fatbas("StokKodu")
+                drv("StokAdi") = fatbas("StokAdi")
+                drv("Miktar") = fatbas("Miktar")
+                drv("FaturaMiktari") = fatbas("FaturaMiktari")
+                drv("Birim") = fatbas("Birim")
+                drv("KdvsizBirimFiyat") = fatbas("BirimFiyat")
+                drv("KdvliBirimFiyat") = fatbas("BirimFiyat")
+                drv("Isk1") = fatbas("Iskonto1")
+                drv("Isk2") = fatbas("Iskonto2")
+                drv("Isk3") = fatbas("Iskonto3")
+                drv("Isk4") = fatbas("Iskonto4")
+                drv("EkIsk1") = fatbas("AltIskYuzde1")
+                drv("EkIsk2") = fatbas("AltIskYuzde2")
+                drv("EkIsk3") = fatbas("AltIskYuzde3")
+                drv("KdvOrani") = fatbas("Kdv")
+                drv("IsksizTutar") = fatbas("Tutar")
+                drv("SatirIskTutar") = fatbas("SatirIskTut")
+                drv("EkIskTutar") = fatbas("EkIskTutTop")
+                ' Line discount plus extra discount. For example, SatirIskTut 12.50 and EkIskTutTop
+                ' 2.50 give IskTutar 15.00.
+                drv("IskTutar") = fatbas("SatirIskTut") + fatbas("EkIskTutTop")
+                drv("KdvTutar") = fatbas("KdvTutari")
+                drv("GenelTutar") = fatbas("TopTutar")
+                drv("Depo") = fatbas("Depo")
+                drv("GC") = "Q"
+                drv("KdvHD") = fatbas("KDVHD")
+                drv("IslemNo") = fatbas("IslemNo")
+                ' PocketIslemNo stays 0 so these rows match the "IslemNo=" filter used for invoices
+                ' made outside the device.
+                drv("PocketIslemNo") = 0
+                drv("ToplamOkutma") = 0
+                drv("StokAgirlik") = 0
+                ' Commits each new row into the TBLSTOKHAR table before the next AddNew.
+                TBLSTOKHARBindingSource.EndEdit()
+                drv.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
 
-        End While
+            End While
 
         Finally
-        If fatbas IsNot Nothing Then fatbas.Close()
-        baglanti.Close()
+            If fatbas IsNot Nothing Then fatbas.Close()
+            baglanti.Close()
         End Try
 
     End Sub

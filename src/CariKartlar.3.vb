@@ -351,35 +351,35 @@ Partial Public Class CariKartlar
         MusCom.Parameters.Add("@MUSNO", SqlDbType.Int).Value = SeciliCari.Item("CariNo")
         MusBag.Open()
         Try
-        SqlOkuyucu = MusCom.ExecuteReader
-        While SqlOkuyucu.Read
-            ' Each server row becomes a new local row. Fields the server query does not supply get
-            ' 0 or empty text, and Bakiye stays 0 until the balance loop fills it.
-            Kayit = CariHareketler.TBLCARIISLEMLERBindingSource.AddNew
-            Kayit.Item("CariNo") = SqlOkuyucu.Item("MUSNO")
-            Kayit.Item("CariKodu") = SqlOkuyucu.Item("MUSKOD")
-            Kayit.Item("CariAdi") = SqlOkuyucu.Item("MUSADI")
-            Kayit.Item("Tarih") = SqlOkuyucu.Item("TARIH")
-            Kayit.Item("IslemTipi") = SqlOkuyucu.Item("BAACIKLA")
-            Kayit.Item("Aciklama") = SqlOkuyucu.Item("ACIKLAMA")
-            ' BA is turned into text whatever type the server returns for it.
-            Kayit.Item("BA") = SqlOkuyucu.Item("BA").ToString
-            Kayit.Item("Borc") = SqlOkuyucu.Item("BORC")
-            Kayit.Item("Alacak") = SqlOkuyucu.Item("ALACAK")
-            Kayit.Item("MakbuzNo") = 0
-            Kayit.Item("FaturaNo") = 0
-            Kayit.Item("KasaTipi") = ""
-            Kayit.Item("KasaKodu") = ""
-            Kayit.Item("KasaAdi") = ""
-            Kayit.Item("IslemNo") = SqlOkuyucu.Item("ISLEMNO")
-            Kayit.Item("PocketIslemNo") = 0
-            Kayit.Item("Bakiye") = 0
-            CariHareketler.TBLCARIISLEMLERBindingSource.EndEdit()
-            Kayit.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
-        End While
+            SqlOkuyucu = MusCom.ExecuteReader
+            While SqlOkuyucu.Read
+                ' Each server row becomes a new local row. Fields the server query does not supply get
+                ' 0 or empty text, and Bakiye stays 0 until the balance loop fills it.
+                Kayit = CariHareketler.TBLCARIISLEMLERBindingSource.AddNew
+                Kayit.Item("CariNo") = SqlOkuyucu.Item("MUSNO")
+                Kayit.Item("CariKodu") = SqlOkuyucu.Item("MUSKOD")
+                Kayit.Item("CariAdi") = SqlOkuyucu.Item("MUSADI")
+                Kayit.Item("Tarih") = SqlOkuyucu.Item("TARIH")
+                Kayit.Item("IslemTipi") = SqlOkuyucu.Item("BAACIKLA")
+                Kayit.Item("Aciklama") = SqlOkuyucu.Item("ACIKLAMA")
+                ' BA is turned into text whatever type the server returns for it.
+                Kayit.Item("BA") = SqlOkuyucu.Item("BA").ToString
+                Kayit.Item("Borc") = SqlOkuyucu.Item("BORC")
+                Kayit.Item("Alacak") = SqlOkuyucu.Item("ALACAK")
+                Kayit.Item("MakbuzNo") = 0
+                Kayit.Item("FaturaNo") = 0
+                Kayit.Item("KasaTipi") = ""
+                Kayit.Item("KasaKodu") = ""
+                Kayit.Item("KasaAdi") = ""
+                Kayit.Item("IslemNo") = SqlOkuyucu.Item("ISLEMNO")
+                Kayit.Item("PocketIslemNo") = 0
+                Kayit.Item("Bakiye") = 0
+                CariHareketler.TBLCARIISLEMLERBindingSource.EndEdit()
+                Kayit.EndEdit() ' the new row itself: Mono's AddNew leaves it pending, not current
+            End While
         Finally
-        If SqlOkuyucu IsNot Nothing Then SqlOkuyucu.Close()
-        MusBag.Close()
+            If SqlOkuyucu IsNot Nothing Then SqlOkuyucu.Close()
+            MusBag.Close()
         End Try
         'İşlemi Bitirmek İçin Cihazdaki Veritabanına Yeni Eklenen Kayıtları
         'Güncellemek İçin Kayıt Et

@@ -10,38 +10,38 @@ Partial Public Class CekSenet
         Try
             Using SQLCONN As New SqlConnection("Data Source=" & Login.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=<password>;initial catalog=" & "Ent_" & Login.txtfirma.Text & ";")
 
-            SQLCONN.Open()
+                SQLCONN.Open()
 
-            Dim SqlCommand As SqlCommand = SQLCONN.CreateCommand
-            SqlCommand.CommandText = "select Deger from Parametre where Param='Vardiya No'"
-            Dim myReader2 As SqlDataReader = SqlCommand.ExecuteReader()
-            ' If Parametre holds several 'Vardiya No' rows, the last one read wins. With none,
-            ' VardiyaNo is unchanged.
-            While myReader2.Read()
-                VardiyaNo = myReader2.GetValue(0)
-            End While
+                Dim SqlCommand As SqlCommand = SQLCONN.CreateCommand
+                SqlCommand.CommandText = "select Deger from Parametre where Param='Vardiya No'"
+                Dim myReader2 As SqlDataReader = SqlCommand.ExecuteReader()
+                ' If Parametre holds several 'Vardiya No' rows, the last one read wins. With none,
+                ' VardiyaNo is unchanged.
+                While myReader2.Read()
+                    VardiyaNo = myReader2.GetValue(0)
+                End While
 
-            myReader2.Close()
-            SQLCONN.Close()
+                myReader2.Close()
+                SQLCONN.Close()
 
-            ' A closed SqlConnection can be opened again, and the command stays bound to it.
-            SQLCONN.Open()
+                ' A closed SqlConnection can be opened again, and the command stays bound to it.
+                SQLCONN.Open()
 
-            ' With no ORDER BY, TOP 1 takes whichever row the server returns first.
-            SqlCommand.CommandText = "select TOP 1 GunFiyati from DOVIZT"
-            Dim myReader As SqlDataReader = SqlCommand.ExecuteReader()
-            While myReader.Read()
-                DovizKuru = myReader.GetValue(0)
-            End While
+                ' With no ORDER BY, TOP 1 takes whichever row the server returns first.
+                SqlCommand.CommandText = "select TOP 1 GunFiyati from DOVIZT"
+                Dim myReader As SqlDataReader = SqlCommand.ExecuteReader()
+                While myReader.Read()
+                    DovizKuru = myReader.GetValue(0)
+                End While
 
-            myReader.Close()
-            SQLCONN.Close()
+                myReader.Close()
+                SQLCONN.Close()
 
-            ' Reached only when both reads succeed. An exception above leaves the department
-            ' fields as they were.
-            DepartmanKodu = "01"
-            DepartmanAdi = "Merkez"
-            DepartmanDuzeyi = "01000000"
+                ' Reached only when both reads succeed. An exception above leaves the department
+                ' fields as they were.
+                DepartmanKodu = "01"
+                DepartmanAdi = "Merkez"
+                DepartmanDuzeyi = "01000000"
             End Using
 
         Catch ex As Exception
@@ -58,28 +58,28 @@ Partial Public Class CekSenet
         Try
             Using SQLCONN As New SqlConnection("Data Source=" & Login.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=<password>;initial catalog=" & "Ent_" & Login.txtfirma.Text & ";")
 
-            SQLCONN.Open()
+                SQLCONN.Open()
 
-            Dim SqlCommand As SqlCommand = SQLCONN.CreateCommand
-            SqlCommand.CommandText = "select BORDRONO from ADIGSABITLER"
-            Dim myReader As SqlDataReader = SqlCommand.ExecuteReader()
-            While myReader.Read()
-                BORDRONO = myReader.GetValue(0)
-            End While
+                Dim SqlCommand As SqlCommand = SQLCONN.CreateCommand
+                SqlCommand.CommandText = "select BORDRONO from ADIGSABITLER"
+                Dim myReader As SqlDataReader = SqlCommand.ExecuteReader()
+                While myReader.Read()
+                    BORDRONO = myReader.GetValue(0)
+                End While
 
-            ' Closing the connection also ends the reader that is still open on it.
-            SQLCONN.Close()
+                ' Closing the connection also ends the reader that is still open on it.
+                SQLCONN.Close()
 
-            Dim Connect As New SqlConnection
-            Connect.ConnectionString = String.Format("Data Source=" & Login.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=<password>;initial catalog=" & "Ent_" & Login.txtfirma.Text & ";")
-            Dim Selection As New SqlDataAdapter("select BORDRONO from ADIGSABITLER", Connect)
-            Dim numaraGuncelle As New SqlCommand("UPDATE ADIGSABITLER SET BORDRONO=BORDRONO+1", Connect)
-            ' The read and the increment run on separate connections with no transaction around
-            ' them. If the read throws, the increment is skipped. If only the increment fails,
-            ' BORDRONO is set but the counter does not advance.
-            Connect.Open()
-            numaraGuncelle.ExecuteNonQuery()
-            Connect.Close()
+                Dim Connect As New SqlConnection
+                Connect.ConnectionString = String.Format("Data Source=" & Login.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=<password>;initial catalog=" & "Ent_" & Login.txtfirma.Text & ";")
+                Dim Selection As New SqlDataAdapter("select BORDRONO from ADIGSABITLER", Connect)
+                Dim numaraGuncelle As New SqlCommand("UPDATE ADIGSABITLER SET BORDRONO=BORDRONO+1", Connect)
+                ' The read and the increment run on separate connections with no transaction around
+                ' them. If the read throws, the increment is skipped. If only the increment fails,
+                ' BORDRONO is set but the counter does not advance.
+                Connect.Open()
+                numaraGuncelle.ExecuteNonQuery()
+                Connect.Close()
             End Using
 
         Catch ex As Exception
@@ -127,24 +127,24 @@ Partial Public Class CekSenet
         Try
             Using SQLCONN As New SqlConnection("Data Source=" & Login.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=<password>;initial catalog=" & "Ent_" & Login.txtfirma.Text & ";")
 
-            SQLCONN.Open()
+                SQLCONN.Open()
 
-            Dim SqlCommand As SqlCommand = SQLCONN.CreateCommand
-            SqlCommand.CommandText = "select PORTFOYNO from ADIGSABITLER"
-            Dim myReader As SqlDataReader = SqlCommand.ExecuteReader()
-            While myReader.Read()
-                PORTFOYNO = myReader.GetValue(0)
-            End While
+                Dim SqlCommand As SqlCommand = SQLCONN.CreateCommand
+                SqlCommand.CommandText = "select PORTFOYNO from ADIGSABITLER"
+                Dim myReader As SqlDataReader = SqlCommand.ExecuteReader()
+                While myReader.Read()
+                    PORTFOYNO = myReader.GetValue(0)
+                End While
 
-            SQLCONN.Close()
+                SQLCONN.Close()
 
-            Dim Connect As New SqlConnection
-            Connect.ConnectionString = String.Format("Data Source=" & Login.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=<password>;initial catalog=" & "Ent_" & Login.txtfirma.Text & ";")
-            Dim Selection As New SqlDataAdapter("select PORTFOYNO from ADIGSABITLER", Connect)
-            Dim numaraGuncelle As New SqlCommand("UPDATE ADIGSABITLER SET PORTFOYNO=PORTFOYNO+1", Connect)
-            Connect.Open()
-            numaraGuncelle.ExecuteNonQuery()
-            Connect.Close()
+                Dim Connect As New SqlConnection
+                Connect.ConnectionString = String.Format("Data Source=" & Login.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=<password>;initial catalog=" & "Ent_" & Login.txtfirma.Text & ";")
+                Dim Selection As New SqlDataAdapter("select PORTFOYNO from ADIGSABITLER", Connect)
+                Dim numaraGuncelle As New SqlCommand("UPDATE ADIGSABITLER SET PORTFOYNO=PORTFOYNO+1", Connect)
+                Connect.Open()
+                numaraGuncelle.ExecuteNonQuery()
+                Connect.Close()
             End Using
 
         Catch ex As Exception
