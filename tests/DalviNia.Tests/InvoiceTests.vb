@@ -292,8 +292,8 @@ Public Class InvoiceTests
                End Sub)
     End Sub
 
-    ' F2, an extra discount box emptied (no discount) and left, then the line's quantity edited: the line
-    ' is worked out without it.
+    ' F2, an extra discount box emptied (no discount) and left, then the line's quantity edited and the
+    ' sale saved: the line is worked out without it and the header has no extra discount.
     <Fact>
     Public Sub F2_Extra_discount_box_emptied()
         Ui.Run(Sub()
@@ -306,21 +306,10 @@ Public Class InvoiceTests
                    Ui.Raise(f.TBLSTOKHARDataGrid, "DoubleClick")
                    Tus("3")
                    Assert.Equal(54.0, Math.Round(CType(f.TBLSTOKHARBindingSource.Current, DataRowView)("GenelTutar"), 2))
-               End Sub)
-    End Sub
-
-    ' F2, a sale saved with an extra discount box emptied (no discount): its header has no extra discount.
-    <Fact>
-    Public Sub F2_Saved_with_an_extra_discount_box_emptied()
-        Ui.Run(Sub()
-                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
-                   Yeni(f, "C1")
-                   Okut(f, "1", "111")
-                   f.txtekisk1.Text = ""
                    Ui.Raise(f.btnkaydet, "Click")
                    Assert.Empty(Ui.Boxes)
                End Sub)
-        Assert.Equal("0.0 18.0", Deger("SELECT EkIsk1 || ' ' || round(GenelTutar, 2) FROM TBLSTOKHARDETBAG"))
+        Assert.Equal("0.0 54.0", Deger("SELECT EkIsk1 || ' ' || round(GenelTutar, 2) FROM TBLSTOKHARDETBAG"))
     End Sub
 
     ' F4: "Satır Sil" confirmed on a new slip that has no line yet.
