@@ -623,6 +623,21 @@ Public Class CustomerOnlineTests
         CustomerTests.Giris()
     End Sub
 
+    ' A new transaction of M011, picked from the card list, of this type and amount, saved.
+    Private Sub M011Kaydet(ByVal tipi As String, ByVal tutar As String)
+        Giris()
+        Steps.Tap(Forms.AnaMenu.lstCari, "Cari İşlemler")
+        Dim f As DalviNia.CariIslemler = Forms.CariIslemler
+        Ui.Raise(f.btnyeni, "Click")
+        Ui.Raise(f.btnara, "Click")
+        Forms.CariKartlar.txtkodbul.Text = "M011"
+        Ui.Raise(Forms.CariKartlar.btnKayitGetir, "Click")
+        Ui.Raise(Forms.CariKartlar.btngeri, "Click")
+        f.IslemTuruComboBox.Text = tipi
+        f.TutarTextBox.Text = tutar
+        Ui.Raise(f.btnkaydet, "Click")
+    End Sub
+
     ' C1 and C2 online: "Bul" brings the server's cards by code and name; the detail shows the server's balances.
     <Fact>
     Public Sub C1_C2_Cards_from_the_server_with_their_balances()
@@ -670,19 +685,9 @@ Public Class CustomerOnlineTests
     <Fact>
     Public Sub C9_Transactions_sent_to_the_server()
         Ui.Run(Sub()
-                   Giris()
-                   Steps.Tap(Forms.AnaMenu.lstCari, "Cari İşlemler")
-                   Dim f As DalviNia.CariIslemler = Forms.CariIslemler
-                   Ui.Raise(f.btnyeni, "Click")
-                   Ui.Raise(f.btnara, "Click")
-                   Forms.CariKartlar.txtkodbul.Text = "M011"
-                   Ui.Raise(Forms.CariKartlar.btnKayitGetir, "Click")
-                   Ui.Raise(Forms.CariKartlar.btngeri, "Click")
-                   f.IslemTuruComboBox.Text = "Tahsilat"
-                   f.TutarTextBox.Text = "120"
                    Ui.Answers.Enqueue(DialogResult.No)
                    Ui.Answers.Enqueue(DialogResult.Yes)
-                   Ui.Raise(f.btnkaydet, "Click")
+                   M011Kaydet("Tahsilat", "120")
                    Assert.Equal({"Makbuz Yazdırılsın Mı?", "Sunucuya Kayıtlar Aktarılsın Mı?"}, Ui.Boxes)
                End Sub)
         Assert.Equal("11|M011|120.0|A|Tahsilat|500|7|2", Db.Sql(Catalog, "SELECT MUSNO || '|' || MUSKOD || '|' || ALACAK || '|' || BA || '|' || BAACIKLA || '|' || ISLEMNO || '|' || VardiyaNo || '|' || KULNO FROM ACARI WHERE ISLEMNO = 500"))
@@ -697,17 +702,7 @@ Public Class CustomerOnlineTests
     Public Sub A_debit_sent_with_no_currency_rate()
         Db.Sql(Catalog, "DELETE FROM DOVIZT")
         Ui.Run(Sub()
-                   Giris()
-                   Steps.Tap(Forms.AnaMenu.lstCari, "Cari İşlemler")
-                   Dim f As DalviNia.CariIslemler = Forms.CariIslemler
-                   Ui.Raise(f.btnyeni, "Click")
-                   Ui.Raise(f.btnara, "Click")
-                   Forms.CariKartlar.txtkodbul.Text = "M011"
-                   Ui.Raise(Forms.CariKartlar.btnKayitGetir, "Click")
-                   Ui.Raise(Forms.CariKartlar.btngeri, "Click")
-                   f.IslemTuruComboBox.Text = "Borç"
-                   f.TutarTextBox.Text = "70"
-                   Ui.Raise(f.btnkaydet, "Click")
+                   M011Kaydet("Borç", "70")
                    Assert.Equal({"Sunucuya Kayıtlar Aktarılsın Mı?"}, Ui.Boxes)
                End Sub)
         Assert.Equal("70.0|0.0", Db.Sql(Catalog, "SELECT BORC || '|' || DOVIZTUT FROM ACARI WHERE ISLEMNO = 500"))
@@ -717,25 +712,10 @@ Public Class CustomerOnlineTests
     ' and the debit stays on the device to be sent again.
     <Fact>
     Public Sub A_debit_kept_when_the_server_gives_no_transaction_number()
-        Db.Sql(Catalog, "CREATE TRIGGER IslemNoKilitli BEFORE UPDATE ON ADIGSABITLER BEGIN SELECT RAISE(ABORT, 'kilitli'); END")
-        Try
-            Ui.Run(Sub()
-                       Giris()
-                       Steps.Tap(Forms.AnaMenu.lstCari, "Cari İşlemler")
-                       Dim f As DalviNia.CariIslemler = Forms.CariIslemler
-                       Ui.Raise(f.btnyeni, "Click")
-                       Ui.Raise(f.btnara, "Click")
-                       Forms.CariKartlar.txtkodbul.Text = "M011"
-                       Ui.Raise(Forms.CariKartlar.btnKayitGetir, "Click")
-                       Ui.Raise(Forms.CariKartlar.btngeri, "Click")
-                       f.IslemTuruComboBox.Text = "Borç"
-                       f.TutarTextBox.Text = "70"
-                       Ui.Raise(f.btnkaydet, "Click")
-                       Assert.Equal({"Sunucuya Kayıtlar Aktarılsın Mı?", "Yeni kayıt için gerekli İşlem Numarası alınamadı. SQL Server ile bağlantı kesilmediğinden emin olunuz."}, Ui.Boxes)
-                   End Sub)
-        Finally
-            Db.Sql(Catalog, "DROP TRIGGER IslemNoKilitli")
-        End Try
+        Steps.IslemNoKilitli(Catalog, Sub()
+                                          M011Kaydet("Borç", "70")
+                                          Assert.Equal({"Sunucuya Kayıtlar Aktarılsın Mı?", "Yeni kayıt için gerekli İşlem Numarası alınamadı. SQL Server ile bağlantı kesilmediğinden emin olunuz."}, Ui.Boxes)
+                                      End Sub)
         Assert.Equal("1 500", Convert.ToString(Db.Sql(Catalog, "SELECT (SELECT count(*) FROM ACARI) || ' ' || ISLEMNO FROM ADIGSABITLER")))
         Assert.Equal(1L, Db.Sql(Db.Local, "SELECT COUNT(*) FROM TBLCARIISLEMLER"))
     End Sub

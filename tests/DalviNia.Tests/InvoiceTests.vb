@@ -609,40 +609,34 @@ Public Class InvoiceTests
     ' F7 in a second unit: one KOLI of 12 prints as 1 KOLI (its FaturaMiktari), not 12 KOLI.
     <Fact>
     Public Sub F7_A_line_in_a_second_unit_printed_in_that_unit()
+        Assert.Matches("S1 +SU +1 KOLI +18 +183\.05 +216\.00", SatisYazdir("222"))
+    End Sub
+
+    ' A sale to C1 of one line read by its barcode, saved and printed with the invoice design on the
+    ' serial printer: what the printer got.
+    Private Function SatisYazdir(ByVal barkod As String) As String
         Db.Sql(Db.Local, "UPDATE TBLSABITLER SET YaziciPortu = @p0", Yazici.Port)
         Dim once As Integer = Yazici.Text.Length
         Ui.Run(Sub()
                    Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
                    Yeni(f, "C1")
-                   Okut(f, "1", "222")
+                   Okut(f, "1", barkod)
                    Ui.Raise(f.btnkaydet, "Click")
                    Ui.Raise(f.btnyazdir, "Click")
                    f.rdfatura.Checked = True
                    Ui.Raise(f.btnyaz1, "Click")
                    Assert.Empty(Ui.Boxes)
                End Sub)
-        Assert.Matches("S1 +SU +1 KOLI +18 +183\.05 +216\.00", Yazici.Text.Substring(once))
-    End Sub
+        Return Yazici.Text.Substring(once)
+    End Function
 
     ' F7 on a page of one line: a one-line invoice prints on one page, its header once, with the
     ' customer's İ as I, and the serial printer prints its due date as the built-in one does.
     <Fact>
     Public Sub F7_An_invoice_that_fills_its_page_printed_on_the_serial_printer()
-        Db.Sql(Db.Local, "UPDATE TBLSABITLER SET YaziciPortu = @p0", Yazici.Port)
         Db.Sql(Db.Local, "UPDATE TBLCARIKARTLAR SET CariAdi = 'ALİ VELİ'")
         Db.Sql(Db.Local, "UPDATE TBLYAZICIDETAYTASARIM SET KalemSayisi = 1 WHERE TasarimNo = 1")
-        Dim once As Integer = Yazici.Text.Length
-        Ui.Run(Sub()
-                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
-                   Yeni(f, "C1")
-                   Okut(f, "1", "111")
-                   Ui.Raise(f.btnkaydet, "Click")
-                   Ui.Raise(f.btnyazdir, "Click")
-                   f.rdfatura.Checked = True
-                   Ui.Raise(f.btnyaz1, "Click")
-                   Assert.Empty(Ui.Boxes)
-               End Sub)
-        Dim metin As String = Yazici.Text.Substring(once)
+        Dim metin As String = SatisYazdir("111")
         Assert.Contains("Bu faturanin odeme vadesi ", metin)
         Assert.Contains("Sayin ALI VELI", metin)
         Assert.Equal(metin.IndexOf("Sayin "), metin.LastIndexOf("Sayin "))
@@ -805,20 +799,15 @@ Public Class InvoiceOnlineTests
     ' and the invoice stays on the handheld to be sent again.
     <Fact>
     Public Sub Invoice_kept_when_the_server_gives_no_transaction_number()
-        Db.Sql(Catalog, "CREATE TRIGGER IslemNoKilitli BEFORE UPDATE ON ADIGSABITLER BEGIN SELECT RAISE(ABORT, 'kilitli'); END")
-        Try
-            Ui.Run(Sub()
-                       Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
-                       InvoiceTests.Yeni(f, "M011")
-                       InvoiceTests.Okut(f, "1", "555")
-                       Ui.Raise(f.btnkaydet, "Click")
-                       f.MenuItem4.PerformClick()
-                       Assert.Equal({"Yeni kayıt için gerekli İşlem Numarası alınamadı. SQL Server ile bağlantı kesilmediğinden emin olunuz."}, Ui.Boxes)
-                       Assert.Equal(1, f.TBLSTOKHARDETBAGBindingSource.Count)
-                   End Sub)
-        Finally
-            Db.Sql(Catalog, "DROP TRIGGER IslemNoKilitli")
-        End Try
+        Steps.IslemNoKilitli(Catalog, Sub()
+                                          Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                                          InvoiceTests.Yeni(f, "M011")
+                                          InvoiceTests.Okut(f, "1", "555")
+                                          Ui.Raise(f.btnkaydet, "Click")
+                                          f.MenuItem4.PerformClick()
+                                          Assert.Equal({"Yeni kayıt için gerekli İşlem Numarası alınamadı. SQL Server ile bağlantı kesilmediğinden emin olunuz."}, Ui.Boxes)
+                                          Assert.Equal(1, f.TBLSTOKHARDETBAGBindingSource.Count)
+                                      End Sub)
         Assert.Equal("0 500", Sunucu("SELECT (SELECT count(*) FROM STOKHARDETBAG) || ' ' || ISLEMNO FROM ADIGSABITLER"))
     End Sub
 

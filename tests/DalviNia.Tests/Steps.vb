@@ -41,6 +41,17 @@ Public NotInheritable Class Steps
                                                      ({"Stok Seçimi Yapabilir", "1"}), ({"Stok Uyarısı geçebilsin", "1"}), ({"Tahsilat Silebilir", "1"}),
                                                      ({"Varsayılan Cari Fiyat Grubu", ""}), ({"Yazıcı Portu", "COM1"}), ({"Yazıcı Portu2", "COM2"}), ({"Yeni Cari Kart Açma", "1"})}
 
+    ' Runs body (as Ui.Run does) while the server catalog's transaction counter cannot be advanced:
+    ' an UPDATE of ADIGSABITLER aborts.
+    Public Shared Sub IslemNoKilitli(ByVal catalog As String, ByVal body As Action)
+        Db.Sql(catalog, "CREATE TRIGGER IslemNoKilitli BEFORE UPDATE ON ADIGSABITLER BEGIN SELECT RAISE(ABORT, 'kilitli'); END")
+        Try
+            Ui.Run(body)
+        Finally
+            Db.Sql(catalog, "DROP TRIGGER IslemNoKilitli")
+        End Try
+    End Sub
+
     ' A user's settings (name, value) in a server catalog's KullaniciAyarlari.
     Public Shared Sub AddSettings(ByVal catalog As String, ByVal kullaniciNo As Integer, ByVal ayarlar As IEnumerable(Of String()))
         For Each ayar As String() In ayarlar
