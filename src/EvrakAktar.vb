@@ -160,10 +160,6 @@ Public Class EvrakAktar
     End Sub
 
     Private Sub Aktar()
-        If Not IsNumeric(txtportfoyno.Text) Then
-            MsgBox("Portföy No Bilgisini Girmeliniz")
-            Exit Sub
-        End If
         Dim turu As String
         ' Any other type leaves turu as Nothing, and that is what gets written to Durum.
         If CekSenet.cmbturu.Text = "Çek Girişi" Then turu = "CG"
