@@ -127,7 +127,7 @@ Public Class CariHareketler
         Dim fatbas As SqlDataReader
         Dim baglanti As New SqlConnection
         ' The database name is "Ent_" followed by the company code typed at login.
-        baglanti = New SqlConnection("Data Source=" & Login.txtsunucu.Text & ";persist security info=True;uid=YOUR_USER;password=YOUR_PASSWORD;initial catalog=Ent_" & Login.txtfirma.Text & ";")
+        baglanti = New SqlConnection((New SqlConnectionStringBuilder("persist security info=True;uid=YOUR_USER;password=YOUR_PASSWORD") With {.DataSource = Login.txtsunucu.Text, .InitialCatalog = "Ent_" & Login.txtfirma.Text}).ConnectionString)
         Dim fatsor As New SqlCommand("select * from STOKHAR Where IslemNo=@IslemNo", baglanti)
         fatsor.Parameters.Add("@IslemNo", SqlDbType.Int).Value = IslemNo
         Try

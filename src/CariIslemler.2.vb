@@ -399,7 +399,7 @@ Partial Public Class CariIslemler
                     Cursor.Current = Cursors.WaitCursor
                     ' The catalog name is "Ent_" followed by the firm code entered on the login
                     ' form.
-                    sqlbaglanti = New SqlConnection("Data Source=" & Login.txtsunucu.Text & ";" & "persist security info=True;uid=DB_USER;password=DB_PASSWORD;initial catalog=Ent_" & Login.txtfirma.Text & ";")
+                    sqlbaglanti = New SqlConnection((New SqlConnectionStringBuilder("persist security info=True;uid=DB_USER;password=DB_PASSWORD") With {.DataSource = Login.txtsunucu.Text, .InitialCatalog = "Ent_" & Login.txtfirma.Text}).ConnectionString)
                     Dim kayitsayisi As Integer
                     Dim sayac As Integer
                     kayitsayisi = 0

@@ -342,7 +342,7 @@ Partial Public Class CariKartlar
         Dim Kayit As DataRowView
         ' Server address and company come from the login screen. The catalog name is "Ent_"
         ' followed by the company text.
-        MusBag = New SqlClient.SqlConnection("Data Source=" & Login.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=<password>;initial catalog=Ent_" & Login.txtfirma.Text & ";")
+        MusBag = New SqlClient.SqlConnection((New SqlClient.SqlConnectionStringBuilder("persist security info=True;uid=ENTEGRE;password=<password>") With {.DataSource = Login.txtsunucu.Text, .InitialCatalog = "Ent_" & Login.txtfirma.Text}).ConnectionString)
         'Önce Seçili Carinin Hareketlerini Çek
         Dim SeciliCari As DataRowView = TBLCARIKARTLARBindingSource.Current
         MusCom = New SqlClient.SqlCommand("select * from ACARI Where MUSNO=@MUSNO", MusBag)

@@ -71,7 +71,7 @@ Partial Public Class CariKartlar
         Dim SBakiye As String
         ' The catalog name is "Ent_" followed by the firm field, so firm "01" opens catalog
         ' "Ent_01".
-        Dim BCN As New SqlConnection("Data Source=" + Login.txtsunucu.Text + ";persist security info=True;uid=ENTEGRE;password=<password>;initial catalog=Ent_" + Login.txtfirma.Text + ";")
+        Dim BCN As New SqlConnection((New SqlConnectionStringBuilder("persist security info=True;uid=ENTEGRE;password=<password>") With {.DataSource = Login.txtsunucu.Text, .InitialCatalog = "Ent_" + Login.txtfirma.Text}).ConnectionString)
         BCN.Open()
         Dim CMD As SqlCommand = BCN.CreateCommand()
         CMD.CommandText = "select MUSBORC,MUSALACAK,MUSBAKIYE from AMUSTERI where MUSKOD=@MUSKOD"

@@ -312,7 +312,7 @@ Partial Public Class CekSenet
             Dim SQLbaglan As New SqlConnection
             ' The server and database come from the login form, so firm "001" selects catalog
             ' Ent_001.
-            SQLbaglan = New SqlConnection("Data Source=" & Login.txtsunucu.Text & ";persist security info=True;uid=<DB_USER>;password=<DB_PASSWORD>;initial catalog=Ent_" & Login.txtfirma.Text & ";")
+            SQLbaglan = New SqlConnection((New SqlConnectionStringBuilder("persist security info=True;uid=<DB_USER>;password=<DB_PASSWORD>") With {.DataSource = Login.txtsunucu.Text, .InitialCatalog = "Ent_" & Login.txtfirma.Text}).ConnectionString)
             Dim sqlcmd As New SqlCommand("INSERT INTO BORDRO (BORDRONO, EVRAKTUR, TARIH, MUSKODU, MUSADI, TUTAR, DURUM, ISLEMNO, MUSNO, DovizTut, DovizCinsi, DovizKodu, KULNO, KULADI,SaticiKodu,SaticiAdi,AcikKapali, Departman, KayitDuzeyi) VALUES (@BORDRONO, @EVRAKTUR, @TARIH, @MUSKODU, @MUSADI, @TUTAR, @DURUM, @ISLEMNO, @MUSNO, @DovizTut, @DovizCinsi, @DovizKodu, @KULNO, @KULADI,@SaticiKodu,@SaticiAdi,@AcikKapali, @Departman, @KayitDuzeyi)", SQLbaglan)
             Dim drv, drv1 As DataRowView
             drv = TBLBORDROBindingSource.Current

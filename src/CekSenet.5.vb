@@ -14,7 +14,7 @@ Partial Public Class CekSenet
             Dim objConnection As New SqlConnection
             ' The database name is "Ent_" plus the firm text from the login form, so firm "001"
             ' targets Ent_001.
-            objConnection = New SqlConnection("Data Source=" & Login.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=YOUR_DB_PASSWORD;initial catalog=Ent_" & Login.txtfirma.Text & ";")
+            objConnection = New SqlConnection((New SqlConnectionStringBuilder("persist security info=True;uid=ENTEGRE;password=YOUR_DB_PASSWORD") With {.DataSource = Login.txtsunucu.Text, .InitialCatalog = "Ent_" & Login.txtfirma.Text}).ConnectionString)
 
 
             Dim drv As DataRowView = TBLBORDROBindingSource.Current
@@ -142,7 +142,7 @@ Partial Public Class CekSenet
             ' code and salesperson.
             SabitlerAl()
             Dim objConnection As New SqlConnection
-            objConnection = New SqlConnection("Data Source=" & Login.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=YOUR_DB_PASSWORD;initial catalog=Ent_" & Login.txtfirma.Text & ";")
+            objConnection = New SqlConnection((New SqlConnectionStringBuilder("persist security info=True;uid=ENTEGRE;password=YOUR_DB_PASSWORD") With {.DataSource = Login.txtsunucu.Text, .InitialCatalog = "Ent_" & Login.txtfirma.Text}).ConnectionString)
             Dim commandARI As New SqlCommand("insert into ACARI (TESSIRNO,MUSNO,MUSADI,TARIH,ACIKLAMA,BORC,ALACAK,BA,BAACIKLA,BAKIYE,BORDRONO,ISLEMNO,TDATE,DOVIZTUT,DOVIZCINSI,MUSKOD,DOVIZKODU,BELGENO,KULNO,KULADI,SaticiKodu,SaticiAdi,CariOPlanGunu,GunAy,OpsiyonGunu,AcikKapali,DovizBorc,DovizAlacak,VardiyaKodu,VardiyaDurumu,Departman,IslemNo2,KayitDuzeyi,KayitDuzeyiNo,IslemNo3,OnOdeme,VadeTarihi,IsIstasyonKodu,IsIstasyonAdi,SiraNo,VardiyaNo)" & _
             "values(@TESSIRNO,@MUSNO,@MUSADI,@TARIH,@ACIKLAMA,@BORC,@ALACAK,@BA,@BAACIKLA,0,@BORDRONO,@ISLEMNO,@TDATE,@DOVIZTUT,@DOVIZCINSI,@MUSKOD,@DOVIZKODU,@BELGENO,@KULNO,@KULADI,@SaticiKodu,@SaticiAdi,@CariOPlanGunu,@GunAy,@OpsiyonGunu,'A',@DovizBorc,@DovizAlacak,'99','Bekliyor',@Departman,0,0,0,0,'H',@VadeTarihi,'01','Merkez',1,@VardiyaNo)", objConnection)
 
@@ -232,7 +232,7 @@ Partial Public Class CekSenet
 
         Try
             Dim objConnection As New SqlConnection
-            objConnection = New SqlConnection("Data Source=" & Login.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=YOUR_DB_PASSWORD;initial catalog=Ent_" & Login.txtfirma.Text & ";")
+            objConnection = New SqlConnection((New SqlConnectionStringBuilder("persist security info=True;uid=ENTEGRE;password=YOUR_DB_PASSWORD") With {.DataSource = Login.txtsunucu.Text, .InitialCatalog = "Ent_" & Login.txtfirma.Text}).ConnectionString)
             Dim commandODE As New SqlCommand("insert into Odeme (IslemNo,Tarih,Tutar,Aciklama,Durum,CariNo,CariKodu,CariAdi,Borc,Alacak,Bakiye,ValorB,ValorA,NoNo,KULNO,KULADI,BAAcikla,Departman,KayitDuzeyi,SiraNo,Modul)" & _
            "values (@IslemNo,@Tarih,@Tutar,@Aciklama,@Durum,@CariNo,@CariKodu,@CariAdi,@Borc,@Alacak,0,0,0,0,@KULNO,@KULADI,@BAAcikla,@Departman,0,1,'001')", objConnection)
 
@@ -272,7 +272,7 @@ Partial Public Class CekSenet
         Dim conn As New SqlConnection
         IslemNoAlindi = False
         Try
-            conn = New SqlConnection("Data Source=" & Login.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=YOUR_DB_PASSWORD;initial catalog=Ent_" & Login.txtfirma.Text & ";")
+            conn = New SqlConnection((New SqlConnectionStringBuilder("persist security info=True;uid=ENTEGRE;password=YOUR_DB_PASSWORD") With {.DataSource = Login.txtsunucu.Text, .InitialCatalog = "Ent_" & Login.txtfirma.Text}).ConnectionString)
             conn.Open()
             Dim cmd As New SqlCommand("select ISLEMNO from ADIGSABITLER", conn)
             Dim drIslem As SqlDataReader = cmd.ExecuteReader
@@ -286,7 +286,7 @@ Partial Public Class CekSenet
 
             Dim con As New SqlConnection
             Dim sqlcmd As String
-            con.ConnectionString = String.Format("Data Source=" & Login.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=YOUR_DB_PASSWORD;initial catalog=Ent_" & Login.txtfirma.Text & ";")
+            con.ConnectionString = (New SqlConnectionStringBuilder("persist security info=True;uid=ENTEGRE;password=YOUR_DB_PASSWORD") With {.DataSource = Login.txtsunucu.Text, .InitialCatalog = "Ent_" & Login.txtfirma.Text}).ConnectionString
             sqlcmd = "select ISLEMNO from ADIGSABITLER"
             Dim da As New SqlDataAdapter(sqlcmd, con)
             ' The UPDATE runs only after the read, so the number just taken is the pre-increment

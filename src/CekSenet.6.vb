@@ -8,7 +8,7 @@ Partial Public Class CekSenet
     ''' </summary>
     Private Sub SabitlerAl()
         Try
-            Using SQLCONN As New SqlConnection("Data Source=" & Login.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=<password>;initial catalog=" & "Ent_" & Login.txtfirma.Text & ";")
+            Using SQLCONN As New SqlConnection((New SqlConnectionStringBuilder("persist security info=True;uid=ENTEGRE;password=<password>") With {.DataSource = Login.txtsunucu.Text, .InitialCatalog = "Ent_" & Login.txtfirma.Text}).ConnectionString)
 
                 SQLCONN.Open()
 
@@ -56,7 +56,7 @@ Partial Public Class CekSenet
     ''' </summary>
     Private Sub BordroNoAl()
         Try
-            Using SQLCONN As New SqlConnection("Data Source=" & Login.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=<password>;initial catalog=" & "Ent_" & Login.txtfirma.Text & ";")
+            Using SQLCONN As New SqlConnection((New SqlConnectionStringBuilder("persist security info=True;uid=ENTEGRE;password=<password>") With {.DataSource = Login.txtsunucu.Text, .InitialCatalog = "Ent_" & Login.txtfirma.Text}).ConnectionString)
 
                 SQLCONN.Open()
 
@@ -71,7 +71,7 @@ Partial Public Class CekSenet
                 SQLCONN.Close()
 
                 Dim Connect As New SqlConnection
-                Connect.ConnectionString = String.Format("Data Source=" & Login.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=<password>;initial catalog=" & "Ent_" & Login.txtfirma.Text & ";")
+                Connect.ConnectionString = (New SqlConnectionStringBuilder("persist security info=True;uid=ENTEGRE;password=<password>") With {.DataSource = Login.txtsunucu.Text, .InitialCatalog = "Ent_" & Login.txtfirma.Text}).ConnectionString
                 Dim Selection As New SqlDataAdapter("select BORDRONO from ADIGSABITLER", Connect)
                 Dim numaraGuncelle As New SqlCommand("UPDATE ADIGSABITLER SET BORDRONO=BORDRONO+1", Connect)
                 ' The read and the increment run on separate connections with no transaction around
@@ -97,7 +97,7 @@ Partial Public Class CekSenet
             Dim table As New DataTable
 
             Dim Connect As New SqlConnection()
-            Connect.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=<password>;initial catalog={1};", Login.txtsunucu.Text, "Ent_" & Login.txtfirma.Text)
+            Connect.ConnectionString = (New SqlConnectionStringBuilder("persist security info=True;uid=ENTEGRE;password=<password>") With {.DataSource = Login.txtsunucu.Text, .InitialCatalog = "Ent_" & Login.txtfirma.Text}).ConnectionString
             Dim Selection As New SqlDataAdapter(selSqlStatement, Connect)
             ' A parameter whose value is Nothing is sent without a value and the query fails.
             ' Coalescing to an empty string lets the query run.
@@ -125,7 +125,7 @@ Partial Public Class CekSenet
     ''' </summary>
     Private Sub PortfoyNoAl()
         Try
-            Using SQLCONN As New SqlConnection("Data Source=" & Login.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=<password>;initial catalog=" & "Ent_" & Login.txtfirma.Text & ";")
+            Using SQLCONN As New SqlConnection((New SqlConnectionStringBuilder("persist security info=True;uid=ENTEGRE;password=<password>") With {.DataSource = Login.txtsunucu.Text, .InitialCatalog = "Ent_" & Login.txtfirma.Text}).ConnectionString)
 
                 SQLCONN.Open()
 
@@ -139,7 +139,7 @@ Partial Public Class CekSenet
                 SQLCONN.Close()
 
                 Dim Connect As New SqlConnection
-                Connect.ConnectionString = String.Format("Data Source=" & Login.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=<password>;initial catalog=" & "Ent_" & Login.txtfirma.Text & ";")
+                Connect.ConnectionString = (New SqlConnectionStringBuilder("persist security info=True;uid=ENTEGRE;password=<password>") With {.DataSource = Login.txtsunucu.Text, .InitialCatalog = "Ent_" & Login.txtfirma.Text}).ConnectionString
                 Dim Selection As New SqlDataAdapter("select PORTFOYNO from ADIGSABITLER", Connect)
                 Dim numaraGuncelle As New SqlCommand("UPDATE ADIGSABITLER SET PORTFOYNO=PORTFOYNO+1", Connect)
                 Connect.Open()
@@ -160,7 +160,7 @@ Partial Public Class CekSenet
     Private Sub CariHareketYaz()
         Try
             Dim Connect As New SqlConnection
-            Connect.ConnectionString = String.Format("Data Source=" & Login.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=<password>;initial catalog=" & "Ent_" & Login.txtfirma.Text & ";")
+            Connect.ConnectionString = (New SqlConnectionStringBuilder("persist security info=True;uid=ENTEGRE;password=<password>") With {.DataSource = Login.txtsunucu.Text, .InitialCatalog = "Ent_" & Login.txtfirma.Text}).ConnectionString
 
             Dim DormanizeHareket As New SqlCommand("insert into ACARI (TESSIRNO,MUSNO,MUSADI,TARIH,ACIKLAMA,BORC,ALACAK,BA,BAACIKLA,BAKIYE,BORDRONO,ISLEMNO,TDATE,DOVIZTUT,DOVIZCINSI,MUSKOD,DOVIZKODU,BELGENO,KULNO,KULADI,SaticiKodu,SaticiAdi,CariOPlanGunu,GunAy,OpsiyonGunu,AcikKapali,DovizBorc,DovizAlacak,VardiyaKodu,VardiyaDurumu,Departman,IslemNo2,KayitDuzeyi,KayitDuzeyiNo,IslemNo3,OnOdeme,VadeTarihi,IsIstasyonKodu,IsIstasyonAdi,SiraNo,VardiyaNo)" & _
                                                    "values(@TESSIRNO,@MUSNO,@MUSADI,@TARIH,@ACIKLAMA,@BORC,@ALACAK,@BA,@BAACIKLA,0,@BORDRONO,@ISLEMNO,@TDATE,@DOVIZTUT,@DOVIZCINSI,@MUSKOD,@DOVIZKODU,@BELGENO,@KULNO,@KULADI,@SaticiKodu,@SaticiAdi,@CariOPlanGunu,@GunAy,@OpsiyonGunu,'A',@DovizBorc,@DovizAlacak,'99','Bekliyor','01000000',0,0,0,0,'H',@VadeTarihi,'01','Merkez',1,@VardiyaNo)", Connect)
@@ -257,7 +257,7 @@ Partial Public Class CekSenet
     Private Sub KasaHareketYaz()
         Try
             Dim Connect As New SqlConnection
-            Connect.ConnectionString = String.Format("Data Source=" & Login.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=<password>;initial catalog=" & "Ent_" & Login.txtfirma.Text & ";")
+            Connect.ConnectionString = (New SqlConnectionStringBuilder("persist security info=True;uid=ENTEGRE;password=<password>") With {.DataSource = Login.txtsunucu.Text, .InitialCatalog = "Ent_" & Login.txtfirma.Text}).ConnectionString
 
             Dim myselection As New SqlDataAdapter("select * from KASA", Connect)
 

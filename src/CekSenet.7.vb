@@ -14,7 +14,7 @@ Partial Public Class CekSenet
 
         Dim sqlcon As New SqlConnection
         Try
-            sqlcon.ConnectionString = String.Format("Data Source=" + Login.txtsunucu.Text + ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" + Login.txtfirma.Text + ";")
+            sqlcon.ConnectionString = (New SqlConnectionStringBuilder("persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD") With {.DataSource = Login.txtsunucu.Text, .InitialCatalog = "Ent_" + Login.txtfirma.Text}).ConnectionString
             Dim sqlda As New SqlDataAdapter("select * from Odeme", sqlcon)
             ' Bakiye, ValorB, ValorA and NoNo are always written as 0. Departman, KayitDuzeyi,
             ' SiraNo and Modul are fixed literals, so only the parameters bind per row.

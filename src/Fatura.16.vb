@@ -100,7 +100,7 @@ Partial Public Class Fatura
     ''' to the document, the invoice or order writes, then the local copy removed.
     ''' </summary>
     Private Sub SunucuyaYaz(ByVal PocketIslemNo As Integer)
-        sqlbaglanti = New SqlConnection("Data Source=" & Login.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=<password>;initial catalog=Ent_" & Login.txtfirma.Text & ";")
+        sqlbaglanti = New SqlConnection((New SqlConnectionStringBuilder("persist security info=True;uid=ENTEGRE;password=<password>") With {.DataSource = Login.txtsunucu.Text, .InitialCatalog = "Ent_" & Login.txtfirma.Text}).ConnectionString)
         ' With no server the document stays on the handheld to be sent again.
         Try
             sqlbaglanti.Open()

@@ -45,7 +45,7 @@ Public Class Login
         Sabitler.Show()
         Sabitler.Hide()
         If chkonlineaktif.Checked Then
-            Dim baglantistr As String = "Data Source=" + txtsunucu.Text + ";persist security info=True;uid=ENTEGRE;password=<password>;initial catalog=Ent_" + txtfirma.Text + ";"
+            Dim baglantistr As String = (New SqlConnectionStringBuilder("persist security info=True;uid=ENTEGRE;password=<password>") With {.DataSource = txtsunucu.Text, .InitialCatalog = "Ent_" + txtfirma.Text}).ConnectionString
             sunucubaglantisi = New SqlConnection(baglantistr)
             sunucubaglantisi.Open()
             'FiyatGrupları Getir
@@ -245,7 +245,7 @@ Public Class Login
                 For i = 1 To RecCount
                     TBLKULLANICILARBindingSource.RemoveCurrent()
                 Next
-                Dim baglantistr As String = "Data Source=" + txtsunucu.Text + ";persist security info=True;uid=ENTEGRE;password=<password>;initial catalog=Ent_" + txtfirma.Text + ";"
+                Dim baglantistr As String = (New SqlConnectionStringBuilder("persist security info=True;uid=ENTEGRE;password=<password>") With {.DataSource = txtsunucu.Text, .InitialCatalog = "Ent_" + txtfirma.Text}).ConnectionString
                 Dim sunucubaglantisi As New SqlConnection(baglantistr)
                 sunucubaglantisi.Open()
                 Dim sunucukomut As SqlCommand = sunucubaglantisi.CreateCommand
