@@ -15,8 +15,8 @@ Partial Public Class CariKartlar
         CepTextBox.Text = ""
         IlTextBox.Text = ""
         IlceTextBox.Text = ""
-        ' Numeric fields start at 0 rather than empty, because their text is copied straight into
-        ' the new row on save.
+        ' Numeric fields start at 0 rather than empty. Their text is copied into the new row on
+        ' save, an emptied one as 0.
         RiskLimitiTextBox.Text = "0"
         FiyatGrupComboBox.Text = ""
         CariTipiComboBox.Text = ""
@@ -68,7 +68,7 @@ Partial Public Class CariKartlar
             NewRow.Item("Cep") = CepTextBox.Text
             NewRow.Item("Il") = IlTextBox.Text
             NewRow.Item("Ilce") = IlceTextBox.Text
-            NewRow.Item("RiskLimiti") = RiskLimitiTextBox.Text
+            NewRow.Item("RiskLimiti") = IIf(RiskLimitiTextBox.Text = "", 0, RiskLimitiTextBox.Text)
             NewRow.Item("FiyatGrup") = FiyatGrupComboBox.Text
             NewRow.Item("CariTipi") = CariTipiComboBox.Text
             NewRow.Item("VergiDairesi") = VergiDairesiTextBox.Text
@@ -76,10 +76,10 @@ Partial Public Class CariKartlar
             NewRow.Item("Aciklama1") = Aciklama1TextBox.Text
             NewRow.Item("Aciklama2") = Aciklama2TextBox.Text
             NewRow.Item("Aciklama3") = Aciklama3TextBox.Text
-            NewRow.Item("Iskonto1") = Iskonto1TextBox.Text
-            NewRow.Item("Iskonto2") = Iskonto2TextBox.Text
-            NewRow.Item("Iskonto3") = Iskonto3TextBox.Text
-            NewRow.Item("VadeGun") = VadeGunTextBox.Text
+            NewRow.Item("Iskonto1") = IIf(Iskonto1TextBox.Text = "", 0, Iskonto1TextBox.Text)
+            NewRow.Item("Iskonto2") = IIf(Iskonto2TextBox.Text = "", 0, Iskonto2TextBox.Text)
+            NewRow.Item("Iskonto3") = IIf(Iskonto3TextBox.Text = "", 0, Iskonto3TextBox.Text)
+            NewRow.Item("VadeGun") = IIf(VadeGunTextBox.Text = "", 0, VadeGunTextBox.Text)
             NewRow.Item("GunAy") = GunAyTextBox.Text
             NewRow.Item("FaturaKes") = "H"
             NewRow.Item("Kilitli") = "Açık"

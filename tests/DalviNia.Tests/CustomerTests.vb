@@ -68,7 +68,7 @@ Public Class CustomerTests
                End Sub)
     End Sub
 
-    ' C3: a new card is saved on the device (PckCari E) and, having no movements, deleted with btnsil.
+    ' C3: a new card is saved on the device (PckCari E; an emptied risk limit as 0) and, having no movements, deleted with btnsil.
     <Fact>
     Public Sub C3_Add_a_card_and_delete_it()
         Card("C001", "ALFA MARKET")
@@ -80,8 +80,9 @@ Public Class CustomerTests
                    f.CariKoduTextBox.Text = "Y001"
                    f.CariAdiTextBox.Text = "YENİ MÜŞTERİ"
                    f.Tel1TextBox.Text = "5550000"
+                   f.RiskLimitiTextBox.Text = ""
                    Ui.Raise(f.btnkaydet, "Click")
-                   Assert.Equal("YENİ MÜŞTERİ|5550000|E|E", Db.Sql(Db.Local, "SELECT CariAdi || '|' || Tel1 || '|' || PckCari || '|' || RutIci FROM TBLCARIKARTLAR WHERE CariKodu = 'Y001'"))
+                   Assert.Equal("YENİ MÜŞTERİ|5550000|E|E|0.0", Db.Sql(Db.Local, "SELECT CariAdi || '|' || Tel1 || '|' || PckCari || '|' || RutIci || '|' || RiskLimiti FROM TBLCARIKARTLAR WHERE CariKodu = 'Y001'"))
                    Assert.Equal({"C001", "Y001"}, Kodlar(f.TBLCARIKARTLARBindingSource))
                    Assert.True(f.btnsil.Visible)
                    f.TBLCARIKARTLARBindingSource.Position = 1
