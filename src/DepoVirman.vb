@@ -11,6 +11,11 @@ Imports System.IO.Ports
 ''' </summary>
 Public Class DepoVirman
     Dim islem As String = "incele"
+    ''' <summary>
+    ''' True while the tab handler switches back to the detail tab, so that the pass it raises
+    ''' loads nothing over the slip being entered.
+    ''' </summary>
+    Dim SekmeGeriAliniyor As Boolean = False
     Public AktifIslemNo As Integer = 0
     Public KlavyeAcilacakMi As String = "Evet"
     Dim ListedeVarmi As String
@@ -342,6 +347,7 @@ Public Class DepoVirman
     Private Sub btnduzelt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnduzelt.Click
         Dim drv As DataRowView
         drv = Me.TBLDEPOHARDETBAGBindingSource.Current
+        If drv Is Nothing Then Exit Sub
         islem = "düzelt"
         AktifIslemNo = drv.Item("PocketIslemNo")
         DataGirisModuAc()
@@ -353,9 +359,14 @@ Public Class DepoVirman
     Private Sub tabdepo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tabdepo.SelectedIndexChanged
         Try
             ' While a slip is being created or edited, the list tab cannot stay open. The handler
-            ' switches straight back to the detail tab, which raises this handler again.
+            ' switches straight back to the detail tab, which raises this handler again; neither
+            ' pass reloads the header or the lines, so what was entered is kept.
+            If SekmeGeriAliniyor Then Exit Sub
             If islem <> "incele" And Me.tabdepo.SelectedIndex = 0 Then
+                SekmeGeriAliniyor = True
                 Me.tabdepo.SelectedIndex = 1
+                SekmeGeriAliniyor = False
+                Exit Sub
             End If
             ' In new mode the header typed so far must not be overwritten by the list's current
             ' row.
@@ -381,6 +392,7 @@ Public Class DepoVirman
         If yaniti = 6 Then
             Dim drv As DataRowView
             drv = Me.TBLDEPOHARDETBAGBindingSource.Current
+            If drv Is Nothing Then Exit Sub
             Dim deletedID As Integer = drv.Item("PocketIslemNo")
             ' The slip's lines are read before they go, so that StokSonBakiyeYaz can write their
             ' cards' balances without them (as Fatura's delete does).

@@ -134,6 +134,9 @@ Public Class StockTests
         Ui.Run(Sub()
                    Ac("Stok", Function(m) m.lstStok, "Depo Virman")
                    Dim depo As DalviNia.DepoVirman = DalviNia.My.MyProject.Forms.DepoVirman
+                   ' Düzelt and Sil on the empty list do nothing.
+                   Ui.Raise(depo.btnduzelt, "Click")
+                   Ui.Raise(depo.btnsil, "Click")
                    Ui.Raise(depo.btnyeni, "Click")
                    depo.cmbcikisdepo.Text = "ANA DEPO"
                    depo.cmbgirisdepo.Text = "MERKEZ DEPO"
@@ -144,10 +147,13 @@ Public Class StockTests
                    Okut(depo, "KB1")
                    depo.txtcarpan.Text = "10"
                    Okut(depo, "C1")
+                   ' A tap on the list tab goes back to the slip with its lines.
+                   depo.tabdepo.SelectedIndex = 0
+                   Assert.Equal(1, depo.tabdepo.SelectedIndex)
                    Assert.Equal("3", depo.lblsatirsayisi.Text)
                    Ui.Raise(depo.btnkaydet, "Click")
                End Sub)
-        Assert.Empty(Ui.Boxes)
+        Assert.Equal({"Depo Virman İşlemi Silmek İstediğinize Emin Misiniz?"}, Ui.Boxes)
         Assert.Equal("A1 36 3 KOLI|B1 24 2 KOLI|C1 10 10 ADET", Db.Sql(Db.Local, "SELECT group_concat(printf('%s %g %g %s', StokKodu, Miktar, FaturaMiktari, Birim), '|') FROM (SELECT * FROM TBLSTOKHAR ORDER BY StokKodu)"))
     End Sub
 
