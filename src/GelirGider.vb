@@ -397,9 +397,10 @@ Public Class GelirGider
         If islem <> "incele" And tabgelirgider.SelectedIndex = 0 Then
             tabgelirgider.SelectedIndex = 1
         End If
-        ' In view or edit mode, the detail tab shows the current list row. New entries are skipped
-        ' so the cleared fields survive.
-        If tabgelirgider.SelectedIndex > 0 And islem <> "yeni" Then
+        ' In view mode, the detail tab shows the current list row. New entries and edits are
+        ' skipped so the fields being typed survive the switch back (Düzelt loads the row before
+        ' islem becomes "duzelt").
+        If tabgelirgider.SelectedIndex > 0 And islem = "incele" Then
             Dim drv As DataRowView
             Try
                 drv = TBLGELIRGIDERBindingSource.Current
@@ -528,6 +529,7 @@ Public Class GelirGider
         Dim Cevap As Integer
         Dim drv As DataRowView
         drv = TBLGELIRGIDERBindingSource.Current
+        If drv Is Nothing Then Exit Sub
 
         Cevap = MsgBox("Kayıt Silinecek Emin Misiniz?", MsgBoxStyle.YesNo)
         ' Kasa and cari movements are both deleted by PocketIslemNo, whichever account the entry

@@ -117,6 +117,8 @@ Public Class CashReportTests
                    Ui.Raise(gg.btnduzelt, "Click")
                    Assert.Equal("75", gg.TutarTextBox.Text)
                    gg.TutarTextBox.Text = "80"
+                   gg.tabgelirgider.SelectedIndex = 0
+                   Assert.Equal(1, gg.tabgelirgider.SelectedIndex)
                    Ui.Raise(gg.btnkaydet, "Click")
                    Assert.Equal("80|80", Db.Sql(Db.Local, "SELECT (SELECT printf('%g', Borc)" & Yeni & "group_concat(printf('%g', Alacak)) FROM TBLKASAHAREKETLERI WHERE PocketIslemNo <> 1)"))
                    gg.TBLGELIRGIDERBindingSource.Position = 1
@@ -124,6 +126,15 @@ Public Class CashReportTests
                End Sub)
         Assert.Equal({"Kayıt Silinecek Emin Misiniz?"}, Ui.Boxes)
         Assert.Equal("5|5", Db.Sql(Db.Local, "SELECT (SELECT group_concat(printf('%g', Borc)) FROM TBLGELIRGIDER) || '|' || (SELECT group_concat(printf('%g', Alacak)) FROM TBLKASAHAREKETLERI)"))
+    End Sub
+
+    ' Sil on an empty list asks nothing and deletes nothing.
+    <Fact>
+    Public Sub G1_delete_on_an_empty_list()
+        Ui.Run(Sub()
+                   Ui.Raise(GelirGiderAc().btnsil, "Click")
+               End Sub)
+        Assert.Empty(Ui.Boxes)
     End Sub
 
     <Fact>
