@@ -149,8 +149,9 @@ Public Class Ziyaret
         Dim CurDrv As DataRowView = CariKartlar.TBLCARIKARTLARBindingSource.Current
 
         ' "B" takes the customer off the route. The picker opened by btnara lists only RutIci='E'
-        ' rows, so a customer saved here no longer appears there.
-        CurDrv("RutIci") = "B"
+        ' rows, so a customer saved here no longer appears there. A code and name typed by hand
+        ' that no card has leave the list empty, and no card changes.
+        If CurDrv IsNot Nothing Then CurDrv("RutIci") = "B"
         CariKartlar.TBLCARIKARTLARBindingSource.EndEdit()
         CariKartlar.TBLCARIKARTLARTableAdapter.Update(CariKartlar.PocketDataSet.TBLCARIKARTLAR)
         CariKartlar.PocketDataSet.AcceptChanges()
@@ -186,9 +187,11 @@ Public Class Ziyaret
         If islem <> "incele" And tabziyaretler.SelectedIndex = 0 Then
             tabziyaretler.SelectedIndex = 1
         End If
-        ' In view mode the detail fields are loaded from the row currently selected in the grid.
+        ' In view mode the detail fields are loaded from the row currently selected in the grid;
+        ' with no row in the list (none saved, or none the search matches) they are left as they are.
         If tabziyaretler.SelectedIndex = 1 And islem <> "yeni" Then 'Detay Sekmesiyse ve yeni girilmiyorsa bilgileri form üzerine taşı
             Dim dr As DataRowView = TBLZIYARETBindingSource.Current
+            If dr Is Nothing Then Exit Sub
             CariKoduTextBox.Text = dr("CariKodu")
             CariAdiTextBox.Text = dr("CariAdi")
             TarihDateTimePicker.Value = dr("Tarih")

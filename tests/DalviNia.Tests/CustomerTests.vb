@@ -563,7 +563,8 @@ Public Class CustomerTests
         Assert.Equal("E|B", Db.Sql(Db.Local, "SELECT group_concat(RutIci, '|') FROM (SELECT RutIci FROM TBLCARIKARTLAR ORDER BY CariKodu)"))
     End Sub
 
-    ' A code typed key by key into Ziyaret's search box keeps every key and filters the list.
+    ' A code typed key by key into Ziyaret's search box keeps every key and filters the list; the detail
+    ' tab opens on a search that matches no visit.
     <Fact>
     Public Sub C10_A_code_typed_into_the_visit_search_box()
         Db.Sql(Db.Local, "INSERT INTO TBLZIYARET (CariKodu, CariAdi, Tarih, Aciklama, AdresNo) VALUES ('C001', 'ALFA MARKET', '2024-03-01', 'Diğer', 1), ('C002', 'BETA BAKKAL', '2024-03-01', 'Diğer', 1)")
@@ -577,6 +578,8 @@ Public Class CustomerTests
                    Next
                    Assert.Equal("c002", z.txtkodbul.Text)
                    Assert.Equal("BETA BAKKAL", z.TBLZIYARETBindingSource.Cast(Of DataRowView)().Single()("CariAdi"))
+                   Ui.Key(z.txtkodbul, AscW("9"c))
+                   z.tabziyaretler.SelectedIndex = 1
                End Sub)
     End Sub
 
@@ -596,6 +599,22 @@ Public Class CustomerTests
                    Assert.Equal({"Bu cari kart için daha önce ziyaret notur girilmiştir. Tekrar Girilemez."}, Ui.Boxes)
                End Sub)
         Assert.Equal("C001,C002", Db.Sql(Db.Local, "SELECT group_concat(CariKodu) FROM (SELECT CariKodu FROM TBLZIYARET ORDER BY CariKodu)"))
+    End Sub
+
+    ' A visit for a code and name typed by hand that no card has is saved.
+    <Fact>
+    Public Sub A_visit_typed_by_hand_for_no_card_is_saved()
+        Card("C001", "ALFA MARKET")
+        Ui.Run(Sub()
+                   Giris()
+                   Steps.Tap(Forms.AnaMenu.lstCari, "Ziyaret İşlemleri")
+                   Dim z As DalviNia.Ziyaret = Forms.Ziyaret
+                   Ui.Raise(z.btnyeni, "Click")
+                   z.CariKoduTextBox.Text = "C009"
+                   z.CariAdiTextBox.Text = "ZETA"
+                   Ui.Raise(z.btnkaydet, "Click")
+               End Sub)
+        Assert.Equal("C009 ZETA|E", Db.Sql(Db.Local, "SELECT (SELECT CariKodu || ' ' || CariAdi FROM TBLZIYARET) || '|' || (SELECT RutIci FROM TBLCARIKARTLAR)"))
     End Sub
 End Class
 
