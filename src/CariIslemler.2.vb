@@ -328,6 +328,14 @@ Partial Public Class CariIslemler
                 Dim rowislem As DataRowView
                 rowislem = TBLCARIISLEMLERBindingSource.Current()
                 AktifIslemNo = rowislem("PocketIslemNo")
+                ' An edited collection gives its old amount back to its card's TaksitBakiye first;
+                ' SonBakiyeYaz then takes off the new one.
+                If rowislem("IslemTipi") = "Tahsilat" Then
+                    CariKartlar.TBLCARIKARTLARBindingSource.Filter = "CariKodu='" & rowislem("CariKodu").ToString.Replace("'", "''") & "' and CariAdi='" & rowislem("CariAdi").ToString.Replace("'", "''") & "'"
+                    Dim EskiCariSatir As DataRowView = CariKartlar.TBLCARIKARTLARBindingSource.Current
+                    EskiCariSatir.Item("TaksitBakiye") = CDbl(EskiCariSatir.Item("TaksitBakiye")) + CDbl(rowislem("Alacak"))
+                    EskiCariSatir.EndEdit()
+                End If
                 rowislem("CariNo") = IslemCariNo
                 rowislem("CariKodu") = CariKoduTextBox.Text
                 rowislem("CariAdi") = CariAdiTextBox.Text

@@ -245,6 +245,9 @@ Partial Public Class CariIslemler
                 'Secili kaydın Cari Kodunu oku
                 Dim CariTmp As String = HareketSatir.Item("CariKodu")
                 Dim CariAdiTmp As String = HareketSatir.Item("CariAdi")
+                ' A collection's amount, which SonBakiyeYaz took off TaksitBakiye, goes back to it.
+                Dim TahsilatTmp As Double = 0.0
+                If HareketSatir.Item("IslemTipi") = "Tahsilat" Then TahsilatTmp = CDbl(HareketSatir.Item("Alacak"))
 
                 'Secili kaydın işlem Noid sini oku. Yani aktifislemno.
                 AktifIslemNo = HareketSatir.Item("PocketIslemNo")
@@ -283,8 +286,9 @@ Partial Public Class CariIslemler
                 Dim CariSatir As DataRowView = CariKartlar.TBLCARIKARTLARBindingSource.Current
                 CariSatir.Item("Borc") = Borculari
                 CariSatir.Item("Alacak") = Alacakları
-                ' Unlike SonBakiyeYaz, deleting leaves TaksitBakiye and RutIci unchanged.
+                ' Unlike SonBakiyeYaz, deleting leaves RutIci unchanged.
                 CariSatir.Item("Bakiye") = Format(Bakiye, "#0.00")
+                CariSatir.Item("TaksitBakiye") = CDbl(CariSatir.Item("TaksitBakiye")) + TahsilatTmp
 
                 CariKartlar.TBLCARIKARTLARBindingSource.EndEdit()
                 CariKartlar.TBLCARIKARTLARTableAdapter.Update(CariKartlar.PocketDataSet.TBLCARIKARTLAR)

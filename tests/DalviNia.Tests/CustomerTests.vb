@@ -444,6 +444,29 @@ Public Class CustomerTests
         Assert.Equal("1|80.0", Db.Sql(Db.Local, "SELECT group_concat(PocketIslemNo) || '|' || (SELECT Bakiye FROM TBLCARIKARTLAR) FROM TBLCARIISLEMLER"))
     End Sub
 
+    ' C7: a collection takes its amount off the card's instalment balance; edited, it takes the new amount
+    ' in place of the old; deleted, it gives its amount back.
+    <Fact>
+    Public Sub C7_A_collection_edited_and_deleted_keeps_the_instalment_balance()
+        Card("C001", "ALFA MARKET")
+        Db.Sql(Db.Local, "UPDATE TBLCARIKARTLAR SET TaksitBakiye = 300")
+        Ui.Run(Sub()
+                   Giris()
+                   Dim f As DalviNia.CariIslemler = YeniIslem(0, "Tahsilat", "250")
+                   Ui.Answers.Enqueue(DialogResult.No)
+                   Ui.Raise(f.btnkaydet, "Click")
+                   Assert.Equal(50.0, Db.Sql(Db.Local, "SELECT TaksitBakiye FROM TBLCARIKARTLAR"))
+                   Ui.Raise(f.btnduzelt, "Click")
+                   f.TutarTextBox.Text = "200"
+                   Ui.Answers.Enqueue(DialogResult.No)
+                   Ui.Raise(f.btnkaydet, "Click")
+                   Assert.Equal(100.0, Db.Sql(Db.Local, "SELECT TaksitBakiye FROM TBLCARIKARTLAR"))
+                   Ui.Raise(f.btnsil, "Click")
+                   Assert.Equal({"Makbuz Yazdırılsın Mı?", "Makbuz Yazdırılsın Mı?", "Kayıt Silinecek Emin Misiniz?"}, Ui.Boxes)
+               End Sub)
+        Assert.Equal("0|300.0", Db.Sql(Db.Local, "SELECT (SELECT COUNT(*) FROM TBLCARIISLEMLER) || '|' || TaksitBakiye FROM TBLCARIKARTLAR"))
+    End Sub
+
     ' With no transaction of the device's in the list, edit and delete say so.
     <Fact>
     Public Sub Edit_and_delete_on_an_empty_transaction_list()
