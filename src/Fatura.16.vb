@@ -5,6 +5,8 @@ Partial Public Class Fatura
 
     Private PesinIskontoUygulandi As Boolean
     Private IslemNoAlindi As Boolean
+    ' Set by the Catch of each write to the server, so SunucuyaYaz keeps the document on the handheld.
+    Private AktarimHatasi As Boolean
 
     Private Sub btnsonduzelt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsonduzelt.Click
 
@@ -97,7 +99,8 @@ Partial Public Class Fatura
     ''' <summary>
     ''' Sends one document to the central server as CariIslemler does for its transactions: the
     ''' connection to Ent_ and the firm typed at login, a new transaction number, the lists narrowed
-    ''' to the document, the invoice or order writes, then the local copy removed.
+    ''' to the document, the invoice or order writes, then the local copy removed when none of
+    ''' them failed.
     ''' </summary>
     Private Sub SunucuyaYaz(ByVal PocketIslemNo As Integer)
         sqlbaglanti = New SqlConnection("Data Source=" & Login.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=<password>;initial catalog=Ent_" & Login.txtfirma.Text & ";")
@@ -113,12 +116,20 @@ Partial Public Class Fatura
         If Not IslemNoAlindi Then sqlbaglanti.Close() : Exit Sub
         TBLSTOKHARDETBAGBindingSource.Filter = "PocketIslemNo=" & PocketIslemNo
         TBLSTOKHARBindingSource.Filter = "PocketIslemNo=" & PocketIslemNo
+        AktarimHatasi = False
         If FormTuru = "Fatura" Then
             FaturaAktar()
         Else
             SiparisAktar()
         End If
         sqlbaglanti.Close()
+        ' A write that failed (its message shown) leaves the document on the handheld, the lists
+        ' as after a transfer, to be sent again.
+        If AktarimHatasi Then
+            TBLSTOKHARDETBAGBindingSource.Filter = "HareketTuru='" & If(FormTuru = "Fatura", "F", "S") & "'"
+            TBLSTOKHARBindingSource.RemoveFilter()
+            Exit Sub
+        End If
         AktarilanFaturaSil(PocketIslemNo)
         TBLSTOKHARTableAdapter.Fill(PocketDataSet.TBLSTOKHAR)
         TBLSTOKHARDETBAGTableAdapter.Fill(PocketDataSet.TBLSTOKHARDETBAG)
@@ -368,6 +379,7 @@ Partial Public Class Fatura
             FaturaBagliCariHareketlerAktar()
             FaturaOdemePlaniYaz()
         Catch ex As Exception
+            AktarimHatasi = True
             MsgBox("Yeni Fatura Yazma İşlemi Başarısız. Sunucu ile bağlantı bulunamadı.Lütfen tekrar bağlantı kurarak bilgiyi sunucuya aktarınız.")
         End Try
 

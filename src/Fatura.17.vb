@@ -115,6 +115,7 @@ Partial Public Class Fatura
             Next
             StokKartlari.TBLSTOKKARTLARIBindingSource.RemoveFilter()
         Catch ex As Exception
+            AktarimHatasi = True
             MsgBox("Yeni Fatura Detay Kalemi Yazma İşlemi Başarısız. SQL Server ile bağlantı kesilmediğinden emin olunuz.")
         End Try
     End Sub
@@ -178,6 +179,7 @@ Partial Public Class Fatura
             sqlkmt8.Parameters.Add("@BAAcikla", SqlDbType.NVarChar).Value = drvsthrttrcurrent("IslemTipi")
             sqlkmt8.ExecuteNonQuery()
         Catch ex As Exception
+            AktarimHatasi = True
             MsgBox("Yeni Faturaya ait ödeme planı Yazma İşlemi Başarısız. SQL Server ile bağlantı kesilmediğinden emin olunuz.")
         End Try
     End Sub

@@ -105,6 +105,7 @@ Partial Public Class Fatura
             End If
 
         Catch ex As Exception
+            AktarimHatasi = True
             MsgBox("Yeni Cari İşlem Yazma İşlemi Başarısız. SQL Server ile bağlantı kesilmediğinden emin olunuz.")
 
         End Try
@@ -167,6 +168,7 @@ Partial Public Class Fatura
             sqlkomut3000.Parameters.Add("@BAAcikla", SqlDbType.NVarChar).Value = CikacakBAAciklamasi
             sqlkomut3000.ExecuteNonQuery()
         Catch ex As Exception
+            AktarimHatasi = True
             MsgBox("Yeni Cari İşleme ait ödeme planı yazma işlemi Başarısız. SQL Server ile bağlantı kesilmediğinden emin olunuz.")
         End Try
 
@@ -234,6 +236,7 @@ Partial Public Class Fatura
             sqlkomut2010.Parameters.Add("@VardiyaNo", SqlDbType.NVarChar).Value = VardiyaNo
             sqlkomut2010.ExecuteNonQuery()
         Catch ex As Exception
+            AktarimHatasi = True
             MsgBox("Yeni Kasa İşlemi Yazma İşlemi Başarısız. SQL Server ile bağlantı kesilmediğinden emin olunuz.")
 
         End Try

@@ -112,6 +112,7 @@ Partial Public Class Fatura
         Catch ex As Exception
             ' Every exception from this method lands here, such as a missing current row or a
             ' value that cannot convert, and not only a lost connection.
+            AktarimHatasi = True
             MsgBox("Yeni Sipariş Modülü Yazma İşlemi Başarısız. SQL Server ile bağlantı kesilmediğinden emin olunuz.")   ' Hata Olursa Uyarı Verilir
         End Try
     End Sub
@@ -252,6 +253,7 @@ Partial Public Class Fatura
 
             Next
         Catch ex As Exception
+            AktarimHatasi = True
             MsgBox("Yeni Sipariş Modülü Detay Kalemi Yazma İşlemi Başarısız. SQL Server ile bağlantı kesilmediğinden emin olunuz.")   ' Hata Olursa Uyarı Verilir
         End Try
 

@@ -811,6 +811,29 @@ Public Class InvoiceOnlineTests
         Assert.Equal("0 500", Sunucu("SELECT (SELECT count(*) FROM STOKHARDETBAG) || ' ' || ISLEMNO FROM ADIGSABITLER"))
     End Sub
 
+    ' A sale settled in cash whose lines, and then whose cash row, the server refuses stays on the handheld
+    ' each time, to be sent again.
+    <Fact>
+    Public Sub Invoice_kept_when_the_server_refuses_its_lines_or_its_cash_row()
+        Dim f As Fatura = Nothing
+        Steps.EklemeReddedilir(Catalog, "STOKHAR", Sub()
+                                                       f = Ac("Fatura", "Fatura İşlemleri")
+                                                       InvoiceTests.Yeni(f, "M011")
+                                                       InvoiceTests.Okut(f, "2", "555")
+                                                       f.cmbak.SelectedIndex = 1
+                                                       Ui.Raise(f.btnkaydet, "Click")
+                                                       Ui.Raise(f.btnfatkapattamam, "Click")
+                                                       f.MenuItem4.PerformClick()
+                                                       Assert.Equal(1, f.TBLSTOKHARDETBAGBindingSource.Count)
+                                                   End Sub)
+        Steps.EklemeReddedilir(Catalog, "KASA", Sub()
+                                                    f.MenuItem4.PerformClick()
+                                                    Assert.Equal(1, f.TBLSTOKHARDETBAGBindingSource.Count)
+                                                End Sub)
+        Assert.Equal({"Yeni Fatura Detay Kalemi Yazma İşlemi Başarısız. SQL Server ile bağlantı kesilmediğinden emin olunuz.",
+                      "Yeni Kasa İşlemi Yazma İşlemi Başarısız. SQL Server ile bağlantı kesilmediğinden emin olunuz."}, Ui.Boxes)
+    End Sub
+
     ' A purchase return (Alış İade) is sent with its lines on the debit side, as a sale's are.
     <Fact>
     Public Sub Purchase_return_lines_sent_on_the_debit_side()

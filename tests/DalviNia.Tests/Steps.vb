@@ -52,6 +52,16 @@ Public NotInheritable Class Steps
         End Try
     End Sub
 
+    ' Runs body (as Ui.Run does) while the server catalog's table takes no new row: an INSERT aborts.
+    Public Shared Sub EklemeReddedilir(ByVal catalog As String, ByVal table As String, ByVal body As Action)
+        Db.Sql(catalog, "CREATE TRIGGER EklemeReddedilir BEFORE INSERT ON " & table & " BEGIN SELECT RAISE(ABORT, 'reddedildi'); END")
+        Try
+            Ui.Run(body)
+        Finally
+            Db.Sql(catalog, "DROP TRIGGER EklemeReddedilir")
+        End Try
+    End Sub
+
     ' A user's settings (name, value) in a server catalog's KullaniciAyarlari.
     Public Shared Sub AddSettings(ByVal catalog As String, ByVal kullaniciNo As Integer, ByVal ayarlar As IEnumerable(Of String()))
         For Each ayar As String() In ayarlar
