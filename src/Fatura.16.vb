@@ -114,6 +114,9 @@ Partial Public Class Fatura
         ' Without a new transaction number nothing is written, as without a server.
         IslemNoAl()
         If Not IslemNoAlindi Then sqlbaglanti.Close() : Exit Sub
+        ' The writes read the seller, currency and depot from the constants, which only Yeni and
+        ' Düzelt load otherwise: a document of an earlier session is sent with them too.
+        TBLSABITLERTableAdapter.Fill(PocketDataSet.TBLSABITLER)
         TBLSTOKHARDETBAGBindingSource.Filter = "PocketIslemNo=" & PocketIslemNo
         TBLSTOKHARBindingSource.Filter = "PocketIslemNo=" & PocketIslemNo
         AktarimHatasi = False

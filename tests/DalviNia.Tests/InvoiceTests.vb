@@ -834,6 +834,22 @@ Public Class InvoiceOnlineTests
                       "Yeni Kasa İşlemi Yazma İşlemi Başarısız. SQL Server ile bağlantı kesilmediğinden emin olunuz."}, Ui.Boxes)
     End Sub
 
+    ' An order of an earlier session sent from the list: its header is written, its lines cannot be (the
+    ' online login took their stock card off the handheld), and it stays on the handheld to be sent again.
+    <Fact>
+    Public Sub Order_kept_when_its_lines_cannot_be_written()
+        Db.Sql(Db.Local, "INSERT INTO TBLSTOKHARDETBAG (FisNo, HareketTuru, CariNo, CariKodu, CariAdi, IslemTarihi, IslemTipi, KdvHD, AcikKapali, IrsaliyeTarihi, GenelTutar, PocketIslemNo) VALUES (12, 'S', 11, 'M011', 'DELTA', '2026-01-05 10:00:00', 'Alınan', 'H', 'A', '2026-01-05', 43.2, 60)")
+        Db.Sql(Db.Local, "INSERT INTO TBLSTOKHAR (FisNo, HareketTuru, CariNo, CariKodu, CariAdi, IslemTipi, StokKodu, StokAdi, Miktar, FaturaMiktari, Birim, KdvsizBirimFiyat, KdvOrani, IsksizTutar, KdvTutar, GenelTutar, PocketIslemNo) VALUES (12, 'S', 11, 'M011', 'DELTA', 'Alınan', 'K5', 'CAY', 4, 4, 'ADET', 10, 8, 40, 3.2, 43.2, 60)")
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Sipariş", "Sipariş İşlemleri")
+                   f.MenuItem8.PerformClick()
+                   Assert.Equal({"Yeni Sipariş Modülü Detay Kalemi Yazma İşlemi Başarısız. SQL Server ile bağlantı kesilmediğinden emin olunuz."}, Ui.Boxes)
+                   Assert.Equal(1, f.TBLSTOKHARDETBAGBindingSource.Count)
+               End Sub)
+        Assert.Equal("1", Sunucu("SELECT COUNT(*) FROM SIPARISHARDETBAG"))
+        Assert.Equal(1L, Db.Sql(Db.Local, "SELECT COUNT(*) FROM TBLSTOKHAR"))
+    End Sub
+
     ' A purchase return (Alış İade) is sent with its lines on the debit side, as a sale's are.
     <Fact>
     Public Sub Purchase_return_lines_sent_on_the_debit_side()
