@@ -328,7 +328,7 @@ Partial Public Class CariKartlar
     End Sub
 
     'Online Olduğunda Hareketleri Yakalamak İçin
-    Private Sub OnlineHareketAl()
+    Friend Sub OnlineHareketAl()
         'Önce Cihazdaki Bilgiler Eğer Değiştirilmişse Kaydediliyor
         'Yapılanların Güncellemesi Kayıp Olmasın Diye İşlemi Aktarımdan Önce Yapıyoruz
         CariIslemler.TBLCARIISLEMLERTableAdapter.Update(CariIslemler.PocketDataSet.TBLCARIISLEMLER)

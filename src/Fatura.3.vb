@@ -363,8 +363,11 @@ Partial Public Class Fatura
 
     Private Sub txtcariadi_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtcariadi.GotFocus
 
-        ' The balance panel opens only when both customer code and name are filled in.
+        ' The balance panel opens only when both customer code and name are filled in and the code
+        ' has a card on the handheld (a listed document's customer may have none).
         If Not (txtcarikodu.Text = "") And Not (txtcariadi.Text = "") Then
+            CariKartlar.TBLCARIKARTLARBindingSource.Filter = "CariKodu ='" & txtcarikodu.Text.Replace("'", "''") & "'"
+            If CariKartlar.TBLCARIKARTLARBindingSource.Count = 0 Then Exit Sub
             CariBilgiGetir()
             pnlbilgi.Visible = True
         End If
@@ -401,7 +404,9 @@ Partial Public Class Fatura
             CariKodu = txtcarikodu.Text
 
             If Login.chkonlineaktif.Checked Then
-
+                ' Online the movements come from the server, as Cari Kartlar's "Hareketler" brings
+                ' them, for the card CariBilgiGetir left current (this code's).
+                CariKartlar.OnlineHareketAl()
             Else
                 'OFFLINE DATABASE DEKI DEGISIKLIKLERI SERVERE AKTARALIM
 

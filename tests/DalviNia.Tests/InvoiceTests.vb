@@ -82,6 +82,8 @@ Public Class InvoiceTests
                    f.TBLSTOKHARDETBAGBindingSource.Position = f.TBLSTOKHARDETBAGBindingSource.Find("FisNo", 12)
                    f.tabfaturalar.SelectedIndex = 1
                    Assert.Equal({"12", "C2", "Alış", "1"}, {f.txtfisno.Text, f.txtcarikodu.Text, f.cmbturu.Text, f.lblsatirsayisi.Text})
+                   Ui.Raise(f.txtcariadi, "GotFocus")
+                   Assert.False(f.pnlbilgi.Visible)
                    f.tabfaturalar.SelectedIndex = 0
                    Ui.Raise(f.btngeri, "Click")
                    Menu("Sipariş", "Sipariş İşlemleri")
@@ -765,6 +767,21 @@ Public Class InvoiceOnlineTests
                    Dim satir As DataRowView = f.TBLSTOKHARBindingSource.Current
                    Assert.Equal("K5 10 1 KOLI 120 129.6", String.Format(Globalization.CultureInfo.InvariantCulture, "{0} {1} {2} {3} {4} {5:0.##}", satir("StokKodu"), satir("Miktar"), satir("FaturaMiktari"), satir("Birim"), satir("KdvsizBirimFiyat"), satir("GenelTutar")))
                    Assert.Empty(Ui.Boxes)
+               End Sub)
+    End Sub
+
+    ' The movements of the invoice's customer, from its balance panel, come from the server's ACARI.
+    <Fact>
+    Public Sub Movements_of_the_invoice_customer_from_the_server()
+        Db.Sql(Catalog, "INSERT INTO ACARI (MUSNO, MUSKOD, MUSADI, TARIH, BA, BAACIKLA, BORC, ALACAK, ISLEMNO) VALUES (11, 'M011', 'DELTA', '2024-02-01', 'B', 'Satış', 300, 0, 40)")
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   InvoiceTests.Yeni(f, "M011")
+                   Ui.Raise(f.txtcariadi, "GotFocus")
+                   Ui.Raise(f.LinkHareketler, "Click")
+                   Dim h As CariHareketler = DalviNia.My.MyProject.Forms.CariHareketler
+                   Assert.True(h.Visible)
+                   Assert.Equal(300.0, h.TBLCARIISLEMLERBindingSource.Cast(Of DataRowView)().Single()("Borc"))
                End Sub)
     End Sub
 
