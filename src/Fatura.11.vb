@@ -830,8 +830,10 @@ Partial Public Class Fatura
         Catch ex As Exception
             ' Every exception in the Try ends here with this one message, whatever its cause.
             ' Fields filled before the failure keep their new values, and later ones keep what
-            ' they held before.
+            ' they held before (another document's), so the error goes on to Yazdir, which stops
+            ' the print instead of printing that header.
             MessageBox.Show("Tasarim Dosyası Üst Sablonu Bulunamadı")
+            Throw
         Finally
             ' The filter is lifted after every value has been read from drv, the row that was
             ' taken under that filter, or after a failure.

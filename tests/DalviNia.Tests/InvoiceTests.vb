@@ -644,6 +644,25 @@ Public Class InvoiceTests
         Assert.Equal(metin.IndexOf("Sayin "), metin.LastIndexOf("Sayin "))
     End Sub
 
+    ' F7 after a printed invoice: one of the list whose customer has no card on the handheld stops at its
+    ' header and does not go out under the header of the invoice printed before it.
+    <Fact>
+    Public Sub F7_An_invoice_without_its_customer_card_not_printed_under_another_header()
+        Db.Sql(Db.Local, "INSERT INTO TBLSTOKHARDETBAG (FisNo, HareketTuru, CariNo, CariKodu, CariAdi, IslemTarihi, IslemTipi, KdvHD, AcikKapali, IrsaliyeTarihi, GenelTutar, PocketIslemNo, AdresNo) VALUES (12, 'F', 8, 'C2', 'AYSE', '2026-01-06 10:00:00', 'Satış', 'H', 'A', '2026-01-06', 59, 51, 1)")
+        Db.Sql(Db.Local, "INSERT INTO TBLSTOKHAR (FisNo, HareketTuru, CariKodu, IslemTipi, StokKodu, StokAdi, Miktar, FaturaMiktari, GenelTutar, PocketIslemNo) VALUES (12, 'F', 'C2', 'Satış', 'S1', 'SU', 5, 5, 59, 51)")
+        SatisYazdir("111")
+        Dim once As Integer = Yazici.Text.Length
+        Ui.Run(Sub()
+                   Dim f As Fatura = Forms.Fatura
+                   f.TBLSTOKHARDETBAGBindingSource.Position = f.TBLSTOKHARDETBAGBindingSource.Find("PocketIslemNo", 51)
+                   Ui.Raise(f.btnyazdir, "Click")
+                   f.rdfatura.Checked = True
+                   Ui.Raise(f.btnyaz1, "Click")
+                   Assert.Equal("Tasarim Dosyası Üst Sablonu Bulunamadı", Ui.Boxes(0))
+               End Sub)
+        Assert.DoesNotContain("Sayin", Yazici.Text.Substring(once))
+    End Sub
+
     ' F3/F7: with no invoice in the list, the collection button only asks for one and print does nothing.
     <Fact>
     Public Sub Collection_and_print_with_no_invoice_in_the_list()
