@@ -82,6 +82,8 @@ Public Class InvoiceTests
                    f.TBLSTOKHARDETBAGBindingSource.Position = f.TBLSTOKHARDETBAGBindingSource.Find("FisNo", 12)
                    f.tabfaturalar.SelectedIndex = 1
                    Assert.Equal({"12", "C2", "Alış", "1"}, {f.txtfisno.Text, f.txtcarikodu.Text, f.cmbturu.Text, f.lblsatirsayisi.Text})
+                   Ui.Raise(f.txtcariadi, "GotFocus")
+                   Assert.False(f.pnlbilgi.Visible)
                    f.tabfaturalar.SelectedIndex = 0
                    Ui.Raise(f.btngeri, "Click")
                    Menu("Sipariş", "Sipariş İşlemleri")
@@ -642,6 +644,25 @@ Public Class InvoiceTests
         Assert.Equal(metin.IndexOf("Sayin "), metin.LastIndexOf("Sayin "))
     End Sub
 
+    ' F7 after a printed invoice: one of the list whose customer has no card on the handheld stops at its
+    ' header and does not go out under the header of the invoice printed before it.
+    <Fact>
+    Public Sub F7_An_invoice_without_its_customer_card_not_printed_under_another_header()
+        Db.Sql(Db.Local, "INSERT INTO TBLSTOKHARDETBAG (FisNo, HareketTuru, CariNo, CariKodu, CariAdi, IslemTarihi, IslemTipi, KdvHD, AcikKapali, IrsaliyeTarihi, GenelTutar, PocketIslemNo, AdresNo) VALUES (12, 'F', 8, 'C2', 'AYSE', '2026-01-06 10:00:00', 'Satış', 'H', 'A', '2026-01-06', 59, 51, 1)")
+        Db.Sql(Db.Local, "INSERT INTO TBLSTOKHAR (FisNo, HareketTuru, CariKodu, IslemTipi, StokKodu, StokAdi, Miktar, FaturaMiktari, GenelTutar, PocketIslemNo) VALUES (12, 'F', 'C2', 'Satış', 'S1', 'SU', 5, 5, 59, 51)")
+        SatisYazdir("111")
+        Dim once As Integer = Yazici.Text.Length
+        Ui.Run(Sub()
+                   Dim f As Fatura = Forms.Fatura
+                   f.TBLSTOKHARDETBAGBindingSource.Position = f.TBLSTOKHARDETBAGBindingSource.Find("PocketIslemNo", 51)
+                   Ui.Raise(f.btnyazdir, "Click")
+                   f.rdfatura.Checked = True
+                   Ui.Raise(f.btnyaz1, "Click")
+                   Assert.Equal("Tasarim Dosyası Üst Sablonu Bulunamadı", Ui.Boxes(0))
+               End Sub)
+        Assert.DoesNotContain("Sayin", Yazici.Text.Substring(once))
+    End Sub
+
     ' F3/F7: with no invoice in the list, the collection button only asks for one and print does nothing.
     <Fact>
     Public Sub Collection_and_print_with_no_invoice_in_the_list()
@@ -765,6 +786,21 @@ Public Class InvoiceOnlineTests
                    Dim satir As DataRowView = f.TBLSTOKHARBindingSource.Current
                    Assert.Equal("K5 10 1 KOLI 120 129.6", String.Format(Globalization.CultureInfo.InvariantCulture, "{0} {1} {2} {3} {4} {5:0.##}", satir("StokKodu"), satir("Miktar"), satir("FaturaMiktari"), satir("Birim"), satir("KdvsizBirimFiyat"), satir("GenelTutar")))
                    Assert.Empty(Ui.Boxes)
+               End Sub)
+    End Sub
+
+    ' The movements of the invoice's customer, from its balance panel, come from the server's ACARI.
+    <Fact>
+    Public Sub Movements_of_the_invoice_customer_from_the_server()
+        Db.Sql(Catalog, "INSERT INTO ACARI (MUSNO, MUSKOD, MUSADI, TARIH, BA, BAACIKLA, BORC, ALACAK, ISLEMNO) VALUES (11, 'M011', 'DELTA', '2024-02-01', 'B', 'Satış', 300, 0, 40)")
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   InvoiceTests.Yeni(f, "M011")
+                   Ui.Raise(f.txtcariadi, "GotFocus")
+                   Ui.Raise(f.LinkHareketler, "Click")
+                   Dim h As CariHareketler = DalviNia.My.MyProject.Forms.CariHareketler
+                   Assert.True(h.Visible)
+                   Assert.Equal(300.0, h.TBLCARIISLEMLERBindingSource.Cast(Of DataRowView)().Single()("Borc"))
                End Sub)
     End Sub
 
