@@ -376,9 +376,11 @@ Partial Public Class Fatura
             cmd2.Parameters.Add("@SevkAdresNo", SqlDbType.Int).Value = AdresNo
             ' The header row is inserted first, then the details, the linked customer transactions
             ' and the payment plan, all on one connection with no transaction. If a later step
-            ' throws, the rows already written stay on the server.
+            ' throws, the rows already written stay on the server. Lines that failed write no
+            ' account rows, which the document's next send writes.
             cmd2.ExecuteNonQuery()
             FaturaDetayYaz()
+            If AktarimHatasi Then Exit Try
             FaturaBagliCariHareketlerAktar()
             FaturaOdemePlaniYaz()
         Catch ex As Exception

@@ -848,7 +848,7 @@ Public Class InvoiceOnlineTests
     End Sub
 
     ' A sale settled in cash whose lines, and then whose cash row, the server refuses stays on the handheld
-    ' each time, to be sent again.
+    ' each time, to be sent again; refused lines write no account row.
     <Fact>
     Public Sub Invoice_kept_when_the_server_refuses_its_lines_or_its_cash_row()
         Dim f As Fatura = Nothing
@@ -862,6 +862,7 @@ Public Class InvoiceOnlineTests
                                                        f.MenuItem4.PerformClick()
                                                        Assert.Equal(1, f.TBLSTOKHARDETBAGBindingSource.Count)
                                                    End Sub)
+        Assert.Equal("0", Sunucu("SELECT COUNT(*) FROM ACARI"))
         Steps.EklemeReddedilir(Catalog, "KASA", Sub()
                                                     f.MenuItem4.PerformClick()
                                                     Assert.Equal(1, f.TBLSTOKHARDETBAGBindingSource.Count)
