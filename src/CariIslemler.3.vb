@@ -356,8 +356,11 @@ Partial Public Class CariIslemler
 
 #Region "Cariadi GotFocuss LostFocus"
     Private Sub CariAdiTextBox_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CariAdiTextBox.GotFocus
-        ' The info panel appears only when both code and name are filled.
+        ' The info panel appears only when both code and name are filled and the code has a card
+        ' on the device (a transaction's customer may have none).
         If CariKoduTextBox.Text <> "" And CariAdiTextBox.Text <> "" Then
+            CariKartlar.TBLCARIKARTLARBindingSource.Filter = "CariKodu ='" & CariKoduTextBox.Text.Replace("'", "''") & "'"
+            If CariKartlar.TBLCARIKARTLARBindingSource.Count = 0 Then Exit Sub
             Call CariBilgiGetir()
             pnlbilgi.Visible = True
         End If

@@ -481,6 +481,22 @@ Public Class CustomerTests
         Assert.Equal({"Seçili İşlem Buradan Düzeltilemez!", "Seçili İşlem Buradan Silinemez!"}, Ui.Boxes)
     End Sub
 
+    ' A transaction whose customer has no card on the device (an online login empties the cards), looked at
+    ' in its detail tab: its name box opens no balance panel.
+    <Fact>
+    Public Sub A_transaction_without_its_card_looked_at()
+        Db.Sql(Db.Local, "INSERT INTO TBLCARIISLEMLER (CariKodu, CariAdi, Tarih, IslemTipi, BA, Borc, Aciklama, MakbuzNo, PocketIslemNo) VALUES ('C9', 'YOK', '2024-03-01', 'Borç', 'B', 10, '', 0, 1)")
+        Ui.Run(Sub()
+                   Giris()
+                   Steps.Tap(Forms.AnaMenu.lstCari, "Cari İşlemler")
+                   Dim f As DalviNia.CariIslemler = Forms.CariIslemler
+                   f.tabcariislemler.SelectedIndex = 1
+                   Assert.Equal("C9", f.CariKoduTextBox.Text)
+                   Ui.Raise(f.CariAdiTextBox, "GotFocus")
+                   Assert.False(f.pnlbilgi.Visible)
+               End Sub)
+    End Sub
+
     ' With RiskKontrol E a debit edited down is checked on the balance without its old amount: 190 - 150 + 100
     ' is 140, under the limit of 200, and is saved.
     <Fact>
