@@ -44,21 +44,21 @@ Public NotInheritable Class Steps
     ' Runs body (as Ui.Run does) while the server catalog's transaction counter cannot be advanced:
     ' an UPDATE of ADIGSABITLER aborts.
     Public Shared Sub IslemNoKilitli(ByVal catalog As String, ByVal body As Action)
-        Db.Sql(catalog, "CREATE TRIGGER IslemNoKilitli BEFORE UPDATE ON ADIGSABITLER BEGIN SELECT RAISE(ABORT, 'kilitli'); END")
-        Try
-            Ui.Run(body)
-        Finally
-            Db.Sql(catalog, "DROP TRIGGER IslemNoKilitli")
-        End Try
+        Reddedilir(catalog, "UPDATE ON ADIGSABITLER", body)
     End Sub
 
     ' Runs body (as Ui.Run does) while the server catalog's table takes no new row: an INSERT aborts.
     Public Shared Sub EklemeReddedilir(ByVal catalog As String, ByVal table As String, ByVal body As Action)
-        Db.Sql(catalog, "CREATE TRIGGER EklemeReddedilir BEFORE INSERT ON " & table & " BEGIN SELECT RAISE(ABORT, 'reddedildi'); END")
+        Reddedilir(catalog, "INSERT ON " & table, body)
+    End Sub
+
+    ' Runs body (as Ui.Run does) while the server catalog aborts the statements olay names, e.g. "INSERT ON KASA".
+    Private Shared Sub Reddedilir(ByVal catalog As String, ByVal olay As String, ByVal body As Action)
+        Db.Sql(catalog, "CREATE TRIGGER Reddedilir BEFORE " & olay & " BEGIN SELECT RAISE(ABORT, 'reddedildi'); END")
         Try
             Ui.Run(body)
         Finally
-            Db.Sql(catalog, "DROP TRIGGER EklemeReddedilir")
+            Db.Sql(catalog, "DROP TRIGGER Reddedilir")
         End Try
     End Sub
 
