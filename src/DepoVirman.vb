@@ -681,6 +681,11 @@ Public Class DepoVirman
                     MsgBox("Lütfen Öncelikle Giriş ve Çıkış Depolarını Seçiniz")
                     Exit Sub
                 End If
+                Dim drv As DataRowView = Sabitler.TBLSABITLERBindingSource.Current
+                If cmbcikisdepo.Text <> drv.Item("VDepoAdi") And cmbgirisdepo.Text <> drv.Item("VDepoAdi") Then
+                    MsgBox("Giriş ve Çıkış Deposundan en az biri sizin deponuz olmalıdır!")
+                    Exit Sub
+                End If
                 UrunAktar()
                 ' The barcode lookups filter and refill the StokKartlari list; this hands it back
                 ' unfiltered.

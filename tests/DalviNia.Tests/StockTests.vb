@@ -286,6 +286,28 @@ Public Class StockTests
         Assert.Equal(0L, Db.Sql(Db.Local, "SELECT (SELECT COUNT(*) FROM TBLDEPOHARDETBAG) + (SELECT COUNT(*) FROM TBLSTOKHAR)"))
     End Sub
 
+    ' A scan on a slip between two depots, neither of them this device's (MERKEZ DEPO), is refused as the list is.
+    <Fact>
+    Public Sub A_scan_on_a_slip_between_two_other_depots_is_refused()
+        Db.Sql(Db.Local, "INSERT INTO TBLGRUP (GrupAdi, Turu) VALUES ('ARAC 1', 'D'), ('ARAC 2', 'D')")
+        Kart("A1", "ARMUT", "", "", 10)
+        Kart("B1", "BAL", "", "", 40)
+        Db.Sql(Db.Local, "INSERT INTO TBLDEPOHARDETBAG (Tarih, CikisDepo, GirisDepo, IslemTipi, FisNo, PocketIslemNo) VALUES ('2026-03-02 00:00:00', 'ARAC 1', 'ARAC 2', 'Depo Virman', 77, 5)")
+        Db.Sql(Db.Local, "INSERT INTO TBLSTOKHAR (FisNo, HareketTuru, StokKodu, StokAdi, Miktar, FaturaMiktari, Birim, GC, Depo, PocketIslemNo, ToplamOkutma) VALUES (77, 'V', 'A1', 'ARMUT', 4, 4, 'ADET', 'G', 'MERKEZ DEPO', 5, 1)")
+        Ui.Run(Sub()
+                   Ac("Stok", Function(m) m.lstStok, "Depo Virman")
+                   Dim depo As DalviNia.DepoVirman = DalviNia.My.MyProject.Forms.DepoVirman
+                   Ui.Raise(depo.btnduzelt, "Click")
+                   Assert.Equal("ARAC 2", depo.cmbgirisdepo.Text)
+                   Ui.Raise(depo.btnbarkod, "Click")
+                   Okut(depo, "B1")
+                   Assert.Equal("1", depo.lblsatirsayisi.Text)
+                   Ui.Raise(depo.btnkaydet, "Click")
+               End Sub)
+        Assert.Equal({"Giriş ve Çıkış Deposundan en az biri sizin deponuz olmalıdır!"}, Ui.Boxes)
+        Assert.Equal("A1 4 G", Db.Sql(Db.Local, "SELECT group_concat(printf('%s %g %s', StokKodu, Miktar, GC), '|') FROM TBLSTOKHAR"))
+    End Sub
+
     ' S3: "Satır Sil" confirmed on a new slip that has no line yet.
     <Fact>
     Public Sub S3_a_line_deleted_on_an_empty_slip()
