@@ -340,31 +340,31 @@ Public Class Login
         Dim YaziciPortu As String
         Dim YaziciPortu2 As String
         Dim FaturaKdv As String
-        Dim AlisFiyatiGorsun As String
-        Dim KmTakibi As String
-        Dim AracPlaka As String
-        Dim AracAdi As String
-        Dim CariSec As String
+        Dim AlisFiyatiGorsun As String = ""
+        Dim KmTakibi As String = ""
+        Dim AracPlaka As String = ""
+        Dim AracAdi As String = ""
+        Dim CariSec As String = ""
         Dim MinMaks As String
-        Dim KdvDegistir As String
-        Dim FiyatDegistir As String
+        Dim KdvDegistir As String = ""
+        Dim FiyatDegistir As String = ""
         Dim PesinIskonto As Double = 0
-        Dim MusteriKartiAktif As String
+        Dim MusteriKartiAktif As String = ""
         Dim PetrolSistemi As String
-        Dim RiskKontrol As String
-        Dim RiskGecebilir As String
-        Dim RutDisi As String
+        Dim RiskKontrol As String = ""
+        Dim RiskGecebilir As String = ""
+        Dim RutDisi As String = ""
         Dim Iskontolar As String
-        Dim SatirIskonto As String
+        Dim SatirIskonto As String = ""
         Dim SiparisKdv As String
-        Dim StokKontrol As String
-        Dim StokKontrolGec As String
-        Dim TahsilatSil As String
-        Dim VadeRisk As String
-        Dim FiyatGrup As String
-        Dim YeniCariKart As String
-        Dim StokSecimiYapabilir As String
-        Dim PetrolYazarKasaNo As String
+        Dim StokKontrol As String = ""
+        Dim StokKontrolGec As String = ""
+        Dim TahsilatSil As String = ""
+        Dim VadeRisk As String = ""
+        Dim FiyatGrup As String = ""
+        Dim YeniCariKart As String = ""
+        Dim StokSecimiYapabilir As String = ""
+        Dim PetrolYazarKasaNo As String = ""
 
         Dim yoladigi As New SqlCommand("select * from dbo.Vuser_KullaniciAyarlariElTerm where KullaniciNo=@KullaniciNo order by Ayar", sunucubaglantisi)
         yoladigi.Parameters.Add(New SqlParameter("@KullaniciNo", cmbkullanici.SelectedValue))
@@ -665,6 +665,9 @@ Public Class Login
         adapterDepo.Fill(setDepo, "KullaniciAyarlari")
         Dim srcDepo As New BindingSource(setDepo, "KullaniciAyarlari")
         dtDepo = setDepo.Tables("KullaniciAyarlari")
+        VDepoKodu = ""
+        VDepoAdi = ""
+        If dtDepo.Rows.Count = 0 Then Exit Sub
         rowDepo = dtDepo.Rows(0)
         VDepoKodu = rowDepo("Deger").ToString
         VDepoAdi = rowDepo("Deger").ToString
@@ -685,6 +688,8 @@ Public Class Login
         adapterSaticiKodu.Fill(setSaticiKodu, "KullaniciAyarlari")
         Dim srcSaticiKodu As New BindingSource(setSaticiKodu, "KullaniciAyarlari")
         dtSaticiKodu = setSaticiKodu.Tables("KullaniciAyarlari")
+        VSaticiKodu = ""
+        If dtSaticiKodu.Rows.Count = 0 Then Exit Sub
         rowSaticiKodu = dtSaticiKodu.Rows(0)
         VSaticiKodu = rowSaticiKodu("Deger").ToString
     End Sub
@@ -699,6 +704,8 @@ Public Class Login
         adapterSaticiAdi.Fill(setSaticiAdi, "KullaniciAyarlari")
         Dim srcSaticiAdi As New BindingSource(setSaticiAdi, "KullaniciAyarlari")
         dtSaticiAdi = setSaticiAdi.Tables("KullaniciAyarlari")
+        VSaticiAdi = ""
+        If dtSaticiAdi.Rows.Count = 0 Then Exit Sub
         rowSaticiAdi = dtSaticiAdi.Rows(0)
         VSaticiAdi = rowSaticiAdi("Deger").ToString
     End Sub
@@ -718,6 +725,8 @@ Public Class Login
         adapterKasaKodu.Fill(setKasaKodu, "KullaniciAyarlari")
         Dim srcKasaKodu As New BindingSource(setKasaKodu, "KullaniciAyarlari")
         dtKasaKodu = setKasaKodu.Tables("KullaniciAyarlari")
+        VKasaKodu = ""
+        If dtKasaKodu.Rows.Count = 0 Then Exit Sub
         rowKasaKodu = dtKasaKodu.Rows(0)
         VKasaKodu = rowKasaKodu("Deger").ToString
     End Sub
@@ -732,6 +741,8 @@ Public Class Login
         adapterKasaAdi.Fill(setKasaAdi, "KullaniciAyarlari")
         Dim srcKasaAdi As New BindingSource(setKasaAdi, "KullaniciAyarlari")
         dtKasaAdi = setKasaAdi.Tables("KullaniciAyarlari")
+        VKasaAdi = ""
+        If dtKasaAdi.Rows.Count = 0 Then Exit Sub
         rowKasaAdi = dtKasaAdi.Rows(0)
         VKasaAdi = rowKasaAdi("Deger").ToString
     End Sub
@@ -746,6 +757,8 @@ Public Class Login
         adapterPosKodu.Fill(setPosKodu, "KullaniciAyarlari")
         Dim srcPosKodu As New BindingSource(setPosKodu, "KullaniciAyarlari")
         dtPosKodu = setPosKodu.Tables("KullaniciAyarlari")
+        VPosKodu = ""
+        If dtPosKodu.Rows.Count = 0 Then Exit Sub
         rowPosKodu = dtPosKodu.Rows(0)
         VPosKodu = rowPosKodu("Deger").ToString
     End Sub
@@ -760,6 +773,8 @@ Public Class Login
         adapterPosAdi.Fill(setPosAdi, "KullaniciAyarlari")
         Dim srcPosAdi As New BindingSource(setPosAdi, "KullaniciAyarlari")
         dtPosAdi = setPosAdi.Tables("KullaniciAyarlari")
+        VPosAdi = ""
+        If dtPosAdi.Rows.Count = 0 Then Exit Sub
         rowPosAdi = dtPosAdi.Rows(0)
         VPosAdi = rowPosAdi("Deger").ToString
     End Sub

@@ -373,6 +373,21 @@ Public Class OnlineLoginTests
         Assert.Equal("K1 KASA 1 N, V1 POS 1 V", Db.Sql(Db.Local, "SELECT group_concat(KasaKodu || ' ' || KasaAdi || ' ' || KasaTuru, ', ') FROM (SELECT * FROM TBLKASA ORDER BY KasaKodu)"))
     End Sub
 
+    ' L4 for a user whose settings lack one of the listed keys and the default warehouse: the login goes
+    ' through, each missing value stored empty.
+    <Fact>
+    Public Sub L4_online_login_of_a_user_without_a_setting_or_a_default_warehouse()
+        Dim ent As String = Steps.ServerCatalog(Server, "L4EKSIK")
+        Db.Sql(ent, "DELETE FROM KullaniciAyarlari WHERE Ayar IN ('Araç Plaka', 'Varsayılan Depo')")
+        Steps.OnlineSettings(Server.Server, "L4EKSIK")
+        Ui.Run(Sub()
+                   Steps.Login("1")
+                   Assert.True(DalviNia.My.MyProject.Forms.AnaMenu.Visible)
+               End Sub)
+        Assert.Empty(Ui.Boxes)
+        Assert.Equal("|", Db.Sql(Db.Local, "SELECT VDepoKodu || '|' || AracPlaka FROM TBLSABITLER"))
+    End Sub
+
     <Fact>
     Public Sub L4_no_server_is_told_when_the_user_list_is_opened()
         Steps.OnlineSettings("127.0.0.1,1", "L4")
