@@ -516,9 +516,10 @@ Partial Public Class Fatura
             stkdvtutar = stgeneltutar - ekisk3lututar
 
         Catch ex As Exception
-            ' Any failure only shows this message. Fields already assigned before the failure keep
-            ' their new values.
+            ' Any failure shows this message, then goes on to UrunAktar's catch, which ends the scan
+            ' so that no line is written from the fields left by the previous scan.
             MsgBox("Hesaplama Yapılamadı. Lütfen Kontrol Edininiz!")
+            Throw
         End Try
 
     End Sub

@@ -183,6 +183,23 @@ Public Class InvoiceTests
         Assert.Equal("S1 1.0 KOLI;S3 1.0 ADET;S1 1.0 ADET", Deger("SELECT group_concat(StokKodu || ' ' || FaturaMiktari || ' ' || Birim, ';') FROM TBLSTOKHAR"))
     End Sub
 
+    ' F2, a read of a product with no price in the customer's group (F2Fiyat NULL) after S1's line: the
+    ' line cannot be worked out, so the read is refused and no line is written (not one at S1's price).
+    <Fact>
+    Public Sub F2_A_product_without_its_price_is_not_added()
+        Db.Sql(Db.Local, "INSERT INTO TBLSTOKKARTLARI (StokNo, StokKodu, StokAdi, Barkodu, AnaBirim, F2Fiyat, F2Kdv, SatisKdv, AlisKdv, StokAdedi) VALUES (3, 'S3', 'CAY', '333', 'ADET', NULL, 'D', 18, 18, 100)")
+        Ui.Run(Sub()
+                   Dim f As Fatura = Ac("Fatura", "Fatura İşlemleri")
+                   Yeni(f, "C1")
+                   Okut(f, "1", "111")
+                   Okut(f, "1", "333")
+                   Assert.Equal({"Hesaplama Yapılamadı. Lütfen Kontrol Edininiz!", "Ürün Aktarılamadı.Kontrol Ediniz"}, Ui.Boxes)
+                   Assert.Equal(1, f.TBLSTOKHARBindingSource.Count)
+                   Ui.Raise(f.btnkaydet, "Click")
+               End Sub)
+        Assert.Equal("S1 18.0", Deger("SELECT group_concat(StokKodu || ' ' || round(KdvliBirimFiyat, 2), ';') FROM TBLSTOKHAR"))
+    End Sub
+
     <Fact>
     Public Sub F2_List_sale_in_a_second_unit()
         Ui.Run(Sub()
