@@ -104,6 +104,7 @@ Partial Public Class CekSenet
             Next
         Catch exm As Exception
             MsgBox("Yeni Bordro Detay Yazma İşlemi Başarısız. SQL Server ile bağlantı kesilmediğinden emin olunuz.")
+            Throw
         End Try
     End Sub
 
@@ -221,6 +222,7 @@ Partial Public Class CekSenet
             End If
         Catch exm As Exception
             MsgBox("Bordro Bağlı Cari İşlem Yazma İşlemi Başarısız. SQL Server ile bağlantı kesilmediğinden emin olunuz.")
+            Throw
         End Try
     End Sub
 

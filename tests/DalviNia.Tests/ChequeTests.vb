@@ -184,6 +184,32 @@ Public Class ChequeTests
         Assert.Equal(1L, Db.Sql(ent, "SELECT COUNT(*) FROM Odeme WHERE CariKodu = 'C002' AND CariNo = 55 AND Alacak = 150 AND IslemNo = 900 AND KULNO = 2"))
     End Sub
 
+    ' A slip whose notes the server refuses writes no account row (ACARI) after them; sent again once they are
+    ' taken, it writes its account row once.
+    <Fact>
+    Public Sub A_slip_whose_notes_the_server_refuses_writes_no_account_row()
+        Dim ent As String = Steps.ServerCatalog(Server, "K5", "AMUSTERI", "ACARI", "BORDRO", "CEK", "Odeme")
+        Db.Sql(ent, "INSERT INTO AMUSTERI (MUSNO, MUSKOD, MUSADI) VALUES (5, 'C001', 'ALİ VELİ')")
+        Dim cek As CekSenet = Nothing
+        Steps.EklemeReddedilir(ent, "CEK", Sub()
+                                              cek = Open("Bordrolar", "K5")
+                                              Ui.Raise(cek.btnyeni, "Click")
+                                              Ui.Raise(cek.btnara, "Click")
+                                              Dim kartlar As CariKartlar = Forms.CariKartlar
+                                              Ui.Raise(kartlar.btnKayitGetir, "Click")
+                                              Ui.Raise(kartlar.TBLCARIKARTLARDataGrid, "DoubleClick")
+                                              AddCheque(cek, "150")
+                                              Ui.Raise(cek.btnkaydet, "Click")
+                                              cek.tabceksenet.SelectedIndex = 2
+                                              cek.btnsunucuyaz.PerformClick()
+                                          End Sub)
+        Assert.Equal(0L, Db.Sql(ent, "SELECT COUNT(*) FROM ACARI"))
+        Ui.Run(Sub() cek.btnsunucuyaz.PerformClick())
+        Assert.Equal(1L, Db.Sql(ent, "SELECT COUNT(*) FROM ACARI WHERE MUSKOD = 'C001' AND ALACAK = 150"))
+        Assert.Equal({"Yeni Bordro Detay Yazma İşlemi Başarısız. SQL Server ile bağlantı kesilmediğinden emin olunuz.",
+                      "Yeni Bordro Yazma İşlemi Başarısız. SQL Server ile bağlantı kesilmediğinden emin olunuz."}, Ui.Boxes)
+    End Sub
+
     <Fact>
     Public Sub A_cheque_line_without_its_bank_details_is_refused()
         Ui.Run(Sub()
