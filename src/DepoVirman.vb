@@ -1015,9 +1015,10 @@ Public Class DepoVirman
             stgeneltutar = ((100 + kdvorani) / 100) * ekisk3lututar
             stkdvtutar = stgeneltutar - ekisk3lututar
         Catch ex As Exception
-            ' The line is still written by UrunAktar, with whatever values these fields held
-            ' before.
+            ' After this message UrunAktar's catch ends the scan, so no line is written with the
+            ' values these fields held before.
             MsgBox("Hesaplama Yapılamadı. Lütfen Kontrol Edininiz!")
+            Throw
         End Try
     End Sub
 #End Region

@@ -308,6 +308,29 @@ Public Class StockTests
         Assert.Equal("A1 4 G", Db.Sql(Db.Local, "SELECT group_concat(printf('%s %g %s', StokKodu, Miktar, GC), '|') FROM TBLSTOKHAR"))
     End Sub
 
+    ' S3: a card with no transfer price (F4Fiyat NULL) read after another product adds no line.
+    <Fact>
+    Public Sub S3_a_product_without_its_price_is_not_added()
+        Db.Sql(Db.Local, "INSERT INTO TBLGRUP (GrupAdi, Turu) VALUES ('MERKEZ DEPO', 'D'), ('ARAC 1', 'D')")
+        Kart("A1", "ARMUT", "", "", 10)
+        Kart("N1", "NAR", "", "", 20)
+        Db.Sql(Db.Local, "UPDATE TBLSTOKKARTLARI SET F4Fiyat = NULL WHERE StokKodu = 'N1'")
+        Ui.Run(Sub()
+                   Ac("Stok", Function(m) m.lstStok, "Depo Virman")
+                   Dim depo As DalviNia.DepoVirman = DalviNia.My.MyProject.Forms.DepoVirman
+                   Ui.Raise(depo.btnyeni, "Click")
+                   depo.cmbcikisdepo.Text = "ARAC 1"
+                   depo.cmbgirisdepo.Text = "MERKEZ DEPO"
+                   Ui.Raise(depo.btnbarkod, "Click")
+                   Okut(depo, "A1")
+                   Okut(depo, "N1")
+                   Assert.Equal("1", depo.lblsatirsayisi.Text)
+                   Ui.Raise(depo.btnkaydet, "Click")
+               End Sub)
+        Assert.Equal("Hesaplama Yapılamadı. Lütfen Kontrol Edininiz!", Ui.Boxes(0))
+        Assert.Equal("A1 1 G", Db.Sql(Db.Local, "SELECT group_concat(printf('%s %g %s', StokKodu, Miktar, GC), '|') FROM TBLSTOKHAR"))
+    End Sub
+
     ' S3: "Satır Sil" confirmed on a new slip that has no line yet.
     <Fact>
     Public Sub S3_a_line_deleted_on_an_empty_slip()
