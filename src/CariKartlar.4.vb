@@ -31,10 +31,18 @@ Partial Public Class CariKartlar
                 CepTextBox.Text = drv.Item("Cep")
                 IlTextBox.Text = drv.Item("Il")
                 IlceTextBox.Text = drv.Item("Ilce")
-                ' In online mode the balances are read live from the server. Otherwise they come
-                ' from the stored columns.
+                ' In online mode the balances are read live from the server; if that read fails the
+                ' balance boxes are emptied and the rest is still filled. Otherwise they come from
+                ' the stored columns.
                 If Login.chkonlineaktif.Checked Then
-                    BakiyeAl(drv.Item("CariKodu"))
+                    Try
+                        BakiyeAl(drv.Item("CariKodu"))
+                    Catch ex As Exception
+                        BorcTextBox.Text = ""
+                        AlacakTextBox.Text = ""
+                        BakiyeTextBox.Text = ""
+                        MsgBox("Bakiye Okunamadı. Sunucuyla Bağlantıyı Kontrol Ediniz")
+                    End Try
                 Else
                     ' "#0.00" always gives two decimals, for example 1234.5 shows as "1234.50" and
                     ' 0.5 as "0.50".
@@ -58,6 +66,7 @@ Partial Public Class CariKartlar
                 Cursor.Current = Cursors.Default
             End If
         Catch ex As Exception
+            Cursor.Current = Cursors.Default
             MsgBox("İncelenecek Kayıt Bulunamadı")
         End Try
     End Sub

@@ -715,6 +715,33 @@ Public Class CustomerOnlineTests
                End Sub)
     End Sub
 
+    ' C2 online: when the server cannot give a card's balance (its AMUSTERI gone), the detail still shows that card's own
+    ' fields, no balance of the card seen before, and the cursor back to normal.
+    <Fact>
+    Public Sub C2_A_card_whose_balance_cannot_be_read()
+        Db.Sql(Catalog, "UPDATE AMUSTERI SET RISK = 750, Iskonto1 = 5, FaturaOPlanGunu = 30 WHERE MUSKOD = 'M012'")
+        Ui.Run(Sub()
+                   Giris()
+                   Steps.Tap(Forms.AnaMenu.lstCari, "Cari Kartlar")
+                   Dim f As DalviNia.CariKartlar = Forms.CariKartlar
+                   Ui.Raise(f.btnKayitGetir, "Click")
+                   f.tabcarikartlar.SelectedIndex = 1
+                   Assert.Equal("M011|300", f.CariKoduTextBox.Text & "|" & f.BakiyeTextBox.Text)
+                   f.tabcarikartlar.SelectedIndex = 0
+                   f.TBLCARIKARTLARBindingSource.Position = 1
+                   Db.Sql(Catalog, "ALTER TABLE AMUSTERI RENAME TO AMUSTERI_")
+                   Try
+                       f.tabcarikartlar.SelectedIndex = 1
+                   Finally
+                       Db.Sql(Catalog, "ALTER TABLE AMUSTERI_ RENAME TO AMUSTERI")
+                   End Try
+                   Assert.Equal("M012|750|5|30", f.CariKoduTextBox.Text & "|" & f.RiskLimitiTextBox.Text & "|" & f.Iskonto1TextBox.Text & "|" & f.VadeGunTextBox.Text)
+                   Assert.Equal({"", "", ""}, {f.BorcTextBox.Text, f.AlacakTextBox.Text, f.BakiyeTextBox.Text})
+                   Assert.Same(Cursors.Default, Cursor.Current)
+                   Assert.Equal({"Bakiye Okunamadı. Sunucuyla Bağlantıyı Kontrol Ediniz"}, Ui.Boxes)
+               End Sub)
+    End Sub
+
     ' C4 online: the card's movements come from the server's ACARI, a sale's lines from its STOKHAR.
     <Fact>
     Public Sub C4_Movements_and_invoice_lines_from_the_server()
