@@ -157,13 +157,18 @@ Public Class StockTests
         Assert.Equal("A1 36 3 KOLI|B1 24 2 KOLI|C1 10 10 ADET", Db.Sql(Db.Local, "SELECT group_concat(printf('%s %g %g %s', StokKodu, Miktar, FaturaMiktari, Birim), '|') FROM (SELECT * FROM TBLSTOKHAR ORDER BY StokKodu)"))
     End Sub
 
+    ' A saved transfer: slip 77 from ARAC 1 to the given depot with one line, 4 ARMUT (A1); BAL (B1) has a card.
+    Private Shared Sub KayitliFis(ByVal girisDepo As String)
+        Kart("A1", "ARMUT", "", "", 10)
+        Kart("B1", "BAL", "", "", 40)
+        Db.Sql(Db.Local, "INSERT INTO TBLDEPOHARDETBAG (Tarih, CikisDepo, GirisDepo, IslemTipi, FisNo, PocketIslemNo) VALUES ('2026-03-02 00:00:00', 'ARAC 1', @p0, 'Depo Virman', 77, 5)", girisDepo)
+        Db.Sql(Db.Local, "INSERT INTO TBLSTOKHAR (FisNo, HareketTuru, StokKodu, StokAdi, Miktar, FaturaMiktari, Birim, GC, Depo, PocketIslemNo, ToplamOkutma) VALUES (77, 'V', 'A1', 'ARMUT', 4, 4, 'ADET', 'G', 'MERKEZ DEPO', 5, 1)")
+    End Sub
+
     <Fact>
     Public Sub S3_a_slip_printed_edited_and_deleted()
         Db.Sql(Db.Local, "INSERT INTO TBLGRUP (GrupAdi, Turu) VALUES ('MERKEZ DEPO', 'D'), ('ARAC 1', 'D')")
-        Kart("A1", "ARMUT", "", "", 10)
-        Kart("B1", "BAL", "", "", 40)
-        Db.Sql(Db.Local, "INSERT INTO TBLDEPOHARDETBAG (Tarih, CikisDepo, GirisDepo, IslemTipi, FisNo, PocketIslemNo) VALUES ('2026-03-02 00:00:00', 'ARAC 1', 'MERKEZ DEPO', 'Depo Virman', 77, 5)")
-        Db.Sql(Db.Local, "INSERT INTO TBLSTOKHAR (FisNo, HareketTuru, StokKodu, StokAdi, Miktar, FaturaMiktari, Birim, GC, Depo, PocketIslemNo, ToplamOkutma) VALUES (77, 'V', 'A1', 'ARMUT', 4, 4, 'ADET', 'G', 'MERKEZ DEPO', 5, 1)")
+        KayitliFis("MERKEZ DEPO")
         Ui.Run(Sub()
                    Ac("Stok", Function(m) m.lstStok, "Depo Virman")
                    Dim depo As DalviNia.DepoVirman = DalviNia.My.MyProject.Forms.DepoVirman
@@ -290,10 +295,7 @@ Public Class StockTests
     <Fact>
     Public Sub A_scan_on_a_slip_between_two_other_depots_is_refused()
         Db.Sql(Db.Local, "INSERT INTO TBLGRUP (GrupAdi, Turu) VALUES ('ARAC 1', 'D'), ('ARAC 2', 'D')")
-        Kart("A1", "ARMUT", "", "", 10)
-        Kart("B1", "BAL", "", "", 40)
-        Db.Sql(Db.Local, "INSERT INTO TBLDEPOHARDETBAG (Tarih, CikisDepo, GirisDepo, IslemTipi, FisNo, PocketIslemNo) VALUES ('2026-03-02 00:00:00', 'ARAC 1', 'ARAC 2', 'Depo Virman', 77, 5)")
-        Db.Sql(Db.Local, "INSERT INTO TBLSTOKHAR (FisNo, HareketTuru, StokKodu, StokAdi, Miktar, FaturaMiktari, Birim, GC, Depo, PocketIslemNo, ToplamOkutma) VALUES (77, 'V', 'A1', 'ARMUT', 4, 4, 'ADET', 'G', 'MERKEZ DEPO', 5, 1)")
+        KayitliFis("ARAC 2")
         Ui.Run(Sub()
                    Ac("Stok", Function(m) m.lstStok, "Depo Virman")
                    Dim depo As DalviNia.DepoVirman = DalviNia.My.MyProject.Forms.DepoVirman
